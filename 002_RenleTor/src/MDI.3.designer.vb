@@ -1,0 +1,55 @@
+Partial Class MDI
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents BarSubItem7 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents btnConCce As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bsiEstLote As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents btnInut As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pb1 As DevExpress.XtraEditors.Repository.RepositoryItemProgressBar
+    Friend WithEvents RibbonPage2 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup6 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup20 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup19 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup5 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rpgMigracao As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rpgQuery As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup16 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rpSistema As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents btnDanfe As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ofdArquivo As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents RepositoryItemPictureEdit3 As DevExpress.XtraEditors.Repository.RepositoryItemPictureEdit
+    Friend WithEvents btnEmitir As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnConsultar As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnRelCancelamento As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnRelInutilizacao As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnExecutaQuery As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage4 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents btnNfeCancelar As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup4 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnCCe As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pnlPrincipal As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents btnExcluirTeste As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup9 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnConsultaChave As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup10 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnConsultaChave2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItem1 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents btnAtualizarTabelas As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pnlAviso As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PictureEdit2 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnCadCliente As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnCadProduto As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnCadFornecedor As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnCadTransportadora As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage5 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup12 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnAlterarSenha As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnCadUsuario As DevExpress.XtraBars.BarButtonItem
+End Class

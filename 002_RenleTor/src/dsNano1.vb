@@ -1,0 +1,5 @@
+Partial Class dsNano
+    Partial Public Class BancoDataTable
+
+    End Class
+End Class

@@ -1,0 +1,64 @@
+Partial Class frmEmisaoNfe
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents txtNomePro As Campos.NanoCampo
+    Friend WithEvents txtQtd As Campos.NanoCampo
+    Friend WithEvents txtValor As Campos.NanoCampo
+    Friend WithEvents DataColumn62 As System.Data.DataColumn
+    Friend WithEvents colVCalcCred As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents tbDup As System.Data.DataTable
+    Friend WithEvents DataColumn63 As System.Data.DataColumn
+    Friend WithEvents DataColumn64 As System.Data.DataColumn
+    Friend WithEvents DataColumn65 As System.Data.DataColumn
+    Friend WithEvents DataColumn66 As System.Data.DataColumn
+    Friend WithEvents pnlDuplicata As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GridControl3 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents grd4 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colCodigo2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNumero2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colData As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colValor As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnExcluirDup As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnAddDup As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents dtDataDup As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents txtNumDuplicata As Campos.NanoCampo
+    Friend WithEvents txtValDuplicata As Campos.NanoCampo
+    Friend WithEvents pnlFatura As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents txtNumFatura As Campos.NanoCampo
+    Friend WithEvents txtValOrigFatura As Campos.NanoCampo
+    Friend WithEvents txtValDescFatura As Campos.NanoCampo
+    Friend WithEvents txtValLiqFatura As Campos.NanoCampo
+    Friend WithEvents XtraTabPage8 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents LabelControl70 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents memContribuinte As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents LabelControl69 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents memFisco As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents cboIndPag As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl88 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnNatOpe As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PanelControl11 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents grpVal As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GaugeControl1 As DevExpress.XtraGauges.Win.GaugeControl
+    Friend WithEvents txtTotal As DevExpress.XtraGauges.Win.Gauges.Digital.DigitalGauge
+    Private WithEvents DigitalBackgroundLayerComponent1 As DevExpress.XtraGauges.Win.Gauges.Digital.DigitalBackgroundLayerComponent
+    Friend WithEvents lblValDesc As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtValorDesconto As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPor As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblDesc As System.Windows.Forms.Label
+    Friend WithEvents txtDesconto As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents gauMobra As DevExpress.XtraGauges.Win.GaugeControl
+    Friend WithEvents txtTotalItens As DevExpress.XtraGauges.Win.Gauges.Digital.DigitalGauge
+    Private WithEvents DigitalBackgroundLayerComponent3 As DevExpress.XtraGauges.Win.Gauges.Digital.DigitalBackgroundLayerComponent
+    Friend WithEvents pcLinha As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GaugeControl2 As DevExpress.XtraGauges.Win.GaugeControl
+    Friend WithEvents txtTotProd As DevExpress.XtraGauges.Win.Gauges.Digital.DigitalGauge
+    Private WithEvents DigitalBackgroundLayerComponent2 As DevExpress.XtraGauges.Win.Gauges.Digital.DigitalBackgroundLayerComponent
+    Friend WithEvents colUniSemDesc As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents DataColumn67 As System.Data.DataColumn
+    Friend WithEvents colValAprox As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GaugeControl3 As DevExpress.XtraGauges.Win.GaugeControl
+    Friend WithEvents txtTotalAproximado As DevExpress.XtraGauges.Win.Gauges.Digital.DigitalGauge
+    Private WithEvents DigitalBackgroundLayerComponent4 As DevExpress.XtraGauges.Win.Gauges.Digital.DigitalBackgroundLayerComponent
+
+End Class
