@@ -94,13 +94,13 @@ Public Class frmUpdate
                 Select Case intContador
                     Case 1
                         IO.File.Delete(My.Application.Info.DirectoryPath & "\RenleTor.exe.gz")
-                        WC.DownloadFile("https://updates.example/renletor/RenleTor.exe.gz?attredirects=0&d=1", My.Application.Info.DirectoryPath & "\RenleTor.exe.gz")
+                        WC.DownloadFile(My.Settings.EnderecoAtualizacao & "RenleTor.exe.gz?attredirects=0&d=1", My.Application.Info.DirectoryPath & "\RenleTor.exe.gz")
                     Case 2
                         IO.File.Delete(My.Application.Info.DirectoryPath & "\RenleTor.pdb.gz")
-                        WC.DownloadFile("https://updates.example/renletor/RenleTor.pdb.gz?attredirects=0&d=1", My.Application.Info.DirectoryPath & "\RenleTor.pdb.gz")
+                        WC.DownloadFile(My.Settings.EnderecoAtualizacao & "RenleTor.pdb.gz?attredirects=0&d=1", My.Application.Info.DirectoryPath & "\RenleTor.pdb.gz")
                     Case 3
                         IO.File.Delete(My.Application.Info.DirectoryPath & "\RenleTor.xml.gz")
-                        WC.DownloadFile("https://updates.example/renletor/RenleTor.xml.gz?attredirects=0&d=1", My.Application.Info.DirectoryPath & "\RenleTor.xml.gz")
+                        WC.DownloadFile(My.Settings.EnderecoAtualizacao & "RenleTor.xml.gz?attredirects=0&d=1", My.Application.Info.DirectoryPath & "\RenleTor.xml.gz")
                 End Select
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Information)

@@ -58,8 +58,8 @@ Partial Public Class MDI
     Private Sub AvisosImagem1()
         Dim wcImage As New WebClient
         '  'ler imagem do servidor
-        tImage = Image.FromStream(New MemoryStream(wcImage.DownloadData("http://www.servidor-avisos.example/imagens/aviso.png")))
-        tImage2 = Image.FromStream(New MemoryStream(wcImage.DownloadData("http://www.servidor-avisos.example/imagens/plano_plus.png")))
+        tImage = Image.FromStream(New MemoryStream(wcImage.DownloadData(My.Settings.AvisoImagem1)))
+        tImage2 = Image.FromStream(New MemoryStream(wcImage.DownloadData(My.Settings.AvisoImagem2)))
         mThreadImagem1.Abort()
     End Sub
 #End Region
@@ -96,7 +96,7 @@ Partial Public Class MDI
 
     Private Sub PictureEdit3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureEdit3.Click
         If PictureEdit3.Cursor = Cursors.Hand Then
-            System.Diagnostics.Process.Start("http://www.servidor-avisos.example/contratar/")
+            System.Diagnostics.Process.Start(My.Settings.AvisoContratar)
         End If
     End Sub
 End Class

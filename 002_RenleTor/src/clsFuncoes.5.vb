@@ -513,7 +513,7 @@ Partial Public Class clsFuncoes
     End Function
     Public Shared Function CarregarDadosMySQL(ByVal parCmdSql As String, ByVal parGrid As GridControl) As Boolean
 
-        Dim MySqlString = "server=mysql.vendor.example;User Id=app_user;Password=YOUR_PASSWORD;database=app_db;Convert Zero Datetime=True"
+        Dim MySqlString = My.Settings.StringMySQL
         Dim myConnection As New MySqlConnection
         myConnection.ConnectionString = MySqlString
         myConnection.Open()
@@ -543,7 +543,7 @@ Partial Public Class clsFuncoes
     End Function
     Public Shared Function CarregarDataTableMySQL(ByVal parCmdSql As String) As DataTable
 
-        Dim MySqlString = "server=mysql.vendor.example;User Id=app_user;Password=YOUR_PASSWORD;database=app_db;Convert Zero Datetime=True"
+        Dim MySqlString = My.Settings.StringMySQL
         Dim myConnection As New MySqlConnection
         myConnection.ConnectionString = MySqlString
         myConnection.Open()
@@ -576,7 +576,7 @@ Partial Public Class clsFuncoes
         Try
 
             Dim conexao As Object = New MySql.Data.MySqlClient.MySqlConnection( _
-            "server=mysql.vendor.example;User Id=app_user;Password=YOUR_PASSWORD;database=app_db")
+            My.Settings.StringMySQL)
 
             conexao.open()
 
@@ -604,7 +604,7 @@ Partial Public Class clsFuncoes
 
         Try
             Dim conexao As Object = New MySql.Data.MySqlClient.MySqlConnection( _
-            "server=mysql.vendor.example;User Id=app_user;Password=YOUR_PASSWORD;database=app_db")
+            My.Settings.StringMySQL)
 
             conexao.open()
 

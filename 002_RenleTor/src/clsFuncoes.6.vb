@@ -103,7 +103,7 @@ Partial Public Class clsFuncoes
         Dim cont As Integer
         Dim parNome, parEstado, parEndereco As String
 
-        If WelterenBanco = "0" Then
+        If NanoBanco = "0" Then
             txtXML = LerArquivo(PastaWebServices & "\WebServices.xml", True)
             If VersaoXml <> "2.00" Then
                 txtXML = LerArquivo(PastaWebServices & "\WebServices_3.10.xml", True)

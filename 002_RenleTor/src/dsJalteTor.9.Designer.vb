@@ -588,6 +588,607 @@ Partial Public Class dsJalteTor
             End Get
         End Property
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NumeroColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNumero
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ComplementoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnComplemento
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BairroColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBairro
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CepColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCep
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CidadeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCidade
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property EstadoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEstado
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TelefoneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTelefone
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FaxColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFax
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CelularColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCelular
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property EmailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEmail
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DataColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnData
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FantasiaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFantasia
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ObservacaoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnObservacao
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property InadimplenteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInadimplente
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property StatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStatus
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NascimentoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNascimento
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SexoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSexo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LimiteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLimite
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property EmpresaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEmpresa
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TelEmpresaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTelEmpresa
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SalarioColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSalario
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CreditoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCredito
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MarcasColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMarcas
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CodConfigColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodConfig
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Pessoa1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPessoa1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Pessoa2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPessoa2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property RG1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRG1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property RG2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRG2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property InativoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInativo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TempoTrabalhoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTempoTrabalho
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MoradiaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMoradia
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NomeConjugeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNomeConjuge
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TelConjugeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTelConjuge
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SuframaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSuframa
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CodMunicipioColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodMunicipio
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CodPaisColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodPais
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NomePaisColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNomePais
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As ClienteRow
+            Get
+                Return CType(Me.Rows(index),ClienteRow)
+            End Get
+        End Property
+        
+        Public Event ClienteRowChanging As ClienteRowChangeEventHandler
+        
+        Public Event ClienteRowChanged As ClienteRowChangeEventHandler
+        
+        Public Event ClienteRowDeleting As ClienteRowChangeEventHandler
+        
+        Public Event ClienteRowDeleted As ClienteRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddClienteRow(ByVal row As ClienteRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddClienteRow(ByVal Nome As String, ByVal RGIE As String, ByVal CPF As String, ByVal Endereco As String, ByVal Numero As String, ByVal Complemento As String, ByVal Bairro As String, ByVal Cep As String, ByVal Cidade As String, ByVal Estado As String, ByVal Telefone As String, ByVal Fax As String, ByVal Celular As String, ByVal Email As String, ByVal Data As Date, ByVal Fantasia As String, ByVal Observacao As String, ByVal Inadimplente As Boolean, ByVal Status As String, ByVal Nascimento As Date, ByVal Sexo As String, ByVal Limite As String, ByVal Empresa As String, ByVal TelEmpresa As String, ByVal Salario As String, ByVal Credito As String, ByVal Marcas As String, ByVal CodConfig As Integer, ByVal Pessoa1 As String, ByVal Pessoa2 As String, ByVal RG1 As String, ByVal RG2 As String, ByVal Inativo As Boolean, ByVal TempoTrabalho As String, ByVal Moradia As String, ByVal NomeConjuge As String, ByVal TelConjuge As String, ByVal Suframa As String, ByVal CodMunicipio As String, ByVal CodPais As String, ByVal NomePais As String) As ClienteRow
+            Dim rowClienteRow As ClienteRow = CType(Me.NewRow,ClienteRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, Nome, RGIE, CPF, Endereco, Numero, Complemento, Bairro, Cep, Cidade, Estado, Telefone, Fax, Celular, Email, Data, Fantasia, Observacao, Inadimplente, Status, Nascimento, Sexo, Limite, Empresa, TelEmpresa, Salario, Credito, Marcas, CodConfig, Pessoa1, Pessoa2, RG1, RG2, Inativo, TempoTrabalho, Moradia, NomeConjuge, TelConjuge, Suframa, CodMunicipio, CodPais, NomePais}
+            rowClienteRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowClienteRow)
+            Return rowClienteRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByCodigo(ByVal Codigo As Integer) As ClienteRow
+            Return CType(Me.Rows.Find(New Object() {Codigo}),ClienteRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As ClienteDataTable = CType(MyBase.Clone,ClienteDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New ClienteDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnNome = MyBase.Columns("Nome")
+            Me.columnRGIE = MyBase.Columns("RGIE")
+            Me.columnCPF = MyBase.Columns("CPF")
+            Me.columnEndereco = MyBase.Columns("Endereco")
+            Me.columnNumero = MyBase.Columns("Numero")
+            Me.columnComplemento = MyBase.Columns("Complemento")
+            Me.columnBairro = MyBase.Columns("Bairro")
+            Me.columnCep = MyBase.Columns("Cep")
+            Me.columnCidade = MyBase.Columns("Cidade")
+            Me.columnEstado = MyBase.Columns("Estado")
+            Me.columnTelefone = MyBase.Columns("Telefone")
+            Me.columnFax = MyBase.Columns("Fax")
+            Me.columnCelular = MyBase.Columns("Celular")
+            Me.columnEmail = MyBase.Columns("Email")
+            Me.columnData = MyBase.Columns("Data")
+            Me.columnFantasia = MyBase.Columns("Fantasia")
+            Me.columnObservacao = MyBase.Columns("Observacao")
+            Me.columnInadimplente = MyBase.Columns("Inadimplente")
+            Me.columnStatus = MyBase.Columns("Status")
+            Me.columnNascimento = MyBase.Columns("Nascimento")
+            Me.columnSexo = MyBase.Columns("Sexo")
+            Me.columnLimite = MyBase.Columns("Limite")
+            Me.columnEmpresa = MyBase.Columns("Empresa")
+            Me.columnTelEmpresa = MyBase.Columns("TelEmpresa")
+            Me.columnSalario = MyBase.Columns("Salario")
+            Me.columnCredito = MyBase.Columns("Credito")
+            Me.columnMarcas = MyBase.Columns("Marcas")
+            Me.columnCodConfig = MyBase.Columns("CodConfig")
+            Me.columnPessoa1 = MyBase.Columns("Pessoa1")
+            Me.columnPessoa2 = MyBase.Columns("Pessoa2")
+            Me.columnRG1 = MyBase.Columns("RG1")
+            Me.columnRG2 = MyBase.Columns("RG2")
+            Me.columnInativo = MyBase.Columns("Inativo")
+            Me.columnTempoTrabalho = MyBase.Columns("TempoTrabalho")
+            Me.columnMoradia = MyBase.Columns("Moradia")
+            Me.columnNomeConjuge = MyBase.Columns("NomeConjuge")
+            Me.columnTelConjuge = MyBase.Columns("TelConjuge")
+            Me.columnSuframa = MyBase.Columns("Suframa")
+            Me.columnCodMunicipio = MyBase.Columns("CodMunicipio")
+            Me.columnCodPais = MyBase.Columns("CodPais")
+            Me.columnNomePais = MyBase.Columns("NomePais")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnNome = New Global.System.Data.DataColumn("Nome", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNome)
+            Me.columnRGIE = New Global.System.Data.DataColumn("RGIE", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRGIE)
+            Me.columnCPF = New Global.System.Data.DataColumn("CPF", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCPF)
+            Me.columnEndereco = New Global.System.Data.DataColumn("Endereco", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEndereco)
+            Me.columnNumero = New Global.System.Data.DataColumn("Numero", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNumero)
+            Me.columnComplemento = New Global.System.Data.DataColumn("Complemento", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnComplemento)
+            Me.columnBairro = New Global.System.Data.DataColumn("Bairro", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBairro)
+            Me.columnCep = New Global.System.Data.DataColumn("Cep", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCep)
+            Me.columnCidade = New Global.System.Data.DataColumn("Cidade", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCidade)
+            Me.columnEstado = New Global.System.Data.DataColumn("Estado", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEstado)
+            Me.columnTelefone = New Global.System.Data.DataColumn("Telefone", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTelefone)
+            Me.columnFax = New Global.System.Data.DataColumn("Fax", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFax)
+            Me.columnCelular = New Global.System.Data.DataColumn("Celular", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCelular)
+            Me.columnEmail = New Global.System.Data.DataColumn("Email", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEmail)
+            Me.columnData = New Global.System.Data.DataColumn("Data", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnData)
+            Me.columnFantasia = New Global.System.Data.DataColumn("Fantasia", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFantasia)
+            Me.columnObservacao = New Global.System.Data.DataColumn("Observacao", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnObservacao)
+            Me.columnInadimplente = New Global.System.Data.DataColumn("Inadimplente", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInadimplente)
+            Me.columnStatus = New Global.System.Data.DataColumn("Status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStatus)
+            Me.columnNascimento = New Global.System.Data.DataColumn("Nascimento", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNascimento)
+            Me.columnSexo = New Global.System.Data.DataColumn("Sexo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSexo)
+            Me.columnLimite = New Global.System.Data.DataColumn("Limite", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLimite)
+            Me.columnEmpresa = New Global.System.Data.DataColumn("Empresa", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEmpresa)
+            Me.columnTelEmpresa = New Global.System.Data.DataColumn("TelEmpresa", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTelEmpresa)
+            Me.columnSalario = New Global.System.Data.DataColumn("Salario", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSalario)
+            Me.columnCredito = New Global.System.Data.DataColumn("Credito", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCredito)
+            Me.columnMarcas = New Global.System.Data.DataColumn("Marcas", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMarcas)
+            Me.columnCodConfig = New Global.System.Data.DataColumn("CodConfig", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodConfig)
+            Me.columnPessoa1 = New Global.System.Data.DataColumn("Pessoa1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPessoa1)
+            Me.columnPessoa2 = New Global.System.Data.DataColumn("Pessoa2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPessoa2)
+            Me.columnRG1 = New Global.System.Data.DataColumn("RG1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRG1)
+            Me.columnRG2 = New Global.System.Data.DataColumn("RG2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRG2)
+            Me.columnInativo = New Global.System.Data.DataColumn("Inativo", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInativo)
+            Me.columnTempoTrabalho = New Global.System.Data.DataColumn("TempoTrabalho", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTempoTrabalho)
+            Me.columnMoradia = New Global.System.Data.DataColumn("Moradia", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMoradia)
+            Me.columnNomeConjuge = New Global.System.Data.DataColumn("NomeConjuge", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNomeConjuge)
+            Me.columnTelConjuge = New Global.System.Data.DataColumn("TelConjuge", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTelConjuge)
+            Me.columnSuframa = New Global.System.Data.DataColumn("Suframa", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSuframa)
+            Me.columnCodMunicipio = New Global.System.Data.DataColumn("CodMunicipio", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodMunicipio)
+            Me.columnCodPais = New Global.System.Data.DataColumn("CodPais", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodPais)
+            Me.columnNomePais = New Global.System.Data.DataColumn("NomePais", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNomePais)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
+            Me.columnCodigo.AutoIncrement = true
+            Me.columnCodigo.AllowDBNull = false
+            Me.columnCodigo.ReadOnly = true
+            Me.columnCodigo.Unique = true
+            Me.columnNome.MaxLength = 150
+            Me.columnRGIE.MaxLength = 15
+            Me.columnCPF.MaxLength = 25
+            Me.columnEndereco.MaxLength = 150
+            Me.columnNumero.MaxLength = 10
+            Me.columnComplemento.MaxLength = 75
+            Me.columnBairro.MaxLength = 100
+            Me.columnCep.MaxLength = 20
+            Me.columnCidade.MaxLength = 80
+            Me.columnEstado.MaxLength = 40
+            Me.columnTelefone.MaxLength = 18
+            Me.columnFax.MaxLength = 18
+            Me.columnCelular.MaxLength = 18
+            Me.columnEmail.MaxLength = 50
+            Me.columnFantasia.MaxLength = 80
+            Me.columnObservacao.MaxLength = 2147483647
+            Me.columnStatus.MaxLength = 1
+            Me.columnSexo.MaxLength = 1
+            Me.columnLimite.MaxLength = 18
+            Me.columnEmpresa.MaxLength = 100
+            Me.columnTelEmpresa.MaxLength = 18
+            Me.columnSalario.MaxLength = 18
+            Me.columnCredito.MaxLength = 18
+            Me.columnMarcas.MaxLength = 200
+            Me.columnPessoa1.MaxLength = 100
+            Me.columnPessoa2.MaxLength = 100
+            Me.columnRG1.MaxLength = 15
+            Me.columnRG2.MaxLength = 15
+            Me.columnTempoTrabalho.MaxLength = 255
+            Me.columnMoradia.MaxLength = 255
+            Me.columnNomeConjuge.MaxLength = 255
+            Me.columnTelConjuge.MaxLength = 255
+            Me.columnSuframa.MaxLength = 255
+            Me.columnCodMunicipio.MaxLength = 255
+            Me.columnCodPais.MaxLength = 255
+            Me.columnNomePais.MaxLength = 255
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewClienteRow() As ClienteRow
+            Return CType(Me.NewRow,ClienteRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New ClienteRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(ClienteRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent ClienteRowChanged(Me, New ClienteRowChangeEvent(CType(e.Row,ClienteRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent ClienteRowChanging(Me, New ClienteRowChangeEvent(CType(e.Row,ClienteRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent ClienteRowDeleted(Me, New ClienteRowChangeEvent(CType(e.Row,ClienteRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent ClienteRowDeleting(Me, New ClienteRowChangeEvent(CType(e.Row,ClienteRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveClienteRow(ByVal row As ClienteRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+            Dim ds As dsJalteTor = New dsJalteTor
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "ClienteDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
     End Class
     
 End Class

@@ -669,6 +669,562 @@ Partial Public Class dsNano
             End Get
         End Property
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CodigoBarraColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigoBarra
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NivelComboCodCFColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNivelComboCodCF
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DescontoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesconto
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SetorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSetor
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TipoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTipo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As ProdutoRow
+            Get
+                Return CType(Me.Rows(index),ProdutoRow)
+            End Get
+        End Property
+        
+        Public Event ProdutoRowChanging As ProdutoRowChangeEventHandler
+        
+        Public Event ProdutoRowChanged As ProdutoRowChangeEventHandler
+        
+        Public Event ProdutoRowDeleting As ProdutoRowChangeEventHandler
+        
+        Public Event ProdutoRowDeleted As ProdutoRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddProdutoRow(ByVal row As ProdutoRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddProdutoRow(ByVal Nome As String, ByVal UnidadeMedida As String, ByVal Valor As String, ByVal ValorCusto As String, ByVal Locacao As String, ByVal CodigoInterno As String, ByVal Porcentagens As String, ByVal Fabricante As String, ByVal parentGrupoRowByfk_Produto As GrupoRow, ByVal Obs As String, ByVal Data As String, ByVal CodigoBarra As String, ByVal NivelComboCodCF As String, ByVal Desconto As String, ByVal Setor As String, ByVal Tipo As String) As ProdutoRow
+            Dim rowProdutoRow As ProdutoRow = CType(Me.NewRow,ProdutoRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, Nome, UnidadeMedida, Valor, ValorCusto, Locacao, CodigoInterno, Porcentagens, Fabricante, Nothing, Obs, Data, CodigoBarra, NivelComboCodCF, Desconto, Setor, Tipo}
+            If (Not (parentGrupoRowByfk_Produto) Is Nothing) Then
+                columnValuesArray(9) = parentGrupoRowByfk_Produto(1)
+            End If
+            rowProdutoRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowProdutoRow)
+            Return rowProdutoRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByCodigo(ByVal Codigo As Integer) As ProdutoRow
+            Return CType(Me.Rows.Find(New Object() {Codigo}),ProdutoRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As ProdutoDataTable = CType(MyBase.Clone,ProdutoDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New ProdutoDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnNome = MyBase.Columns("Nome")
+            Me.columnUnidadeMedida = MyBase.Columns("UnidadeMedida")
+            Me.columnValor = MyBase.Columns("Valor")
+            Me.columnValorCusto = MyBase.Columns("ValorCusto")
+            Me.columnLocacao = MyBase.Columns("Locacao")
+            Me.columnCodigoInterno = MyBase.Columns("CodigoInterno")
+            Me.columnPorcentagens = MyBase.Columns("Porcentagens")
+            Me.columnFabricante = MyBase.Columns("Fabricante")
+            Me.columnGrupo = MyBase.Columns("Grupo")
+            Me.columnObs = MyBase.Columns("Obs")
+            Me.columnData = MyBase.Columns("Data")
+            Me.columnCodigoBarra = MyBase.Columns("CodigoBarra")
+            Me.columnNivelComboCodCF = MyBase.Columns("NivelComboCodCF")
+            Me.columnDesconto = MyBase.Columns("Desconto")
+            Me.columnSetor = MyBase.Columns("Setor")
+            Me.columnTipo = MyBase.Columns("Tipo")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnNome = New Global.System.Data.DataColumn("Nome", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNome)
+            Me.columnUnidadeMedida = New Global.System.Data.DataColumn("UnidadeMedida", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnidadeMedida)
+            Me.columnValor = New Global.System.Data.DataColumn("Valor", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValor)
+            Me.columnValorCusto = New Global.System.Data.DataColumn("ValorCusto", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValorCusto)
+            Me.columnLocacao = New Global.System.Data.DataColumn("Locacao", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLocacao)
+            Me.columnCodigoInterno = New Global.System.Data.DataColumn("CodigoInterno", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigoInterno)
+            Me.columnPorcentagens = New Global.System.Data.DataColumn("Porcentagens", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPorcentagens)
+            Me.columnFabricante = New Global.System.Data.DataColumn("Fabricante", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFabricante)
+            Me.columnGrupo = New Global.System.Data.DataColumn("Grupo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGrupo)
+            Me.columnObs = New Global.System.Data.DataColumn("Obs", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnObs)
+            Me.columnData = New Global.System.Data.DataColumn("Data", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnData)
+            Me.columnCodigoBarra = New Global.System.Data.DataColumn("CodigoBarra", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigoBarra)
+            Me.columnNivelComboCodCF = New Global.System.Data.DataColumn("NivelComboCodCF", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNivelComboCodCF)
+            Me.columnDesconto = New Global.System.Data.DataColumn("Desconto", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesconto)
+            Me.columnSetor = New Global.System.Data.DataColumn("Setor", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSetor)
+            Me.columnTipo = New Global.System.Data.DataColumn("Tipo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipo)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
+            Me.columnCodigo.AutoIncrement = true
+            Me.columnCodigo.AllowDBNull = false
+            Me.columnCodigo.Unique = true
+            Me.columnNome.MaxLength = 255
+            Me.columnUnidadeMedida.MaxLength = 255
+            Me.columnValor.MaxLength = 18
+            Me.columnValorCusto.MaxLength = 18
+            Me.columnLocacao.MaxLength = 255
+            Me.columnCodigoInterno.MaxLength = 255
+            Me.columnPorcentagens.MaxLength = 255
+            Me.columnFabricante.MaxLength = 255
+            Me.columnGrupo.MaxLength = 255
+            Me.columnObs.MaxLength = 536870910
+            Me.columnData.MaxLength = 255
+            Me.columnCodigoBarra.MaxLength = 255
+            Me.columnNivelComboCodCF.MaxLength = 255
+            Me.columnDesconto.MaxLength = 18
+            Me.columnSetor.MaxLength = 255
+            Me.columnTipo.MaxLength = 255
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewProdutoRow() As ProdutoRow
+            Return CType(Me.NewRow,ProdutoRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New ProdutoRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(ProdutoRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.ProdutoRowChangedEvent) Is Nothing) Then
+                RaiseEvent ProdutoRowChanged(Me, New ProdutoRowChangeEvent(CType(e.Row,ProdutoRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.ProdutoRowChangingEvent) Is Nothing) Then
+                RaiseEvent ProdutoRowChanging(Me, New ProdutoRowChangeEvent(CType(e.Row,ProdutoRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.ProdutoRowDeletedEvent) Is Nothing) Then
+                RaiseEvent ProdutoRowDeleted(Me, New ProdutoRowChangeEvent(CType(e.Row,ProdutoRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.ProdutoRowDeletingEvent) Is Nothing) Then
+                RaiseEvent ProdutoRowDeleting(Me, New ProdutoRowChangeEvent(CType(e.Row,ProdutoRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveProdutoRow(ByVal row As ProdutoRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+            Dim ds As dsNano = New dsNano
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "ProdutoDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class QtdeDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnCodigo As Global.System.Data.DataColumn
+        
+        Private columnCodProd As Global.System.Data.DataColumn
+        
+        Private columnTamanho As Global.System.Data.DataColumn
+        
+        Private columnQtdMinima As Global.System.Data.DataColumn
+        
+        Private columnQtd As Global.System.Data.DataColumn
+        
+        Private columnLote As Global.System.Data.DataColumn
+        
+        Private columnEmFalta As Global.System.Data.DataColumn
+        
+        Private columnValorCusto As Global.System.Data.DataColumn
+        
+        Private columnAcabou As Global.System.Data.DataColumn
+        
+        Private columnCodConfig As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Qtde"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CodProdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodProd
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TamanhoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTamanho
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QtdMinimaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQtdMinima
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QtdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQtd
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LoteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLote
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property EmFaltaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEmFalta
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ValorCustoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnValorCusto
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property AcabouColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcabou
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CodConfigColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodConfig
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As QtdeRow
+            Get
+                Return CType(Me.Rows(index),QtdeRow)
+            End Get
+        End Property
+        
+        Public Event QtdeRowChanging As QtdeRowChangeEventHandler
+        
+        Public Event QtdeRowChanged As QtdeRowChangeEventHandler
+        
+        Public Event QtdeRowDeleting As QtdeRowChangeEventHandler
+        
+        Public Event QtdeRowDeleted As QtdeRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddQtdeRow(ByVal row As QtdeRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddQtdeRow(ByVal parentProdutoRowByfk_Prod As ProdutoRow, ByVal Tamanho As String, ByVal QtdMinima As String, ByVal Qtd As String, ByVal Lote As String, ByVal EmFalta As String, ByVal ValorCusto As String, ByVal Acabou As Boolean, ByVal CodConfig As Integer) As QtdeRow
+            Dim rowQtdeRow As QtdeRow = CType(Me.NewRow,QtdeRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, Nothing, Tamanho, QtdMinima, Qtd, Lote, EmFalta, ValorCusto, Acabou, CodConfig}
+            If (Not (parentProdutoRowByfk_Prod) Is Nothing) Then
+                columnValuesArray(1) = parentProdutoRowByfk_Prod(0)
+            End If
+            rowQtdeRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowQtdeRow)
+            Return rowQtdeRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByCodigo(ByVal Codigo As Integer) As QtdeRow
+            Return CType(Me.Rows.Find(New Object() {Codigo}),QtdeRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As QtdeDataTable = CType(MyBase.Clone,QtdeDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New QtdeDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnCodProd = MyBase.Columns("CodProd")
+            Me.columnTamanho = MyBase.Columns("Tamanho")
+            Me.columnQtdMinima = MyBase.Columns("QtdMinima")
+            Me.columnQtd = MyBase.Columns("Qtd")
+            Me.columnLote = MyBase.Columns("Lote")
+            Me.columnEmFalta = MyBase.Columns("EmFalta")
+            Me.columnValorCusto = MyBase.Columns("ValorCusto")
+            Me.columnAcabou = MyBase.Columns("Acabou")
+            Me.columnCodConfig = MyBase.Columns("CodConfig")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnCodProd = New Global.System.Data.DataColumn("CodProd", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodProd)
+            Me.columnTamanho = New Global.System.Data.DataColumn("Tamanho", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTamanho)
+            Me.columnQtdMinima = New Global.System.Data.DataColumn("QtdMinima", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQtdMinima)
+            Me.columnQtd = New Global.System.Data.DataColumn("Qtd", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQtd)
+            Me.columnLote = New Global.System.Data.DataColumn("Lote", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLote)
+            Me.columnEmFalta = New Global.System.Data.DataColumn("EmFalta", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEmFalta)
+            Me.columnValorCusto = New Global.System.Data.DataColumn("ValorCusto", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValorCusto)
+            Me.columnAcabou = New Global.System.Data.DataColumn("Acabou", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcabou)
+            Me.columnCodConfig = New Global.System.Data.DataColumn("CodConfig", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodConfig)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
+            Me.columnCodigo.AutoIncrement = true
+            Me.columnCodigo.AllowDBNull = false
+            Me.columnCodigo.Unique = true
+            Me.columnTamanho.MaxLength = 255
+            Me.columnQtdMinima.MaxLength = 18
+            Me.columnQtd.MaxLength = 18
+            Me.columnLote.MaxLength = 255
+            Me.columnEmFalta.MaxLength = 255
+            Me.columnValorCusto.MaxLength = 18
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewQtdeRow() As QtdeRow
+            Return CType(Me.NewRow,QtdeRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New QtdeRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(QtdeRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent QtdeRowChanged(Me, New QtdeRowChangeEvent(CType(e.Row,QtdeRow), e.Action))
+        End Sub
     End Class
     
 End Class

@@ -9,7 +9,7 @@ Partial Public Class dsNano
         Implements Global.System.Collections.IEnumerable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function AddRepresentanteRow(ByVal parentFornecedorRowByfk_Fornece As FornecedorRow, ByVal Nome As String, ByVal Tel1 As String, ByVal Tel2 As String, ByVal Web As String) As RepresentanteRow
+        Public Overloads Function AddRepresentanteRow(ByVal parentFornecedorRowByfk_Fornece As FornecedorRow, ByVal Nome As String, ByVal Tel1 As String, ByVal Tel2 As String, ByVal Web As String) As RepresentanteRow
             Dim rowRepresentanteRow As RepresentanteRow = CType(Me.NewRow,RepresentanteRow)
             Dim columnValuesArray() As Object = New Object() {Nothing, Nothing, Nome, Tel1, Tel2, Web}
             If (Not (parentFornecedorRowByfk_Fornece) Is Nothing) Then

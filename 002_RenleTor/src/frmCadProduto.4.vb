@@ -89,7 +89,7 @@ Partial Public Class frmCadProduto
             ' The password is asked only after the user confirms.
             If clsFuncoes.SenhaEstaOK = False Then Exit Sub
             ' "0" selects the non-Access functions, and the Access branch repeats the same steps.
-            If WelterenBanco = "0" Then
+            If NanoBanco = "0" Then
                 If clsFuncoes.Excluir("Delete from Produto where Codigo = " & intCodPro) Then
                     ' The log row is written only when the delete succeeded. Quotes in the name
                     ' are doubled to keep the SQL literal valid.
@@ -183,7 +183,7 @@ Partial Public Class frmCadProduto
         frmGrupo.ShowDialog()
 
         cboGrp.Properties.Items.Clear()
-        If WelterenBanco = "0" Then
+        If NanoBanco = "0" Then
             clsFuncoes.PreencherGrupoSetorCusto("G", cboGrp)
         Else
             clsFuncoes.PreencherGrupoSetorCustoAccess("G", cboGrp)
@@ -283,7 +283,7 @@ Partial Public Class frmCadProduto
             Exit Sub
         End If
 
-        If WelterenBanco = "0" Then
+        If NanoBanco = "0" Then
             ' The typed value is looked up as both an internal code and a barcode, because either
             ' column may hold it.
             clsFuncoes.PesquisarProduto(txtCodBarra, "CodigoInterno")
@@ -324,7 +324,7 @@ Partial Public Class frmCadProduto
             End If
         End If
 
-        If WelterenBanco = "0" Then
+        If NanoBanco = "0" Then
             clsFuncoes.PesquisarProduto(txtCodInt, "CodigoInterno")
 
             ' The barcode lookup runs only if the field is still filled after the code lookup.
@@ -362,7 +362,7 @@ Partial Public Class frmCadProduto
         frmGrupo.ShowDialog()
 
         cboSet.Properties.Items.Clear()
-        If WelterenBanco = "0" Then
+        If NanoBanco = "0" Then
             clsFuncoes.PreencherGrupoSetorCusto("S", cboSet)
         Else
             clsFuncoes.PreencherGrupoSetorCustoAccess("S", cboSet)
@@ -376,7 +376,7 @@ Partial Public Class frmCadProduto
 
         cboFabricante.Properties.Items.Clear()
 
-        If WelterenBanco = "0" Then
+        If NanoBanco = "0" Then
             clsFuncoes.PreencherCombo("Fornecedor where Tipo = 'F'", cboFabricante, 1, "Nome")
         Else
             clsFuncoes.PreencherComboAccess("Fornecedor where Tipo = 'F'", cboFabricante, 1, "Nome")

@@ -62,15 +62,15 @@ Partial Public Class frmEmisaoNfe
 
 
                 ' With segment "1" the same lookup field is labelled as a sale number.
-                If modFuncoes.WelterenSegmento = "1" Then
+                If modFuncoes.NanoSegmento = "1" Then
                     lblCodPed.Text = "Nº Venda"
                 End If
 
             Case 1
 
-                ' For type 1 the order lookup and both panels are shown only when WelterenSegmento
+                ' For type 1 the order lookup and both panels are shown only when NanoSegmento
                 ' is not "0"; otherwise they are hidden as in type 2.
-                If modFuncoes.WelterenSegmento = "0" Then
+                If modFuncoes.NanoSegmento = "0" Then
 
                     txtNomeCli.Enabled = True
                     lblCodPed.Visible = False
@@ -295,12 +295,12 @@ Partial Public Class frmEmisaoNfe
     Private Sub btnNatOpe_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNatOpe.Click
 
         frmCadNatOpe.ShowDialog()
-        ' The list is rebuilt after the dialog closes so natures added there appear. WelterenBanco
+        ' The list is rebuilt after the dialog closes so natures added there appear. NanoBanco
         ' "0" selects the non-Access fill.
         cboNat.Properties.Items.Clear()
 
 
-        If modFuncoes.WelterenBanco = "0" Then
+        If modFuncoes.NanoBanco = "0" Then
             clsFuncoes.PreencherOrdenado("NatOpe", cboNat, 1, "Descricao")
         Else
             clsFuncoes.PreencherOrdenadoAccess("NatOpe", cboNat, 1, "Descricao")
@@ -481,9 +481,9 @@ Partial Public Class frmEmisaoNfe
             Exit Sub
         End If
 
-        If modFuncoes.WelterenBanco = "0" Then
+        If modFuncoes.NanoBanco = "0" Then
             ' The DANFE is built from the authorised XML at
-            ' PastaAutorizadas\<strChave>-procNfe.xml. WelterenBanco picks the SQL or the Access
+            ' PastaAutorizadas\<strChave>-procNfe.xml. NanoBanco picks the SQL or the Access
             ' generator.
             GerarDanfe.GerarDanfeSql(modFuncoes.PastaAutorizadas & "\" & strChave & "-procNfe.xml", True)
         Else

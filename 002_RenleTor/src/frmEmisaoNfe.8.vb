@@ -46,7 +46,7 @@ Partial Public Class frmEmisaoNfe
                             strPessoa = " and CodForn = " & intCodFor
                     End Select
                     Dim tbNota As DataTable = Nothing
-                    If modFuncoes.WelterenBanco = "0" Then
+                    If modFuncoes.NanoBanco = "0" Then
                         tbNota = clsFuncoes.CarregarDataTable("SELECT Chave FROM TotalNfe where Status = 'OK' and CodOrdem = " & strCodOrdem & " and StatusEmitente = '" & StatusEmitente & "' and VNF = " & clsFuncoes.Num(txtTotalNota.Text) & strPessoa)
                     Else
                         tbNota = clsFuncoes.CarregarDataTable("SELECT Chave FROM TotalNfe where Status = 'OK' and CodOrdem = " & strCodOrdem & " and StatusEmitente = '" & StatusEmitente & "' " & strPessoa)
@@ -166,8 +166,8 @@ Partial Public Class frmEmisaoNfe
                 For k = 0 To arrCodOrdem.Length - 1
                     strCodCli = arrCodOrdem(k)
                     If strCodCli <> "" Then
-                        If modFuncoes.WelterenBanco = "0" Then
-                            Select Case WelterenSegmento
+                        If modFuncoes.NanoBanco = "0" Then
+                            Select Case NanoSegmento
                                 Case "0"
                                     If modFuncoes.NomeEmpresa.Contains(modFuncoes.EmpresaBeltetor) Then
                                         clsFuncoes.Atualizar("Update Total set CodNFe = " & strCodOrdem & " where Total.CodigoPedido = '" & strCodCli & "' and CodConfig = " & CodConfig)
@@ -202,7 +202,7 @@ Partial Public Class frmEmisaoNfe
                         strCPF = strCPF + "|" + strCPFS
                     End If
                 Next
-                If modFuncoes.WelterenBanco = "0" Then
+                If modFuncoes.NanoBanco = "0" Then
                     If clsFuncoes.Inserir("INSERT INTO TotalNfe (CodOrdem, CodNF, NumNF, Chave, IndPag, DEmi, DEntSai, HEntSai, CDV, CodCli, VBC, VICMS, VBCST, VST, VProd, VFrete, VSeg, VDesc, VIPI, VPIS, VCOFINS, VOutro, VNF, DCont, HCont, JustCont, NatOp, " & _
                         "TipoNF, TipoImp, TipoEmi, TipoAmb, FinNfe, ProcEmi, VerProc, ModFrete, ObsFisco, ObsCont, CodForn, NomeTrans, CNPJTrans, IETRans, EndTrans, BairroTrans, NumTrans, UFTrans, CidadeTrans, Placa, UFVei, RNTC, CodVenda, Serie, NumFatura, ValOrigFatura, ValDescFatura, ValLiqFatura, Desconto, CodConfig, CodEmitente, Status, IndFinal, IndPres, IdDest, IndIEDest, AutXml, ValFCPUFDest, ValICMSUFDest, ValICMSUFRemet, " & _
                         "NomeDest, IEDest, CPFDest, EnderecoDest, NumeroDest, ComplementoDest, BairroDest, CidadeDest, CodMunicipioDest, UFDest, CepDest, CodPaisDest, NomePaisDest, TelefoneDest, EmailDest, StatusEmitente) " & _
@@ -305,7 +305,7 @@ Partial Public Class frmEmisaoNfe
                     strVICMSUFRemet = grd1.GetRowCellDisplayText(k, colValICMSUFRemet)
                     strnVeicPedCompra = grd1.GetRowCellDisplayText(k, colPedCompra)
                     strnItemPedCompra = grd1.GetRowCellDisplayText(k, colNumItemCompra)
-                    If modFuncoes.WelterenBanco = "0" Then
+                    If modFuncoes.NanoBanco = "0" Then
                         If clsFuncoes.Inserir("INSERT INTO ItensNfe (CodOrdem, CodProd, CodInterno, CodBarra, Produto, NCM, CFOP, EXTIPI, UCom, QCom, VUnCom, VProd, Origem, CSTICMS, ModBC, VBCICMS, RedBC, ICMS, ValICMS, ModBCST, RedBCST, VBCST, ICMSST, ValICMSST, MVaST, CalcCred, CodEnq, CSTIPI, VBCIPI, PerIPI, ValIPI, CSTPIS, VBCPIS, PerPIS, ValPIS, CSTCOFINS, VCBCOFINS, PerCOFINS, ValCOFINS, VCalcCred, ValAprox, CodConfig, CodEmitente, UniSemDesc, CodigoANP, UFComb, Cest, ValBCUFDest, PerFCPUFDest, PerICMSUFDest, PerICMSInter, PerICMSInterPart, ValFCPUFDest, ValICMSUFDest, ValICMSUFRemet, PedCompra, NumItemCompra, StatusEmitente) " & _
                                              "VALUES (" & strCodOrdem & "," & strCodProd & ",'" & strCodInterno & "','" & strCodigoBarra & "','" & strProduto & "','" & strNCM & "','" & strCFOP & "','" & strEXTIPI & "','" & strUM & "'," & clsFuncoes.Num(strQCom) & "," & clsFuncoes.Num(strVUnCom) & "," & clsFuncoes.Num(strVProd) & ",'" & strOrigem & "','" & strCSTICMS & "','" & strModBC & "','" & strVBCICMS & "','" & strRedBC & "','" & strICMS & "','" & strValICMS & "','" & strModBCST & "','" & strRedBCST & "','" & strVBCST & "','" & strICMSST & "','" & strValICMSST & "','" & strMVAST & "','" & _
                                              strCalcCred & "','" & strCodEnqIPI & "','" & strCSTIPI & "','" & strVbcIpi & "','" & strAliqIPI & "','" & strValIPI & "','" & strCSTPIS & "','" & strVCBCPIS & "','" & strAliqPIS & "','" & strValPIS & "','" & strCSTCOFINS & "','" & strVCBCOFINS & "','" & strAlCOFINS & "','" & strValCOFINS & "','" & strVCalcCred & "','" & strVlCalcB & "'," & CodConfig & "," & _
@@ -352,7 +352,7 @@ Partial Public Class frmEmisaoNfe
                     strEmissao = grd2.GetRowCellDisplayText(k, colEmissao)
                     strNumECF = grd2.GetRowCellDisplayText(k, colNumECF)
                     strNumCOO = grd2.GetRowCellDisplayText(k, colNumCOO)
-                    If modFuncoes.WelterenBanco = "0" Then
+                    If modFuncoes.NanoBanco = "0" Then
                         If clsFuncoes.Inserir("INSERT INTO RefNfe (CodOrdem, Tipo, Chave, Serie, Numero, Modelo, UF, CNPJ, Emissao, CodConfig, CodEmitente, NumECF, NumCOO, StatusEmitente) " & _
                                               "VALUES (" & strCodOrdem & ",'" & strTipo & "','" & strChave & "','" & strCodFil & "','" & strQC & "','" & strVC & "','" & strUF & "','" & strCNPJ & "','" & strEmissao & "'," & CodConfig & "," & CodEmitente & ",'" & strNumECF & "','" & strNumCOO & "','" & StatusEmitente & "')") = False Then
                             ExcluiDadosErrados()
@@ -384,7 +384,7 @@ Partial Public Class frmEmisaoNfe
                     strNumero1 = grd3.GetRowCellDisplayText(k, colNumero1)
                     strPesoLiq = grd3.GetRowCellDisplayText(k, colPesoLiq)
                     strPesoBruto = grd3.GetRowCellDisplayText(k, colPesoBruto)
-                    If modFuncoes.WelterenBanco = "0" Then
+                    If modFuncoes.NanoBanco = "0" Then
                         If clsFuncoes.Inserir("INSERT INTO VolumeNfe (CodOrdem, Qtde, Especie, Marca, Numero, PesoLiq, PesoBruto, CodConfig, CodEmitente, StatusEmitente) " & _
                                               "VALUES (" & strCodOrdem & ",'" & strQtde & "','" & strEspecie & "','" & strMarca & "','" & strNumero1 & "','" & strPesoLiq & "','" & strPesoBruto & "'," & CodConfig & "," & CodEmitente & ",'" & StatusEmitente & "')") = False Then
                             ExcluiDadosErrados()
@@ -413,7 +413,7 @@ Partial Public Class frmEmisaoNfe
                     strNumero2 = tbDup.Rows(k)("Numero").ToString()
                     strData = tbDup.Rows(k)("Data").ToString()
                     strValor = tbDup.Rows(k)("Valor").ToString()
-                    If modFuncoes.WelterenBanco = "0" Then
+                    If modFuncoes.NanoBanco = "0" Then
                         If clsFuncoes.Inserir("INSERT INTO DuplicataNfe (CodOrdem, Numero, Data, Valor, CodConfig, CodEmitente, StatusEmitente) " & _
                                               "VALUES (" & strCodOrdem & ",'" & strNumero2 & "','" & strData & "','" & strValor & "'," & CodConfig & "," & CodEmitente & ",'" & StatusEmitente & "')") = False Then
                             ExcluiDadosErrados()
@@ -437,7 +437,7 @@ Partial Public Class frmEmisaoNfe
                         End If
                     End If
                 Next
-                If modFuncoes.WelterenBanco = "0" Then
+                If modFuncoes.NanoBanco = "0" Then
                     If clsFuncoes.Inserir("Insert into Ordens (Cod, Tabela, CodConfig, CodEmitente, StatusEmitente) Values(" & strCodOrdem & ",'Nfe'," & CodConfig & "," & CodEmitente & ",'" & StatusEmitente & "')") = False Then
                         ExcluiDadosErrados()
                         If parTipo = "Emitir" Then
@@ -487,7 +487,7 @@ Partial Public Class frmEmisaoNfe
             frmProcesNfe.strCaminhoNfe = strCaminhoDaNfe
             frmProcesNfe.ShowDialog()
             If strArquivoProcessado = "OK" Then
-                If modFuncoes.WelterenBanco = "0" Then
+                If modFuncoes.NanoBanco = "0" Then
                     clsFuncoes.Atualizar("UPDATE TotalNfe set Status = 'OK' where CodOrdem = " & strCodOrdem & " and CodEmitente = " & CodEmitente & " and CodConfig = " & CodConfig & " and StatusEmitente = '" & StatusEmitente & "'")
                 Else
                     clsFuncoes.AtualizarAccess("UPDATE TotalNfe set Status = 'OK' where CodOrdem = " & strCodOrdem & " and CodEmitente = " & CodEmitente & " and CodConfig = " & CodConfig & " and StatusEmitente = '" & StatusEmitente & "'")
@@ -505,7 +505,7 @@ Partial Public Class frmEmisaoNfe
                 ExcluiDadosErrados()
                 strStatus = ""
             ElseIf strArquivoProcessado = "AGUARDANDO" Then
-                If modFuncoes.WelterenBanco = "0" Then
+                If modFuncoes.NanoBanco = "0" Then
                     clsFuncoes.Atualizar("UPDATE TotalNfe set Status = 'AGUARDANDO' where CodOrdem = " & strCodOrdem & " and CodEmitente = " & CodEmitente & " and CodConfig = " & CodConfig & " and StatusEmitente = '" & StatusEmitente & "'")
                 Else
                     clsFuncoes.AtualizarAccess("UPDATE TotalNfe set Status = 'AGUARDANDO' where CodOrdem = " & strCodOrdem & " and CodEmitente = " & CodEmitente & " and CodConfig = " & CodConfig & " and StatusEmitente = '" & StatusEmitente & "'")

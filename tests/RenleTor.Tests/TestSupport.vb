@@ -1,0 +1,119 @@
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' What the tests share: running the program's forms on a thread of their own, and answering its modal
+' dialogs (MsgBox, ShowDialog) from outside, as a user would.
+Public Module TestSupport
+
+    ' Runs a test body on a new STA thread (fresh default form instances), rethrowing its failure.
+    Public Sub Sta(body As Action)
+        Dim erro As Exception = Nothing
+        Dim t As New Thread(Sub()
+                                Try
+                                    body()
+                                Catch ex As Exception
+                                    erro = ex
+                                End Try
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        If Not t.Join(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("test body did not finish")
+        If erro IsNot Nothing Then Throw New Exception(erro.Message, erro)
+    End Sub
+
+    ' A Friend member (control, field or property) of the program's forms, as the form's own code sees it.
+    Public Function Membro(o As Object, nome As String) As Object
+        Dim flags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.IgnoreCase
+        Dim t = o.GetType()
+        Do While t IsNot Nothing
+            Dim p = t.GetProperty(nome, flags Or BindingFlags.DeclaredOnly)
+            If p IsNot Nothing Then Return p.GetValue(o)
+            Dim f = t.GetField(nome, flags Or BindingFlags.DeclaredOnly)
+            If f IsNot Nothing Then Return f.GetValue(o)
+            t = t.BaseType
+        Loop
+        Throw New MissingMemberException(o.GetType().Name, nome)
+    End Function
+
+    ' Presses, on each modal dialog that opens while it runs, the first button whose caption is one of
+    ' the given ones, and records the dialog's text. Dispose stops it.
+    Public Class Respondedor
+        Implements IDisposable
+        Public ReadOnly Mensagens As New List(Of String)
+        Private ReadOnly botoes() As String
+        Private parar As Boolean
+        Private ReadOnly th As Thread
+
+        Public Sub New(ParamArray botoes() As String)
+            Me.botoes = botoes
+            th = New Thread(AddressOf Rodar) With {.IsBackground = True}
+            th.Start()
+        End Sub
+
+        Private Sub Rodar()
+            Do Until parar
+                Thread.Sleep(150)
+                Dim forms() As Form
+                Try
+                    forms = Application.OpenForms.Cast(Of Form)().ToArray()
+                Catch
+                    Continue Do
+                End Try
+                For Each f In forms
+                    Try
+                        If Not f.Visible OrElse Not f.Modal Then Continue For
+                        Dim alvo = f
+                        f.Invoke(Sub() Responder(alvo))
+                    Catch
+                    End Try
+                Next
+            Loop
+        End Sub
+
+        Private Sub Responder(f As Form)
+            If Not f.Visible Then Exit Sub
+            SyncLock Mensagens
+                Mensagens.Add(TextoDe(f))
+            End SyncLock
+            For Each nome In botoes
+                Dim b = Botao(f, nome)
+                If b IsNot Nothing Then b.PerformClick() : Exit Sub
+            Next
+            f.DialogResult = DialogResult.Cancel
+        End Sub
+
+        Private Shared Function Botao(c As Control, nome As String) As Button
+            For Each filho As Control In c.Controls
+                If TypeOf filho Is Button AndAlso filho.Text.Replace("&", "") = nome Then Return filho
+                Dim b = Botao(filho, nome)
+                If b IsNot Nothing Then Return b
+            Next
+            Return Nothing
+        End Function
+
+        ' The text a dialog shows: Mono's message box keeps it in a field; other forms in their controls.
+        Private Shared Function TextoDe(f As Form) As String
+            Dim campo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+            If campo IsNot Nothing Then Return CStr(campo.GetValue(f))
+            Dim partes As New List(Of String) From {f.Text}
+            For Each c As Control In f.Controls
+                partes.Add(c.Text)
+            Next
+            Return String.Join(" | ", partes)
+        End Function
+
+        Public Function Todas() As String
+            SyncLock Mensagens
+                Return String.Join(vbLf, Mensagens)
+            End SyncLock
+        End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            parar = True
+            th.Join(2000)
+        End Sub
+    End Class
+
+End Module
