@@ -73,7 +73,11 @@ sqlserver_build() {
 port_open() { (exec 3<>"/dev/tcp/127.0.0.1/$1") 2>/dev/null; }
 
 sqlserver_start() {
-    [ -f "$SQL_EXE" ] || sqlserver_build
+    # (re)built when missing or older than its sources
+    if [ ! -f "$SQL_EXE" ] || [ -n "$(find "$REPO/stubs/SqlServer" -newer "$SQL_EXE" -name '*.vb*' 2>/dev/null)" ]; then
+        sqlserver_stop
+        sqlserver_build
+    fi
     if ! port_open $SQL_PORT; then
         nohup mono "$SQL_EXE" --port $SQL_PORT --password "$SQL_PASSWORD" --socket "$MDB_SOCK" \
             --dump-dir "$RUN" >"$RUN/sqlserver.log" 2>&1 &
@@ -92,16 +96,97 @@ sqlserver_stop() {
     if [ -f "$RUN/sqlserver.pid" ]; then
         kill "$(cat "$RUN/sqlserver.pid")" 2>/dev/null || true
         rm -f "$RUN/sqlserver.pid"
+        for _ in $(seq 1 20); do port_open $SQL_PORT || break; sleep 0.25; done
     fi
 }
 
+# ---- Notice/banner server stand-in (stubs/Avisos) on 18080: blank banners for MDI.4 ----
+AVISOS_PORT=18080
+avisos_start() {
+    port_open $AVISOS_PORT && return 0
+    nohup python3 -m http.server $AVISOS_PORT --bind 127.0.0.1 --directory "$REPO/stubs/Avisos/www" \
+        >"$RUN/avisos.log" 2>&1 &
+    echo $! >"$RUN/avisos.pid"
+    for _ in $(seq 1 20); do port_open $AVISOS_PORT && break; sleep 0.25; done
+}
+avisos_stop() {
+    if [ -f "$RUN/avisos.pid" ]; then kill "$(cat "$RUN/avisos.pid")" 2>/dev/null || true; rm -f "$RUN/avisos.pid"; fi
+}
+
+# ---- SEFAZ web services + CEP look-ups stand-in (stubs/WebServices) on 18085, and the test certificate ----
+SEFAZ_BIN="$RUN/bin/WebServices"
+SEFAZ_PORT=18085
+CERT_DIR="$RUN/certificado"
+CERT_PASSWORD='RenleTor#Cert'
+sefaz_build() {
+    dotnet build "$REPO/stubs/WebServices/WebServices.vbproj" -nologo -v q -o "$SEFAZ_BIN" \
+        --artifacts-path "$RUN/artifacts/WebServices" >"$RUN/sefaz-build.log" 2>&1 \
+        || { cat "$RUN/sefaz-build.log"; return 1; }
+}
+# A self-signed test certificate made once (never committed), put with its key into Mono's
+# CurrentUser My store; its serial goes to run/certificado/serial.txt and to ConfigNfe.SerialName.
+certificado_criar() {
+    if [ ! -f "$CERT_DIR/certificado.pfx" ]; then
+        mkdir -p "$CERT_DIR"
+        openssl req -x509 -newkey rsa:2048 -nodes -days 730 -keyout "$CERT_DIR/chave.pem" -out "$CERT_DIR/certificado.pem" \
+            -subj "/C=BR/O=ICP-Brasil/OU=Certificado de teste/CN=EMPRESA TESTE LTDA:11222333000181" 2>/dev/null
+        openssl x509 -in "$CERT_DIR/certificado.pem" -outform DER -out "$CERT_DIR/certificado.cer"
+        # Mono reads only the older PKCS#12 ciphers.
+        openssl pkcs12 -export -inkey "$CERT_DIR/chave.pem" -in "$CERT_DIR/certificado.pem" -out "$CERT_DIR/certificado.pfx" \
+            -passout "pass:$CERT_PASSWORD" -certpbe PBE-SHA1-3DES -keypbe PBE-SHA1-3DES -macalg sha1
+    fi
+    certmgr -add -c My "$CERT_DIR/certificado.cer" >/dev/null
+    certmgr -importKey -c -p "$CERT_PASSWORD" My "$CERT_DIR/certificado.pfx" >/dev/null
+    openssl x509 -in "$CERT_DIR/certificado.pem" -noout -serial | cut -d= -f2 >"$CERT_DIR/serial.txt"
+    echo "test certificate serial (ConfigNfe.SerialName): $(cat "$CERT_DIR/serial.txt")"
+}
+sefaz_start() {
+    [ -f "$SEFAZ_BIN/WebServices.exe" ] || sefaz_build
+    certificado_criar
+    # SerialName exists once the first login has brought the schema up to date (clsBanco.GerenciaTabelas).
+    if mdb -e "select SerialName from $SQL_DATABASE.ConfigNfe limit 0" >/dev/null 2>&1; then
+        mdb "$SQL_DATABASE" -e "UPDATE ConfigNfe SET SerialName = '$(cat "$CERT_DIR/serial.txt")'"
+    fi
+    if mdb -e "select CaminhoPastaNotaNfe from $SQL_DATABASE.Config limit 0" >/dev/null 2>&1; then
+        # WebServices.xml / WebServices_3.10.xml into each configured PastaWebServices (the sibling of Remessas).
+        (mdb "$SQL_DATABASE" -N -e "SELECT DISTINCT CaminhoPastaNotaNfe FROM Config WHERE CaminhoPastaNotaNfe <> ''" 2>/dev/null || true) |
+            while IFS= read -r pasta; do
+                case "$pasta" in *:*) continue ;; esac
+                destino="$(printf '%s' "$pasta" | tr '\\' '/' | sed 's/Remessas/WebServices/')"
+                case "$destino" in /*) ;; *) destino="${RENLETOR_WORKDIR:-$RUN}/$destino" ;; esac
+                mkdir -p "$destino" && cp "$REPO/002_RenleTor/src/WebServices.xml" "$REPO/002_RenleTor/src/WebServices_3.10.xml" "$destino/"
+            done
+    fi
+    port_open $SEFAZ_PORT && return 0
+    nohup mono "$SEFAZ_BIN/WebServices.exe" $SEFAZ_PORT "$REPO/stubs/WebServices/ceps.csv" "$RUN/sefaz-estado.txt" \
+        >"$RUN/sefaz.log" 2>&1 &
+    echo $! >"$RUN/sefaz.pid"
+    for _ in $(seq 1 40); do port_open $SEFAZ_PORT && break; sleep 0.25; done
+    port_open $SEFAZ_PORT || { cat "$RUN/sefaz.log"; return 1; }
+}
+sefaz_stop() {
+    if [ -f "$RUN/sefaz.pid" ]; then kill "$(cat "$RUN/sefaz.pid")" 2>/dev/null || true; rm -f "$RUN/sefaz.pid"; fi
+}
+
+# ---- E-mail sink (clsFuncoes.enviaMensagemEmail) on 2525: prints each message to run/smtp.log ----
+SMTP_PORT=2525
+smtp_start() {
+    port_open $SMTP_PORT && return 0
+    nohup python3 -W ignore -u -m smtpd -n -c DebuggingServer 127.0.0.1:$SMTP_PORT >>"$RUN/smtp.log" 2>&1 &
+    echo $! >"$RUN/smtp.pid"
+    for _ in $(seq 1 20); do port_open $SMTP_PORT && break; sleep 0.25; done
+}
+smtp_stop() {
+    if [ -f "$RUN/smtp.pid" ]; then kill "$(cat "$RUN/smtp.pid")" 2>/dev/null || true; rm -f "$RUN/smtp.pid"; fi
+}
+
 # Services in start order (stopped in reverse).
-SERVICES=(mariadb sqlserver)
+SERVICES=(mariadb sqlserver avisos sefaz smtp)
 [ $# -gt 1 ] && SERVICES=("${@:2}")
 
 case "${1:-}" in
     start) for s in "${SERVICES[@]}"; do "${s}_start"; done; echo "services started" ;;
     stop) for ((i=${#SERVICES[@]}-1; i>=0; i--)); do "${SERVICES[$i]}_stop"; done; echo "services stopped" ;;
-    build) sqlserver_build ;;
+    build) sqlserver_build; sefaz_build ;;
     *) echo "usage: $0 start|stop|build" >&2; exit 2 ;;
 esac

@@ -1169,10 +1169,10 @@ Public Class GerarDanfe
         Else
 
 
-            TextObj(5).Text = Format(DataEmi, "dd/MM/yyyy")
+            TextObj(5).Text = Format(CDate(DataEmi), "dd/MM/yyyy")
             If DataSaiEnt <> "" Then
                 TextObj(6) = objReportCrystal.Section2.ReportObjects("txtDataSaiEnt")
-                TextObj(6).Text = Format(DataSaiEnt, "dd/MM/yyyy")
+                TextObj(6).Text = Format(CDate(DataSaiEnt), "dd/MM/yyyy")
                 TextObj(7) = objReportCrystal.Section2.ReportObjects("txtHoraSaiEnt")
                 TextObj(7).Text = HoraSaiEnt
 
@@ -1296,7 +1296,7 @@ Public Class GerarDanfe
             Select Case Item.Name
                 Case "vBC"
                     TextObj(22) = objReportCrystal.Section2.ReportObjects("txtBCICMS")
-                    TextObj(22).Text = Item.InnerText
+                    TextObj(22).Text = Item.InnerText.ToString.Replace(".", ",")
                 Case "vICMS"
                     TextObj(23) = objReportCrystal.Section2.ReportObjects("txtValIcms")
                     TextObj(23).Text = Item.InnerText.ToString.Replace(".", ",")
@@ -1439,9 +1439,9 @@ Public Class GerarDanfe
                 For Each Item As XmlNode In Node
                     Select Case Item.Name
                         Case "dup"
-                            ' This reading shows at most 11 instalments: the loop exits once
-                            ' contParc reaches 11, so only slots 0 to 10 are filled.
-                            If contParc > 10 Then Exit For
+                            ' At most 12 instalments are shown: the loop exits once
+                            ' contParc reaches 12, so slots 0 to 11 are filled.
+                            If contParc > 11 Then Exit For
                             Dim nDup, dVenc, vDup As String
                             nDup = ""
                             dVenc = ""

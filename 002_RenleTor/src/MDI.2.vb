@@ -60,7 +60,7 @@ Partial Public Class MDI
                 If NomeEmpresa.Contains(StrAux.Trim) Then
                     If StrAux.Trim.Contains("BLOQUEAR") Then
                         MsgBox("O seu sistema está bloqueado, entre em contato com a ElviTix!", MsgBoxStyle.Information)
-                        bolSistemaBloqueado = True
+                        SistemaBloqueado = True
                         Me.Close()
                         Exit Sub
                     Else

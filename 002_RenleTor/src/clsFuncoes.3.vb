@@ -445,7 +445,7 @@ Partial Public Class clsFuncoes
         Dim source As Hashtable = Nothing
         Try
             tmp = New DataSet()
-            tmp.ReadXml("http://cep.republicavirtual.com.br/web_cep.php?cep=" + cep.Replace("-", "").Trim() + "&formato=xml")
+            tmp.ReadXml(My.Settings.UrlBuscaCep2 + "?cep=" + cep.Replace("-", "").Trim() + "&formato=xml")
             If Not IsNothing(tmp) Then
                 If tmp.Tables(0).Rows.Count > 0 Then
                     resultado = tmp.Tables(0).Rows(0).Item("resultado").ToString()
@@ -486,7 +486,7 @@ Partial Public Class clsFuncoes
         Dim source As Hashtable = Nothing
         Try
             tmp = New DataSet()
-            tmp.ReadXml("http://cep.paicon.com.br/xml/" + cep.Replace("-", "").Replace(".", "").Trim())
+            tmp.ReadXml(My.Settings.UrlBuscaCep + cep.Replace("-", "").Replace(".", "").Trim())
 
             If Not IsNothing(tmp) Then
                 If tmp.Tables(0).Rows.Count > 0 Then

@@ -113,7 +113,7 @@ Partial Public Class clsFuncoes
             'Apaga a linha da grid
             nomeGrid.DeleteRow(parIndex)
 
-            vcmd.UpdatedRowSource = Data.UpdateRowSource.Both
+            vcmd.UpdatedRowSource = System.Data.UpdateRowSource.Both
             MsgBox("Exclusão concluída com sucesso!", MsgBoxStyle.Information)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
@@ -555,7 +555,7 @@ Partial Public Class clsFuncoes
 
             Dim vCommand As New SqlClient.SqlCommand(strSQL, vCon)
             vCommand.ExecuteNonQuery()
-            vCommand.UpdatedRowSource = Data.UpdateRowSource.Both
+            vCommand.UpdatedRowSource = System.Data.UpdateRowSource.Both
 
             vCon.Close()
 
@@ -592,7 +592,7 @@ Partial Public Class clsFuncoes
 
             Dim vCommand As New OleDb.OleDbCommand(strSQL, vCon)
             vCommand.ExecuteNonQuery()
-            vCommand.UpdatedRowSource = Data.UpdateRowSource.Both
+            vCommand.UpdatedRowSource = System.Data.UpdateRowSource.Both
 
             vCon.Close()
 
@@ -631,7 +631,7 @@ Partial Public Class clsFuncoes
 
             Dim vCommand As New SqlClient.SqlCommand(strSQL, vCon)
             vCommand.ExecuteNonQuery()
-            vCommand.UpdatedRowSource = Data.UpdateRowSource.Both
+            vCommand.UpdatedRowSource = System.Data.UpdateRowSource.Both
 
             vCon.Close()
 

@@ -485,7 +485,7 @@ Partial Public Class frmEmisaoNfe
             ' The DANFE is built from the authorised XML at
             ' PastaAutorizadas\<strChave>-procNfe.xml. NanoBanco picks the SQL or the Access
             ' generator.
-            GerarDanfe.GerarDanfeSql(modFuncoes.PastaAutorizadas & "\" & strChave & "-procNfe.xml", True)
+            GerarDanfe.GerarDanfe(modFuncoes.PastaAutorizadas & "\" & strChave & "-procNfe.xml", True)
         Else
             GerarDanfe.GerarDanfeAccess(modFuncoes.PastaAutorizadas & "\" & strChave & "-procNfe.xml", True)
 

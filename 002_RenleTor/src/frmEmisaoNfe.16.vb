@@ -257,9 +257,10 @@ Partial Public Class frmEmisaoNfe
                 End If
             Next
 
-            ' Also reached for "NFe" when no infProt child exists. In that case the result is "OK"
-            ' while parProtocolo and parRetorno keep the caller's values.
-            parOk = "OK"
+            ' Also reached for "NFe" when no infProt child exists (the key is not authorised at
+            ' SEFAZ). In that case the result is "NOK" while parProtocolo and parRetorno keep the
+            ' caller's values.
+            parOk = "NOK"
         Catch ex As Exception
             parOk = "SEM RETORNO"
             MsgBox(ex.Message, 64)

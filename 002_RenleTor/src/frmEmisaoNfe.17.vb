@@ -254,7 +254,7 @@ Partial Public Class frmEmisaoNfe
         txtCPF.Focus()
     End Sub
 
-    Private Sub txtCPF_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtCPF.KeyPress, txtCPFAut.KeyPress
+    Private Sub txtCPF_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtCPF.KeyPress
         If Char.IsNumber(e.KeyChar) = False And e.KeyChar <> vbBack Then
             e.Handled = True
         End If
@@ -268,7 +268,7 @@ Partial Public Class frmEmisaoNfe
         clsFuncoes.FormatarDocumento(txtCPF, parTipo)
     End Sub
 
-    Private Sub txtCPF_Leave(sender As System.Object, e As System.EventArgs) Handles txtCPF.Leave, txtCPFAut.Leave
+    Private Sub txtCPF_Leave(sender As System.Object, e As System.EventArgs) Handles txtCPF.Leave
         If txtCPF.Text.Trim = "" Then
             clsFuncoes.CampoInvalido(txtCPF, True)
         Else

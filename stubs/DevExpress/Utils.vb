@@ -371,10 +371,69 @@ Namespace DevExpress.Utils
     End Class
 
     ' ---- images ----
-    ''' <summary>Holds the images of an ImageCollection when they come from a resource.</summary>
-    <Serializable>
+    ''' <summary>
+    ''' Holds the images of an ImageCollection when they come from a resource. In a .resx it is stored
+    ''' as bytes (type "DevExpress.Utils.ImageCollectionStreamer, DevExpress", byte-array mime type):
+    ''' an empty array, or one picture (PNG, BMP...) that is a horizontal strip of square images.
+    ''' </summary>
+    <Serializable, TypeConverter(GetType(ImageCollectionStreamerConverter))>
     Public Class ImageCollectionStreamer
         Public ReadOnly Property Images As New List(Of Image)
+
+        Public Shared Function FromBytes(ByVal data As Byte()) As ImageCollectionStreamer
+            Dim s As New ImageCollectionStreamer()
+            If data Is Nothing OrElse data.Length = 0 Then Return s
+            Try
+                Using ms As New IO.MemoryStream(data)
+                    Dim strip As New Bitmap(ms)
+                    Dim h As Integer = Math.Max(1, strip.Height)
+                    If strip.Width > h AndAlso strip.Width Mod h = 0 Then
+                        For x As Integer = 0 To strip.Width - h Step h
+                            s.Images.Add(strip.Clone(New Rectangle(x, 0, h, h), strip.PixelFormat))
+                        Next
+                    Else
+                        s.Images.Add(New Bitmap(strip))
+                    End If
+                End Using
+            Catch ex As ArgumentException
+            End Try
+            Return s
+        End Function
+
+        ''' <summary>The images side by side as one PNG strip (empty when there are none).</summary>
+        Public Function ToBytes() As Byte()
+            If Images.Count = 0 Then Return New Byte() {}
+            Dim h As Integer = Images.Max(Function(i) i.Height)
+            Using strip As New Bitmap(h * Images.Count, h)
+                Using g = Graphics.FromImage(strip)
+                    For i As Integer = 0 To Images.Count - 1
+                        g.DrawImage(Images(i), i * h, 0, h, h)
+                    Next
+                End Using
+                Using ms As New IO.MemoryStream()
+                    strip.Save(ms, Imaging.ImageFormat.Png)
+                    Return ms.ToArray()
+                End Using
+            End Using
+        End Function
+    End Class
+
+    Public Class ImageCollectionStreamerConverter
+        Inherits TypeConverter
+        Public Overrides Function CanConvertFrom(context As ITypeDescriptorContext, sourceType As Type) As Boolean
+            Return sourceType Is GetType(Byte()) OrElse MyBase.CanConvertFrom(context, sourceType)
+        End Function
+        Public Overrides Function CanConvertTo(context As ITypeDescriptorContext, destinationType As Type) As Boolean
+            Return destinationType Is GetType(Byte()) OrElse MyBase.CanConvertTo(context, destinationType)
+        End Function
+        Public Overrides Function ConvertFrom(context As ITypeDescriptorContext, culture As Globalization.CultureInfo, value As Object) As Object
+            If TypeOf value Is Byte() Then Return ImageCollectionStreamer.FromBytes(DirectCast(value, Byte()))
+            Return MyBase.ConvertFrom(context, culture, value)
+        End Function
+        Public Overrides Function ConvertTo(context As ITypeDescriptorContext, culture As Globalization.CultureInfo, value As Object, destinationType As Type) As Object
+            If destinationType Is GetType(Byte()) AndAlso TypeOf value Is ImageCollectionStreamer Then Return DirectCast(value, ImageCollectionStreamer).ToBytes()
+            Return MyBase.ConvertTo(context, culture, value, destinationType)
+        End Function
     End Class
 
     Public Class ImageCollection
@@ -398,6 +457,7 @@ Namespace DevExpress.Utils
             End Get
             Set(value As ImageCollectionStreamer)
                 m_stream = value
+                Images.Clear()
                 If value IsNot Nothing Then Images.AddRange(value.Images)
             End Set
         End Property

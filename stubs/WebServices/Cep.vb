@@ -29,7 +29,7 @@ Public Class Cep
     Public Function Paicon(ByVal cep As String) As String
         Dim c() As String = Nothing
         If Not ceps.TryGetValue(SoDigitos(cep), c) Then Return "<?xml version=""1.0"" encoding=""utf-8""?><cep></cep>"
-        Return "<?xml version=""1.0"" encoding=""utf-8""?><cep><cep>" & E(c(0)) & "</cep><uf>" & E(c(1)) & "</uf><cidade>" & E(c(2)) &
+        Return "<?xml version=""1.0"" encoding=""utf-8""?><cep><uf>" & E(c(1)) & "</uf><cidade>" & E(c(2)) &
             "</cidade><bairro>" & E(c(3)) & "</bairro><tipoLogradouro>" & E(c(4)) & "</tipoLogradouro><logradouro>" & E(c(5)) & "</logradouro></cep>"
     End Function
 

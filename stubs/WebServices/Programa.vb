@@ -1,11 +1,8 @@
 ' Stand-in for the SEFAZ NF-e web services and the CEP look-up services the program calls.
 ' One small HTTP server on 127.0.0.1: SOAP requests go to Sefaz, CEP look-ups to Cep.
 '   WebServices.exe <porta> <ceps.csv> <arquivo de estado>
-'   WebServices.exe --importar-certificado <arquivo.pfx> <senha>   (puts the certificate with its key
-'     into the CurrentUser My store and prints its serial number)
 Imports System.IO
 Imports System.Net
-Imports System.Security.Cryptography.X509Certificates
 Imports System.Text
 Imports System.Threading
 Imports System.Xml
@@ -19,9 +16,6 @@ Module Programa
     Private oCep As Cep
 
     Function Main(ByVal args() As String) As Integer
-        If args.Length = 3 AndAlso args(0) = "--importar-certificado" Then
-            Return ImportarCertificado(args(1), args(2))
-        End If
         If args.Length < 3 Then
             Console.Error.WriteLine("uso: WebServices.exe <porta> <ceps.csv> <arquivo de estado>")
             Return 2
@@ -36,16 +30,6 @@ Module Programa
             Dim ctx As HttpListenerContext = listener.GetContext()
             ThreadPool.QueueUserWorkItem(AddressOf Atender, ctx)
         Loop
-    End Function
-
-    Private Function ImportarCertificado(ByVal arquivo As String, ByVal senha As String) As Integer
-        Dim cert As New X509Certificate2(arquivo, senha, X509KeyStorageFlags.Exportable Or X509KeyStorageFlags.PersistKeySet)
-        Dim store As New X509Store(StoreName.My, StoreLocation.CurrentUser)
-        store.Open(OpenFlags.ReadWrite)
-        store.Add(cert)
-        store.Close()
-        Console.WriteLine(cert.SerialNumber)
-        Return 0
     End Function
 
     Private Sub Atender(ByVal estado As Object)
@@ -109,7 +93,10 @@ Module Programa
         Dim wsdlNs As String = dados.NamespaceURI
         If operacao = "" Then operacao = dados.LocalName.Replace("nfeDadosMsg", "resposta")
 
-        Dim retorno As String = oSefaz.Processar(mensagem)
+        ' The address tells the environment: …/producao/… = 1, …/homologacao/… = 2.
+        Dim caminho As String = ctx.Request.Url.AbsolutePath.ToLower()
+        Dim ambiente As String = If(caminho.Contains("/producao/"), "1", If(caminho.Contains("/homologacao/"), "2", ""))
+        Dim retorno As String = oSefaz.Processar(mensagem, ambiente)
 
         Dim sb As New StringBuilder()
         sb.Append("<?xml version=""1.0"" encoding=""utf-8""?>")

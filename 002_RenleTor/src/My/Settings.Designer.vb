@@ -57,7 +57,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=RenleTor;User ID=sa;Password=RenleTor#2026")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=RenleTor;User ID=sa;Password=SqlSa#2026")>  _
         Public ReadOnly Property dsJalteTor() As String
             Get
                 Return CType(Me("dsJalteTor"),String)
@@ -76,7 +76,7 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=RenleTor;User ID=sa;Password=RenleTor#2026")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=RenleTor;User ID=sa;Password=SqlSa#2026")>  _
         Public ReadOnly Property StringDeConexao() As String
             Get
                 Return CType(Me("StringDeConexao"),String)
@@ -94,7 +94,7 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=RenleTorOnline;User ID=sa;Password=RenleTor#2026")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=RenleTorOnline;User ID=sa;Password=SqlSa#2026")>  _
         Public ReadOnly Property StringOnline() As String
             Get
                 Return CType(Me("StringOnline"),String)
@@ -134,6 +134,24 @@ Namespace My
         Public ReadOnly Property AvisoContratar() As String
             Get
                 Return CType(Me("AvisoContratar"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://cep.paicon.com.br/xml/")>  _
+        Public ReadOnly Property UrlBuscaCep() As String
+            Get
+                Return CType(Me("UrlBuscaCep"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://cep.republicavirtual.com.br/web_cep.php")>  _
+        Public ReadOnly Property UrlBuscaCep2() As String
+            Get
+                Return CType(Me("UrlBuscaCep2"),String)
             End Get
         End Property
     End Class

@@ -1,0 +1,6 @@
+' Shell: members its callers use; the form's own issue makes it work.
+Public Class frmInutilizacao
+
+    Public strCaminhoDaNfe As String = ""
+
+End Class
