@@ -33,4 +33,7 @@ Partial Public Class frmCadProduto
         MyBase.Dispose(disposing)
     End Sub
 
+    Private Sub AtualizarGrid()
+    End Sub
+
 End Class

@@ -29,8 +29,6 @@ Partial Class frmEmisaoNfe
         Me.txtCodPed = New DevExpress.XtraEditors.TextEdit()
         Me.btnConsulta = New DevExpress.XtraEditors.SimpleButton()
         Me.Panel1 = New System.Windows.Forms.Panel()
-        Me.LabelControl89 = New DevExpress.XtraEditors.LabelControl()
-        Me.txtChaveDeAcesso = New DevExpress.XtraEditors.TextEdit()
         Me.XtraTabControl1 = New DevExpress.XtraTab.XtraTabControl()
         Me.tabEmitente = New DevExpress.XtraTab.XtraTabPage()
         Me.lblEmitente = New DevExpress.XtraEditors.LabelControl()
@@ -134,12 +132,18 @@ Partial Class frmEmisaoNfe
         Me.txtCodNF = New Campos.NanoCampo()
         Me.LabelControl25 = New DevExpress.XtraEditors.LabelControl()
         Me.txtDV = New Campos.NanoCampo()
+        Me.LabelControl89 = New DevExpress.XtraEditors.LabelControl()
+        Me.txtChaveDeAcesso = New DevExpress.XtraEditors.TextEdit()
         Me.LabelControl26 = New DevExpress.XtraEditors.LabelControl()
         Me.dtDEmi = New DevExpress.XtraEditors.DateEdit()
         Me.chkDataEmissao = New DevExpress.XtraEditors.CheckEdit()
         Me.LabelControl95 = New DevExpress.XtraEditors.LabelControl()
         Me.dtEntSai = New DevExpress.XtraEditors.DateEdit()
         Me.chkDataEntSai = New DevExpress.XtraEditors.CheckEdit()
+        Me.LabelControl88 = New DevExpress.XtraEditors.LabelControl()
+        Me.cboIndPag = New DevExpress.XtraEditors.ComboBoxEdit()
+        Me.LabelControl22 = New DevExpress.XtraEditors.LabelControl()
+        Me.txtVersaoProc = New Campos.NanoCampo()
         Me.LabelControl10 = New DevExpress.XtraEditors.LabelControl()
         Me.cboTipoNf = New DevExpress.XtraEditors.ComboBoxEdit()
         Me.LabelControl12 = New DevExpress.XtraEditors.LabelControl()
@@ -150,15 +154,11 @@ Partial Class frmEmisaoNfe
         Me.cboTipoAmb = New DevExpress.XtraEditors.ComboBoxEdit()
         Me.LabelControl19 = New DevExpress.XtraEditors.LabelControl()
         Me.cboFinalidade = New DevExpress.XtraEditors.ComboBoxEdit()
-        Me.LabelControl88 = New DevExpress.XtraEditors.LabelControl()
-        Me.cboIndPag = New DevExpress.XtraEditors.ComboBoxEdit()
-        Me.LabelControl20 = New DevExpress.XtraEditors.LabelControl()
-        Me.cboProcEmi = New DevExpress.XtraEditors.ComboBoxEdit()
-        Me.LabelControl22 = New DevExpress.XtraEditors.LabelControl()
-        Me.txtVersaoProc = New Campos.NanoCampo()
         Me.LabelControl27 = New DevExpress.XtraEditors.LabelControl()
         Me.cboNat = New DevExpress.XtraEditors.ComboBoxEdit()
         Me.btnNatOpe = New DevExpress.XtraEditors.SimpleButton()
+        Me.LabelControl20 = New DevExpress.XtraEditors.LabelControl()
+        Me.cboProcEmi = New DevExpress.XtraEditors.ComboBoxEdit()
         Me.LabelControl93 = New DevExpress.XtraEditors.LabelControl()
         Me.cboIdDest = New DevExpress.XtraEditors.ComboBoxEdit()
         Me.LabelControl94 = New DevExpress.XtraEditors.LabelControl()
@@ -588,7 +588,6 @@ Partial Class frmEmisaoNfe
         CType(Me.PanelControl11, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.rdgNfe.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtCodPed.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.txtChaveDeAcesso.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.XtraTabControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pnlEmitente, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GroupControl2, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -624,19 +623,20 @@ Partial Class frmEmisaoNfe
         CType(Me.txtNumNF.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtCodNF.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtDV.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtChaveDeAcesso.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.dtDEmi.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.chkDataEmissao.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.dtEntSai.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.chkDataEntSai.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cboIndPag.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtVersaoProc.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.cboTipoNf.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.cboTipoImp.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.cboTipoEmi.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.cboTipoAmb.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.cboFinalidade.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.cboIndPag.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.cboProcEmi.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.txtVersaoProc.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.cboNat.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cboProcEmi.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.cboIdDest.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.cboIndFinal.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.cboIndPres.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -928,8 +928,6 @@ Partial Class frmEmisaoNfe
         Me.PanelControl11.Controls.Add(Me.txtCodPed)
         Me.PanelControl11.Controls.Add(Me.btnConsulta)
         Me.PanelControl11.Controls.Add(Me.Panel1)
-        Me.PanelControl11.Controls.Add(Me.LabelControl89)
-        Me.PanelControl11.Controls.Add(Me.txtChaveDeAcesso)
         Me.PanelControl11.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelControl11.Name = "PanelControl11"
         Me.PanelControl11.Size = New System.Drawing.Size(1010, 46)
@@ -940,34 +938,34 @@ Partial Class frmEmisaoNfe
         Me.rdgNfe.Location = New System.Drawing.Point(10, 8)
         Me.rdgNfe.Name = "rdgNfe"
         Me.rdgNfe.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(0, "Venda"), New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Consignação"), New DevExpress.XtraEditors.Controls.RadioGroupItem(2, "Manual")})
-        Me.rdgNfe.Size = New System.Drawing.Size(250, 24)
+        Me.rdgNfe.Size = New System.Drawing.Size(220, 24)
         Me.rdgNfe.TabIndex = 0
         '
         'Panel2
         '
         Me.Panel2.BackColor = System.Drawing.Color.Silver
-        Me.Panel2.Location = New System.Drawing.Point(274, 7)
+        Me.Panel2.Location = New System.Drawing.Point(244, 7)
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(2, 26)
         Me.Panel2.TabIndex = 1
         '
         'lblCodPed
         '
-        Me.lblCodPed.Location = New System.Drawing.Point(290, 13)
+        Me.lblCodPed.Location = New System.Drawing.Point(260, 13)
         Me.lblCodPed.Name = "lblCodPed"
         Me.lblCodPed.Size = New System.Drawing.Size(49, 13)
         Me.lblCodPed.Text = "Nº Venda"
         '
         'txtCodPed
         '
-        Me.txtCodPed.Location = New System.Drawing.Point(343, 10)
+        Me.txtCodPed.Location = New System.Drawing.Point(313, 10)
         Me.txtCodPed.Name = "txtCodPed"
         Me.txtCodPed.Size = New System.Drawing.Size(150, 20)
         Me.txtCodPed.TabIndex = 2
         '
         'btnConsulta
         '
-        Me.btnConsulta.Location = New System.Drawing.Point(507, 9)
+        Me.btnConsulta.Location = New System.Drawing.Point(477, 9)
         Me.btnConsulta.Name = "btnConsulta"
         Me.btnConsulta.Size = New System.Drawing.Size(30, 23)
         Me.btnConsulta.TabIndex = 3
@@ -976,25 +974,10 @@ Partial Class frmEmisaoNfe
         'Panel1
         '
         Me.Panel1.BackColor = System.Drawing.Color.Silver
-        Me.Panel1.Location = New System.Drawing.Point(551, 7)
+        Me.Panel1.Location = New System.Drawing.Point(521, 7)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(2, 26)
         Me.Panel1.TabIndex = 4
-        '
-        'LabelControl89
-        '
-        Me.LabelControl89.Location = New System.Drawing.Point(567, 13)
-        Me.LabelControl89.Name = "LabelControl89"
-        Me.LabelControl89.Size = New System.Drawing.Size(87, 13)
-        Me.LabelControl89.Text = "Chave de acesso"
-        '
-        'txtChaveDeAcesso
-        '
-        Me.txtChaveDeAcesso.Location = New System.Drawing.Point(658, 10)
-        Me.txtChaveDeAcesso.Name = "txtChaveDeAcesso"
-        Me.txtChaveDeAcesso.Properties.ReadOnly = True
-        Me.txtChaveDeAcesso.Size = New System.Drawing.Size(300, 20)
-        Me.txtChaveDeAcesso.TabIndex = 5
         '
         'XtraTabControl1
         '
@@ -1412,7 +1395,7 @@ Partial Class frmEmisaoNfe
         Me.PanelControl5.Controls.Add(Me.txtCRT)
         Me.PanelControl5.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelControl5.Name = "PanelControl5"
-        Me.PanelControl5.Size = New System.Drawing.Size(1004, 68)
+        Me.PanelControl5.Size = New System.Drawing.Size(1004, 40)
         Me.PanelControl5.TabIndex = 0
         '
         'LabelControl1
@@ -1426,63 +1409,63 @@ Partial Class frmEmisaoNfe
         '
         Me.txtNome.Location = New System.Drawing.Point(80, 10)
         Me.txtNome.Name = "txtNome"
-        Me.txtNome.Size = New System.Drawing.Size(330, 20)
+        Me.txtNome.Size = New System.Drawing.Size(260, 20)
         Me.txtNome.TabIndex = 0
         '
         'LabelControl5
         '
-        Me.LabelControl5.Location = New System.Drawing.Point(424, 13)
+        Me.LabelControl5.Location = New System.Drawing.Point(354, 13)
         Me.LabelControl5.Name = "LabelControl5"
-        Me.LabelControl5.Size = New System.Drawing.Size(78, 13)
-        Me.LabelControl5.Text = "Nome fantasia"
+        Me.LabelControl5.Size = New System.Drawing.Size(48, 13)
+        Me.LabelControl5.Text = "Fantasia"
         '
         'txtFant
         '
-        Me.txtFant.Location = New System.Drawing.Point(506, 10)
+        Me.txtFant.Location = New System.Drawing.Point(406, 10)
         Me.txtFant.Name = "txtFant"
-        Me.txtFant.Size = New System.Drawing.Size(250, 20)
+        Me.txtFant.Size = New System.Drawing.Size(170, 20)
         Me.txtFant.TabIndex = 1
         '
         'LabelControl2
         '
-        Me.LabelControl2.Location = New System.Drawing.Point(10, 41)
+        Me.LabelControl2.Location = New System.Drawing.Point(590, 13)
         Me.LabelControl2.Name = "LabelControl2"
         Me.LabelControl2.Size = New System.Drawing.Size(30, 13)
         Me.LabelControl2.Text = "CNPJ"
         '
         'txtCNPJ
         '
-        Me.txtCNPJ.Location = New System.Drawing.Point(44, 38)
+        Me.txtCNPJ.Location = New System.Drawing.Point(624, 10)
         Me.txtCNPJ.Name = "txtCNPJ"
-        Me.txtCNPJ.Size = New System.Drawing.Size(130, 20)
+        Me.txtCNPJ.Size = New System.Drawing.Size(120, 20)
         Me.txtCNPJ.TabIndex = 2
         '
         'LabelControl3
         '
-        Me.LabelControl3.Location = New System.Drawing.Point(188, 41)
+        Me.LabelControl3.Location = New System.Drawing.Point(758, 13)
         Me.LabelControl3.Name = "LabelControl3"
         Me.LabelControl3.Size = New System.Drawing.Size(12, 13)
         Me.LabelControl3.Text = "IE"
         '
         'txtIE
         '
-        Me.txtIE.Location = New System.Drawing.Point(204, 38)
+        Me.txtIE.Location = New System.Drawing.Point(774, 10)
         Me.txtIE.Name = "txtIE"
-        Me.txtIE.Size = New System.Drawing.Size(120, 20)
+        Me.txtIE.Size = New System.Drawing.Size(100, 20)
         Me.txtIE.TabIndex = 3
         '
         'LabelControl4
         '
-        Me.LabelControl4.Location = New System.Drawing.Point(338, 41)
+        Me.LabelControl4.Location = New System.Drawing.Point(888, 13)
         Me.LabelControl4.Name = "LabelControl4"
         Me.LabelControl4.Size = New System.Drawing.Size(23, 13)
         Me.LabelControl4.Text = "CRT"
         '
         'txtCRT
         '
-        Me.txtCRT.Location = New System.Drawing.Point(365, 38)
+        Me.txtCRT.Location = New System.Drawing.Point(915, 10)
         Me.txtCRT.Name = "txtCRT"
-        Me.txtCRT.Size = New System.Drawing.Size(40, 20)
+        Me.txtCRT.Size = New System.Drawing.Size(30, 20)
         Me.txtCRT.TabIndex = 4
         '
         'PanelControl1
@@ -1509,7 +1492,7 @@ Partial Class frmEmisaoNfe
         Me.PanelControl1.Controls.Add(Me.txtTel1)
         Me.PanelControl1.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelControl1.Name = "PanelControl1"
-        Me.PanelControl1.Size = New System.Drawing.Size(1004, 96)
+        Me.PanelControl1.Size = New System.Drawing.Size(1004, 68)
         Me.PanelControl1.TabIndex = 1
         '
         'LabelControl11
@@ -1523,135 +1506,135 @@ Partial Class frmEmisaoNfe
         '
         Me.txtEnd.Location = New System.Drawing.Point(65, 10)
         Me.txtEnd.Name = "txtEnd"
-        Me.txtEnd.Size = New System.Drawing.Size(330, 20)
+        Me.txtEnd.Size = New System.Drawing.Size(300, 20)
         Me.txtEnd.TabIndex = 0
         '
         'LabelControl6
         '
-        Me.LabelControl6.Location = New System.Drawing.Point(409, 13)
+        Me.LabelControl6.Location = New System.Drawing.Point(379, 13)
         Me.LabelControl6.Name = "LabelControl6"
         Me.LabelControl6.Size = New System.Drawing.Size(42, 13)
         Me.LabelControl6.Text = "Número"
         '
         'txtNum
         '
-        Me.txtNum.Location = New System.Drawing.Point(455, 10)
+        Me.txtNum.Location = New System.Drawing.Point(425, 10)
         Me.txtNum.Name = "txtNum"
         Me.txtNum.Size = New System.Drawing.Size(60, 20)
         Me.txtNum.TabIndex = 1
         '
         'LabelControl16
         '
-        Me.LabelControl16.Location = New System.Drawing.Point(529, 13)
+        Me.LabelControl16.Location = New System.Drawing.Point(499, 13)
         Me.LabelControl16.Name = "LabelControl16"
         Me.LabelControl16.Size = New System.Drawing.Size(36, 13)
         Me.LabelControl16.Text = "Bairro"
         '
         'txtBairro
         '
-        Me.txtBairro.Location = New System.Drawing.Point(569, 10)
+        Me.txtBairro.Location = New System.Drawing.Point(539, 10)
         Me.txtBairro.Name = "txtBairro"
-        Me.txtBairro.Size = New System.Drawing.Size(180, 20)
+        Me.txtBairro.Size = New System.Drawing.Size(170, 20)
         Me.txtBairro.TabIndex = 2
         '
         'LabelControl45
         '
-        Me.LabelControl45.Location = New System.Drawing.Point(10, 41)
+        Me.LabelControl45.Location = New System.Drawing.Point(723, 13)
         Me.LabelControl45.Name = "LabelControl45"
         Me.LabelControl45.Size = New System.Drawing.Size(23, 13)
         Me.LabelControl45.Text = "CEP"
         '
         'txtCep
         '
-        Me.txtCep.Location = New System.Drawing.Point(37, 38)
+        Me.txtCep.Location = New System.Drawing.Point(750, 10)
         Me.txtCep.Name = "txtCep"
-        Me.txtCep.Size = New System.Drawing.Size(80, 20)
+        Me.txtCep.Size = New System.Drawing.Size(75, 20)
         Me.txtCep.TabIndex = 3
         '
         'LabelControl14
         '
-        Me.LabelControl14.Location = New System.Drawing.Point(131, 41)
+        Me.LabelControl14.Location = New System.Drawing.Point(839, 13)
         Me.LabelControl14.Name = "LabelControl14"
         Me.LabelControl14.Size = New System.Drawing.Size(16, 13)
         Me.LabelControl14.Text = "UF"
         '
         'cboUF
         '
-        Me.cboUF.Location = New System.Drawing.Point(151, 38)
+        Me.cboUF.Location = New System.Drawing.Point(859, 10)
         Me.cboUF.Name = "cboUF"
         Me.cboUF.Properties.Items.AddRange(New Object() {"AC", "AL", "AM", "AP", "BA", "CE", "DF", "ES", "GO", "MA", "MG", "MS", "MT", "PA", "PB", "PE", "PI", "PR", "RJ", "RN", "RO", "RR", "RS", "SC", "SE", "SP", "TO"})
-        Me.cboUF.Size = New System.Drawing.Size(50, 20)
+        Me.cboUF.Size = New System.Drawing.Size(45, 20)
         Me.cboUF.TabIndex = 4
         '
         'LabelControl15
         '
-        Me.LabelControl15.Location = New System.Drawing.Point(215, 41)
+        Me.LabelControl15.Location = New System.Drawing.Point(10, 41)
         Me.LabelControl15.Name = "LabelControl15"
         Me.LabelControl15.Size = New System.Drawing.Size(36, 13)
         Me.LabelControl15.Text = "Cidade"
         '
         'cboCidade
         '
-        Me.cboCidade.Location = New System.Drawing.Point(255, 38)
+        Me.cboCidade.Location = New System.Drawing.Point(50, 38)
         Me.cboCidade.Name = "cboCidade"
         Me.cboCidade.Size = New System.Drawing.Size(180, 20)
         Me.cboCidade.TabIndex = 5
         '
         'LabelControl43
         '
-        Me.LabelControl43.Location = New System.Drawing.Point(449, 41)
+        Me.LabelControl43.Location = New System.Drawing.Point(244, 41)
         Me.LabelControl43.Name = "LabelControl43"
         Me.LabelControl43.Size = New System.Drawing.Size(78, 13)
         Me.LabelControl43.Text = "Cód. município"
         '
         'txtCodMun
         '
-        Me.txtCodMun.Location = New System.Drawing.Point(531, 38)
+        Me.txtCodMun.Location = New System.Drawing.Point(326, 38)
         Me.txtCodMun.Name = "txtCodMun"
-        Me.txtCodMun.Size = New System.Drawing.Size(70, 20)
+        Me.txtCodMun.Size = New System.Drawing.Size(65, 20)
         Me.txtCodMun.TabIndex = 6
         '
         'LabelControl13
         '
-        Me.LabelControl13.Location = New System.Drawing.Point(10, 69)
+        Me.LabelControl13.Location = New System.Drawing.Point(405, 41)
         Me.LabelControl13.Name = "LabelControl13"
         Me.LabelControl13.Size = New System.Drawing.Size(27, 13)
         Me.LabelControl13.Text = "País"
         '
         'cboPais
         '
-        Me.cboPais.Location = New System.Drawing.Point(41, 66)
+        Me.cboPais.Location = New System.Drawing.Point(436, 38)
         Me.cboPais.Name = "cboPais"
         Me.cboPais.Properties.Items.AddRange(New Object() {"BRASIL"})
-        Me.cboPais.Size = New System.Drawing.Size(120, 20)
+        Me.cboPais.Size = New System.Drawing.Size(110, 20)
         Me.cboPais.TabIndex = 7
         '
         'LabelControl44
         '
-        Me.LabelControl44.Location = New System.Drawing.Point(175, 69)
+        Me.LabelControl44.Location = New System.Drawing.Point(560, 41)
         Me.LabelControl44.Name = "LabelControl44"
         Me.LabelControl44.Size = New System.Drawing.Size(51, 13)
         Me.LabelControl44.Text = "Cód. país"
         '
         'txtCodPais
         '
-        Me.txtCodPais.Location = New System.Drawing.Point(230, 66)
+        Me.txtCodPais.Location = New System.Drawing.Point(615, 38)
         Me.txtCodPais.Name = "txtCodPais"
-        Me.txtCodPais.Size = New System.Drawing.Size(50, 20)
+        Me.txtCodPais.Size = New System.Drawing.Size(45, 20)
         Me.txtCodPais.TabIndex = 8
         '
         'LabelControl21
         '
-        Me.LabelControl21.Location = New System.Drawing.Point(294, 69)
+        Me.LabelControl21.Location = New System.Drawing.Point(674, 41)
         Me.LabelControl21.Name = "LabelControl21"
         Me.LabelControl21.Size = New System.Drawing.Size(48, 13)
         Me.LabelControl21.Text = "Telefone"
         '
         'txtTel1
         '
-        Me.txtTel1.Location = New System.Drawing.Point(346, 66)
+        Me.txtTel1.Location = New System.Drawing.Point(726, 38)
         Me.txtTel1.Name = "txtTel1"
-        Me.txtTel1.Size = New System.Drawing.Size(110, 20)
+        Me.txtTel1.Size = New System.Drawing.Size(100, 20)
         Me.txtTel1.TabIndex = 9
         '
         'pnlCont
@@ -1664,31 +1647,31 @@ Partial Class frmEmisaoNfe
         Me.pnlCont.Controls.Add(Me.memJustCont)
         Me.pnlCont.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.pnlCont.Name = "pnlCont"
-        Me.pnlCont.Size = New System.Drawing.Size(1004, 84)
+        Me.pnlCont.Size = New System.Drawing.Size(1004, 40)
         Me.pnlCont.TabIndex = 2
         '
         'LabelControl39
         '
         Me.LabelControl39.Location = New System.Drawing.Point(10, 13)
         Me.LabelControl39.Name = "LabelControl39"
-        Me.LabelControl39.Size = New System.Drawing.Size(105, 13)
-        Me.LabelControl39.Text = "Contingência - data"
+        Me.LabelControl39.Size = New System.Drawing.Size(99, 13)
+        Me.LabelControl39.Text = "Contingência: data"
         '
         'dtCont
         '
-        Me.dtCont.Location = New System.Drawing.Point(119, 10)
+        Me.dtCont.Location = New System.Drawing.Point(113, 10)
         Me.dtCont.Name = "dtCont"
         Me.dtCont.Properties.DisplayFormat.FormatString = "dd/MM/yyyy"
         Me.dtCont.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.dtCont.Properties.EditFormat.FormatString = "dd/MM/yyyy"
         Me.dtCont.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.dtCont.Properties.Mask.EditMask = "dd/MM/yyyy"
-        Me.dtCont.Size = New System.Drawing.Size(100, 20)
+        Me.dtCont.Size = New System.Drawing.Size(90, 20)
         Me.dtCont.TabIndex = 0
         '
         'LabelControl60
         '
-        Me.LabelControl60.Location = New System.Drawing.Point(233, 13)
+        Me.LabelControl60.Location = New System.Drawing.Point(217, 13)
         Me.LabelControl60.Name = "LabelControl60"
         Me.LabelControl60.Size = New System.Drawing.Size(27, 13)
         Me.LabelControl60.Text = "Hora"
@@ -1696,24 +1679,24 @@ Partial Class frmEmisaoNfe
         'txtHCont
         '
         Me.txtHCont.EditValue = New Date(2000, 1, 1, 0, 0, 0, 0)
-        Me.txtHCont.Location = New System.Drawing.Point(264, 10)
+        Me.txtHCont.Location = New System.Drawing.Point(248, 10)
         Me.txtHCont.Name = "txtHCont"
-        Me.txtHCont.Size = New System.Drawing.Size(80, 20)
+        Me.txtHCont.Size = New System.Drawing.Size(75, 20)
         Me.txtHCont.TabIndex = 1
         '
         'LabelControl38
         '
-        Me.LabelControl38.Location = New System.Drawing.Point(10, 41)
+        Me.LabelControl38.Location = New System.Drawing.Point(337, 13)
         Me.LabelControl38.Name = "LabelControl38"
         Me.LabelControl38.Size = New System.Drawing.Size(72, 13)
         Me.LabelControl38.Text = "Justificativa"
         '
         'memJustCont
         '
-        Me.memJustCont.Location = New System.Drawing.Point(86, 38)
+        Me.memJustCont.Location = New System.Drawing.Point(413, 10)
         Me.memJustCont.Name = "memJustCont"
         Me.memJustCont.Properties.MaxLength = 256
-        Me.memJustCont.Size = New System.Drawing.Size(560, 36)
+        Me.memJustCont.Size = New System.Drawing.Size(470, 20)
         Me.memJustCont.TabIndex = 2
         '
         'PanelControl2
@@ -1728,12 +1711,18 @@ Partial Class frmEmisaoNfe
         Me.PanelControl2.Controls.Add(Me.txtCodNF)
         Me.PanelControl2.Controls.Add(Me.LabelControl25)
         Me.PanelControl2.Controls.Add(Me.txtDV)
+        Me.PanelControl2.Controls.Add(Me.LabelControl89)
+        Me.PanelControl2.Controls.Add(Me.txtChaveDeAcesso)
         Me.PanelControl2.Controls.Add(Me.LabelControl26)
         Me.PanelControl2.Controls.Add(Me.dtDEmi)
         Me.PanelControl2.Controls.Add(Me.chkDataEmissao)
         Me.PanelControl2.Controls.Add(Me.LabelControl95)
         Me.PanelControl2.Controls.Add(Me.dtEntSai)
         Me.PanelControl2.Controls.Add(Me.chkDataEntSai)
+        Me.PanelControl2.Controls.Add(Me.LabelControl88)
+        Me.PanelControl2.Controls.Add(Me.cboIndPag)
+        Me.PanelControl2.Controls.Add(Me.LabelControl22)
+        Me.PanelControl2.Controls.Add(Me.txtVersaoProc)
         Me.PanelControl2.Controls.Add(Me.LabelControl10)
         Me.PanelControl2.Controls.Add(Me.cboTipoNf)
         Me.PanelControl2.Controls.Add(Me.LabelControl12)
@@ -1744,15 +1733,11 @@ Partial Class frmEmisaoNfe
         Me.PanelControl2.Controls.Add(Me.cboTipoAmb)
         Me.PanelControl2.Controls.Add(Me.LabelControl19)
         Me.PanelControl2.Controls.Add(Me.cboFinalidade)
-        Me.PanelControl2.Controls.Add(Me.LabelControl88)
-        Me.PanelControl2.Controls.Add(Me.cboIndPag)
-        Me.PanelControl2.Controls.Add(Me.LabelControl20)
-        Me.PanelControl2.Controls.Add(Me.cboProcEmi)
-        Me.PanelControl2.Controls.Add(Me.LabelControl22)
-        Me.PanelControl2.Controls.Add(Me.txtVersaoProc)
         Me.PanelControl2.Controls.Add(Me.LabelControl27)
         Me.PanelControl2.Controls.Add(Me.cboNat)
         Me.PanelControl2.Controls.Add(Me.btnNatOpe)
+        Me.PanelControl2.Controls.Add(Me.LabelControl20)
+        Me.PanelControl2.Controls.Add(Me.cboProcEmi)
         Me.PanelControl2.Controls.Add(Me.LabelControl93)
         Me.PanelControl2.Controls.Add(Me.cboIdDest)
         Me.PanelControl2.Controls.Add(Me.LabelControl94)
@@ -1761,7 +1746,7 @@ Partial Class frmEmisaoNfe
         Me.PanelControl2.Controls.Add(Me.cboIndPres)
         Me.PanelControl2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.PanelControl2.Name = "PanelControl2"
-        Me.PanelControl2.Size = New System.Drawing.Size(1004, 239)
+        Me.PanelControl2.Size = New System.Drawing.Size(1004, 155)
         Me.PanelControl2.TabIndex = 3
         '
         'LabelControl7
@@ -1776,65 +1761,80 @@ Partial Class frmEmisaoNfe
         Me.txtModelo.Location = New System.Drawing.Point(52, 10)
         Me.txtModelo.Name = "txtModelo"
         Me.txtModelo.Properties.ReadOnly = True
-        Me.txtModelo.Size = New System.Drawing.Size(40, 20)
+        Me.txtModelo.Size = New System.Drawing.Size(30, 20)
         Me.txtModelo.TabIndex = 0
         '
         'LabelControl8
         '
-        Me.LabelControl8.Location = New System.Drawing.Point(106, 13)
+        Me.LabelControl8.Location = New System.Drawing.Point(96, 13)
         Me.LabelControl8.Name = "LabelControl8"
         Me.LabelControl8.Size = New System.Drawing.Size(30, 13)
         Me.LabelControl8.Text = "Série"
         '
         'txtSerie
         '
-        Me.txtSerie.Location = New System.Drawing.Point(140, 10)
+        Me.txtSerie.Location = New System.Drawing.Point(130, 10)
         Me.txtSerie.Name = "txtSerie"
-        Me.txtSerie.Size = New System.Drawing.Size(40, 20)
+        Me.txtSerie.Size = New System.Drawing.Size(35, 20)
         Me.txtSerie.TabIndex = 1
         '
         'LabelControl9
         '
-        Me.LabelControl9.Location = New System.Drawing.Point(194, 13)
+        Me.LabelControl9.Location = New System.Drawing.Point(179, 13)
         Me.LabelControl9.Name = "LabelControl9"
         Me.LabelControl9.Size = New System.Drawing.Size(59, 13)
         Me.LabelControl9.Text = "Número NF"
         '
         'txtNumNF
         '
-        Me.txtNumNF.Location = New System.Drawing.Point(257, 10)
+        Me.txtNumNF.Location = New System.Drawing.Point(242, 10)
         Me.txtNumNF.Name = "txtNumNF"
-        Me.txtNumNF.Size = New System.Drawing.Size(90, 20)
+        Me.txtNumNF.Size = New System.Drawing.Size(80, 20)
         Me.txtNumNF.TabIndex = 2
         Me.txtNumNF.Tag = "Número NF"
         '
         'LabelControl24
         '
-        Me.LabelControl24.Location = New System.Drawing.Point(361, 13)
+        Me.LabelControl24.Location = New System.Drawing.Point(336, 13)
         Me.LabelControl24.Name = "LabelControl24"
         Me.LabelControl24.Size = New System.Drawing.Size(53, 13)
         Me.LabelControl24.Text = "Código NF"
         '
         'txtCodNF
         '
-        Me.txtCodNF.Location = New System.Drawing.Point(418, 10)
+        Me.txtCodNF.Location = New System.Drawing.Point(393, 10)
         Me.txtCodNF.Name = "txtCodNF"
-        Me.txtCodNF.Size = New System.Drawing.Size(80, 20)
+        Me.txtCodNF.Size = New System.Drawing.Size(70, 20)
         Me.txtCodNF.TabIndex = 3
         '
         'LabelControl25
         '
-        Me.LabelControl25.Location = New System.Drawing.Point(512, 13)
+        Me.LabelControl25.Location = New System.Drawing.Point(477, 13)
         Me.LabelControl25.Name = "LabelControl25"
         Me.LabelControl25.Size = New System.Drawing.Size(16, 13)
         Me.LabelControl25.Text = "DV"
         '
         'txtDV
         '
-        Me.txtDV.Location = New System.Drawing.Point(532, 10)
+        Me.txtDV.Location = New System.Drawing.Point(497, 10)
         Me.txtDV.Name = "txtDV"
         Me.txtDV.Size = New System.Drawing.Size(30, 20)
         Me.txtDV.TabIndex = 4
+        '
+        'LabelControl89
+        '
+        Me.LabelControl89.Location = New System.Drawing.Point(541, 13)
+        Me.LabelControl89.Name = "LabelControl89"
+        Me.LabelControl89.Size = New System.Drawing.Size(87, 13)
+        Me.LabelControl89.Text = "Chave de acesso"
+        '
+        'txtChaveDeAcesso
+        '
+        Me.txtChaveDeAcesso.Location = New System.Drawing.Point(632, 10)
+        Me.txtChaveDeAcesso.Name = "txtChaveDeAcesso"
+        Me.txtChaveDeAcesso.Properties.ReadOnly = True
+        Me.txtChaveDeAcesso.Size = New System.Drawing.Size(300, 20)
+        Me.txtChaveDeAcesso.TabIndex = 5
         '
         'LabelControl26
         '
@@ -1852,43 +1852,72 @@ Partial Class frmEmisaoNfe
         Me.dtDEmi.Properties.EditFormat.FormatString = "dd/MM/yyyy HH:mm:ss"
         Me.dtDEmi.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.dtDEmi.Properties.Mask.EditMask = "dd/MM/yyyy HH:mm:ss"
-        Me.dtDEmi.Size = New System.Drawing.Size(150, 20)
-        Me.dtDEmi.TabIndex = 5
+        Me.dtDEmi.Size = New System.Drawing.Size(140, 20)
+        Me.dtDEmi.TabIndex = 6
         '
         'chkDataEmissao
         '
-        Me.chkDataEmissao.Location = New System.Drawing.Point(223, 38)
+        Me.chkDataEmissao.Location = New System.Drawing.Point(213, 38)
         Me.chkDataEmissao.Name = "chkDataEmissao"
         Me.chkDataEmissao.Properties.Caption = "Fixar"
-        Me.chkDataEmissao.Size = New System.Drawing.Size(60, 19)
-        Me.chkDataEmissao.TabIndex = 6
+        Me.chkDataEmissao.Size = New System.Drawing.Size(50, 19)
+        Me.chkDataEmissao.TabIndex = 7
         '
         'LabelControl95
         '
-        Me.LabelControl95.Location = New System.Drawing.Point(297, 41)
+        Me.LabelControl95.Location = New System.Drawing.Point(277, 41)
         Me.LabelControl95.Name = "LabelControl95"
         Me.LabelControl95.Size = New System.Drawing.Size(82, 13)
         Me.LabelControl95.Text = "Entrada/saída"
         '
         'dtEntSai
         '
-        Me.dtEntSai.Location = New System.Drawing.Point(383, 38)
+        Me.dtEntSai.Location = New System.Drawing.Point(363, 38)
         Me.dtEntSai.Name = "dtEntSai"
         Me.dtEntSai.Properties.DisplayFormat.FormatString = "dd/MM/yyyy HH:mm"
         Me.dtEntSai.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.dtEntSai.Properties.EditFormat.FormatString = "dd/MM/yyyy HH:mm"
         Me.dtEntSai.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.dtEntSai.Properties.Mask.EditMask = "dd/MM/yyyy HH:mm"
-        Me.dtEntSai.Size = New System.Drawing.Size(130, 20)
-        Me.dtEntSai.TabIndex = 7
+        Me.dtEntSai.Size = New System.Drawing.Size(120, 20)
+        Me.dtEntSai.TabIndex = 8
         '
         'chkDataEntSai
         '
-        Me.chkDataEntSai.Location = New System.Drawing.Point(527, 38)
+        Me.chkDataEntSai.Location = New System.Drawing.Point(497, 38)
         Me.chkDataEntSai.Name = "chkDataEntSai"
         Me.chkDataEntSai.Properties.Caption = "Fixar"
-        Me.chkDataEntSai.Size = New System.Drawing.Size(60, 19)
-        Me.chkDataEntSai.TabIndex = 8
+        Me.chkDataEntSai.Size = New System.Drawing.Size(50, 19)
+        Me.chkDataEntSai.TabIndex = 9
+        '
+        'LabelControl88
+        '
+        Me.LabelControl88.Location = New System.Drawing.Point(561, 41)
+        Me.LabelControl88.Name = "LabelControl88"
+        Me.LabelControl88.Size = New System.Drawing.Size(60, 13)
+        Me.LabelControl88.Text = "Pagamento"
+        '
+        'cboIndPag
+        '
+        Me.cboIndPag.Location = New System.Drawing.Point(625, 38)
+        Me.cboIndPag.Name = "cboIndPag"
+        Me.cboIndPag.Properties.Items.AddRange(New Object() {"0 - A VISTA", "1 - A PRAZO", "2 - OUTROS"})
+        Me.cboIndPag.Size = New System.Drawing.Size(110, 20)
+        Me.cboIndPag.TabIndex = 10
+        '
+        'LabelControl22
+        '
+        Me.LabelControl22.Location = New System.Drawing.Point(749, 41)
+        Me.LabelControl22.Name = "LabelControl22"
+        Me.LabelControl22.Size = New System.Drawing.Size(69, 13)
+        Me.LabelControl22.Text = "Versão proc."
+        '
+        'txtVersaoProc
+        '
+        Me.txtVersaoProc.Location = New System.Drawing.Point(822, 38)
+        Me.txtVersaoProc.Name = "txtVersaoProc"
+        Me.txtVersaoProc.Size = New System.Drawing.Size(70, 20)
+        Me.txtVersaoProc.TabIndex = 11
         '
         'LabelControl10
         '
@@ -1902,181 +1931,152 @@ Partial Class frmEmisaoNfe
         Me.cboTipoNf.Location = New System.Drawing.Point(38, 66)
         Me.cboTipoNf.Name = "cboTipoNf"
         Me.cboTipoNf.Properties.Items.AddRange(New Object() {"0 - Entrada", "1 - Saída"})
-        Me.cboTipoNf.Size = New System.Drawing.Size(110, 20)
-        Me.cboTipoNf.TabIndex = 9
+        Me.cboTipoNf.Size = New System.Drawing.Size(95, 20)
+        Me.cboTipoNf.TabIndex = 12
         '
         'LabelControl12
         '
-        Me.LabelControl12.Location = New System.Drawing.Point(162, 69)
+        Me.LabelControl12.Location = New System.Drawing.Point(147, 69)
         Me.LabelControl12.Name = "LabelControl12"
         Me.LabelControl12.Size = New System.Drawing.Size(56, 13)
         Me.LabelControl12.Text = "Impressão"
         '
         'cboTipoImp
         '
-        Me.cboTipoImp.Location = New System.Drawing.Point(222, 66)
+        Me.cboTipoImp.Location = New System.Drawing.Point(207, 66)
         Me.cboTipoImp.Name = "cboTipoImp"
         Me.cboTipoImp.Properties.Items.AddRange(New Object() {"1 - Retrato", "2 - Paisagem"})
-        Me.cboTipoImp.Size = New System.Drawing.Size(110, 20)
-        Me.cboTipoImp.TabIndex = 10
+        Me.cboTipoImp.Size = New System.Drawing.Size(100, 20)
+        Me.cboTipoImp.TabIndex = 13
         '
         'LabelControl17
         '
-        Me.LabelControl17.Location = New System.Drawing.Point(346, 69)
+        Me.LabelControl17.Location = New System.Drawing.Point(321, 69)
         Me.LabelControl17.Name = "LabelControl17"
-        Me.LabelControl17.Size = New System.Drawing.Size(96, 13)
-        Me.LabelControl17.Text = "Forma de emissão"
+        Me.LabelControl17.Size = New System.Drawing.Size(45, 13)
+        Me.LabelControl17.Text = "Emissão"
         '
         'cboTipoEmi
         '
-        Me.cboTipoEmi.Location = New System.Drawing.Point(446, 66)
+        Me.cboTipoEmi.Location = New System.Drawing.Point(370, 66)
         Me.cboTipoEmi.Name = "cboTipoEmi"
         Me.cboTipoEmi.Properties.Items.AddRange(New Object() {"1 - Normal", "2 - Contingência FS", "3 - Contingência SCAN", "4 - Contingência DPEC", "5 - Contingência FS-DA", "6 - Contingência SVC-AN", "7 - Contingência SVC-RS"})
-        Me.cboTipoEmi.Size = New System.Drawing.Size(190, 20)
-        Me.cboTipoEmi.TabIndex = 11
+        Me.cboTipoEmi.Size = New System.Drawing.Size(175, 20)
+        Me.cboTipoEmi.TabIndex = 14
         '
         'LabelControl18
         '
-        Me.LabelControl18.Location = New System.Drawing.Point(10, 97)
+        Me.LabelControl18.Location = New System.Drawing.Point(559, 69)
         Me.LabelControl18.Name = "LabelControl18"
         Me.LabelControl18.Size = New System.Drawing.Size(51, 13)
         Me.LabelControl18.Text = "Ambiente"
         '
         'cboTipoAmb
         '
-        Me.cboTipoAmb.Location = New System.Drawing.Point(65, 94)
+        Me.cboTipoAmb.Location = New System.Drawing.Point(614, 66)
         Me.cboTipoAmb.Name = "cboTipoAmb"
         Me.cboTipoAmb.Properties.Items.AddRange(New Object() {"1 - Produção", "2 - Homologação"})
-        Me.cboTipoAmb.Size = New System.Drawing.Size(130, 20)
-        Me.cboTipoAmb.TabIndex = 12
+        Me.cboTipoAmb.Size = New System.Drawing.Size(120, 20)
+        Me.cboTipoAmb.TabIndex = 15
         '
         'LabelControl19
         '
-        Me.LabelControl19.Location = New System.Drawing.Point(209, 97)
+        Me.LabelControl19.Location = New System.Drawing.Point(748, 69)
         Me.LabelControl19.Name = "LabelControl19"
         Me.LabelControl19.Size = New System.Drawing.Size(54, 13)
         Me.LabelControl19.Text = "Finalidade"
         '
         'cboFinalidade
         '
-        Me.cboFinalidade.Location = New System.Drawing.Point(267, 94)
+        Me.cboFinalidade.Location = New System.Drawing.Point(806, 66)
         Me.cboFinalidade.Name = "cboFinalidade"
         Me.cboFinalidade.Properties.Items.AddRange(New Object() {"1 - NF-e normal", "2 - NF-e complementar", "3 - NF-e de ajuste"})
-        Me.cboFinalidade.Size = New System.Drawing.Size(180, 20)
-        Me.cboFinalidade.TabIndex = 13
-        '
-        'LabelControl88
-        '
-        Me.LabelControl88.Location = New System.Drawing.Point(461, 97)
-        Me.LabelControl88.Name = "LabelControl88"
-        Me.LabelControl88.Size = New System.Drawing.Size(60, 13)
-        Me.LabelControl88.Text = "Pagamento"
-        '
-        'cboIndPag
-        '
-        Me.cboIndPag.Location = New System.Drawing.Point(525, 94)
-        Me.cboIndPag.Name = "cboIndPag"
-        Me.cboIndPag.Properties.Items.AddRange(New Object() {"0 - A VISTA", "1 - A PRAZO", "2 - OUTROS"})
-        Me.cboIndPag.Size = New System.Drawing.Size(120, 20)
-        Me.cboIndPag.TabIndex = 14
-        '
-        'LabelControl20
-        '
-        Me.LabelControl20.Location = New System.Drawing.Point(10, 125)
-        Me.LabelControl20.Name = "LabelControl20"
-        Me.LabelControl20.Size = New System.Drawing.Size(51, 13)
-        Me.LabelControl20.Text = "Processo"
-        '
-        'cboProcEmi
-        '
-        Me.cboProcEmi.Location = New System.Drawing.Point(65, 122)
-        Me.cboProcEmi.Name = "cboProcEmi"
-        Me.cboProcEmi.Properties.Items.AddRange(New Object() {"0 - Aplicativo do contribuinte", "1 - Avulsa pelo Fisco", "2 - Avulsa pelo contribuinte no site do Fisco", "3 - Aplicativo fornecido pelo Fisco"})
-        Me.cboProcEmi.Size = New System.Drawing.Size(300, 20)
-        Me.cboProcEmi.TabIndex = 15
-        '
-        'LabelControl22
-        '
-        Me.LabelControl22.Location = New System.Drawing.Point(379, 125)
-        Me.LabelControl22.Name = "LabelControl22"
-        Me.LabelControl22.Size = New System.Drawing.Size(105, 13)
-        Me.LabelControl22.Text = "Versão do processo"
-        '
-        'txtVersaoProc
-        '
-        Me.txtVersaoProc.Location = New System.Drawing.Point(488, 122)
-        Me.txtVersaoProc.Name = "txtVersaoProc"
-        Me.txtVersaoProc.Size = New System.Drawing.Size(80, 20)
-        Me.txtVersaoProc.TabIndex = 16
+        Me.cboFinalidade.Size = New System.Drawing.Size(160, 20)
+        Me.cboFinalidade.TabIndex = 16
         '
         'LabelControl27
         '
-        Me.LabelControl27.Location = New System.Drawing.Point(10, 153)
+        Me.LabelControl27.Location = New System.Drawing.Point(10, 97)
         Me.LabelControl27.Name = "LabelControl27"
         Me.LabelControl27.Size = New System.Drawing.Size(117, 13)
         Me.LabelControl27.Text = "Natureza da operação"
         '
         'cboNat
         '
-        Me.cboNat.Location = New System.Drawing.Point(131, 150)
+        Me.cboNat.Location = New System.Drawing.Point(131, 94)
         Me.cboNat.Name = "cboNat"
-        Me.cboNat.Size = New System.Drawing.Size(380, 20)
+        Me.cboNat.Size = New System.Drawing.Size(330, 20)
         Me.cboNat.TabIndex = 17
         '
         'btnNatOpe
         '
-        Me.btnNatOpe.Location = New System.Drawing.Point(525, 149)
+        Me.btnNatOpe.Location = New System.Drawing.Point(475, 93)
         Me.btnNatOpe.Name = "btnNatOpe"
         Me.btnNatOpe.Size = New System.Drawing.Size(30, 23)
         Me.btnNatOpe.TabIndex = 18
         Me.btnNatOpe.Text = "..."
         '
+        'LabelControl20
+        '
+        Me.LabelControl20.Location = New System.Drawing.Point(519, 97)
+        Me.LabelControl20.Name = "LabelControl20"
+        Me.LabelControl20.Size = New System.Drawing.Size(51, 13)
+        Me.LabelControl20.Text = "Processo"
+        '
+        'cboProcEmi
+        '
+        Me.cboProcEmi.Location = New System.Drawing.Point(574, 94)
+        Me.cboProcEmi.Name = "cboProcEmi"
+        Me.cboProcEmi.Properties.Items.AddRange(New Object() {"0 - Aplicativo do contribuinte", "1 - Avulsa pelo Fisco", "2 - Avulsa pelo contribuinte no site do Fisco", "3 - Aplicativo fornecido pelo Fisco"})
+        Me.cboProcEmi.Size = New System.Drawing.Size(300, 20)
+        Me.cboProcEmi.TabIndex = 19
+        '
         'LabelControl93
         '
-        Me.LabelControl93.Location = New System.Drawing.Point(10, 184)
+        Me.LabelControl93.Location = New System.Drawing.Point(10, 128)
         Me.LabelControl93.Name = "LabelControl93"
         Me.LabelControl93.Size = New System.Drawing.Size(42, 13)
         Me.LabelControl93.Text = "Destino"
         '
         'cboIdDest
         '
-        Me.cboIdDest.Location = New System.Drawing.Point(56, 181)
+        Me.cboIdDest.Location = New System.Drawing.Point(56, 125)
         Me.cboIdDest.Name = "cboIdDest"
         Me.cboIdDest.Properties.Items.AddRange(New Object() {"1 - Operação interna", "2 - Operação interestadual", "3 - Operação com exterior"})
-        Me.cboIdDest.Size = New System.Drawing.Size(190, 20)
-        Me.cboIdDest.TabIndex = 19
+        Me.cboIdDest.Size = New System.Drawing.Size(180, 20)
+        Me.cboIdDest.TabIndex = 20
         Me.cboIdDest.Tag = "Destino da operação"
         '
         'LabelControl94
         '
-        Me.LabelControl94.Location = New System.Drawing.Point(260, 184)
+        Me.LabelControl94.Location = New System.Drawing.Point(250, 128)
         Me.LabelControl94.Name = "LabelControl94"
         Me.LabelControl94.Size = New System.Drawing.Size(90, 13)
         Me.LabelControl94.Text = "Consumidor final"
         '
         'cboIndFinal
         '
-        Me.cboIndFinal.Location = New System.Drawing.Point(354, 181)
+        Me.cboIndFinal.Location = New System.Drawing.Point(344, 125)
         Me.cboIndFinal.Name = "cboIndFinal"
         Me.cboIndFinal.Properties.Items.AddRange(New Object() {"0 - Não", "1 - Consumidor final"})
-        Me.cboIndFinal.Size = New System.Drawing.Size(130, 20)
-        Me.cboIndFinal.TabIndex = 20
+        Me.cboIndFinal.Size = New System.Drawing.Size(120, 20)
+        Me.cboIndFinal.TabIndex = 21
         Me.cboIndFinal.Tag = "Consumidor final"
         '
         'LabelControl92
         '
-        Me.LabelControl92.Location = New System.Drawing.Point(10, 212)
+        Me.LabelControl92.Location = New System.Drawing.Point(478, 128)
         Me.LabelControl92.Name = "LabelControl92"
-        Me.LabelControl92.Size = New System.Drawing.Size(126, 13)
-        Me.LabelControl92.Text = "Presença do comprador"
+        Me.LabelControl92.Size = New System.Drawing.Size(51, 13)
+        Me.LabelControl92.Text = "Presença"
         '
         'cboIndPres
         '
-        Me.cboIndPres.Location = New System.Drawing.Point(140, 209)
+        Me.cboIndPres.Location = New System.Drawing.Point(533, 125)
         Me.cboIndPres.Name = "cboIndPres"
         Me.cboIndPres.Properties.Items.AddRange(New Object() {"0 - Não se aplica", "1 - Operação presencial", "2 - Não presencial, pela Internet", "3 - Não presencial, teleatendimento", "9 - Não presencial, outros"})
-        Me.cboIndPres.Size = New System.Drawing.Size(250, 20)
-        Me.cboIndPres.TabIndex = 21
+        Me.cboIndPres.Size = New System.Drawing.Size(240, 20)
+        Me.cboIndPres.TabIndex = 22
         Me.cboIndPres.Tag = "Presença do comprador"
         '
         'XtraTabPage3
@@ -2481,84 +2481,84 @@ Partial Class frmEmisaoNfe
         Me.txtCodPro.Location = New System.Drawing.Point(50, 28)
         Me.txtCodPro.Name = "txtCodPro"
         Me.txtCodPro.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.txtCodPro.Size = New System.Drawing.Size(110, 20)
+        Me.txtCodPro.Size = New System.Drawing.Size(100, 20)
         Me.txtCodPro.TabIndex = 0
         Me.txtCodPro.Tag = "Código do produto"
         '
         'LabelControl105
         '
-        Me.LabelControl105.Location = New System.Drawing.Point(174, 31)
+        Me.LabelControl105.Location = New System.Drawing.Point(164, 31)
         Me.LabelControl105.Name = "LabelControl105"
         Me.LabelControl105.Size = New System.Drawing.Size(45, 13)
         Me.LabelControl105.Text = "Produto"
         '
         'txtNomePro
         '
-        Me.txtNomePro.Location = New System.Drawing.Point(223, 28)
+        Me.txtNomePro.Location = New System.Drawing.Point(213, 28)
         Me.txtNomePro.Name = "txtNomePro"
-        Me.txtNomePro.Size = New System.Drawing.Size(280, 20)
+        Me.txtNomePro.Size = New System.Drawing.Size(200, 20)
         Me.txtNomePro.TabIndex = 1
         Me.txtNomePro.Tag = "Produto"
         '
         'LabelControl106
         '
-        Me.LabelControl106.Location = New System.Drawing.Point(517, 31)
+        Me.LabelControl106.Location = New System.Drawing.Point(427, 31)
         Me.LabelControl106.Name = "LabelControl106"
         Me.LabelControl106.Size = New System.Drawing.Size(24, 13)
         Me.LabelControl106.Text = "Qtd."
         '
         'txtQtd
         '
-        Me.txtQtd.Location = New System.Drawing.Point(545, 28)
+        Me.txtQtd.Location = New System.Drawing.Point(455, 28)
         Me.txtQtd.Name = "txtQtd"
-        Me.txtQtd.Size = New System.Drawing.Size(70, 20)
+        Me.txtQtd.Size = New System.Drawing.Size(60, 20)
         Me.txtQtd.TabIndex = 2
         Me.txtQtd.Tag = "Quantidade"
         '
         'LabelControl107
         '
-        Me.LabelControl107.Location = New System.Drawing.Point(629, 31)
+        Me.LabelControl107.Location = New System.Drawing.Point(529, 31)
         Me.LabelControl107.Name = "LabelControl107"
         Me.LabelControl107.Size = New System.Drawing.Size(30, 13)
         Me.LabelControl107.Text = "Valor"
         '
         'txtValor
         '
-        Me.txtValor.Location = New System.Drawing.Point(663, 28)
+        Me.txtValor.Location = New System.Drawing.Point(563, 28)
         Me.txtValor.Name = "txtValor"
-        Me.txtValor.Size = New System.Drawing.Size(80, 20)
+        Me.txtValor.Size = New System.Drawing.Size(70, 20)
         Me.txtValor.TabIndex = 3
         Me.txtValor.Tag = "Valor"
         '
         'btnAdd
         '
-        Me.btnAdd.Location = New System.Drawing.Point(757, 27)
+        Me.btnAdd.Location = New System.Drawing.Point(647, 27)
         Me.btnAdd.Name = "btnAdd"
-        Me.btnAdd.Size = New System.Drawing.Size(70, 23)
+        Me.btnAdd.Size = New System.Drawing.Size(62, 23)
         Me.btnAdd.TabIndex = 4
         Me.btnAdd.Text = "Incluir"
         '
         'btnDelete
         '
-        Me.btnDelete.Location = New System.Drawing.Point(841, 27)
+        Me.btnDelete.Location = New System.Drawing.Point(723, 27)
         Me.btnDelete.Name = "btnDelete"
-        Me.btnDelete.Size = New System.Drawing.Size(70, 23)
+        Me.btnDelete.Size = New System.Drawing.Size(62, 23)
         Me.btnDelete.TabIndex = 5
         Me.btnDelete.Text = "Excluir"
         '
         'btnDetalhar
         '
-        Me.btnDetalhar.Location = New System.Drawing.Point(925, 27)
+        Me.btnDetalhar.Location = New System.Drawing.Point(799, 27)
         Me.btnDetalhar.Name = "btnDetalhar"
-        Me.btnDetalhar.Size = New System.Drawing.Size(70, 23)
+        Me.btnDetalhar.Size = New System.Drawing.Size(62, 23)
         Me.btnDetalhar.TabIndex = 6
         Me.btnDetalhar.Text = "Detalhar"
         '
         'btnCadProd
         '
-        Me.btnCadProd.Location = New System.Drawing.Point(1009, 27)
+        Me.btnCadProd.Location = New System.Drawing.Point(875, 27)
         Me.btnCadProd.Name = "btnCadProd"
-        Me.btnCadProd.Size = New System.Drawing.Size(75, 23)
+        Me.btnCadProd.Size = New System.Drawing.Size(66, 23)
         Me.btnCadProd.TabIndex = 7
         Me.btnCadProd.Text = "Cadastrar"
         '
@@ -5223,8 +5223,6 @@ Partial Class frmEmisaoNfe
         '
         'frmEmisaoNfe
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1010, 660)
         Me.Controls.Add(Me.XtraTabControl1)
         Me.Controls.Add(Me.PanelControl11)
@@ -5366,19 +5364,20 @@ Partial Class frmEmisaoNfe
         CType(Me.cboIndPres.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.cboIndFinal.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.cboIdDest.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.cboNat.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.txtVersaoProc.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.cboProcEmi.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.cboIndPag.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cboNat.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.cboFinalidade.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.cboTipoAmb.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.cboTipoEmi.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.cboTipoImp.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.cboTipoNf.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtVersaoProc.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cboIndPag.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.chkDataEntSai.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.dtEntSai.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.chkDataEmissao.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.dtDEmi.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtChaveDeAcesso.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtDV.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtCodNF.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtNumNF.Properties, System.ComponentModel.ISupportInitialize).EndInit()
@@ -5414,7 +5413,6 @@ Partial Class frmEmisaoNfe
         CType(Me.GroupControl2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pnlEmitente, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.XtraTabControl1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.txtChaveDeAcesso.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtCodPed.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.rdgNfe.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PanelControl11, System.ComponentModel.ISupportInitialize).EndInit()

@@ -119,6 +119,8 @@ Namespace DevExpress.XtraBars
         End Sub
         Public ReadOnly Item As BarItem
         Public ReadOnly Link As BarItemLink
+        ''' <summary>The separator put before this link (BeginGroup); shown only with the item.</summary>
+        Public Separator As ToolStripSeparator
         Public ReadOnly Large As Boolean
         Public ReadOnly InMenu As Boolean
     End Class
@@ -320,6 +322,7 @@ Namespace DevExpress.XtraBars
             Dim inMenu As Boolean = tag IsNot Nothing AndAlso tag.InMenu
             Dim linkVisible As Boolean = tag Is Nothing OrElse tag.Link Is Nothing OrElse tag.Link.Visible
             tsi.Visible = IsVisible AndAlso linkVisible
+            If tag IsNot Nothing AndAlso tag.Separator IsNot Nothing Then tag.Separator.Visible = tsi.Visible
             tsi.Enabled = m_enabled
             Dim caption As String = If(tag IsNot Nothing AndAlso tag.Link IsNot Nothing AndAlso tag.Link.Caption <> "", tag.Link.Caption, m_caption)
             tsi.Text = caption
@@ -1123,12 +1126,22 @@ Namespace DevExpress.XtraBars
         Friend Shared Sub FillStrip(ByVal strip As ToolStrip, ByVal links As BarItemLinkCollection, ByVal large As Boolean)
             For Each l In links
                 If l.Item Is Nothing Then Continue For
-                If l.BeginGroup AndAlso strip.Items.Count > 0 Then strip.Items.Add(New ToolStripSeparator())
+                Dim sep As ToolStripSeparator = Nothing
+                If l.BeginGroup AndAlso strip.Items.Count > 0 Then
+                    sep = New ToolStripSeparator()
+                    strip.Items.Add(sep)
+                End If
                 If TypeOf l.Item Is BarButtonGroup Then
                     FillStrip(strip, DirectCast(l.Item, BarButtonGroup).ItemLinks, large)
                     Continue For
                 End If
-                strip.Items.Add(l.Item.CreateUI(l, large, False))
+                Dim tsi = l.Item.CreateUI(l, large, False)
+                Dim tag = TryCast(tsi.Tag, LinkTag)
+                If tag IsNot Nothing AndAlso sep IsNot Nothing Then
+                    tag.Separator = sep
+                    sep.Visible = tsi.Visible
+                End If
+                strip.Items.Add(tsi)
             Next
         End Sub
 

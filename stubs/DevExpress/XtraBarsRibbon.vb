@@ -607,18 +607,38 @@ Namespace DevExpress.XtraBars.Ribbon
                 For Each g In m_selected.Groups
                     If Not g.Visible Then Continue For
                     Dim box As New Panel() With {.Height = GroupHeight, .Margin = New Padding(1, 0, 1, 0), .BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle}
-                    Dim strip As New ToolStrip() With {.GripStyle = ToolStripGripStyle.Hidden, .Dock = DockStyle.Top, .AutoSize = False, .Height = GroupHeight - 20, .CanOverflow = False, .ImageScalingSize = New Size(32, 32)}
+                    Dim strip As New ToolStrip() With {.GripStyle = ToolStripGripStyle.Hidden, .Dock = DockStyle.Top, .AutoSize = False, .Height = GroupHeight - 20, .CanOverflow = False, .ImageScalingSize = New Size(32, 32), .LayoutStyle = ToolStripLayoutStyle.Flow}
                     BarManager.FillStrip(strip, g.ItemLinks, True)
                     Dim cap As New Label() With {.Text = g.Text, .Dock = DockStyle.Bottom, .Height = 16, .TextAlign = ContentAlignment.MiddleCenter, .ForeColor = SystemColors.GrayText, .AutoEllipsis = True}
                     box.Controls.Add(strip)
                     box.Controls.Add(cap)
-                    box.Width = Math.Max(Math.Max(60, TextRenderer.MeasureText(g.Text, cap.Font).Width + 12), strip.PreferredSize.Width + 6)
+                    Dim itemsW As Integer = 8
+                    For Each it As ToolStripItem In strip.Items
+                        If it.Available OrElse it.Visible Then itemsW += it.GetPreferredSize(Size.Empty).Width + it.Margin.Horizontal
+                    Next
+                    box.Width = Math.Max(Math.Max(60, TextRenderer.MeasureText(g.Text, cap.Font).Width + 12), itemsW + 8)
                     m_groupsPanel.Controls.Add(box)
                 Next
             End If
             m_top.ResumeLayout()
             m_groupsPanel.ResumeLayout()
-            Height = m_top.PreferredSize.Height + GroupHeight + 8
+            UpdateHeight()
+        End Sub
+
+        ''' <summary>Room for the top strip and the groups (plus a scroll bar when they are wider than the ribbon).</summary>
+        Private Sub UpdateHeight()
+            Dim total As Integer = 0
+            For Each c As Control In m_groupsPanel.Controls
+                total += c.Width + c.Margin.Horizontal
+            Next
+            Dim h As Integer = m_top.PreferredSize.Height + GroupHeight + 8
+            If total + m_groupsPanel.Padding.Horizontal > ClientSize.Width Then h += SystemInformation.HorizontalScrollBarHeight
+            If Height <> h Then Height = h
+        End Sub
+
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            If m_groupsPanel IsNot Nothing Then UpdateHeight()
         End Sub
 
         Private Const GroupHeight As Integer = 88
@@ -651,7 +671,7 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Public Sub New()
             Dock = DockStyle.Bottom
-            Height = 24
+            Height = 26
             Controls.Add(m_strip)
             AddHandler m_links.Changed, Sub(s, e) RequestRebuild()
         End Sub
@@ -682,7 +702,7 @@ Namespace DevExpress.XtraBars.Ribbon
             Next
             BarManager.FillStrip(m_strip, m_links, False)
             BarManager.PushRightItems(m_strip)
-            Height = Math.Max(22, m_strip.PreferredSize.Height)
+            Height = 26
         End Sub
     End Class
 

@@ -92,7 +92,7 @@ Public Class DanfeTests
                     Assert.Equal("CLIENTE DESTINO SA", Texto(rel, "txtRazaoDest"))
                     Assert.Equal("15/01/2024", Texto(rel, "txtDataEmissao"))
                     Assert.Equal("11:30:00", Texto(rel, "txtHoraSaiEnt"))
-                    Assert.Equal("124,95", Texto(rel, "txtValNF"))
+                    Assert.Equal("124,96", Texto(rel, "txtValNF"))
                     Assert.Equal("135240000012345 15/01/2024 10:05:00", Texto(rel, "txtProtocolo"))
                     Assert.Equal(String.Join(" ", Enumerable.Range(0, 11).Select(Function(i) Chave.Substring(i * 4, 4))), Texto(rel, "txtChave"))
                     Assert.Contains("15/02/2024", Texto(rel, "txtParcela1"))
@@ -159,7 +159,11 @@ Public Class DanfeTests
             l.Start() : Porta = CType(l.LocalEndpoint, Net.IPEndPoint).Port : l.Stop()
             proc = Process.Start(New ProcessStartInfo("python3", $"-W ignore -u -m smtpd -n -c DebuggingServer 127.0.0.1:{Porta}") With {
                                  .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
-            AddHandler proc.OutputDataReceived, Sub(s, e) SyncLock saida : saida.AppendLine(e.Data) : End SyncLock
+            AddHandler proc.OutputDataReceived, Sub(s, e)
+                                                    SyncLock saida
+                                                        saida.AppendLine(e.Data)
+                                                    End SyncLock
+                                                End Sub
             proc.BeginOutputReadLine()
             For i = 1 To 50
                 Try

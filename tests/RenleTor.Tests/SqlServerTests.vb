@@ -40,11 +40,11 @@ Public Class SqlServerTests
             Dim dt = clsFuncoes.CarregarDataTable("SELECT Valor, Vencimento, Data, RecebidoOK, Recebimento FROM Cheque WHERE Cliente = '" & Marca & "'")
 
             Assert.Equal(1, dt.Rows.Count)
-            Assert.Equal(1234.56D, dt.Rows(0)("Valor"))
-            Assert.Equal(New Date(2026, 3, 5), dt.Rows(0)("Vencimento"))
-            Assert.Equal(New Date(2026, 2, 1), dt.Rows(0)("Data"))
-            Assert.Equal(True, dt.Rows(0)("RecebidoOK"))
-            Assert.Equal(New Date(2026, 3, 7, 14, 30, 0), dt.Rows(0)("Recebimento"))
+            Assert.Equal(1234.56D, CDec(dt.Rows(0)("Valor")))
+            Assert.Equal(New Date(2026, 3, 5), CDate(dt.Rows(0)("Vencimento")))
+            Assert.Equal(New Date(2026, 2, 1), CDate(dt.Rows(0)("Data")))
+            Assert.True(CBool(dt.Rows(0)("RecebidoOK")))
+            Assert.Equal(New Date(2026, 3, 7, 14, 30, 0), CDate(dt.Rows(0)("Recebimento")))
         Finally
             clsFuncoes.Excluir("DELETE FROM Cheque WHERE Cliente = '" & Marca & "'")
         End Try
@@ -57,7 +57,7 @@ Public Class SqlServerTests
         Assert.Equal(1, ta.Insert("2", Marca & "TA", 10.5D, venc, Date.Today, "DOC", "BANCO", "QUEM", False, Nothing, 1))
 
         Dim tabela = ta.GetData()
-        Dim linha = tabela.Where(Function(r) Not r.IsClienteNull AndAlso r.Cliente = Marca & "TA").Single()
+        Dim linha = tabela.Rows.Cast(Of dsJalteTor.ChequeRow)().Where(Function(r) Not r.IsClienteNull AndAlso r.Cliente = Marca & "TA").Single()
         Assert.Equal(10.5D, linha.Valor)
         Assert.Equal(venc, linha.Vencimento)
         Assert.True(linha.IsRecebimentoNull)
@@ -109,7 +109,7 @@ Public Class SqlServerTests
         Dim det = clsFuncoes.ArquivoNfeXml(xml, "/nfeProc/NFe/infNFe/det", "", "")
         Dim nomes = det.Rows.Cast(Of DataRow).Select(Function(r) r("localname").ToString()).ToList()
         Dim i = nomes.IndexOf("nItem", nomes.IndexOf("nItem") + 1)
-        Assert.Equal("2", det.Rows(i + 1)("text"))
+        Assert.Equal("2", CStr(det.Rows(i + 1)("text")))
         Assert.Equal("ICMSSN102", nomes(nomes.LastIndexOf("ICMS") + 1))
     End Sub
 
@@ -147,13 +147,13 @@ Public Class SqlServerTests
 
             Dim emitente = clsFuncoes.CarregarDataTable("SELECT Codigo, VerProc, Padrao, TZDCce, VersaoXml FROM ConfigNfe")
             Assert.Equal(1, emitente.Rows.Count)
-            Assert.Equal("2.0.5", emitente.Rows(0)("VerProc"))
-            Assert.Equal(True, emitente.Rows(0)("Padrao"))
-            Assert.Equal("-02:00", emitente.Rows(0)("TZDCce"))
-            Assert.Equal("3.10", emitente.Rows(0)("VersaoXml"))
-            Assert.Equal(emitente.Rows(0)("Codigo").ToString(), clsFuncoes.CarregarDataTable("SELECT EmitentePadrao FROM Config WHERE Codigo = 1").Rows(0)(0))
-            Assert.Equal(Date.Today, clsFuncoes.CarregarDataTable("SELECT Data FROM Cliente WHERE Nome LIKE 'NF-E EMITIDA EM AMBIENTE DE HOMOLOGACAO%'").Rows(0)(0))
-            Assert.True(clsFuncoes.CarregarDataTable("SELECT COUNT(*) FROM CFOP").Rows(0)(0) > 500)
+            Assert.Equal("2.0.5", CStr(emitente.Rows(0)("VerProc")))
+            Assert.True(CBool(emitente.Rows(0)("Padrao")))
+            Assert.Equal("-02:00", CStr(emitente.Rows(0)("TZDCce")))
+            Assert.Equal("3.10", CStr(emitente.Rows(0)("VersaoXml")))
+            Assert.Equal(emitente.Rows(0)("Codigo").ToString(), CStr(clsFuncoes.CarregarDataTable("SELECT EmitentePadrao FROM Config WHERE Codigo = 1").Rows(0)(0)))
+            Assert.Equal(Date.Today, CDate(clsFuncoes.CarregarDataTable("SELECT Data FROM Cliente WHERE Nome LIKE 'NF-E EMITIDA EM AMBIENTE DE HOMOLOGACAO%'").Rows(0)(0)))
+            Assert.True(CInt(clsFuncoes.CarregarDataTable("SELECT COUNT(*) FROM CFOP").Rows(0)(0)) > 500)
         Finally
             modFuncoes.StringDeConexao = conexao0
             modFuncoes.NomeDoBancoSql = nome0
