@@ -98,13 +98,13 @@ Partial Public Class frmCadProduto
 
                 ' The grid is reloaded even when the delete failed, so the count below reflects
                 ' the database.
-                clsFuncoes.CarregarDados("Select * from produto", GridControl2)
+                AtualizarGrid()
             Else
                 If clsFuncoes.ExcluirAccess("Delete from Produto where Codigo = " & intCodPro) Then
                     clsFuncoes.InserirAccess("INSERT INTO Log (Data, CodUser, Antigo, Novo, Coluna, Tabela, Motivo, CodConfig) VALUES ('" & My.Computer.Clock.LocalTime & "'," & CodUser & ",'" & Replace(strNome, "'", "''") & "','" & "EXCLUÍDO" & "','" & "PRODUTO" & "','" & "PRODUTO" & "','" & "EXCLUSÃO" & "'," & CodConfig & ")")
                 End If
 
-                clsFuncoes.CarregarDadosAccess("Select * from produto", GridControl2)
+                AtualizarGrid()
             End If
 
             txtQtdPro.Text = grd1.RowCount

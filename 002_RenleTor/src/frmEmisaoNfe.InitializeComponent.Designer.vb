@@ -938,6 +938,9 @@ Partial Class frmEmisaoNfe
         Me.rdgNfe.Location = New System.Drawing.Point(10, 8)
         Me.rdgNfe.Name = "rdgNfe"
         Me.rdgNfe.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(0, "Venda"), New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Consignação"), New DevExpress.XtraEditors.Controls.RadioGroupItem(2, "Manual")})
+        Me.rdgNfe.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.rdgNfe.Properties.Appearance.Options.UseBackColor = True
+        Me.rdgNfe.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
         Me.rdgNfe.Size = New System.Drawing.Size(220, 24)
         Me.rdgNfe.TabIndex = 0
         '
@@ -953,19 +956,19 @@ Partial Class frmEmisaoNfe
         '
         Me.lblCodPed.Location = New System.Drawing.Point(260, 13)
         Me.lblCodPed.Name = "lblCodPed"
-        Me.lblCodPed.Size = New System.Drawing.Size(49, 13)
+        Me.lblCodPed.Size = New System.Drawing.Size(60, 13)
         Me.lblCodPed.Text = "Nº Venda"
         '
         'txtCodPed
         '
-        Me.txtCodPed.Location = New System.Drawing.Point(313, 10)
+        Me.txtCodPed.Location = New System.Drawing.Point(324, 10)
         Me.txtCodPed.Name = "txtCodPed"
         Me.txtCodPed.Size = New System.Drawing.Size(150, 20)
         Me.txtCodPed.TabIndex = 2
         '
         'btnConsulta
         '
-        Me.btnConsulta.Location = New System.Drawing.Point(477, 9)
+        Me.btnConsulta.Location = New System.Drawing.Point(488, 9)
         Me.btnConsulta.Name = "btnConsulta"
         Me.btnConsulta.Size = New System.Drawing.Size(30, 23)
         Me.btnConsulta.TabIndex = 3
@@ -974,7 +977,7 @@ Partial Class frmEmisaoNfe
         'Panel1
         '
         Me.Panel1.BackColor = System.Drawing.Color.Silver
-        Me.Panel1.Location = New System.Drawing.Point(521, 7)
+        Me.Panel1.Location = New System.Drawing.Point(532, 7)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(2, 26)
         Me.Panel1.TabIndex = 4
@@ -1002,7 +1005,7 @@ Partial Class frmEmisaoNfe
         '
         Me.lblEmitente.Location = New System.Drawing.Point(10, 13)
         Me.lblEmitente.Name = "lblEmitente"
-        Me.lblEmitente.Size = New System.Drawing.Size(261, 13)
+        Me.lblEmitente.Size = New System.Drawing.Size(314, 13)
         Me.lblEmitente.Text = "Marque o emitente padrão e clique em Selecionar."
         '
         'btnSelecionar
@@ -1402,68 +1405,68 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl1.Location = New System.Drawing.Point(10, 13)
         Me.LabelControl1.Name = "LabelControl1"
-        Me.LabelControl1.Size = New System.Drawing.Size(66, 13)
+        Me.LabelControl1.Size = New System.Drawing.Size(80, 13)
         Me.LabelControl1.Text = "Razão social"
         '
         'txtNome
         '
-        Me.txtNome.Location = New System.Drawing.Point(80, 10)
+        Me.txtNome.Location = New System.Drawing.Point(94, 10)
         Me.txtNome.Name = "txtNome"
-        Me.txtNome.Size = New System.Drawing.Size(260, 20)
+        Me.txtNome.Size = New System.Drawing.Size(240, 20)
         Me.txtNome.TabIndex = 0
         '
         'LabelControl5
         '
-        Me.LabelControl5.Location = New System.Drawing.Point(354, 13)
+        Me.LabelControl5.Location = New System.Drawing.Point(348, 13)
         Me.LabelControl5.Name = "LabelControl5"
-        Me.LabelControl5.Size = New System.Drawing.Size(48, 13)
+        Me.LabelControl5.Size = New System.Drawing.Size(59, 13)
         Me.LabelControl5.Text = "Fantasia"
         '
         'txtFant
         '
-        Me.txtFant.Location = New System.Drawing.Point(406, 10)
+        Me.txtFant.Location = New System.Drawing.Point(411, 10)
         Me.txtFant.Name = "txtFant"
-        Me.txtFant.Size = New System.Drawing.Size(170, 20)
+        Me.txtFant.Size = New System.Drawing.Size(160, 20)
         Me.txtFant.TabIndex = 1
         '
         'LabelControl2
         '
-        Me.LabelControl2.Location = New System.Drawing.Point(590, 13)
+        Me.LabelControl2.Location = New System.Drawing.Point(585, 13)
         Me.LabelControl2.Name = "LabelControl2"
-        Me.LabelControl2.Size = New System.Drawing.Size(30, 13)
+        Me.LabelControl2.Size = New System.Drawing.Size(37, 13)
         Me.LabelControl2.Text = "CNPJ"
         '
         'txtCNPJ
         '
-        Me.txtCNPJ.Location = New System.Drawing.Point(624, 10)
+        Me.txtCNPJ.Location = New System.Drawing.Point(626, 10)
         Me.txtCNPJ.Name = "txtCNPJ"
         Me.txtCNPJ.Size = New System.Drawing.Size(120, 20)
         Me.txtCNPJ.TabIndex = 2
         '
         'LabelControl3
         '
-        Me.LabelControl3.Location = New System.Drawing.Point(758, 13)
+        Me.LabelControl3.Location = New System.Drawing.Point(760, 13)
         Me.LabelControl3.Name = "LabelControl3"
-        Me.LabelControl3.Size = New System.Drawing.Size(12, 13)
+        Me.LabelControl3.Size = New System.Drawing.Size(16, 13)
         Me.LabelControl3.Text = "IE"
         '
         'txtIE
         '
-        Me.txtIE.Location = New System.Drawing.Point(774, 10)
+        Me.txtIE.Location = New System.Drawing.Point(780, 10)
         Me.txtIE.Name = "txtIE"
         Me.txtIE.Size = New System.Drawing.Size(100, 20)
         Me.txtIE.TabIndex = 3
         '
         'LabelControl4
         '
-        Me.LabelControl4.Location = New System.Drawing.Point(888, 13)
+        Me.LabelControl4.Location = New System.Drawing.Point(894, 13)
         Me.LabelControl4.Name = "LabelControl4"
-        Me.LabelControl4.Size = New System.Drawing.Size(23, 13)
+        Me.LabelControl4.Size = New System.Drawing.Size(29, 13)
         Me.LabelControl4.Text = "CRT"
         '
         'txtCRT
         '
-        Me.txtCRT.Location = New System.Drawing.Point(915, 10)
+        Me.txtCRT.Location = New System.Drawing.Point(927, 10)
         Me.txtCRT.Name = "txtCRT"
         Me.txtCRT.Size = New System.Drawing.Size(30, 20)
         Me.txtCRT.TabIndex = 4
@@ -1499,68 +1502,68 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl11.Location = New System.Drawing.Point(10, 13)
         Me.LabelControl11.Name = "LabelControl11"
-        Me.LabelControl11.Size = New System.Drawing.Size(51, 13)
+        Me.LabelControl11.Size = New System.Drawing.Size(62, 13)
         Me.LabelControl11.Text = "Endereço"
         '
         'txtEnd
         '
-        Me.txtEnd.Location = New System.Drawing.Point(65, 10)
+        Me.txtEnd.Location = New System.Drawing.Point(76, 10)
         Me.txtEnd.Name = "txtEnd"
         Me.txtEnd.Size = New System.Drawing.Size(300, 20)
         Me.txtEnd.TabIndex = 0
         '
         'LabelControl6
         '
-        Me.LabelControl6.Location = New System.Drawing.Point(379, 13)
+        Me.LabelControl6.Location = New System.Drawing.Point(390, 13)
         Me.LabelControl6.Name = "LabelControl6"
-        Me.LabelControl6.Size = New System.Drawing.Size(42, 13)
+        Me.LabelControl6.Size = New System.Drawing.Size(52, 13)
         Me.LabelControl6.Text = "Número"
         '
         'txtNum
         '
-        Me.txtNum.Location = New System.Drawing.Point(425, 10)
+        Me.txtNum.Location = New System.Drawing.Point(446, 10)
         Me.txtNum.Name = "txtNum"
         Me.txtNum.Size = New System.Drawing.Size(60, 20)
         Me.txtNum.TabIndex = 1
         '
         'LabelControl16
         '
-        Me.LabelControl16.Location = New System.Drawing.Point(499, 13)
+        Me.LabelControl16.Location = New System.Drawing.Point(520, 13)
         Me.LabelControl16.Name = "LabelControl16"
-        Me.LabelControl16.Size = New System.Drawing.Size(36, 13)
+        Me.LabelControl16.Size = New System.Drawing.Size(44, 13)
         Me.LabelControl16.Text = "Bairro"
         '
         'txtBairro
         '
-        Me.txtBairro.Location = New System.Drawing.Point(539, 10)
+        Me.txtBairro.Location = New System.Drawing.Point(568, 10)
         Me.txtBairro.Name = "txtBairro"
         Me.txtBairro.Size = New System.Drawing.Size(170, 20)
         Me.txtBairro.TabIndex = 2
         '
         'LabelControl45
         '
-        Me.LabelControl45.Location = New System.Drawing.Point(723, 13)
+        Me.LabelControl45.Location = New System.Drawing.Point(752, 13)
         Me.LabelControl45.Name = "LabelControl45"
-        Me.LabelControl45.Size = New System.Drawing.Size(23, 13)
+        Me.LabelControl45.Size = New System.Drawing.Size(29, 13)
         Me.LabelControl45.Text = "CEP"
         '
         'txtCep
         '
-        Me.txtCep.Location = New System.Drawing.Point(750, 10)
+        Me.txtCep.Location = New System.Drawing.Point(785, 10)
         Me.txtCep.Name = "txtCep"
         Me.txtCep.Size = New System.Drawing.Size(75, 20)
         Me.txtCep.TabIndex = 3
         '
         'LabelControl14
         '
-        Me.LabelControl14.Location = New System.Drawing.Point(839, 13)
+        Me.LabelControl14.Location = New System.Drawing.Point(874, 13)
         Me.LabelControl14.Name = "LabelControl14"
-        Me.LabelControl14.Size = New System.Drawing.Size(16, 13)
+        Me.LabelControl14.Size = New System.Drawing.Size(20, 13)
         Me.LabelControl14.Text = "UF"
         '
         'cboUF
         '
-        Me.cboUF.Location = New System.Drawing.Point(859, 10)
+        Me.cboUF.Location = New System.Drawing.Point(898, 10)
         Me.cboUF.Name = "cboUF"
         Me.cboUF.Properties.Items.AddRange(New Object() {"AC", "AL", "AM", "AP", "BA", "CE", "DF", "ES", "GO", "MA", "MG", "MS", "MT", "PA", "PB", "PE", "PI", "PR", "RJ", "RN", "RO", "RR", "RS", "SC", "SE", "SP", "TO"})
         Me.cboUF.Size = New System.Drawing.Size(45, 20)
@@ -1570,40 +1573,40 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl15.Location = New System.Drawing.Point(10, 41)
         Me.LabelControl15.Name = "LabelControl15"
-        Me.LabelControl15.Size = New System.Drawing.Size(36, 13)
+        Me.LabelControl15.Size = New System.Drawing.Size(44, 13)
         Me.LabelControl15.Text = "Cidade"
         '
         'cboCidade
         '
-        Me.cboCidade.Location = New System.Drawing.Point(50, 38)
+        Me.cboCidade.Location = New System.Drawing.Point(58, 38)
         Me.cboCidade.Name = "cboCidade"
         Me.cboCidade.Size = New System.Drawing.Size(180, 20)
         Me.cboCidade.TabIndex = 5
         '
         'LabelControl43
         '
-        Me.LabelControl43.Location = New System.Drawing.Point(244, 41)
+        Me.LabelControl43.Location = New System.Drawing.Point(252, 41)
         Me.LabelControl43.Name = "LabelControl43"
-        Me.LabelControl43.Size = New System.Drawing.Size(78, 13)
+        Me.LabelControl43.Size = New System.Drawing.Size(95, 13)
         Me.LabelControl43.Text = "Cód. município"
         '
         'txtCodMun
         '
-        Me.txtCodMun.Location = New System.Drawing.Point(326, 38)
+        Me.txtCodMun.Location = New System.Drawing.Point(351, 38)
         Me.txtCodMun.Name = "txtCodMun"
         Me.txtCodMun.Size = New System.Drawing.Size(65, 20)
         Me.txtCodMun.TabIndex = 6
         '
         'LabelControl13
         '
-        Me.LabelControl13.Location = New System.Drawing.Point(405, 41)
+        Me.LabelControl13.Location = New System.Drawing.Point(430, 41)
         Me.LabelControl13.Name = "LabelControl13"
-        Me.LabelControl13.Size = New System.Drawing.Size(27, 13)
+        Me.LabelControl13.Size = New System.Drawing.Size(34, 13)
         Me.LabelControl13.Text = "País"
         '
         'cboPais
         '
-        Me.cboPais.Location = New System.Drawing.Point(436, 38)
+        Me.cboPais.Location = New System.Drawing.Point(468, 38)
         Me.cboPais.Name = "cboPais"
         Me.cboPais.Properties.Items.AddRange(New Object() {"BRASIL"})
         Me.cboPais.Size = New System.Drawing.Size(110, 20)
@@ -1611,28 +1614,28 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl44
         '
-        Me.LabelControl44.Location = New System.Drawing.Point(560, 41)
+        Me.LabelControl44.Location = New System.Drawing.Point(592, 41)
         Me.LabelControl44.Name = "LabelControl44"
-        Me.LabelControl44.Size = New System.Drawing.Size(51, 13)
+        Me.LabelControl44.Size = New System.Drawing.Size(62, 13)
         Me.LabelControl44.Text = "Cód. país"
         '
         'txtCodPais
         '
-        Me.txtCodPais.Location = New System.Drawing.Point(615, 38)
+        Me.txtCodPais.Location = New System.Drawing.Point(658, 38)
         Me.txtCodPais.Name = "txtCodPais"
         Me.txtCodPais.Size = New System.Drawing.Size(45, 20)
         Me.txtCodPais.TabIndex = 8
         '
         'LabelControl21
         '
-        Me.LabelControl21.Location = New System.Drawing.Point(674, 41)
+        Me.LabelControl21.Location = New System.Drawing.Point(717, 41)
         Me.LabelControl21.Name = "LabelControl21"
-        Me.LabelControl21.Size = New System.Drawing.Size(48, 13)
+        Me.LabelControl21.Size = New System.Drawing.Size(59, 13)
         Me.LabelControl21.Text = "Telefone"
         '
         'txtTel1
         '
-        Me.txtTel1.Location = New System.Drawing.Point(726, 38)
+        Me.txtTel1.Location = New System.Drawing.Point(780, 38)
         Me.txtTel1.Name = "txtTel1"
         Me.txtTel1.Size = New System.Drawing.Size(100, 20)
         Me.txtTel1.TabIndex = 9
@@ -1654,12 +1657,12 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl39.Location = New System.Drawing.Point(10, 13)
         Me.LabelControl39.Name = "LabelControl39"
-        Me.LabelControl39.Size = New System.Drawing.Size(99, 13)
+        Me.LabelControl39.Size = New System.Drawing.Size(120, 13)
         Me.LabelControl39.Text = "Contingência: data"
         '
         'dtCont
         '
-        Me.dtCont.Location = New System.Drawing.Point(113, 10)
+        Me.dtCont.Location = New System.Drawing.Point(134, 10)
         Me.dtCont.Name = "dtCont"
         Me.dtCont.Properties.DisplayFormat.FormatString = "dd/MM/yyyy"
         Me.dtCont.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
@@ -1671,29 +1674,29 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl60
         '
-        Me.LabelControl60.Location = New System.Drawing.Point(217, 13)
+        Me.LabelControl60.Location = New System.Drawing.Point(238, 13)
         Me.LabelControl60.Name = "LabelControl60"
-        Me.LabelControl60.Size = New System.Drawing.Size(27, 13)
+        Me.LabelControl60.Size = New System.Drawing.Size(34, 13)
         Me.LabelControl60.Text = "Hora"
         '
         'txtHCont
         '
         Me.txtHCont.EditValue = New Date(2000, 1, 1, 0, 0, 0, 0)
-        Me.txtHCont.Location = New System.Drawing.Point(248, 10)
+        Me.txtHCont.Location = New System.Drawing.Point(276, 10)
         Me.txtHCont.Name = "txtHCont"
         Me.txtHCont.Size = New System.Drawing.Size(75, 20)
         Me.txtHCont.TabIndex = 1
         '
         'LabelControl38
         '
-        Me.LabelControl38.Location = New System.Drawing.Point(337, 13)
+        Me.LabelControl38.Location = New System.Drawing.Point(365, 13)
         Me.LabelControl38.Name = "LabelControl38"
-        Me.LabelControl38.Size = New System.Drawing.Size(72, 13)
+        Me.LabelControl38.Size = New System.Drawing.Size(88, 13)
         Me.LabelControl38.Text = "Justificativa"
         '
         'memJustCont
         '
-        Me.memJustCont.Location = New System.Drawing.Point(413, 10)
+        Me.memJustCont.Location = New System.Drawing.Point(457, 10)
         Me.memJustCont.Name = "memJustCont"
         Me.memJustCont.Properties.MaxLength = 256
         Me.memJustCont.Size = New System.Drawing.Size(470, 20)
@@ -1753,12 +1756,12 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl7.Location = New System.Drawing.Point(10, 13)
         Me.LabelControl7.Name = "LabelControl7"
-        Me.LabelControl7.Size = New System.Drawing.Size(38, 13)
+        Me.LabelControl7.Size = New System.Drawing.Size(47, 13)
         Me.LabelControl7.Text = "Modelo"
         '
         'txtModelo
         '
-        Me.txtModelo.Location = New System.Drawing.Point(52, 10)
+        Me.txtModelo.Location = New System.Drawing.Point(61, 10)
         Me.txtModelo.Name = "txtModelo"
         Me.txtModelo.Properties.ReadOnly = True
         Me.txtModelo.Size = New System.Drawing.Size(30, 20)
@@ -1766,28 +1769,28 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl8
         '
-        Me.LabelControl8.Location = New System.Drawing.Point(96, 13)
+        Me.LabelControl8.Location = New System.Drawing.Point(105, 13)
         Me.LabelControl8.Name = "LabelControl8"
-        Me.LabelControl8.Size = New System.Drawing.Size(30, 13)
+        Me.LabelControl8.Size = New System.Drawing.Size(37, 13)
         Me.LabelControl8.Text = "Série"
         '
         'txtSerie
         '
-        Me.txtSerie.Location = New System.Drawing.Point(130, 10)
+        Me.txtSerie.Location = New System.Drawing.Point(146, 10)
         Me.txtSerie.Name = "txtSerie"
         Me.txtSerie.Size = New System.Drawing.Size(35, 20)
         Me.txtSerie.TabIndex = 1
         '
         'LabelControl9
         '
-        Me.LabelControl9.Location = New System.Drawing.Point(179, 13)
+        Me.LabelControl9.Location = New System.Drawing.Point(195, 13)
         Me.LabelControl9.Name = "LabelControl9"
-        Me.LabelControl9.Size = New System.Drawing.Size(59, 13)
+        Me.LabelControl9.Size = New System.Drawing.Size(72, 13)
         Me.LabelControl9.Text = "Número NF"
         '
         'txtNumNF
         '
-        Me.txtNumNF.Location = New System.Drawing.Point(242, 10)
+        Me.txtNumNF.Location = New System.Drawing.Point(271, 10)
         Me.txtNumNF.Name = "txtNumNF"
         Me.txtNumNF.Size = New System.Drawing.Size(80, 20)
         Me.txtNumNF.TabIndex = 2
@@ -1795,64 +1798,64 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl24
         '
-        Me.LabelControl24.Location = New System.Drawing.Point(336, 13)
+        Me.LabelControl24.Location = New System.Drawing.Point(365, 13)
         Me.LabelControl24.Name = "LabelControl24"
-        Me.LabelControl24.Size = New System.Drawing.Size(53, 13)
+        Me.LabelControl24.Size = New System.Drawing.Size(65, 13)
         Me.LabelControl24.Text = "Código NF"
         '
         'txtCodNF
         '
-        Me.txtCodNF.Location = New System.Drawing.Point(393, 10)
+        Me.txtCodNF.Location = New System.Drawing.Point(434, 10)
         Me.txtCodNF.Name = "txtCodNF"
         Me.txtCodNF.Size = New System.Drawing.Size(70, 20)
         Me.txtCodNF.TabIndex = 3
         '
         'LabelControl25
         '
-        Me.LabelControl25.Location = New System.Drawing.Point(477, 13)
+        Me.LabelControl25.Location = New System.Drawing.Point(518, 13)
         Me.LabelControl25.Name = "LabelControl25"
-        Me.LabelControl25.Size = New System.Drawing.Size(16, 13)
+        Me.LabelControl25.Size = New System.Drawing.Size(20, 13)
         Me.LabelControl25.Text = "DV"
         '
         'txtDV
         '
-        Me.txtDV.Location = New System.Drawing.Point(497, 10)
+        Me.txtDV.Location = New System.Drawing.Point(542, 10)
         Me.txtDV.Name = "txtDV"
         Me.txtDV.Size = New System.Drawing.Size(30, 20)
         Me.txtDV.TabIndex = 4
         '
         'LabelControl89
         '
-        Me.LabelControl89.Location = New System.Drawing.Point(541, 13)
+        Me.LabelControl89.Location = New System.Drawing.Point(586, 13)
         Me.LabelControl89.Name = "LabelControl89"
-        Me.LabelControl89.Size = New System.Drawing.Size(87, 13)
+        Me.LabelControl89.Size = New System.Drawing.Size(106, 13)
         Me.LabelControl89.Text = "Chave de acesso"
         '
         'txtChaveDeAcesso
         '
-        Me.txtChaveDeAcesso.Location = New System.Drawing.Point(632, 10)
+        Me.txtChaveDeAcesso.Location = New System.Drawing.Point(696, 10)
         Me.txtChaveDeAcesso.Name = "txtChaveDeAcesso"
         Me.txtChaveDeAcesso.Properties.ReadOnly = True
-        Me.txtChaveDeAcesso.Size = New System.Drawing.Size(300, 20)
+        Me.txtChaveDeAcesso.Size = New System.Drawing.Size(280, 20)
         Me.txtChaveDeAcesso.TabIndex = 5
         '
         'LabelControl26
         '
         Me.LabelControl26.Location = New System.Drawing.Point(10, 41)
         Me.LabelControl26.Name = "LabelControl26"
-        Me.LabelControl26.Size = New System.Drawing.Size(45, 13)
+        Me.LabelControl26.Size = New System.Drawing.Size(55, 13)
         Me.LabelControl26.Text = "Emissão"
         '
         'dtDEmi
         '
-        Me.dtDEmi.Location = New System.Drawing.Point(59, 38)
+        Me.dtDEmi.Location = New System.Drawing.Point(69, 38)
         Me.dtDEmi.Name = "dtDEmi"
         Me.dtDEmi.Properties.DisplayFormat.FormatString = "dd/MM/yyyy HH:mm:ss"
         Me.dtDEmi.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.dtDEmi.Properties.EditFormat.FormatString = "dd/MM/yyyy HH:mm:ss"
         Me.dtDEmi.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.dtDEmi.Properties.Mask.EditMask = "dd/MM/yyyy HH:mm:ss"
-        Me.dtDEmi.Size = New System.Drawing.Size(140, 20)
+        Me.dtDEmi.Size = New System.Drawing.Size(130, 20)
         Me.dtDEmi.TabIndex = 6
         '
         'chkDataEmissao
@@ -1867,24 +1870,24 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl95.Location = New System.Drawing.Point(277, 41)
         Me.LabelControl95.Name = "LabelControl95"
-        Me.LabelControl95.Size = New System.Drawing.Size(82, 13)
+        Me.LabelControl95.Size = New System.Drawing.Size(100, 13)
         Me.LabelControl95.Text = "Entrada/saída"
         '
         'dtEntSai
         '
-        Me.dtEntSai.Location = New System.Drawing.Point(363, 38)
+        Me.dtEntSai.Location = New System.Drawing.Point(381, 38)
         Me.dtEntSai.Name = "dtEntSai"
         Me.dtEntSai.Properties.DisplayFormat.FormatString = "dd/MM/yyyy HH:mm"
         Me.dtEntSai.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.dtEntSai.Properties.EditFormat.FormatString = "dd/MM/yyyy HH:mm"
         Me.dtEntSai.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.dtEntSai.Properties.Mask.EditMask = "dd/MM/yyyy HH:mm"
-        Me.dtEntSai.Size = New System.Drawing.Size(120, 20)
+        Me.dtEntSai.Size = New System.Drawing.Size(115, 20)
         Me.dtEntSai.TabIndex = 8
         '
         'chkDataEntSai
         '
-        Me.chkDataEntSai.Location = New System.Drawing.Point(497, 38)
+        Me.chkDataEntSai.Location = New System.Drawing.Point(510, 38)
         Me.chkDataEntSai.Name = "chkDataEntSai"
         Me.chkDataEntSai.Properties.Caption = "Fixar"
         Me.chkDataEntSai.Size = New System.Drawing.Size(50, 19)
@@ -1892,43 +1895,43 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl88
         '
-        Me.LabelControl88.Location = New System.Drawing.Point(561, 41)
+        Me.LabelControl88.Location = New System.Drawing.Point(574, 41)
         Me.LabelControl88.Name = "LabelControl88"
-        Me.LabelControl88.Size = New System.Drawing.Size(60, 13)
+        Me.LabelControl88.Size = New System.Drawing.Size(73, 13)
         Me.LabelControl88.Text = "Pagamento"
         '
         'cboIndPag
         '
-        Me.cboIndPag.Location = New System.Drawing.Point(625, 38)
+        Me.cboIndPag.Location = New System.Drawing.Point(651, 38)
         Me.cboIndPag.Name = "cboIndPag"
         Me.cboIndPag.Properties.Items.AddRange(New Object() {"0 - A VISTA", "1 - A PRAZO", "2 - OUTROS"})
-        Me.cboIndPag.Size = New System.Drawing.Size(110, 20)
+        Me.cboIndPag.Size = New System.Drawing.Size(100, 20)
         Me.cboIndPag.TabIndex = 10
         '
         'LabelControl22
         '
-        Me.LabelControl22.Location = New System.Drawing.Point(749, 41)
+        Me.LabelControl22.Location = New System.Drawing.Point(765, 41)
         Me.LabelControl22.Name = "LabelControl22"
-        Me.LabelControl22.Size = New System.Drawing.Size(69, 13)
+        Me.LabelControl22.Size = New System.Drawing.Size(84, 13)
         Me.LabelControl22.Text = "Versão proc."
         '
         'txtVersaoProc
         '
-        Me.txtVersaoProc.Location = New System.Drawing.Point(822, 38)
+        Me.txtVersaoProc.Location = New System.Drawing.Point(853, 38)
         Me.txtVersaoProc.Name = "txtVersaoProc"
-        Me.txtVersaoProc.Size = New System.Drawing.Size(70, 20)
+        Me.txtVersaoProc.Size = New System.Drawing.Size(60, 20)
         Me.txtVersaoProc.TabIndex = 11
         '
         'LabelControl10
         '
         Me.LabelControl10.Location = New System.Drawing.Point(10, 69)
         Me.LabelControl10.Name = "LabelControl10"
-        Me.LabelControl10.Size = New System.Drawing.Size(24, 13)
+        Me.LabelControl10.Size = New System.Drawing.Size(30, 13)
         Me.LabelControl10.Text = "Tipo"
         '
         'cboTipoNf
         '
-        Me.cboTipoNf.Location = New System.Drawing.Point(38, 66)
+        Me.cboTipoNf.Location = New System.Drawing.Point(44, 66)
         Me.cboTipoNf.Name = "cboTipoNf"
         Me.cboTipoNf.Properties.Items.AddRange(New Object() {"0 - Entrada", "1 - Saída"})
         Me.cboTipoNf.Size = New System.Drawing.Size(95, 20)
@@ -1936,14 +1939,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl12
         '
-        Me.LabelControl12.Location = New System.Drawing.Point(147, 69)
+        Me.LabelControl12.Location = New System.Drawing.Point(153, 69)
         Me.LabelControl12.Name = "LabelControl12"
-        Me.LabelControl12.Size = New System.Drawing.Size(56, 13)
+        Me.LabelControl12.Size = New System.Drawing.Size(68, 13)
         Me.LabelControl12.Text = "Impressão"
         '
         'cboTipoImp
         '
-        Me.cboTipoImp.Location = New System.Drawing.Point(207, 66)
+        Me.cboTipoImp.Location = New System.Drawing.Point(225, 66)
         Me.cboTipoImp.Name = "cboTipoImp"
         Me.cboTipoImp.Properties.Items.AddRange(New Object() {"1 - Retrato", "2 - Paisagem"})
         Me.cboTipoImp.Size = New System.Drawing.Size(100, 20)
@@ -1951,29 +1954,29 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl17
         '
-        Me.LabelControl17.Location = New System.Drawing.Point(321, 69)
+        Me.LabelControl17.Location = New System.Drawing.Point(339, 69)
         Me.LabelControl17.Name = "LabelControl17"
-        Me.LabelControl17.Size = New System.Drawing.Size(45, 13)
+        Me.LabelControl17.Size = New System.Drawing.Size(55, 13)
         Me.LabelControl17.Text = "Emissão"
         '
         'cboTipoEmi
         '
-        Me.cboTipoEmi.Location = New System.Drawing.Point(370, 66)
+        Me.cboTipoEmi.Location = New System.Drawing.Point(398, 66)
         Me.cboTipoEmi.Name = "cboTipoEmi"
         Me.cboTipoEmi.Properties.Items.AddRange(New Object() {"1 - Normal", "2 - Contingência FS", "3 - Contingência SCAN", "4 - Contingência DPEC", "5 - Contingência FS-DA", "6 - Contingência SVC-AN", "7 - Contingência SVC-RS"})
-        Me.cboTipoEmi.Size = New System.Drawing.Size(175, 20)
+        Me.cboTipoEmi.Size = New System.Drawing.Size(160, 20)
         Me.cboTipoEmi.TabIndex = 14
         '
         'LabelControl18
         '
-        Me.LabelControl18.Location = New System.Drawing.Point(559, 69)
+        Me.LabelControl18.Location = New System.Drawing.Point(572, 69)
         Me.LabelControl18.Name = "LabelControl18"
-        Me.LabelControl18.Size = New System.Drawing.Size(51, 13)
+        Me.LabelControl18.Size = New System.Drawing.Size(62, 13)
         Me.LabelControl18.Text = "Ambiente"
         '
         'cboTipoAmb
         '
-        Me.cboTipoAmb.Location = New System.Drawing.Point(614, 66)
+        Me.cboTipoAmb.Location = New System.Drawing.Point(638, 66)
         Me.cboTipoAmb.Name = "cboTipoAmb"
         Me.cboTipoAmb.Properties.Items.AddRange(New Object() {"1 - Produção", "2 - Homologação"})
         Me.cboTipoAmb.Size = New System.Drawing.Size(120, 20)
@@ -1981,36 +1984,36 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl19
         '
-        Me.LabelControl19.Location = New System.Drawing.Point(748, 69)
+        Me.LabelControl19.Location = New System.Drawing.Point(772, 69)
         Me.LabelControl19.Name = "LabelControl19"
-        Me.LabelControl19.Size = New System.Drawing.Size(54, 13)
+        Me.LabelControl19.Size = New System.Drawing.Size(66, 13)
         Me.LabelControl19.Text = "Finalidade"
         '
         'cboFinalidade
         '
-        Me.cboFinalidade.Location = New System.Drawing.Point(806, 66)
+        Me.cboFinalidade.Location = New System.Drawing.Point(842, 66)
         Me.cboFinalidade.Name = "cboFinalidade"
         Me.cboFinalidade.Properties.Items.AddRange(New Object() {"1 - NF-e normal", "2 - NF-e complementar", "3 - NF-e de ajuste"})
-        Me.cboFinalidade.Size = New System.Drawing.Size(160, 20)
+        Me.cboFinalidade.Size = New System.Drawing.Size(150, 20)
         Me.cboFinalidade.TabIndex = 16
         '
         'LabelControl27
         '
         Me.LabelControl27.Location = New System.Drawing.Point(10, 97)
         Me.LabelControl27.Name = "LabelControl27"
-        Me.LabelControl27.Size = New System.Drawing.Size(117, 13)
+        Me.LabelControl27.Size = New System.Drawing.Size(142, 13)
         Me.LabelControl27.Text = "Natureza da operação"
         '
         'cboNat
         '
-        Me.cboNat.Location = New System.Drawing.Point(131, 94)
+        Me.cboNat.Location = New System.Drawing.Point(156, 94)
         Me.cboNat.Name = "cboNat"
         Me.cboNat.Size = New System.Drawing.Size(330, 20)
         Me.cboNat.TabIndex = 17
         '
         'btnNatOpe
         '
-        Me.btnNatOpe.Location = New System.Drawing.Point(475, 93)
+        Me.btnNatOpe.Location = New System.Drawing.Point(500, 93)
         Me.btnNatOpe.Name = "btnNatOpe"
         Me.btnNatOpe.Size = New System.Drawing.Size(30, 23)
         Me.btnNatOpe.TabIndex = 18
@@ -2018,14 +2021,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl20
         '
-        Me.LabelControl20.Location = New System.Drawing.Point(519, 97)
+        Me.LabelControl20.Location = New System.Drawing.Point(544, 97)
         Me.LabelControl20.Name = "LabelControl20"
-        Me.LabelControl20.Size = New System.Drawing.Size(51, 13)
+        Me.LabelControl20.Size = New System.Drawing.Size(62, 13)
         Me.LabelControl20.Text = "Processo"
         '
         'cboProcEmi
         '
-        Me.cboProcEmi.Location = New System.Drawing.Point(574, 94)
+        Me.cboProcEmi.Location = New System.Drawing.Point(610, 94)
         Me.cboProcEmi.Name = "cboProcEmi"
         Me.cboProcEmi.Properties.Items.AddRange(New Object() {"0 - Aplicativo do contribuinte", "1 - Avulsa pelo Fisco", "2 - Avulsa pelo contribuinte no site do Fisco", "3 - Aplicativo fornecido pelo Fisco"})
         Me.cboProcEmi.Size = New System.Drawing.Size(300, 20)
@@ -2035,12 +2038,12 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl93.Location = New System.Drawing.Point(10, 128)
         Me.LabelControl93.Name = "LabelControl93"
-        Me.LabelControl93.Size = New System.Drawing.Size(42, 13)
+        Me.LabelControl93.Size = New System.Drawing.Size(52, 13)
         Me.LabelControl93.Text = "Destino"
         '
         'cboIdDest
         '
-        Me.cboIdDest.Location = New System.Drawing.Point(56, 125)
+        Me.cboIdDest.Location = New System.Drawing.Point(66, 125)
         Me.cboIdDest.Name = "cboIdDest"
         Me.cboIdDest.Properties.Items.AddRange(New Object() {"1 - Operação interna", "2 - Operação interestadual", "3 - Operação com exterior"})
         Me.cboIdDest.Size = New System.Drawing.Size(180, 20)
@@ -2049,14 +2052,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl94
         '
-        Me.LabelControl94.Location = New System.Drawing.Point(250, 128)
+        Me.LabelControl94.Location = New System.Drawing.Point(260, 128)
         Me.LabelControl94.Name = "LabelControl94"
-        Me.LabelControl94.Size = New System.Drawing.Size(90, 13)
+        Me.LabelControl94.Size = New System.Drawing.Size(109, 13)
         Me.LabelControl94.Text = "Consumidor final"
         '
         'cboIndFinal
         '
-        Me.cboIndFinal.Location = New System.Drawing.Point(344, 125)
+        Me.cboIndFinal.Location = New System.Drawing.Point(373, 125)
         Me.cboIndFinal.Name = "cboIndFinal"
         Me.cboIndFinal.Properties.Items.AddRange(New Object() {"0 - Não", "1 - Consumidor final"})
         Me.cboIndFinal.Size = New System.Drawing.Size(120, 20)
@@ -2065,14 +2068,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl92
         '
-        Me.LabelControl92.Location = New System.Drawing.Point(478, 128)
+        Me.LabelControl92.Location = New System.Drawing.Point(507, 128)
         Me.LabelControl92.Name = "LabelControl92"
-        Me.LabelControl92.Size = New System.Drawing.Size(51, 13)
+        Me.LabelControl92.Size = New System.Drawing.Size(62, 13)
         Me.LabelControl92.Text = "Presença"
         '
         'cboIndPres
         '
-        Me.cboIndPres.Location = New System.Drawing.Point(533, 125)
+        Me.cboIndPres.Location = New System.Drawing.Point(573, 125)
         Me.cboIndPres.Name = "cboIndPres"
         Me.cboIndPres.Properties.Items.AddRange(New Object() {"0 - Não se aplica", "1 - Operação presencial", "2 - Não presencial, pela Internet", "3 - Não presencial, teleatendimento", "9 - Não presencial, outros"})
         Me.cboIndPres.Size = New System.Drawing.Size(240, 20)
@@ -2120,12 +2123,12 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl42.Location = New System.Drawing.Point(204, 13)
         Me.LabelControl42.Name = "LabelControl42"
-        Me.LabelControl42.Size = New System.Drawing.Size(30, 13)
+        Me.LabelControl42.Size = New System.Drawing.Size(37, 13)
         Me.LabelControl42.Text = "Nome"
         '
         'txtNomeCli
         '
-        Me.txtNomeCli.Location = New System.Drawing.Point(238, 10)
+        Me.txtNomeCli.Location = New System.Drawing.Point(245, 10)
         Me.txtNomeCli.Name = "txtNomeCli"
         Me.txtNomeCli.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
         Me.txtNomeCli.Properties.MaxLength = 60
@@ -2135,7 +2138,7 @@ Partial Class frmEmisaoNfe
         '
         'btnCadCli
         '
-        Me.btnCadCli.Location = New System.Drawing.Point(612, 9)
+        Me.btnCadCli.Location = New System.Drawing.Point(619, 9)
         Me.btnCadCli.Name = "btnCadCli"
         Me.btnCadCli.Size = New System.Drawing.Size(75, 23)
         Me.btnCadCli.TabIndex = 2
@@ -2143,9 +2146,9 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl103
         '
-        Me.LabelControl103.Location = New System.Drawing.Point(701, 13)
+        Me.LabelControl103.Location = New System.Drawing.Point(708, 13)
         Me.LabelControl103.Name = "LabelControl103"
-        Me.LabelControl103.Size = New System.Drawing.Size(69, 13)
+        Me.LabelControl103.Size = New System.Drawing.Size(84, 13)
         Me.LabelControl103.Text = "F10 pesquisa"
         '
         'rdgDocCli
@@ -2161,12 +2164,12 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl41.Location = New System.Drawing.Point(144, 45)
         Me.LabelControl41.Name = "LabelControl41"
-        Me.LabelControl41.Size = New System.Drawing.Size(58, 13)
+        Me.LabelControl41.Size = New System.Drawing.Size(71, 13)
         Me.LabelControl41.Text = "CPF/CNPJ"
         '
         'txtCPF
         '
-        Me.txtCPF.Location = New System.Drawing.Point(206, 42)
+        Me.txtCPF.Location = New System.Drawing.Point(219, 42)
         Me.txtCPF.Name = "txtCPF"
         Me.txtCPF.Size = New System.Drawing.Size(140, 20)
         Me.txtCPF.TabIndex = 4
@@ -2174,7 +2177,7 @@ Partial Class frmEmisaoNfe
         '
         'chkCPF
         '
-        Me.chkCPF.Location = New System.Drawing.Point(360, 42)
+        Me.chkCPF.Location = New System.Drawing.Point(373, 42)
         Me.chkCPF.Name = "chkCPF"
         Me.chkCPF.Properties.Caption = "Alterar"
         Me.chkCPF.Size = New System.Drawing.Size(65, 19)
@@ -2183,28 +2186,28 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl40
         '
-        Me.LabelControl40.Location = New System.Drawing.Point(439, 45)
+        Me.LabelControl40.Location = New System.Drawing.Point(452, 45)
         Me.LabelControl40.Name = "LabelControl40"
-        Me.LabelControl40.Size = New System.Drawing.Size(12, 13)
+        Me.LabelControl40.Size = New System.Drawing.Size(16, 13)
         Me.LabelControl40.Text = "IE"
         '
         'txtIECli
         '
-        Me.txtIECli.Location = New System.Drawing.Point(455, 42)
+        Me.txtIECli.Location = New System.Drawing.Point(472, 42)
         Me.txtIECli.Name = "txtIECli"
         Me.txtIECli.Size = New System.Drawing.Size(120, 20)
         Me.txtIECli.TabIndex = 6
         '
         'LabelControl96
         '
-        Me.LabelControl96.Location = New System.Drawing.Point(589, 45)
+        Me.LabelControl96.Location = New System.Drawing.Point(606, 45)
         Me.LabelControl96.Name = "LabelControl96"
-        Me.LabelControl96.Size = New System.Drawing.Size(69, 13)
+        Me.LabelControl96.Size = New System.Drawing.Size(84, 13)
         Me.LabelControl96.Text = "Contribuinte"
         '
         'cboIndIEDest
         '
-        Me.cboIndIEDest.Location = New System.Drawing.Point(662, 42)
+        Me.cboIndIEDest.Location = New System.Drawing.Point(694, 42)
         Me.cboIndIEDest.Name = "cboIndIEDest"
         Me.cboIndIEDest.Properties.Items.AddRange(New Object() {"1 - Contribuinte ICMS", "2 - Contribuinte isento", "9 - Não contribuinte"})
         Me.cboIndIEDest.Size = New System.Drawing.Size(170, 20)
@@ -2241,12 +2244,12 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl33.Location = New System.Drawing.Point(10, 13)
         Me.LabelControl33.Name = "LabelControl33"
-        Me.LabelControl33.Size = New System.Drawing.Size(51, 13)
+        Me.LabelControl33.Size = New System.Drawing.Size(62, 13)
         Me.LabelControl33.Text = "Endereço"
         '
         'txtEndCli
         '
-        Me.txtEndCli.Location = New System.Drawing.Point(65, 10)
+        Me.txtEndCli.Location = New System.Drawing.Point(76, 10)
         Me.txtEndCli.Name = "txtEndCli"
         Me.txtEndCli.Properties.MaxLength = 60
         Me.txtEndCli.Size = New System.Drawing.Size(330, 20)
@@ -2255,14 +2258,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl35
         '
-        Me.LabelControl35.Location = New System.Drawing.Point(409, 13)
+        Me.LabelControl35.Location = New System.Drawing.Point(420, 13)
         Me.LabelControl35.Name = "LabelControl35"
-        Me.LabelControl35.Size = New System.Drawing.Size(42, 13)
+        Me.LabelControl35.Size = New System.Drawing.Size(52, 13)
         Me.LabelControl35.Text = "Número"
         '
         'txtNumCli
         '
-        Me.txtNumCli.Location = New System.Drawing.Point(455, 10)
+        Me.txtNumCli.Location = New System.Drawing.Point(476, 10)
         Me.txtNumCli.Name = "txtNumCli"
         Me.txtNumCli.Properties.MaxLength = 60
         Me.txtNumCli.Size = New System.Drawing.Size(60, 20)
@@ -2272,12 +2275,12 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl30.Location = New System.Drawing.Point(10, 41)
         Me.LabelControl30.Name = "LabelControl30"
-        Me.LabelControl30.Size = New System.Drawing.Size(36, 13)
+        Me.LabelControl30.Size = New System.Drawing.Size(44, 13)
         Me.LabelControl30.Text = "Bairro"
         '
         'txtBairroCli
         '
-        Me.txtBairroCli.Location = New System.Drawing.Point(50, 38)
+        Me.txtBairroCli.Location = New System.Drawing.Point(58, 38)
         Me.txtBairroCli.Name = "txtBairroCli"
         Me.txtBairroCli.Properties.MaxLength = 60
         Me.txtBairroCli.Size = New System.Drawing.Size(180, 20)
@@ -2286,14 +2289,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl28
         '
-        Me.LabelControl28.Location = New System.Drawing.Point(244, 41)
+        Me.LabelControl28.Location = New System.Drawing.Point(252, 41)
         Me.LabelControl28.Name = "LabelControl28"
-        Me.LabelControl28.Size = New System.Drawing.Size(23, 13)
+        Me.LabelControl28.Size = New System.Drawing.Size(29, 13)
         Me.LabelControl28.Text = "CEP"
         '
         'txtCepCli
         '
-        Me.txtCepCli.Location = New System.Drawing.Point(271, 38)
+        Me.txtCepCli.Location = New System.Drawing.Point(285, 38)
         Me.txtCepCli.Name = "txtCepCli"
         Me.txtCepCli.Properties.MaxLength = 9
         Me.txtCepCli.Size = New System.Drawing.Size(80, 20)
@@ -2302,14 +2305,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl31
         '
-        Me.LabelControl31.Location = New System.Drawing.Point(365, 41)
+        Me.LabelControl31.Location = New System.Drawing.Point(379, 41)
         Me.LabelControl31.Name = "LabelControl31"
-        Me.LabelControl31.Size = New System.Drawing.Size(16, 13)
+        Me.LabelControl31.Size = New System.Drawing.Size(20, 13)
         Me.LabelControl31.Text = "UF"
         '
         'cboUFCli
         '
-        Me.cboUFCli.Location = New System.Drawing.Point(385, 38)
+        Me.cboUFCli.Location = New System.Drawing.Point(403, 38)
         Me.cboUFCli.Name = "cboUFCli"
         Me.cboUFCli.Properties.Items.AddRange(New Object() {"AC", "AL", "AM", "AP", "BA", "CE", "DF", "ES", "GO", "MA", "MG", "MS", "MT", "PA", "PB", "PE", "PI", "PR", "RJ", "RN", "RO", "RR", "RS", "SC", "SE", "SP", "TO"})
         Me.cboUFCli.Size = New System.Drawing.Size(50, 20)
@@ -2317,14 +2320,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl29
         '
-        Me.LabelControl29.Location = New System.Drawing.Point(449, 41)
+        Me.LabelControl29.Location = New System.Drawing.Point(467, 41)
         Me.LabelControl29.Name = "LabelControl29"
-        Me.LabelControl29.Size = New System.Drawing.Size(36, 13)
+        Me.LabelControl29.Size = New System.Drawing.Size(44, 13)
         Me.LabelControl29.Text = "Cidade"
         '
         'cboCidadeCli
         '
-        Me.cboCidadeCli.Location = New System.Drawing.Point(489, 38)
+        Me.cboCidadeCli.Location = New System.Drawing.Point(515, 38)
         Me.cboCidadeCli.Name = "cboCidadeCli"
         Me.cboCidadeCli.Size = New System.Drawing.Size(200, 20)
         Me.cboCidadeCli.TabIndex = 5
@@ -2334,12 +2337,12 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl36.Location = New System.Drawing.Point(10, 69)
         Me.LabelControl36.Name = "LabelControl36"
-        Me.LabelControl36.Size = New System.Drawing.Size(78, 13)
+        Me.LabelControl36.Size = New System.Drawing.Size(95, 13)
         Me.LabelControl36.Text = "Cód. município"
         '
         'txtCodMunCli
         '
-        Me.txtCodMunCli.Location = New System.Drawing.Point(92, 66)
+        Me.txtCodMunCli.Location = New System.Drawing.Point(109, 66)
         Me.txtCodMunCli.Name = "txtCodMunCli"
         Me.txtCodMunCli.Size = New System.Drawing.Size(70, 20)
         Me.txtCodMunCli.TabIndex = 6
@@ -2347,14 +2350,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl34
         '
-        Me.LabelControl34.Location = New System.Drawing.Point(176, 69)
+        Me.LabelControl34.Location = New System.Drawing.Point(193, 69)
         Me.LabelControl34.Name = "LabelControl34"
-        Me.LabelControl34.Size = New System.Drawing.Size(27, 13)
+        Me.LabelControl34.Size = New System.Drawing.Size(34, 13)
         Me.LabelControl34.Text = "País"
         '
         'cboPaisCli
         '
-        Me.cboPaisCli.Location = New System.Drawing.Point(207, 66)
+        Me.cboPaisCli.Location = New System.Drawing.Point(231, 66)
         Me.cboPaisCli.Name = "cboPaisCli"
         Me.cboPaisCli.Properties.Items.AddRange(New Object() {"BRASIL"})
         Me.cboPaisCli.Size = New System.Drawing.Size(120, 20)
@@ -2363,14 +2366,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl37
         '
-        Me.LabelControl37.Location = New System.Drawing.Point(341, 69)
+        Me.LabelControl37.Location = New System.Drawing.Point(365, 69)
         Me.LabelControl37.Name = "LabelControl37"
-        Me.LabelControl37.Size = New System.Drawing.Size(51, 13)
+        Me.LabelControl37.Size = New System.Drawing.Size(62, 13)
         Me.LabelControl37.Text = "Cód. país"
         '
         'txtCodPaisCli
         '
-        Me.txtCodPaisCli.Location = New System.Drawing.Point(396, 66)
+        Me.txtCodPaisCli.Location = New System.Drawing.Point(431, 66)
         Me.txtCodPaisCli.Name = "txtCodPaisCli"
         Me.txtCodPaisCli.Size = New System.Drawing.Size(50, 20)
         Me.txtCodPaisCli.TabIndex = 8
@@ -2378,14 +2381,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl32
         '
-        Me.LabelControl32.Location = New System.Drawing.Point(460, 69)
+        Me.LabelControl32.Location = New System.Drawing.Point(495, 69)
         Me.LabelControl32.Name = "LabelControl32"
-        Me.LabelControl32.Size = New System.Drawing.Size(48, 13)
+        Me.LabelControl32.Size = New System.Drawing.Size(59, 13)
         Me.LabelControl32.Text = "Telefone"
         '
         'txtTelCli
         '
-        Me.txtTelCli.Location = New System.Drawing.Point(512, 66)
+        Me.txtTelCli.Location = New System.Drawing.Point(558, 66)
         Me.txtTelCli.Name = "txtTelCli"
         Me.txtTelCli.Size = New System.Drawing.Size(110, 20)
         Me.txtTelCli.TabIndex = 9
@@ -2406,12 +2409,12 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl101.Location = New System.Drawing.Point(10, 13)
         Me.LabelControl101.Name = "LabelControl101"
-        Me.LabelControl101.Size = New System.Drawing.Size(72, 13)
+        Me.LabelControl101.Size = New System.Drawing.Size(88, 13)
         Me.LabelControl101.Text = "Complemento"
         '
         'txtComplementoCli
         '
-        Me.txtComplementoCli.Location = New System.Drawing.Point(86, 10)
+        Me.txtComplementoCli.Location = New System.Drawing.Point(102, 10)
         Me.txtComplementoCli.Name = "txtComplementoCli"
         Me.txtComplementoCli.Properties.MaxLength = 60
         Me.txtComplementoCli.Size = New System.Drawing.Size(250, 20)
@@ -2419,14 +2422,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl102
         '
-        Me.LabelControl102.Location = New System.Drawing.Point(350, 13)
+        Me.LabelControl102.Location = New System.Drawing.Point(366, 13)
         Me.LabelControl102.Name = "LabelControl102"
-        Me.LabelControl102.Size = New System.Drawing.Size(36, 13)
+        Me.LabelControl102.Size = New System.Drawing.Size(44, 13)
         Me.LabelControl102.Text = "E-mail"
         '
         'txtEmailCli
         '
-        Me.txtEmailCli.Location = New System.Drawing.Point(390, 10)
+        Me.txtEmailCli.Location = New System.Drawing.Point(414, 10)
         Me.txtEmailCli.Name = "txtEmailCli"
         Me.txtEmailCli.Properties.MaxLength = 100
         Me.txtEmailCli.Size = New System.Drawing.Size(300, 20)
@@ -2473,12 +2476,12 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl104.Location = New System.Drawing.Point(10, 31)
         Me.LabelControl104.Name = "LabelControl104"
-        Me.LabelControl104.Size = New System.Drawing.Size(36, 13)
+        Me.LabelControl104.Size = New System.Drawing.Size(44, 13)
         Me.LabelControl104.Text = "Código"
         '
         'txtCodPro
         '
-        Me.txtCodPro.Location = New System.Drawing.Point(50, 28)
+        Me.txtCodPro.Location = New System.Drawing.Point(58, 28)
         Me.txtCodPro.Name = "txtCodPro"
         Me.txtCodPro.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
         Me.txtCodPro.Size = New System.Drawing.Size(100, 20)
@@ -2487,14 +2490,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl105
         '
-        Me.LabelControl105.Location = New System.Drawing.Point(164, 31)
+        Me.LabelControl105.Location = New System.Drawing.Point(172, 31)
         Me.LabelControl105.Name = "LabelControl105"
-        Me.LabelControl105.Size = New System.Drawing.Size(45, 13)
+        Me.LabelControl105.Size = New System.Drawing.Size(55, 13)
         Me.LabelControl105.Text = "Produto"
         '
         'txtNomePro
         '
-        Me.txtNomePro.Location = New System.Drawing.Point(213, 28)
+        Me.txtNomePro.Location = New System.Drawing.Point(231, 28)
         Me.txtNomePro.Name = "txtNomePro"
         Me.txtNomePro.Size = New System.Drawing.Size(200, 20)
         Me.txtNomePro.TabIndex = 1
@@ -2502,14 +2505,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl106
         '
-        Me.LabelControl106.Location = New System.Drawing.Point(427, 31)
+        Me.LabelControl106.Location = New System.Drawing.Point(445, 31)
         Me.LabelControl106.Name = "LabelControl106"
-        Me.LabelControl106.Size = New System.Drawing.Size(24, 13)
+        Me.LabelControl106.Size = New System.Drawing.Size(30, 13)
         Me.LabelControl106.Text = "Qtd."
         '
         'txtQtd
         '
-        Me.txtQtd.Location = New System.Drawing.Point(455, 28)
+        Me.txtQtd.Location = New System.Drawing.Point(479, 28)
         Me.txtQtd.Name = "txtQtd"
         Me.txtQtd.Size = New System.Drawing.Size(60, 20)
         Me.txtQtd.TabIndex = 2
@@ -2517,14 +2520,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl107
         '
-        Me.LabelControl107.Location = New System.Drawing.Point(529, 31)
+        Me.LabelControl107.Location = New System.Drawing.Point(553, 31)
         Me.LabelControl107.Name = "LabelControl107"
-        Me.LabelControl107.Size = New System.Drawing.Size(30, 13)
+        Me.LabelControl107.Size = New System.Drawing.Size(37, 13)
         Me.LabelControl107.Text = "Valor"
         '
         'txtValor
         '
-        Me.txtValor.Location = New System.Drawing.Point(563, 28)
+        Me.txtValor.Location = New System.Drawing.Point(594, 28)
         Me.txtValor.Name = "txtValor"
         Me.txtValor.Size = New System.Drawing.Size(70, 20)
         Me.txtValor.TabIndex = 3
@@ -2532,7 +2535,7 @@ Partial Class frmEmisaoNfe
         '
         'btnAdd
         '
-        Me.btnAdd.Location = New System.Drawing.Point(647, 27)
+        Me.btnAdd.Location = New System.Drawing.Point(678, 27)
         Me.btnAdd.Name = "btnAdd"
         Me.btnAdd.Size = New System.Drawing.Size(62, 23)
         Me.btnAdd.TabIndex = 4
@@ -2540,7 +2543,7 @@ Partial Class frmEmisaoNfe
         '
         'btnDelete
         '
-        Me.btnDelete.Location = New System.Drawing.Point(723, 27)
+        Me.btnDelete.Location = New System.Drawing.Point(754, 27)
         Me.btnDelete.Name = "btnDelete"
         Me.btnDelete.Size = New System.Drawing.Size(62, 23)
         Me.btnDelete.TabIndex = 5
@@ -2548,7 +2551,7 @@ Partial Class frmEmisaoNfe
         '
         'btnDetalhar
         '
-        Me.btnDetalhar.Location = New System.Drawing.Point(799, 27)
+        Me.btnDetalhar.Location = New System.Drawing.Point(830, 27)
         Me.btnDetalhar.Name = "btnDetalhar"
         Me.btnDetalhar.Size = New System.Drawing.Size(62, 23)
         Me.btnDetalhar.TabIndex = 6
@@ -2556,7 +2559,7 @@ Partial Class frmEmisaoNfe
         '
         'btnCadProd
         '
-        Me.btnCadProd.Location = New System.Drawing.Point(875, 27)
+        Me.btnCadProd.Location = New System.Drawing.Point(906, 27)
         Me.btnCadProd.Name = "btnCadProd"
         Me.btnCadProd.Size = New System.Drawing.Size(66, 23)
         Me.btnCadProd.TabIndex = 7
@@ -2584,7 +2587,7 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl117.Location = New System.Drawing.Point(10, 28)
         Me.LabelControl117.Name = "LabelControl117"
-        Me.LabelControl117.Size = New System.Drawing.Size(102, 13)
+        Me.LabelControl117.Size = New System.Drawing.Size(124, 13)
         Me.LabelControl117.Text = "Total dos produtos"
         '
         'GaugeControl1
@@ -2594,13 +2597,13 @@ Partial Class frmEmisaoNfe
         Me.GaugeControl1.Gauges.AddRange(New DevExpress.XtraGauges.Base.IGauge() {Me.txtTotal})
         Me.GaugeControl1.Location = New System.Drawing.Point(10, 44)
         Me.GaugeControl1.Name = "GaugeControl1"
-        Me.GaugeControl1.Size = New System.Drawing.Size(210, 44)
+        Me.GaugeControl1.Size = New System.Drawing.Size(210, 34)
         Me.GaugeControl1.TabIndex = 0
         '
         'txtTotal
         '
         Me.txtTotal.BackgroundLayers.AddRange(New DevExpress.XtraGauges.Win.Gauges.Digital.DigitalBackgroundLayerComponent() {Me.DigitalBackgroundLayerComponent1})
-        Me.txtTotal.Bounds = New System.Drawing.Rectangle(0, 0, 210, 44)
+        Me.txtTotal.Bounds = New System.Drawing.Rectangle(0, 0, 210, 34)
         Me.txtTotal.DigitCount = 9
         Me.txtTotal.Name = "txtTotal"
         Me.txtTotal.Text = "0,00"
@@ -2613,9 +2616,9 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl118
         '
-        Me.LabelControl118.Location = New System.Drawing.Point(10, 96)
+        Me.LabelControl118.Location = New System.Drawing.Point(10, 82)
         Me.LabelControl118.Name = "LabelControl118"
-        Me.LabelControl118.Size = New System.Drawing.Size(105, 13)
+        Me.LabelControl118.Size = New System.Drawing.Size(127, 13)
         Me.LabelControl118.Text = "Total sem desconto"
         '
         'GaugeControl2
@@ -2623,15 +2626,15 @@ Partial Class frmEmisaoNfe
         Me.GaugeControl2.BackColor = System.Drawing.Color.Transparent
         Me.GaugeControl2.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
         Me.GaugeControl2.Gauges.AddRange(New DevExpress.XtraGauges.Base.IGauge() {Me.txtTotProd})
-        Me.GaugeControl2.Location = New System.Drawing.Point(10, 112)
+        Me.GaugeControl2.Location = New System.Drawing.Point(10, 98)
         Me.GaugeControl2.Name = "GaugeControl2"
-        Me.GaugeControl2.Size = New System.Drawing.Size(210, 44)
+        Me.GaugeControl2.Size = New System.Drawing.Size(210, 34)
         Me.GaugeControl2.TabIndex = 1
         '
         'txtTotProd
         '
         Me.txtTotProd.BackgroundLayers.AddRange(New DevExpress.XtraGauges.Win.Gauges.Digital.DigitalBackgroundLayerComponent() {Me.DigitalBackgroundLayerComponent2})
-        Me.txtTotProd.Bounds = New System.Drawing.Rectangle(0, 0, 210, 44)
+        Me.txtTotProd.Bounds = New System.Drawing.Rectangle(0, 0, 210, 34)
         Me.txtTotProd.DigitCount = 9
         Me.txtTotProd.Name = "txtTotProd"
         Me.txtTotProd.Text = "0,00"
@@ -2644,9 +2647,9 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl119
         '
-        Me.LabelControl119.Location = New System.Drawing.Point(10, 164)
+        Me.LabelControl119.Location = New System.Drawing.Point(10, 136)
         Me.LabelControl119.Name = "LabelControl119"
-        Me.LabelControl119.Size = New System.Drawing.Size(105, 13)
+        Me.LabelControl119.Size = New System.Drawing.Size(127, 13)
         Me.LabelControl119.Text = "Quantidade de itens"
         '
         'gauMobra
@@ -2654,15 +2657,15 @@ Partial Class frmEmisaoNfe
         Me.gauMobra.BackColor = System.Drawing.Color.Transparent
         Me.gauMobra.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
         Me.gauMobra.Gauges.AddRange(New DevExpress.XtraGauges.Base.IGauge() {Me.txtTotalItens})
-        Me.gauMobra.Location = New System.Drawing.Point(10, 180)
+        Me.gauMobra.Location = New System.Drawing.Point(10, 152)
         Me.gauMobra.Name = "gauMobra"
-        Me.gauMobra.Size = New System.Drawing.Size(210, 44)
+        Me.gauMobra.Size = New System.Drawing.Size(210, 34)
         Me.gauMobra.TabIndex = 2
         '
         'txtTotalItens
         '
         Me.txtTotalItens.BackgroundLayers.AddRange(New DevExpress.XtraGauges.Win.Gauges.Digital.DigitalBackgroundLayerComponent() {Me.DigitalBackgroundLayerComponent3})
-        Me.txtTotalItens.Bounds = New System.Drawing.Rectangle(0, 0, 210, 44)
+        Me.txtTotalItens.Bounds = New System.Drawing.Rectangle(0, 0, 210, 34)
         Me.txtTotalItens.DigitCount = 6
         Me.txtTotalItens.Name = "txtTotalItens"
         Me.txtTotalItens.Text = "0"
@@ -2675,9 +2678,9 @@ Partial Class frmEmisaoNfe
         '
         'lblTotalAproximado
         '
-        Me.lblTotalAproximado.Location = New System.Drawing.Point(10, 232)
+        Me.lblTotalAproximado.Location = New System.Drawing.Point(10, 190)
         Me.lblTotalAproximado.Name = "lblTotalAproximado"
-        Me.lblTotalAproximado.Size = New System.Drawing.Size(117, 13)
+        Me.lblTotalAproximado.Size = New System.Drawing.Size(142, 13)
         Me.lblTotalAproximado.Text = "Tributos aproximados"
         '
         'GaugeControl3
@@ -2685,15 +2688,15 @@ Partial Class frmEmisaoNfe
         Me.GaugeControl3.BackColor = System.Drawing.Color.Transparent
         Me.GaugeControl3.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
         Me.GaugeControl3.Gauges.AddRange(New DevExpress.XtraGauges.Base.IGauge() {Me.txtTotalAproximado})
-        Me.GaugeControl3.Location = New System.Drawing.Point(10, 248)
+        Me.GaugeControl3.Location = New System.Drawing.Point(10, 206)
         Me.GaugeControl3.Name = "GaugeControl3"
-        Me.GaugeControl3.Size = New System.Drawing.Size(210, 44)
+        Me.GaugeControl3.Size = New System.Drawing.Size(210, 34)
         Me.GaugeControl3.TabIndex = 3
         '
         'txtTotalAproximado
         '
         Me.txtTotalAproximado.BackgroundLayers.AddRange(New DevExpress.XtraGauges.Win.Gauges.Digital.DigitalBackgroundLayerComponent() {Me.DigitalBackgroundLayerComponent4})
-        Me.txtTotalAproximado.Bounds = New System.Drawing.Rectangle(0, 0, 210, 44)
+        Me.txtTotalAproximado.Bounds = New System.Drawing.Rectangle(0, 0, 210, 34)
         Me.txtTotalAproximado.DigitCount = 9
         Me.txtTotalAproximado.Name = "txtTotalAproximado"
         Me.txtTotalAproximado.Text = "0,00"
@@ -2706,7 +2709,7 @@ Partial Class frmEmisaoNfe
         '
         'pcLinha
         '
-        Me.pcLinha.Location = New System.Drawing.Point(10, 300)
+        Me.pcLinha.Location = New System.Drawing.Point(10, 244)
         Me.pcLinha.Name = "pcLinha"
         Me.pcLinha.Size = New System.Drawing.Size(210, 2)
         Me.pcLinha.TabIndex = 4
@@ -2730,12 +2733,12 @@ Partial Class frmEmisaoNfe
         Me.lblDesc.BackColor = System.Drawing.Color.Transparent
         Me.lblDesc.Location = New System.Drawing.Point(10, 31)
         Me.lblDesc.Name = "lblDesc"
-        Me.lblDesc.Size = New System.Drawing.Size(73, 13)
+        Me.lblDesc.Size = New System.Drawing.Size(89, 13)
         Me.lblDesc.Text = "Desconto (%)"
         '
         'txtDesconto
         '
-        Me.txtDesconto.Location = New System.Drawing.Point(93, 28)
+        Me.txtDesconto.Location = New System.Drawing.Point(109, 28)
         Me.txtDesconto.Name = "txtDesconto"
         Me.txtDesconto.Size = New System.Drawing.Size(60, 20)
         Me.txtDesconto.TabIndex = 0
@@ -2744,19 +2747,19 @@ Partial Class frmEmisaoNfe
         '
         Me.lblPor.Location = New System.Drawing.Point(10, 59)
         Me.lblPor.Name = "lblPor"
-        Me.lblPor.Size = New System.Drawing.Size(14, 13)
+        Me.lblPor.Size = New System.Drawing.Size(18, 13)
         Me.lblPor.Text = "ou"
         '
         'lblValDesc
         '
-        Me.lblValDesc.Location = New System.Drawing.Point(34, 59)
+        Me.lblValDesc.Location = New System.Drawing.Point(38, 59)
         Me.lblValDesc.Name = "lblValDesc"
-        Me.lblValDesc.Size = New System.Drawing.Size(79, 13)
+        Me.lblValDesc.Size = New System.Drawing.Size(96, 13)
         Me.lblValDesc.Text = "Desconto (R$)"
         '
         'txtValorDesconto
         '
-        Me.txtValorDesconto.Location = New System.Drawing.Point(123, 56)
+        Me.txtValorDesconto.Location = New System.Drawing.Point(144, 56)
         Me.txtValorDesconto.Name = "txtValorDesconto"
         Me.txtValorDesconto.Size = New System.Drawing.Size(70, 20)
         Me.txtValorDesconto.TabIndex = 1
@@ -3361,12 +3364,12 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl62.Location = New System.Drawing.Point(10, 13)
         Me.LabelControl62.Name = "LabelControl62"
-        Me.LabelControl62.Size = New System.Drawing.Size(24, 13)
+        Me.LabelControl62.Size = New System.Drawing.Size(30, 13)
         Me.LabelControl62.Text = "Tipo"
         '
         'cboTipoRef
         '
-        Me.cboTipoRef.Location = New System.Drawing.Point(38, 10)
+        Me.cboTipoRef.Location = New System.Drawing.Point(44, 10)
         Me.cboTipoRef.Name = "cboTipoRef"
         Me.cboTipoRef.Properties.Items.AddRange(New Object() {"", "NF-e", "Nota Fiscal", "ECF", "NFC-e"})
         Me.cboTipoRef.Size = New System.Drawing.Size(110, 20)
@@ -3375,14 +3378,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl61
         '
-        Me.LabelControl61.Location = New System.Drawing.Point(162, 13)
+        Me.LabelControl61.Location = New System.Drawing.Point(168, 13)
         Me.LabelControl61.Name = "LabelControl61"
-        Me.LabelControl61.Size = New System.Drawing.Size(33, 13)
+        Me.LabelControl61.Size = New System.Drawing.Size(41, 13)
         Me.LabelControl61.Text = "Chave"
         '
         'txtChaveRef
         '
-        Me.txtChaveRef.Location = New System.Drawing.Point(199, 10)
+        Me.txtChaveRef.Location = New System.Drawing.Point(213, 10)
         Me.txtChaveRef.Name = "txtChaveRef"
         Me.txtChaveRef.Properties.MaxLength = 44
         Me.txtChaveRef.Size = New System.Drawing.Size(320, 20)
@@ -3393,12 +3396,12 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl63.Location = New System.Drawing.Point(10, 41)
         Me.LabelControl63.Name = "LabelControl63"
-        Me.LabelControl63.Size = New System.Drawing.Size(30, 13)
+        Me.LabelControl63.Size = New System.Drawing.Size(37, 13)
         Me.LabelControl63.Text = "Série"
         '
         'txtSerieRef
         '
-        Me.txtSerieRef.Location = New System.Drawing.Point(44, 38)
+        Me.txtSerieRef.Location = New System.Drawing.Point(51, 38)
         Me.txtSerieRef.Name = "txtSerieRef"
         Me.txtSerieRef.Size = New System.Drawing.Size(40, 20)
         Me.txtSerieRef.TabIndex = 2
@@ -3406,14 +3409,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl64
         '
-        Me.LabelControl64.Location = New System.Drawing.Point(98, 41)
+        Me.LabelControl64.Location = New System.Drawing.Point(105, 41)
         Me.LabelControl64.Name = "LabelControl64"
-        Me.LabelControl64.Size = New System.Drawing.Size(42, 13)
+        Me.LabelControl64.Size = New System.Drawing.Size(52, 13)
         Me.LabelControl64.Text = "Número"
         '
         'txtNumRef
         '
-        Me.txtNumRef.Location = New System.Drawing.Point(144, 38)
+        Me.txtNumRef.Location = New System.Drawing.Point(161, 38)
         Me.txtNumRef.Name = "txtNumRef"
         Me.txtNumRef.Size = New System.Drawing.Size(80, 20)
         Me.txtNumRef.TabIndex = 3
@@ -3421,14 +3424,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl65
         '
-        Me.LabelControl65.Location = New System.Drawing.Point(238, 41)
+        Me.LabelControl65.Location = New System.Drawing.Point(255, 41)
         Me.LabelControl65.Name = "LabelControl65"
-        Me.LabelControl65.Size = New System.Drawing.Size(16, 13)
+        Me.LabelControl65.Size = New System.Drawing.Size(20, 13)
         Me.LabelControl65.Text = "UF"
         '
         'cboUFRef
         '
-        Me.cboUFRef.Location = New System.Drawing.Point(258, 38)
+        Me.cboUFRef.Location = New System.Drawing.Point(279, 38)
         Me.cboUFRef.Name = "cboUFRef"
         Me.cboUFRef.Properties.Items.AddRange(New Object() {"AC", "AL", "AM", "AP", "BA", "CE", "DF", "ES", "GO", "MA", "MG", "MS", "MT", "PA", "PB", "PE", "PI", "PR", "RJ", "RN", "RO", "RR", "RS", "SC", "SE", "SP", "TO"})
         Me.cboUFRef.Size = New System.Drawing.Size(50, 20)
@@ -3437,14 +3440,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl68
         '
-        Me.LabelControl68.Location = New System.Drawing.Point(322, 41)
+        Me.LabelControl68.Location = New System.Drawing.Point(343, 41)
         Me.LabelControl68.Name = "LabelControl68"
-        Me.LabelControl68.Size = New System.Drawing.Size(30, 13)
+        Me.LabelControl68.Size = New System.Drawing.Size(37, 13)
         Me.LabelControl68.Text = "CNPJ"
         '
         'txtCNPJRef
         '
-        Me.txtCNPJRef.Location = New System.Drawing.Point(356, 38)
+        Me.txtCNPJRef.Location = New System.Drawing.Point(384, 38)
         Me.txtCNPJRef.Name = "txtCNPJRef"
         Me.txtCNPJRef.Size = New System.Drawing.Size(140, 20)
         Me.txtCNPJRef.TabIndex = 5
@@ -3452,14 +3455,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl67
         '
-        Me.LabelControl67.Location = New System.Drawing.Point(510, 41)
+        Me.LabelControl67.Location = New System.Drawing.Point(538, 41)
         Me.LabelControl67.Name = "LabelControl67"
-        Me.LabelControl67.Size = New System.Drawing.Size(49, 13)
+        Me.LabelControl67.Size = New System.Drawing.Size(60, 13)
         Me.LabelControl67.Text = "Mês/Ano"
         '
         'txtMesAnoRef
         '
-        Me.txtMesAnoRef.Location = New System.Drawing.Point(563, 38)
+        Me.txtMesAnoRef.Location = New System.Drawing.Point(602, 38)
         Me.txtMesAnoRef.Name = "txtMesAnoRef"
         Me.txtMesAnoRef.Size = New System.Drawing.Size(60, 20)
         Me.txtMesAnoRef.TabIndex = 6
@@ -3469,12 +3472,12 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl66.Location = New System.Drawing.Point(10, 69)
         Me.LabelControl66.Name = "LabelControl66"
-        Me.LabelControl66.Size = New System.Drawing.Size(38, 13)
+        Me.LabelControl66.Size = New System.Drawing.Size(47, 13)
         Me.LabelControl66.Text = "Modelo"
         '
         'txtModeloRef
         '
-        Me.txtModeloRef.Location = New System.Drawing.Point(52, 66)
+        Me.txtModeloRef.Location = New System.Drawing.Point(61, 66)
         Me.txtModeloRef.Name = "txtModeloRef"
         Me.txtModeloRef.Properties.Items.AddRange(New Object() {"01", "02", "2B", "2C", "2D"})
         Me.txtModeloRef.Size = New System.Drawing.Size(60, 20)
@@ -3483,14 +3486,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl90
         '
-        Me.LabelControl90.Location = New System.Drawing.Point(126, 69)
+        Me.LabelControl90.Location = New System.Drawing.Point(135, 69)
         Me.LabelControl90.Name = "LabelControl90"
-        Me.LabelControl90.Size = New System.Drawing.Size(39, 13)
+        Me.LabelControl90.Size = New System.Drawing.Size(48, 13)
         Me.LabelControl90.Text = "Nº ECF"
         '
         'txtNumECF
         '
-        Me.txtNumECF.Location = New System.Drawing.Point(169, 66)
+        Me.txtNumECF.Location = New System.Drawing.Point(187, 66)
         Me.txtNumECF.Name = "txtNumECF"
         Me.txtNumECF.Size = New System.Drawing.Size(60, 20)
         Me.txtNumECF.TabIndex = 8
@@ -3498,14 +3501,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl91
         '
-        Me.LabelControl91.Location = New System.Drawing.Point(243, 69)
+        Me.LabelControl91.Location = New System.Drawing.Point(261, 69)
         Me.LabelControl91.Name = "LabelControl91"
-        Me.LabelControl91.Size = New System.Drawing.Size(39, 13)
+        Me.LabelControl91.Size = New System.Drawing.Size(48, 13)
         Me.LabelControl91.Text = "Nº COO"
         '
         'txtNumCOO
         '
-        Me.txtNumCOO.Location = New System.Drawing.Point(286, 66)
+        Me.txtNumCOO.Location = New System.Drawing.Point(313, 66)
         Me.txtNumCOO.Name = "txtNumCOO"
         Me.txtNumCOO.Size = New System.Drawing.Size(80, 20)
         Me.txtNumCOO.TabIndex = 9
@@ -3513,7 +3516,7 @@ Partial Class frmEmisaoNfe
         '
         'btnAddRef
         '
-        Me.btnAddRef.Location = New System.Drawing.Point(380, 65)
+        Me.btnAddRef.Location = New System.Drawing.Point(407, 65)
         Me.btnAddRef.Name = "btnAddRef"
         Me.btnAddRef.Size = New System.Drawing.Size(70, 23)
         Me.btnAddRef.TabIndex = 10
@@ -3521,7 +3524,7 @@ Partial Class frmEmisaoNfe
         '
         'btnExcluirRef
         '
-        Me.btnExcluirRef.Location = New System.Drawing.Point(464, 65)
+        Me.btnExcluirRef.Location = New System.Drawing.Point(491, 65)
         Me.btnExcluirRef.Name = "btnExcluirRef"
         Me.btnExcluirRef.Size = New System.Drawing.Size(70, 23)
         Me.btnExcluirRef.TabIndex = 11
@@ -3530,7 +3533,7 @@ Partial Class frmEmisaoNfe
         'txtValidaRef
         '
         Me.txtValidaRef.EditValue = "Informe o documento referenciado!"
-        Me.txtValidaRef.Location = New System.Drawing.Point(548, 66)
+        Me.txtValidaRef.Location = New System.Drawing.Point(575, 66)
         Me.txtValidaRef.Name = "txtValidaRef"
         Me.txtValidaRef.Properties.ReadOnly = True
         Me.txtValidaRef.Properties.Appearance.ForeColor = System.Drawing.Color.Red
@@ -3694,12 +3697,12 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl23.Location = New System.Drawing.Point(10, 13)
         Me.LabelControl23.Name = "LabelControl23"
-        Me.LabelControl23.Size = New System.Drawing.Size(107, 13)
+        Me.LabelControl23.Size = New System.Drawing.Size(130, 13)
         Me.LabelControl23.Text = "Modalidade do frete"
         '
         'cboModFrete
         '
-        Me.cboModFrete.Location = New System.Drawing.Point(121, 10)
+        Me.cboModFrete.Location = New System.Drawing.Point(144, 10)
         Me.cboModFrete.Name = "cboModFrete"
         Me.cboModFrete.Properties.Items.AddRange(New Object() {"0 - Por conta do emitente", "1 - Por conta do destinatário/remetente", "2 - Por conta de terceiros", "9 - Sem frete"})
         Me.cboModFrete.Size = New System.Drawing.Size(250, 20)
@@ -3709,12 +3712,12 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl83.Location = New System.Drawing.Point(10, 41)
         Me.LabelControl83.Name = "LabelControl83"
-        Me.LabelControl83.Size = New System.Drawing.Size(87, 13)
+        Me.LabelControl83.Size = New System.Drawing.Size(106, 13)
         Me.LabelControl83.Text = "Transportadora"
         '
         'txtNomeTrans
         '
-        Me.txtNomeTrans.Location = New System.Drawing.Point(101, 38)
+        Me.txtNomeTrans.Location = New System.Drawing.Point(120, 38)
         Me.txtNomeTrans.Name = "txtNomeTrans"
         Me.txtNomeTrans.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
         Me.txtNomeTrans.Properties.MaxLength = 60
@@ -3723,7 +3726,7 @@ Partial Class frmEmisaoNfe
         '
         'btnCadTransp
         '
-        Me.btnCadTransp.Location = New System.Drawing.Point(445, 37)
+        Me.btnCadTransp.Location = New System.Drawing.Point(464, 37)
         Me.btnCadTransp.Name = "btnCadTransp"
         Me.btnCadTransp.Size = New System.Drawing.Size(75, 23)
         Me.btnCadTransp.TabIndex = 2
@@ -3733,26 +3736,26 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl82.Location = New System.Drawing.Point(10, 72)
         Me.LabelControl82.Name = "LabelControl82"
-        Me.LabelControl82.Size = New System.Drawing.Size(58, 13)
+        Me.LabelControl82.Size = New System.Drawing.Size(71, 13)
         Me.LabelControl82.Text = "CNPJ/CPF"
         '
         'txtCNPJTrans
         '
-        Me.txtCNPJTrans.Location = New System.Drawing.Point(72, 69)
+        Me.txtCNPJTrans.Location = New System.Drawing.Point(85, 69)
         Me.txtCNPJTrans.Name = "txtCNPJTrans"
         Me.txtCNPJTrans.Size = New System.Drawing.Size(140, 20)
         Me.txtCNPJTrans.TabIndex = 3
         '
         'LabelControl81
         '
-        Me.LabelControl81.Location = New System.Drawing.Point(226, 72)
+        Me.LabelControl81.Location = New System.Drawing.Point(239, 72)
         Me.LabelControl81.Name = "LabelControl81"
-        Me.LabelControl81.Size = New System.Drawing.Size(12, 13)
+        Me.LabelControl81.Size = New System.Drawing.Size(16, 13)
         Me.LabelControl81.Text = "IE"
         '
         'txtIETrans
         '
-        Me.txtIETrans.Location = New System.Drawing.Point(242, 69)
+        Me.txtIETrans.Location = New System.Drawing.Point(259, 69)
         Me.txtIETrans.Name = "txtIETrans"
         Me.txtIETrans.Size = New System.Drawing.Size(120, 20)
         Me.txtIETrans.TabIndex = 4
@@ -3778,40 +3781,40 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl76.Location = New System.Drawing.Point(10, 13)
         Me.LabelControl76.Name = "LabelControl76"
-        Me.LabelControl76.Size = New System.Drawing.Size(51, 13)
+        Me.LabelControl76.Size = New System.Drawing.Size(62, 13)
         Me.LabelControl76.Text = "Endereço"
         '
         'txtEndTrans
         '
-        Me.txtEndTrans.Location = New System.Drawing.Point(65, 10)
+        Me.txtEndTrans.Location = New System.Drawing.Point(76, 10)
         Me.txtEndTrans.Name = "txtEndTrans"
         Me.txtEndTrans.Size = New System.Drawing.Size(330, 20)
         Me.txtEndTrans.TabIndex = 0
         '
         'LabelControl77
         '
-        Me.LabelControl77.Location = New System.Drawing.Point(409, 13)
+        Me.LabelControl77.Location = New System.Drawing.Point(420, 13)
         Me.LabelControl77.Name = "LabelControl77"
-        Me.LabelControl77.Size = New System.Drawing.Size(42, 13)
+        Me.LabelControl77.Size = New System.Drawing.Size(52, 13)
         Me.LabelControl77.Text = "Número"
         '
         'txtNumTrans
         '
-        Me.txtNumTrans.Location = New System.Drawing.Point(455, 10)
+        Me.txtNumTrans.Location = New System.Drawing.Point(476, 10)
         Me.txtNumTrans.Name = "txtNumTrans"
         Me.txtNumTrans.Size = New System.Drawing.Size(60, 20)
         Me.txtNumTrans.TabIndex = 1
         '
         'LabelControl78
         '
-        Me.LabelControl78.Location = New System.Drawing.Point(529, 13)
+        Me.LabelControl78.Location = New System.Drawing.Point(550, 13)
         Me.LabelControl78.Name = "LabelControl78"
-        Me.LabelControl78.Size = New System.Drawing.Size(36, 13)
+        Me.LabelControl78.Size = New System.Drawing.Size(44, 13)
         Me.LabelControl78.Text = "Bairro"
         '
         'txtBairroTrans
         '
-        Me.txtBairroTrans.Location = New System.Drawing.Point(569, 10)
+        Me.txtBairroTrans.Location = New System.Drawing.Point(598, 10)
         Me.txtBairroTrans.Name = "txtBairroTrans"
         Me.txtBairroTrans.Size = New System.Drawing.Size(160, 20)
         Me.txtBairroTrans.TabIndex = 2
@@ -3820,12 +3823,12 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl72.Location = New System.Drawing.Point(10, 41)
         Me.LabelControl72.Name = "LabelControl72"
-        Me.LabelControl72.Size = New System.Drawing.Size(16, 13)
+        Me.LabelControl72.Size = New System.Drawing.Size(20, 13)
         Me.LabelControl72.Text = "UF"
         '
         'cboUFTrans
         '
-        Me.cboUFTrans.Location = New System.Drawing.Point(30, 38)
+        Me.cboUFTrans.Location = New System.Drawing.Point(34, 38)
         Me.cboUFTrans.Name = "cboUFTrans"
         Me.cboUFTrans.Properties.Items.AddRange(New Object() {"AC", "AL", "AM", "AP", "BA", "CE", "DF", "ES", "GO", "MA", "MG", "MS", "MT", "PA", "PB", "PE", "PI", "PR", "RJ", "RN", "RO", "RR", "RS", "SC", "SE", "SP", "TO"})
         Me.cboUFTrans.Size = New System.Drawing.Size(50, 20)
@@ -3833,14 +3836,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl73
         '
-        Me.LabelControl73.Location = New System.Drawing.Point(94, 41)
+        Me.LabelControl73.Location = New System.Drawing.Point(98, 41)
         Me.LabelControl73.Name = "LabelControl73"
-        Me.LabelControl73.Size = New System.Drawing.Size(36, 13)
+        Me.LabelControl73.Size = New System.Drawing.Size(44, 13)
         Me.LabelControl73.Text = "Cidade"
         '
         'cboCidadeTrans
         '
-        Me.cboCidadeTrans.Location = New System.Drawing.Point(134, 38)
+        Me.cboCidadeTrans.Location = New System.Drawing.Point(146, 38)
         Me.cboCidadeTrans.Name = "cboCidadeTrans"
         Me.cboCidadeTrans.Size = New System.Drawing.Size(200, 20)
         Me.cboCidadeTrans.TabIndex = 4
@@ -3862,12 +3865,12 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl74.Location = New System.Drawing.Point(10, 13)
         Me.LabelControl74.Name = "LabelControl74"
-        Me.LabelControl74.Size = New System.Drawing.Size(87, 13)
+        Me.LabelControl74.Size = New System.Drawing.Size(106, 13)
         Me.LabelControl74.Text = "Placa do veículo"
         '
         'txtPlacaTrans
         '
-        Me.txtPlacaTrans.Location = New System.Drawing.Point(101, 10)
+        Me.txtPlacaTrans.Location = New System.Drawing.Point(120, 10)
         Me.txtPlacaTrans.Name = "txtPlacaTrans"
         Me.txtPlacaTrans.Properties.MaxLength = 7
         Me.txtPlacaTrans.Size = New System.Drawing.Size(80, 20)
@@ -3875,14 +3878,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl71
         '
-        Me.LabelControl71.Location = New System.Drawing.Point(195, 13)
+        Me.LabelControl71.Location = New System.Drawing.Point(214, 13)
         Me.LabelControl71.Name = "LabelControl71"
-        Me.LabelControl71.Size = New System.Drawing.Size(16, 13)
+        Me.LabelControl71.Size = New System.Drawing.Size(20, 13)
         Me.LabelControl71.Text = "UF"
         '
         'cboUFVeiculo
         '
-        Me.cboUFVeiculo.Location = New System.Drawing.Point(215, 10)
+        Me.cboUFVeiculo.Location = New System.Drawing.Point(238, 10)
         Me.cboUFVeiculo.Name = "cboUFVeiculo"
         Me.cboUFVeiculo.Properties.Items.AddRange(New Object() {"AC", "AL", "AM", "AP", "BA", "CE", "DF", "ES", "GO", "MA", "MG", "MS", "MT", "PA", "PB", "PE", "PI", "PR", "RJ", "RN", "RO", "RR", "RS", "SC", "SE", "SP", "TO"})
         Me.cboUFVeiculo.Size = New System.Drawing.Size(50, 20)
@@ -3890,14 +3893,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl75
         '
-        Me.LabelControl75.Location = New System.Drawing.Point(279, 13)
+        Me.LabelControl75.Location = New System.Drawing.Point(302, 13)
         Me.LabelControl75.Name = "LabelControl75"
-        Me.LabelControl75.Size = New System.Drawing.Size(30, 13)
+        Me.LabelControl75.Size = New System.Drawing.Size(37, 13)
         Me.LabelControl75.Text = "RNTC"
         '
         'txtRNTC
         '
-        Me.txtRNTC.Location = New System.Drawing.Point(313, 10)
+        Me.txtRNTC.Location = New System.Drawing.Point(343, 10)
         Me.txtRNTC.Name = "txtRNTC"
         Me.txtRNTC.Properties.MaxLength = 20
         Me.txtRNTC.Size = New System.Drawing.Size(120, 20)
@@ -3928,12 +3931,12 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl79.Location = New System.Drawing.Point(10, 13)
         Me.LabelControl79.Name = "LabelControl79"
-        Me.LabelControl79.Size = New System.Drawing.Size(27, 13)
+        Me.LabelControl79.Size = New System.Drawing.Size(34, 13)
         Me.LabelControl79.Text = "Qtde"
         '
         'txtQtdeVol
         '
-        Me.txtQtdeVol.Location = New System.Drawing.Point(41, 10)
+        Me.txtQtdeVol.Location = New System.Drawing.Point(48, 10)
         Me.txtQtdeVol.Name = "txtQtdeVol"
         Me.txtQtdeVol.Size = New System.Drawing.Size(50, 20)
         Me.txtQtdeVol.TabIndex = 0
@@ -3941,14 +3944,14 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl80
         '
-        Me.LabelControl80.Location = New System.Drawing.Point(105, 13)
+        Me.LabelControl80.Location = New System.Drawing.Point(112, 13)
         Me.LabelControl80.Name = "LabelControl80"
-        Me.LabelControl80.Size = New System.Drawing.Size(42, 13)
+        Me.LabelControl80.Size = New System.Drawing.Size(52, 13)
         Me.LabelControl80.Text = "Espécie"
         '
         'txtEspVol
         '
-        Me.txtEspVol.Location = New System.Drawing.Point(151, 10)
+        Me.txtEspVol.Location = New System.Drawing.Point(168, 10)
         Me.txtEspVol.Name = "txtEspVol"
         Me.txtEspVol.Size = New System.Drawing.Size(100, 20)
         Me.txtEspVol.TabIndex = 1
@@ -3956,28 +3959,28 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl84
         '
-        Me.LabelControl84.Location = New System.Drawing.Point(265, 13)
+        Me.LabelControl84.Location = New System.Drawing.Point(282, 13)
         Me.LabelControl84.Name = "LabelControl84"
-        Me.LabelControl84.Size = New System.Drawing.Size(35, 13)
+        Me.LabelControl84.Size = New System.Drawing.Size(43, 13)
         Me.LabelControl84.Text = "Marca"
         '
         'txtMarcaVol
         '
-        Me.txtMarcaVol.Location = New System.Drawing.Point(304, 10)
+        Me.txtMarcaVol.Location = New System.Drawing.Point(329, 10)
         Me.txtMarcaVol.Name = "txtMarcaVol"
         Me.txtMarcaVol.Size = New System.Drawing.Size(100, 20)
         Me.txtMarcaVol.TabIndex = 2
         '
         'LabelControl85
         '
-        Me.LabelControl85.Location = New System.Drawing.Point(418, 13)
+        Me.LabelControl85.Location = New System.Drawing.Point(443, 13)
         Me.LabelControl85.Name = "LabelControl85"
-        Me.LabelControl85.Size = New System.Drawing.Size(60, 13)
+        Me.LabelControl85.Size = New System.Drawing.Size(73, 13)
         Me.LabelControl85.Text = "Numeração"
         '
         'txtNumVol
         '
-        Me.txtNumVol.Location = New System.Drawing.Point(482, 10)
+        Me.txtNumVol.Location = New System.Drawing.Point(520, 10)
         Me.txtNumVol.Name = "txtNumVol"
         Me.txtNumVol.Size = New System.Drawing.Size(80, 20)
         Me.txtNumVol.TabIndex = 3
@@ -3985,28 +3988,28 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl86
         '
-        Me.LabelControl86.Location = New System.Drawing.Point(576, 13)
+        Me.LabelControl86.Location = New System.Drawing.Point(614, 13)
         Me.LabelControl86.Name = "LabelControl86"
-        Me.LabelControl86.Size = New System.Drawing.Size(48, 13)
+        Me.LabelControl86.Size = New System.Drawing.Size(59, 13)
         Me.LabelControl86.Text = "Peso líq."
         '
         'txtPesoLiqVol
         '
-        Me.txtPesoLiqVol.Location = New System.Drawing.Point(628, 10)
+        Me.txtPesoLiqVol.Location = New System.Drawing.Point(677, 10)
         Me.txtPesoLiqVol.Name = "txtPesoLiqVol"
         Me.txtPesoLiqVol.Size = New System.Drawing.Size(70, 20)
         Me.txtPesoLiqVol.TabIndex = 4
         '
         'LabelControl87
         '
-        Me.LabelControl87.Location = New System.Drawing.Point(712, 13)
+        Me.LabelControl87.Location = New System.Drawing.Point(761, 13)
         Me.LabelControl87.Name = "LabelControl87"
-        Me.LabelControl87.Size = New System.Drawing.Size(60, 13)
+        Me.LabelControl87.Size = New System.Drawing.Size(73, 13)
         Me.LabelControl87.Text = "Peso bruto"
         '
         'txtPesoBrutoVol
         '
-        Me.txtPesoBrutoVol.Location = New System.Drawing.Point(776, 10)
+        Me.txtPesoBrutoVol.Location = New System.Drawing.Point(838, 10)
         Me.txtPesoBrutoVol.Name = "txtPesoBrutoVol"
         Me.txtPesoBrutoVol.Size = New System.Drawing.Size(70, 20)
         Me.txtPesoBrutoVol.TabIndex = 5
@@ -4163,68 +4166,68 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl55.Location = New System.Drawing.Point(10, 31)
         Me.LabelControl55.Name = "LabelControl55"
-        Me.LabelControl55.Size = New System.Drawing.Size(81, 13)
+        Me.LabelControl55.Size = New System.Drawing.Size(98, 13)
         Me.LabelControl55.Text = "Total produtos"
         '
         'txtTotalProduto
         '
-        Me.txtTotalProduto.Location = New System.Drawing.Point(95, 28)
+        Me.txtTotalProduto.Location = New System.Drawing.Point(112, 28)
         Me.txtTotalProduto.Name = "txtTotalProduto"
         Me.txtTotalProduto.Size = New System.Drawing.Size(90, 20)
         Me.txtTotalProduto.TabIndex = 0
         '
         'LabelControl58
         '
-        Me.LabelControl58.Location = New System.Drawing.Point(199, 31)
+        Me.LabelControl58.Location = New System.Drawing.Point(216, 31)
         Me.LabelControl58.Name = "LabelControl58"
-        Me.LabelControl58.Size = New System.Drawing.Size(56, 13)
+        Me.LabelControl58.Size = New System.Drawing.Size(68, 13)
         Me.LabelControl58.Text = "Base ICMS"
         '
         'txtBC
         '
-        Me.txtBC.Location = New System.Drawing.Point(259, 28)
+        Me.txtBC.Location = New System.Drawing.Point(288, 28)
         Me.txtBC.Name = "txtBC"
         Me.txtBC.Size = New System.Drawing.Size(90, 20)
         Me.txtBC.TabIndex = 1
         '
         'LabelControl57
         '
-        Me.LabelControl57.Location = New System.Drawing.Point(363, 31)
+        Me.LabelControl57.Location = New System.Drawing.Point(392, 31)
         Me.LabelControl57.Name = "LabelControl57"
-        Me.LabelControl57.Size = New System.Drawing.Size(28, 13)
+        Me.LabelControl57.Size = New System.Drawing.Size(35, 13)
         Me.LabelControl57.Text = "ICMS"
         '
         'txtICMS
         '
-        Me.txtICMS.Location = New System.Drawing.Point(395, 28)
+        Me.txtICMS.Location = New System.Drawing.Point(431, 28)
         Me.txtICMS.Name = "txtICMS"
         Me.txtICMS.Size = New System.Drawing.Size(90, 20)
         Me.txtICMS.TabIndex = 2
         '
         'LabelControl56
         '
-        Me.LabelControl56.Location = New System.Drawing.Point(499, 31)
+        Me.LabelControl56.Location = New System.Drawing.Point(535, 31)
         Me.LabelControl56.Name = "LabelControl56"
-        Me.LabelControl56.Size = New System.Drawing.Size(73, 13)
+        Me.LabelControl56.Size = New System.Drawing.Size(89, 13)
         Me.LabelControl56.Text = "Base ICMS ST"
         '
         'txtBCST
         '
-        Me.txtBCST.Location = New System.Drawing.Point(576, 28)
+        Me.txtBCST.Location = New System.Drawing.Point(628, 28)
         Me.txtBCST.Name = "txtBCST"
         Me.txtBCST.Size = New System.Drawing.Size(90, 20)
         Me.txtBCST.TabIndex = 3
         '
         'LabelControl47
         '
-        Me.LabelControl47.Location = New System.Drawing.Point(680, 31)
+        Me.LabelControl47.Location = New System.Drawing.Point(732, 31)
         Me.LabelControl47.Name = "LabelControl47"
-        Me.LabelControl47.Size = New System.Drawing.Size(45, 13)
+        Me.LabelControl47.Size = New System.Drawing.Size(55, 13)
         Me.LabelControl47.Text = "ICMS ST"
         '
         'txtICMSST
         '
-        Me.txtICMSST.Location = New System.Drawing.Point(729, 28)
+        Me.txtICMSST.Location = New System.Drawing.Point(791, 28)
         Me.txtICMSST.Name = "txtICMSST"
         Me.txtICMSST.Size = New System.Drawing.Size(90, 20)
         Me.txtICMSST.TabIndex = 4
@@ -4233,68 +4236,68 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl51.Location = New System.Drawing.Point(10, 59)
         Me.LabelControl51.Name = "LabelControl51"
-        Me.LabelControl51.Size = New System.Drawing.Size(15, 13)
+        Me.LabelControl51.Size = New System.Drawing.Size(19, 13)
         Me.LabelControl51.Text = "IPI"
         '
         'txtIPI
         '
-        Me.txtIPI.Location = New System.Drawing.Point(29, 56)
+        Me.txtIPI.Location = New System.Drawing.Point(33, 56)
         Me.txtIPI.Name = "txtIPI"
         Me.txtIPI.Size = New System.Drawing.Size(90, 20)
         Me.txtIPI.TabIndex = 5
         '
         'LabelControl50
         '
-        Me.LabelControl50.Location = New System.Drawing.Point(133, 59)
+        Me.LabelControl50.Location = New System.Drawing.Point(137, 59)
         Me.LabelControl50.Name = "LabelControl50"
-        Me.LabelControl50.Size = New System.Drawing.Size(19, 13)
+        Me.LabelControl50.Size = New System.Drawing.Size(24, 13)
         Me.LabelControl50.Text = "PIS"
         '
         'txtPIS
         '
-        Me.txtPIS.Location = New System.Drawing.Point(156, 56)
+        Me.txtPIS.Location = New System.Drawing.Point(165, 56)
         Me.txtPIS.Name = "txtPIS"
         Me.txtPIS.Size = New System.Drawing.Size(90, 20)
         Me.txtPIS.TabIndex = 6
         '
         'LabelControl59
         '
-        Me.LabelControl59.Location = New System.Drawing.Point(260, 59)
+        Me.LabelControl59.Location = New System.Drawing.Point(269, 59)
         Me.LabelControl59.Name = "LabelControl59"
-        Me.LabelControl59.Size = New System.Drawing.Size(40, 13)
+        Me.LabelControl59.Size = New System.Drawing.Size(49, 13)
         Me.LabelControl59.Text = "COFINS"
         '
         'txtCOFINS
         '
-        Me.txtCOFINS.Location = New System.Drawing.Point(304, 56)
+        Me.txtCOFINS.Location = New System.Drawing.Point(322, 56)
         Me.txtCOFINS.Name = "txtCOFINS"
         Me.txtCOFINS.Size = New System.Drawing.Size(90, 20)
         Me.txtCOFINS.TabIndex = 7
         '
         'LabelControl52
         '
-        Me.LabelControl52.Location = New System.Drawing.Point(408, 59)
+        Me.LabelControl52.Location = New System.Drawing.Point(426, 59)
         Me.LabelControl52.Name = "LabelControl52"
-        Me.LabelControl52.Size = New System.Drawing.Size(8, 13)
+        Me.LabelControl52.Size = New System.Drawing.Size(11, 13)
         Me.LabelControl52.Text = "II"
         '
         'txtII
         '
-        Me.txtII.Location = New System.Drawing.Point(420, 56)
+        Me.txtII.Location = New System.Drawing.Point(441, 56)
         Me.txtII.Name = "txtII"
         Me.txtII.Size = New System.Drawing.Size(90, 20)
         Me.txtII.TabIndex = 8
         '
         'LabelControl97
         '
-        Me.LabelControl97.Location = New System.Drawing.Point(524, 59)
+        Me.LabelControl97.Location = New System.Drawing.Point(545, 59)
         Me.LabelControl97.Name = "LabelControl97"
-        Me.LabelControl97.Size = New System.Drawing.Size(82, 13)
+        Me.LabelControl97.Size = New System.Drawing.Size(100, 13)
         Me.LabelControl97.Text = "FCP UF destino"
         '
         'txtTotalFCP
         '
-        Me.txtTotalFCP.Location = New System.Drawing.Point(610, 56)
+        Me.txtTotalFCP.Location = New System.Drawing.Point(649, 56)
         Me.txtTotalFCP.Name = "txtTotalFCP"
         Me.txtTotalFCP.Size = New System.Drawing.Size(90, 20)
         Me.txtTotalFCP.TabIndex = 9
@@ -4303,68 +4306,68 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl54.Location = New System.Drawing.Point(10, 87)
         Me.LabelControl54.Name = "LabelControl54"
-        Me.LabelControl54.Size = New System.Drawing.Size(33, 13)
+        Me.LabelControl54.Size = New System.Drawing.Size(41, 13)
         Me.LabelControl54.Text = "Frete"
         '
         'txtFrete
         '
-        Me.txtFrete.Location = New System.Drawing.Point(47, 84)
+        Me.txtFrete.Location = New System.Drawing.Point(55, 84)
         Me.txtFrete.Name = "txtFrete"
         Me.txtFrete.Size = New System.Drawing.Size(90, 20)
         Me.txtFrete.TabIndex = 10
         '
         'LabelControl53
         '
-        Me.LabelControl53.Location = New System.Drawing.Point(151, 87)
+        Me.LabelControl53.Location = New System.Drawing.Point(159, 87)
         Me.LabelControl53.Name = "LabelControl53"
-        Me.LabelControl53.Size = New System.Drawing.Size(39, 13)
+        Me.LabelControl53.Size = New System.Drawing.Size(48, 13)
         Me.LabelControl53.Text = "Seguro"
         '
         'txtSeguro
         '
-        Me.txtSeguro.Location = New System.Drawing.Point(194, 84)
+        Me.txtSeguro.Location = New System.Drawing.Point(211, 84)
         Me.txtSeguro.Name = "txtSeguro"
         Me.txtSeguro.Size = New System.Drawing.Size(90, 20)
         Me.txtSeguro.TabIndex = 11
         '
         'LabelControl49
         '
-        Me.LabelControl49.Location = New System.Drawing.Point(298, 87)
+        Me.LabelControl49.Location = New System.Drawing.Point(315, 87)
         Me.LabelControl49.Name = "LabelControl49"
-        Me.LabelControl49.Size = New System.Drawing.Size(90, 13)
+        Me.LabelControl49.Size = New System.Drawing.Size(109, 13)
         Me.LabelControl49.Text = "Outras despesas"
         '
         'txtDespesas
         '
-        Me.txtDespesas.Location = New System.Drawing.Point(392, 84)
+        Me.txtDespesas.Location = New System.Drawing.Point(428, 84)
         Me.txtDespesas.Name = "txtDespesas"
         Me.txtDespesas.Size = New System.Drawing.Size(90, 20)
         Me.txtDespesas.TabIndex = 12
         '
         'LabelControl46
         '
-        Me.LabelControl46.Location = New System.Drawing.Point(496, 87)
+        Me.LabelControl46.Location = New System.Drawing.Point(532, 87)
         Me.LabelControl46.Name = "LabelControl46"
-        Me.LabelControl46.Size = New System.Drawing.Size(51, 13)
+        Me.LabelControl46.Size = New System.Drawing.Size(62, 13)
         Me.LabelControl46.Text = "Desconto"
         '
         'txtValDesc
         '
-        Me.txtValDesc.Location = New System.Drawing.Point(551, 84)
+        Me.txtValDesc.Location = New System.Drawing.Point(598, 84)
         Me.txtValDesc.Name = "txtValDesc"
         Me.txtValDesc.Size = New System.Drawing.Size(90, 20)
         Me.txtValDesc.TabIndex = 13
         '
         'LabelControl48
         '
-        Me.LabelControl48.Location = New System.Drawing.Point(655, 87)
+        Me.LabelControl48.Location = New System.Drawing.Point(702, 87)
         Me.LabelControl48.Name = "LabelControl48"
-        Me.LabelControl48.Size = New System.Drawing.Size(72, 13)
+        Me.LabelControl48.Size = New System.Drawing.Size(88, 13)
         Me.LabelControl48.Text = "Total da nota"
         '
         'txtTotalNota
         '
-        Me.txtTotalNota.Location = New System.Drawing.Point(731, 84)
+        Me.txtTotalNota.Location = New System.Drawing.Point(794, 84)
         Me.txtTotalNota.Name = "txtTotalNota"
         Me.txtTotalNota.Size = New System.Drawing.Size(90, 20)
         Me.txtTotalNota.TabIndex = 14
@@ -4373,26 +4376,26 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl98.Location = New System.Drawing.Point(10, 115)
         Me.LabelControl98.Name = "LabelControl98"
-        Me.LabelControl98.Size = New System.Drawing.Size(87, 13)
+        Me.LabelControl98.Size = New System.Drawing.Size(106, 13)
         Me.LabelControl98.Text = "ICMS UF destino"
         '
         'txtTotalICMSUFDest
         '
-        Me.txtTotalICMSUFDest.Location = New System.Drawing.Point(101, 112)
+        Me.txtTotalICMSUFDest.Location = New System.Drawing.Point(120, 112)
         Me.txtTotalICMSUFDest.Name = "txtTotalICMSUFDest"
         Me.txtTotalICMSUFDest.Size = New System.Drawing.Size(90, 20)
         Me.txtTotalICMSUFDest.TabIndex = 15
         '
         'LabelControl99
         '
-        Me.LabelControl99.Location = New System.Drawing.Point(205, 115)
+        Me.LabelControl99.Location = New System.Drawing.Point(224, 115)
         Me.LabelControl99.Name = "LabelControl99"
-        Me.LabelControl99.Size = New System.Drawing.Size(105, 13)
+        Me.LabelControl99.Size = New System.Drawing.Size(127, 13)
         Me.LabelControl99.Text = "ICMS UF remetente"
         '
         'txtTotalICMSUFRemet
         '
-        Me.txtTotalICMSUFRemet.Location = New System.Drawing.Point(314, 112)
+        Me.txtTotalICMSUFRemet.Location = New System.Drawing.Point(355, 112)
         Me.txtTotalICMSUFRemet.Name = "txtTotalICMSUFRemet"
         Me.txtTotalICMSUFRemet.Size = New System.Drawing.Size(90, 20)
         Me.txtTotalICMSUFRemet.TabIndex = 16
@@ -4422,54 +4425,54 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl108.Location = New System.Drawing.Point(10, 13)
         Me.LabelControl108.Name = "LabelControl108"
-        Me.LabelControl108.Size = New System.Drawing.Size(54, 13)
+        Me.LabelControl108.Size = New System.Drawing.Size(66, 13)
         Me.LabelControl108.Text = "Nº fatura"
         '
         'txtNumFatura
         '
-        Me.txtNumFatura.Location = New System.Drawing.Point(68, 10)
+        Me.txtNumFatura.Location = New System.Drawing.Point(80, 10)
         Me.txtNumFatura.Name = "txtNumFatura"
         Me.txtNumFatura.Size = New System.Drawing.Size(90, 20)
         Me.txtNumFatura.TabIndex = 0
         '
         'LabelControl109
         '
-        Me.LabelControl109.Location = New System.Drawing.Point(172, 13)
+        Me.LabelControl109.Location = New System.Drawing.Point(184, 13)
         Me.LabelControl109.Name = "LabelControl109"
-        Me.LabelControl109.Size = New System.Drawing.Size(72, 13)
+        Me.LabelControl109.Size = New System.Drawing.Size(88, 13)
         Me.LabelControl109.Text = "Valor original"
         '
         'txtValOrigFatura
         '
-        Me.txtValOrigFatura.Location = New System.Drawing.Point(248, 10)
+        Me.txtValOrigFatura.Location = New System.Drawing.Point(276, 10)
         Me.txtValOrigFatura.Name = "txtValOrigFatura"
         Me.txtValOrigFatura.Size = New System.Drawing.Size(90, 20)
         Me.txtValOrigFatura.TabIndex = 1
         '
         'LabelControl110
         '
-        Me.LabelControl110.Location = New System.Drawing.Point(352, 13)
+        Me.LabelControl110.Location = New System.Drawing.Point(380, 13)
         Me.LabelControl110.Name = "LabelControl110"
-        Me.LabelControl110.Size = New System.Drawing.Size(51, 13)
+        Me.LabelControl110.Size = New System.Drawing.Size(62, 13)
         Me.LabelControl110.Text = "Desconto"
         '
         'txtValDescFatura
         '
-        Me.txtValDescFatura.Location = New System.Drawing.Point(407, 10)
+        Me.txtValDescFatura.Location = New System.Drawing.Point(446, 10)
         Me.txtValDescFatura.Name = "txtValDescFatura"
         Me.txtValDescFatura.Size = New System.Drawing.Size(90, 20)
         Me.txtValDescFatura.TabIndex = 2
         '
         'LabelControl111
         '
-        Me.LabelControl111.Location = New System.Drawing.Point(511, 13)
+        Me.LabelControl111.Location = New System.Drawing.Point(550, 13)
         Me.LabelControl111.Name = "LabelControl111"
-        Me.LabelControl111.Size = New System.Drawing.Size(69, 13)
+        Me.LabelControl111.Size = New System.Drawing.Size(84, 13)
         Me.LabelControl111.Text = "Valor líquido"
         '
         'txtValLiqFatura
         '
-        Me.txtValLiqFatura.Location = New System.Drawing.Point(584, 10)
+        Me.txtValLiqFatura.Location = New System.Drawing.Point(638, 10)
         Me.txtValLiqFatura.Name = "txtValLiqFatura"
         Me.txtValLiqFatura.Size = New System.Drawing.Size(90, 20)
         Me.txtValLiqFatura.TabIndex = 3
@@ -4478,12 +4481,12 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl112.Location = New System.Drawing.Point(10, 41)
         Me.LabelControl112.Name = "LabelControl112"
-        Me.LabelControl112.Size = New System.Drawing.Size(63, 13)
+        Me.LabelControl112.Size = New System.Drawing.Size(77, 13)
         Me.LabelControl112.Text = "Vencimento"
         '
         'dtDataDup
         '
-        Me.dtDataDup.Location = New System.Drawing.Point(77, 38)
+        Me.dtDataDup.Location = New System.Drawing.Point(91, 38)
         Me.dtDataDup.Name = "dtDataDup"
         Me.dtDataDup.Properties.DisplayFormat.FormatString = "dd/MM/yyyy"
         Me.dtDataDup.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
@@ -4495,28 +4498,28 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl100
         '
-        Me.LabelControl100.Location = New System.Drawing.Point(191, 41)
+        Me.LabelControl100.Location = New System.Drawing.Point(205, 41)
         Me.LabelControl100.Name = "LabelControl100"
-        Me.LabelControl100.Size = New System.Drawing.Size(105, 13)
+        Me.LabelControl100.Size = New System.Drawing.Size(127, 13)
         Me.LabelControl100.Text = "Dias entre parcelas"
         '
         'txtDias
         '
-        Me.txtDias.Location = New System.Drawing.Point(300, 38)
+        Me.txtDias.Location = New System.Drawing.Point(336, 38)
         Me.txtDias.Name = "txtDias"
         Me.txtDias.Size = New System.Drawing.Size(50, 20)
         Me.txtDias.TabIndex = 5
         '
         'LabelControl113
         '
-        Me.LabelControl113.Location = New System.Drawing.Point(364, 41)
+        Me.LabelControl113.Location = New System.Drawing.Point(400, 41)
         Me.LabelControl113.Name = "LabelControl113"
-        Me.LabelControl113.Size = New System.Drawing.Size(48, 13)
+        Me.LabelControl113.Size = New System.Drawing.Size(59, 13)
         Me.LabelControl113.Text = "Parcelas"
         '
         'seParcela
         '
-        Me.seParcela.Location = New System.Drawing.Point(416, 38)
+        Me.seParcela.Location = New System.Drawing.Point(463, 38)
         Me.seParcela.Name = "seParcela"
         Me.seParcela.Properties.IsFloatValue = False
         Me.seParcela.Properties.MaxValue = New Decimal(New Integer() {99, 0, 0, 0})
@@ -4542,26 +4545,26 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl114.Location = New System.Drawing.Point(10, 13)
         Me.LabelControl114.Name = "LabelControl114"
-        Me.LabelControl114.Size = New System.Drawing.Size(66, 13)
+        Me.LabelControl114.Size = New System.Drawing.Size(80, 13)
         Me.LabelControl114.Text = "Nº duplicata"
         '
         'txtNumDuplicata
         '
-        Me.txtNumDuplicata.Location = New System.Drawing.Point(80, 10)
+        Me.txtNumDuplicata.Location = New System.Drawing.Point(94, 10)
         Me.txtNumDuplicata.Name = "txtNumDuplicata"
         Me.txtNumDuplicata.Size = New System.Drawing.Size(90, 20)
         Me.txtNumDuplicata.TabIndex = 0
         '
         'LabelControl115
         '
-        Me.LabelControl115.Location = New System.Drawing.Point(184, 13)
+        Me.LabelControl115.Location = New System.Drawing.Point(198, 13)
         Me.LabelControl115.Name = "LabelControl115"
-        Me.LabelControl115.Size = New System.Drawing.Size(30, 13)
+        Me.LabelControl115.Size = New System.Drawing.Size(37, 13)
         Me.LabelControl115.Text = "Valor"
         '
         'txtValDuplicata
         '
-        Me.txtValDuplicata.Location = New System.Drawing.Point(218, 10)
+        Me.txtValDuplicata.Location = New System.Drawing.Point(239, 10)
         Me.txtValDuplicata.Name = "txtValDuplicata"
         Me.txtValDuplicata.Size = New System.Drawing.Size(90, 20)
         Me.txtValDuplicata.TabIndex = 1
@@ -4569,7 +4572,7 @@ Partial Class frmEmisaoNfe
         '
         'btnAddDup
         '
-        Me.btnAddDup.Location = New System.Drawing.Point(322, 9)
+        Me.btnAddDup.Location = New System.Drawing.Point(343, 9)
         Me.btnAddDup.Name = "btnAddDup"
         Me.btnAddDup.Size = New System.Drawing.Size(70, 23)
         Me.btnAddDup.TabIndex = 2
@@ -4577,7 +4580,7 @@ Partial Class frmEmisaoNfe
         '
         'btnExcluirDup
         '
-        Me.btnExcluirDup.Location = New System.Drawing.Point(406, 9)
+        Me.btnExcluirDup.Location = New System.Drawing.Point(427, 9)
         Me.btnExcluirDup.Name = "btnExcluirDup"
         Me.btnExcluirDup.Size = New System.Drawing.Size(70, 23)
         Me.btnExcluirDup.TabIndex = 3
@@ -4586,7 +4589,7 @@ Partial Class frmEmisaoNfe
         'txtValidaDup
         '
         Me.txtValidaDup.EditValue = "Informe as duplicatas!"
-        Me.txtValidaDup.Location = New System.Drawing.Point(490, 10)
+        Me.txtValidaDup.Location = New System.Drawing.Point(511, 10)
         Me.txtValidaDup.Name = "txtValidaDup"
         Me.txtValidaDup.Properties.ReadOnly = True
         Me.txtValidaDup.Properties.Appearance.ForeColor = System.Drawing.Color.Red
@@ -4679,30 +4682,30 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl69.Location = New System.Drawing.Point(10, 13)
         Me.LabelControl69.Name = "LabelControl69"
-        Me.LabelControl69.Size = New System.Drawing.Size(182, 13)
+        Me.LabelControl69.Size = New System.Drawing.Size(220, 13)
         Me.LabelControl69.Text = "Informações de interesse do fisco"
         '
         'memFisco
         '
-        Me.memFisco.Location = New System.Drawing.Point(196, 10)
+        Me.memFisco.Location = New System.Drawing.Point(234, 10)
         Me.memFisco.Name = "memFisco"
         Me.memFisco.Properties.MaxLength = 2000
-        Me.memFisco.Size = New System.Drawing.Size(760, 110)
+        Me.memFisco.Size = New System.Drawing.Size(700, 110)
         Me.memFisco.TabIndex = 0
         '
         'LabelControl70
         '
         Me.LabelControl70.Location = New System.Drawing.Point(10, 131)
         Me.LabelControl70.Name = "LabelControl70"
-        Me.LabelControl70.Size = New System.Drawing.Size(158, 13)
+        Me.LabelControl70.Size = New System.Drawing.Size(191, 13)
         Me.LabelControl70.Text = "Informações complementares"
         '
         'memContribuinte
         '
-        Me.memContribuinte.Location = New System.Drawing.Point(172, 128)
+        Me.memContribuinte.Location = New System.Drawing.Point(205, 128)
         Me.memContribuinte.Name = "memContribuinte"
         Me.memContribuinte.Properties.MaxLength = 5000
-        Me.memContribuinte.Size = New System.Drawing.Size(760, 150)
+        Me.memContribuinte.Size = New System.Drawing.Size(700, 150)
         Me.memContribuinte.TabIndex = 1
         '
         'btnCadInf
@@ -4746,19 +4749,19 @@ Partial Class frmEmisaoNfe
         '
         Me.LabelControl116.Location = New System.Drawing.Point(144, 13)
         Me.LabelControl116.Name = "LabelControl116"
-        Me.LabelControl116.Size = New System.Drawing.Size(58, 13)
+        Me.LabelControl116.Size = New System.Drawing.Size(71, 13)
         Me.LabelControl116.Text = "CPF/CNPJ"
         '
         'txtCPFAut
         '
-        Me.txtCPFAut.Location = New System.Drawing.Point(206, 10)
+        Me.txtCPFAut.Location = New System.Drawing.Point(219, 10)
         Me.txtCPFAut.Name = "txtCPFAut"
         Me.txtCPFAut.Size = New System.Drawing.Size(140, 20)
         Me.txtCPFAut.TabIndex = 1
         '
         'btnAddCPF
         '
-        Me.btnAddCPF.Location = New System.Drawing.Point(360, 9)
+        Me.btnAddCPF.Location = New System.Drawing.Point(373, 9)
         Me.btnAddCPF.Name = "btnAddCPF"
         Me.btnAddCPF.Size = New System.Drawing.Size(70, 23)
         Me.btnAddCPF.TabIndex = 2
@@ -4766,7 +4769,7 @@ Partial Class frmEmisaoNfe
         '
         'btnExcluirCPF
         '
-        Me.btnExcluirCPF.Location = New System.Drawing.Point(444, 9)
+        Me.btnExcluirCPF.Location = New System.Drawing.Point(457, 9)
         Me.btnExcluirCPF.Name = "btnExcluirCPF"
         Me.btnExcluirCPF.Size = New System.Drawing.Size(70, 23)
         Me.btnExcluirCPF.TabIndex = 3

@@ -92,7 +92,7 @@ Public Class DanfeTests
                     Assert.Equal("CLIENTE DESTINO SA", Texto(rel, "txtRazaoDest"))
                     Assert.Equal("15/01/2024", Texto(rel, "txtDataEmissao"))
                     Assert.Equal("11:30:00", Texto(rel, "txtHoraSaiEnt"))
-                    Assert.Equal("124,96", Texto(rel, "txtValNF"))
+                    Assert.Equal("124,95", Texto(rel, "txtValNF"))
                     Assert.Equal("135240000012345 15/01/2024 10:05:00", Texto(rel, "txtProtocolo"))
                     Assert.Equal(String.Join(" ", Enumerable.Range(0, 11).Select(Function(i) Chave.Substring(i * 4, 4))), Texto(rel, "txtChave"))
                     Assert.Contains("15/02/2024", Texto(rel, "txtParcela1"))

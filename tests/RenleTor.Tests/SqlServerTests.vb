@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports System.Threading
 Imports RenleTor
 
 ' The program's database work through the SQL Server stand-in (stubs/SqlServer, started by
@@ -127,13 +128,27 @@ Public Class SqlServerTests
             modFuncoes.NomeDoBancoSql = banco
             modFuncoes.VersaoDoSistemaBanco = "1.0.0"
             Ajustes()("StringMySQL") = "server=127.0.0.1;port=3306;User Id=app_user;Password=YOUR_PASSWORD;database=renletor_mysql"
-            Dim mensagens As String
-            Using r As New Respondedor("OK")
-                Sta(Sub() clsBanco.GerenciaTabelas())
-                mensagens = r.Todas()
-            End Using
-            ' only the table refresh window opened: no statement failed
-            Assert.All(mensagens.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries), Sub(m) Assert.StartsWith("Atualização de Tabelas", m))
+            ' A failing statement shows a message box (ExecutaSQL) or frmErro (Atualizar): record and close those,
+            ' and leave the table refresh window, which closes itself, alone.
+            Dim erros As New List(Of String)
+            Dim fim = False
+            Dim vigia As New Thread(Sub()
+                                        Do Until fim
+                                            Thread.Sleep(150)
+                                            Try
+                                                For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Name = "frmErro" OrElse x.GetType().Name.Contains("MessageBox")).ToArray()
+                                                    f.Invoke(Sub()
+                                                                 If f.Visible Then erros.Add(f.Text) : f.Close()
+                                                             End Sub)
+                                                Next
+                                            Catch
+                                            End Try
+                                        Loop
+                                    End Sub) With {.IsBackground = True}
+            vigia.Start()
+            Sta(Sub() clsBanco.GerenciaTabelas())
+            fim = True
+            Assert.Empty(erros)
 
             Dim colunas = clsFuncoes.CarregarDataTable("SELECT TABLE_NAME, COLUMN_NAME, DATA_TYPE FROM INFORMATION_SCHEMA.COLUMNS").Rows.Cast(Of DataRow) _
                           .ToDictionary(Function(c) (c(0) & "." & c(1)).ToUpperInvariant(), Function(c) c(2).ToString())
