@@ -2,7 +2,7 @@
 # Starts and stops the local services RenleTor talks to (all on 127.0.0.1), each under <repo>/run.
 #   stubs/services.sh start [name...]   start every service, or the named ones (idempotent)
 #   stubs/services.sh stop [name...]    stop them
-#   stubs/services.sh build   build the SQL Server stand-in into run/bin/SqlServer
+#   stubs/services.sh build             rebuild the stand-ins into run/bin (start builds a missing or stale one)
 # One function per service: <name>_start / <name>_stop, listed in SERVICES.
 set -euo pipefail
 
@@ -17,22 +17,23 @@ MDB_PORT=3306
 mdb() { mariadb --socket="$MDB_SOCK" -uroot "$@"; }
 
 mariadb_start() {
-    if mdb -e "select 1" >/dev/null 2>&1; then return 0; fi
-    mkdir -p "$MDB_DIR"
-    if [ ! -d "$MDB_DIR/data/mysql" ]; then
-        mariadb-install-db --user=root --datadir="$MDB_DIR/data" --auth-root-authentication-method=normal \
-            --lower-case-table-names=1 >"$MDB_DIR/install.log" 2>&1
+    if ! mdb -e "select 1" >/dev/null 2>&1; then
+        mkdir -p "$MDB_DIR"
+        if [ ! -d "$MDB_DIR/data/mysql" ]; then
+            mariadb-install-db --user=root --datadir="$MDB_DIR/data" --auth-root-authentication-method=normal \
+                --lower-case-table-names=1 >"$MDB_DIR/install.log" 2>&1
+        fi
+        # lower_case_table_names=1: table names are case-insensitive, as in SQL Server.
+        nohup mariadbd --no-defaults --user=root --datadir="$MDB_DIR/data" --socket="$MDB_SOCK" \
+            --port=$MDB_PORT --bind-address=127.0.0.1 --pid-file="$MDB_DIR/mariadbd.pid" \
+            --lower-case-table-names=1 --character-set-server=utf8mb4 --collation-server=utf8mb4_general_ci \
+            --skip-name-resolve --log-error="$MDB_DIR/mariadbd.log" >/dev/null 2>&1 &
+        for _ in $(seq 1 60); do
+            mdb -e "select 1" >/dev/null 2>&1 && break
+            sleep 0.5
+        done
+        mdb -e "select 1" >/dev/null
     fi
-    # lower_case_table_names=1: table names are case-insensitive, as in SQL Server.
-    nohup mariadbd --no-defaults --user=root --datadir="$MDB_DIR/data" --socket="$MDB_SOCK" \
-        --port=$MDB_PORT --bind-address=127.0.0.1 --pid-file="$MDB_DIR/mariadbd.pid" \
-        --lower-case-table-names=1 --character-set-server=utf8mb4 --collation-server=utf8mb4_general_ci \
-        --skip-name-resolve --log-error="$MDB_DIR/mariadbd.log" >/dev/null 2>&1 &
-    for _ in $(seq 1 60); do
-        mdb -e "select 1" >/dev/null 2>&1 && break
-        sleep 0.5
-    done
-    mdb -e "select 1" >/dev/null
     # The vendor's MySQL database (clsFuncoes *MySQL functions), pointed here by My.Settings.StringMySQL.
     mdb <<'SQL'
 CREATE DATABASE IF NOT EXISTS renletor_mysql;
@@ -43,7 +44,7 @@ GRANT ALL ON renletor_mysql.* TO 'app_user'@'localhost';
 CREATE TABLE IF NOT EXISTS renletor_mysql.Cidade (Codigo INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
     Nome VARCHAR(50), UF VARCHAR(2), CodIBGE VARCHAR(7));
 CREATE TABLE IF NOT EXISTS renletor_mysql.TabelaIBPT (Codigo INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
-    NCM VARCHAR(10), Ex VARCHAR(3), Tipo VARCHAR(1), Descricao VARCHAR(255),
+    NCM VARCHAR(10), Ex VARCHAR(3), Tipo VARCHAR(1),
     AliqNac DECIMAL(15,3), AliqImp DECIMAL(15,3));
 CREATE DATABASE IF NOT EXISTS master;
 SQL

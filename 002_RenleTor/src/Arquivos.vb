@@ -12,8 +12,6 @@ Public Class Arquivos
     ''' True o texto é acrescentado ao final. A pasta é criada quando ainda não existe.
     ''' </summary>
     Public Shared Sub SalvarArquivo(ByVal parConteudo As String, ByVal parCaminho As String, ByVal parAcrescentar As Boolean)
-        ' Os caminhos do sistema usam "\"; em outra plataforma o separador local é usado.
-        parCaminho = parCaminho.Replace("\"c, Path.DirectorySeparatorChar)
         Dim strPasta As String = Path.GetDirectoryName(parCaminho)
         If strPasta <> "" AndAlso Not Directory.Exists(strPasta) Then
             Directory.CreateDirectory(strPasta)

@@ -118,12 +118,12 @@ Public Class CrystalReport1
         ' Fatura
         L.Titulo(S2, "FATURA / DUPLICATAS", 218)
         For I = 0 To 11
-            L.Valor(S2, "txtParcela" & (I + 1), (I Mod 4) * 134.75, 228 + (I \ 4) * 10, 134.75, 7)
+            L.Valor(S2, "txtParcela" & (I + 1), (I Mod 4) * 134.75, 228 + (I \ 4) * 10, 134.75, 6)
         Next
         ' Cálculo do imposto
         L.Titulo(S2, "CÁLCULO DO IMPOSTO", 260)
-        Dim Impostos = {"BASE DE CÁLCULO DO ICMS", "txtBCICMS", "VALOR DO ICMS", "txtValIcms", "BASE CÁLC. ICMS ST", "txtBCIcmsST", "VALOR DO ICMS ST", "txtValIcmsST", "V. APROX. TRIBUTOS", "txtValAprox", "VALOR TOTAL DOS PRODUTOS", "txtValProd",
-                        "VALOR DO FRETE", "txtValFrete", "VALOR DO SEGURO", "txtValSeguro", "DESCONTO", "txtDesconto", "OUTRAS DESPESAS", "txtOutraDesp", "VALOR DO IPI", "txtValIPI", "VALOR TOTAL DA NOTA", "txtValNF"}
+        Dim Impostos = {"BASE CÁLC. DO ICMS", "txtBCICMS", "VALOR DO ICMS", "txtValIcms", "BASE CÁLC. ICMS ST", "txtBCIcmsST", "VALOR DO ICMS ST", "txtValIcmsST", "V. APROX. TRIBUTOS", "txtValAprox", "V. TOTAL PRODUTOS", "txtValProd",
+                        "VALOR DO FRETE", "txtValFrete", "VALOR DO SEGURO", "txtValSeguro", "DESCONTO", "txtDesconto", "OUTRAS DESPESAS", "txtOutraDesp", "VALOR DO IPI", "txtValIPI", "V. TOTAL DA NOTA", "txtValNF"}
         For I = 0 To 11
             L.Campo(S2, Impostos(I * 2), Impostos(I * 2 + 1), (I Mod 6) * 89.8, 270 + (I \ 6) * 22, 89.8)
         Next

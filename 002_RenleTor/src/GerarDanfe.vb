@@ -447,11 +447,11 @@ Public Class GerarDanfe
             DtProd.Rows(P)("ValAprox") = Decimo
 
             'vBC
-            DtProd.Rows(P)("VBCICMS") = resultadoDtTot(0)("vBC").ToString
+            DtProd.Rows(P)("VBCICMS") = resultadoDtTot(0)("vBC").ToString.Replace(".", ",")
             'vICMS
-            DtProd.Rows(P)("ValICMS") = resultadoDtTot(0)("vICMS").ToString
+            DtProd.Rows(P)("ValICMS") = resultadoDtTot(0)("vICMS").ToString.Replace(".", ",")
             'pICMS
-            DtProd.Rows(P)("ICMS") = resultadoDtTot(0)("pICMS").ToString
+            DtProd.Rows(P)("ICMS") = resultadoDtTot(0)("pICMS").ToString.Replace(".", ",")
 
             ' vIPI
             Dim contador As Integer
@@ -1679,7 +1679,7 @@ Public Class GerarDanfe
                             If vAprox <> "" Then ValAprox = vAprox.Replace(".", ",")
                             DtProd.Rows(ItN)("ValAprox") = ValAprox.ToString("0.00")
                             DtProd.Rows(ItN)("CSTICMS") = orig & CST
-                            DtProd.Rows(ItN)("VBCICMS") = vBC
+                            DtProd.Rows(ItN)("VBCICMS") = vBC.Replace(".", ",")
                             DtProd.Rows(ItN)("ValICMS") = vICMS.Replace(".", ",")
                             DtProd.Rows(ItN)("ICMS") = pICMS.Replace(".", ",")
                             DtProd.Rows(ItN)("ValIPI") = vIPI.Replace(".", ",")

@@ -986,14 +986,12 @@ Namespace DevExpress.XtraBars
             Set(value As Control)
                 If m_form IsNot Nothing Then
                     RemoveHandler m_form.HandleCreated, AddressOf Form_HandleCreated
-                    RemoveHandler m_form.KeyDown, AddressOf Form_KeyDown
+                    RemoveHandler m_form.HandleDestroyed, AddressOf Form_HandleDestroyed
                 End If
                 m_form = value
                 If m_form IsNot Nothing Then
                     AddHandler m_form.HandleCreated, AddressOf Form_HandleCreated
-                    AddHandler m_form.KeyDown, AddressOf Form_KeyDown
-                    Dim f = TryCast(m_form, System.Windows.Forms.Form)
-                    If f IsNot Nothing Then f.KeyPreview = True
+                    AddHandler m_form.HandleDestroyed, AddressOf Form_HandleDestroyed
                 End If
             End Set
         End Property
@@ -1003,21 +1001,47 @@ Namespace DevExpress.XtraBars
             RaiseEvent ItemClick(Me, e)
         End Sub
 
+        Private m_filter As ShortcutFilter
+
         Private Sub Form_HandleCreated(ByVal sender As Object, ByVal e As EventArgs)
             If Not m_built Then Build()
+            If m_filter Is Nothing AndAlso m_items.Any(Function(it) it.ItemShortcut IsNot Nothing AndAlso it.ItemShortcut.IsExist) Then
+                m_filter = New ShortcutFilter(Me)
+                Application.AddMessageFilter(m_filter)
+            End If
         End Sub
 
-        ''' <summary>Item shortcuts (ItemShortcut) work on the whole form.</summary>
-        Private Sub Form_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
-            If e.Handled Then Return
+        Private Sub Form_HandleDestroyed(ByVal sender As Object, ByVal e As EventArgs)
+            If m_filter IsNot Nothing Then
+                Application.RemoveMessageFilter(m_filter)
+                m_filter = Nothing
+            End If
+        End Sub
+
+        ''' <summary>Runs the item whose ItemShortcut matches a key pressed in this manager's form.</summary>
+        Friend Function TryShortcut(ByVal keyData As Keys) As Boolean
+            If m_form Is Nothing OrElse Not m_form.ContainsFocus Then Return False
             For Each it In m_items
-                If it.ItemShortcut IsNot Nothing AndAlso it.ItemShortcut.IsExist AndAlso it.ItemShortcut.Key = e.KeyData AndAlso it.IsVisible AndAlso it.Enabled Then
-                    e.Handled = True
+                If it.ItemShortcut IsNot Nothing AndAlso it.ItemShortcut.IsExist AndAlso it.ItemShortcut.Key = keyData AndAlso it.IsVisible AndAlso it.Enabled Then
                     it.PerformClick()
-                    Return
+                    Return True
                 End If
             Next
-        End Sub
+            Return False
+        End Function
+
+        Private Class ShortcutFilter
+            Implements IMessageFilter
+            Private ReadOnly m_owner As BarManager
+            Public Sub New(ByVal owner As BarManager)
+                m_owner = owner
+            End Sub
+            Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+                If m.Msg <> &H100 AndAlso m.Msg <> &H104 Then Return False
+                Dim key As Keys = CType(CInt(m.WParam.ToInt64() And &HFFFF), Keys) Or Control.ModifierKeys
+                Return m_owner.TryShortcut(key)
+            End Function
+        End Class
 
         Friend Sub RequestBuild()
             If m_init > 0 OrElse Not m_built Then Return

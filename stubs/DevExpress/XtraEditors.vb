@@ -263,12 +263,32 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             AddHandler Appearance.Changed, Sub(s, e) Appearance.ApplyTo(Me, Color.Empty)
+            AddHandler AppearanceCaption.Changed, Sub(s, e) Invalidate()
         End Sub
 
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public ReadOnly Property AppearanceCaption As New AppearanceObject()
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel(Me)
         Public Property CaptionLocation As Locations
+
+        ''' <summary>Frame and caption drawn here so the caption's own colour/font (AppearanceCaption) do not pass to the children.</summary>
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            Dim capFont As Font = If(AppearanceCaption.Options.UseFont AndAlso AppearanceCaption.Font IsNot Nothing, AppearanceCaption.Font, Font)
+            Dim capColor As Color = If(AppearanceCaption.Options.UseForeColor AndAlso Not AppearanceCaption.ForeColor.IsEmpty, AppearanceCaption.ForeColor, ForeColor)
+            Dim text As String = MyBase.Text
+            Dim ts = TextRenderer.MeasureText(e.Graphics, text, capFont)
+            Dim top As Integer = If(text = "", 0, ts.Height \ 2)
+            Using p As New Pen(SystemColors.ControlDark)
+                e.Graphics.DrawRectangle(p, 0, top, Width - 1, Height - top - 1)
+            End Using
+            If text <> "" Then
+                Dim r As New Rectangle(6, 0, Math.Min(ts.Width + 2, Math.Max(0, Width - 12)), ts.Height)
+                Using b As New SolidBrush(BackColor)
+                    e.Graphics.FillRectangle(b, r)
+                End Using
+                TextRenderer.DrawText(e.Graphics, text, capFont, r, capColor, TextFormatFlags.Left Or TextFormatFlags.EndEllipsis)
+            End If
+        End Sub
         Public Property ContentImage As Image
 
         Public Overrides Property Text As String

@@ -849,6 +849,13 @@ Namespace DevExpress.XtraGrid
             m_mainView?.RaiseDoubleClick(e)
         End Sub
 
+        ' A cell's in-place editor (read-only ones too) receives the double-click on its cell.
+        Private Sub Dgv_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles m_dgv.CellDoubleClick
+            If e.RowIndex < 0 Then Return
+            Dim item = ColumnOf(e.ColumnIndex)?.ColumnEdit
+            item?.RaiseDoubleClick(item, EventArgs.Empty)
+        End Sub
+
         Private Sub Dgv_MouseDown(sender As Object, e As MouseEventArgs) Handles m_dgv.MouseDown
             OnMouseDown(TranslateMouse(e))
             m_mainView?.RaiseMouseDown(e)
@@ -867,6 +874,11 @@ Namespace DevExpress.XtraGrid
         Private Sub Dgv_KeyDown(sender As Object, e As KeyEventArgs) Handles m_dgv.KeyDown
             m_mainView?.RaiseKeyDown(e)
             If Not e.Handled Then OnKeyDown(e)
+            ' Keys on a focused cell that is not being edited reach its (read-only) in-place editor too.
+            If Not e.Handled AndAlso Not m_dgv.IsCurrentCellInEditMode Then
+                Dim item = CurrentEdit()
+                item?.RaiseKeyDown(item, e)
+            End If
             If Not e.Handled AndAlso e.KeyCode = Keys.Space AndAlso m_dgv.CurrentCell IsNot Nothing Then
                 If TypeOf m_dgv.Columns(m_dgv.CurrentCell.ColumnIndex) Is DataGridViewCheckBoxColumn Then
                     ToggleCheck(m_dgv.CurrentCell.RowIndex, m_dgv.CurrentCell.ColumnIndex)

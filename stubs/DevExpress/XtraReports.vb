@@ -632,73 +632,71 @@ Namespace DevExpress.XtraReports.UI
             Return l
         End Function
 
+        ''' <summary>The report's pages: report header, page header, one detail band per row, footers.</summary>
+        Public Function CreatePageSource() As PageSource
+            Dim rowIndex As Integer = 0
+            Dim reportHeaderDone As Boolean = False
+            Dim src As New PageSource(
+                Sub()
+                    rowIndex = 0
+                    reportHeaderDone = False
+                    RaiseEvent BeforePrint(Me, New PrintEventArgs())
+                End Sub,
+                Function(g As Graphics, area As Rectangle, page As Integer) As Boolean
+                    Dim rows = GetRows()
+                    Dim count As Integer = If(rows Is Nothing, 1, rows.Count)
+                    Dim ctx As New RenderContext() With {.PageNumber = page}
+                    Dim left = area.Left
+                    Dim y = area.Top
+                    Dim bottom = area.Bottom
+                    Dim footer = m_bands.OfType(Of PageFooterBand)().FirstOrDefault()
+                    If footer IsNot Nothing AndAlso footer.Visible Then bottom -= footer.Height
+                    If rows IsNot Nothing AndAlso rows.Count > 0 Then ctx.Row = rows(Math.Min(rowIndex, rows.Count - 1))
+                    If Not reportHeaderDone Then
+                        For Each b In m_bands.OfType(Of ReportHeaderBand)()
+                            If b.Visible Then b.Render(g, New Point(left, y), ctx) : y += b.Height
+                        Next
+                        reportHeaderDone = True
+                    End If
+                    For Each b In m_bands.OfType(Of PageHeaderBand)()
+                        If b.Visible Then b.Render(g, New Point(left, y), ctx) : y += b.Height
+                    Next
+                    Dim detail = m_bands.OfType(Of DetailBand)().FirstOrDefault()
+                    While rowIndex < count
+                        Dim h As Integer = If(detail IsNot Nothing AndAlso detail.Visible, detail.Height, 0)
+                        If y + h > bottom AndAlso h > 0 AndAlso y > area.Top Then Exit While
+                        ctx.Row = If(rows IsNot Nothing AndAlso rowIndex < rows.Count, rows(rowIndex), Nothing)
+                        If detail IsNot Nothing AndAlso detail.Visible Then
+                            detail.RaiseBeforePrint(New PrintEventArgs())
+                            detail.Render(g, New Point(left, y), ctx)
+                        End If
+                        y += h
+                        rowIndex += 1
+                    End While
+                    Dim more As Boolean = rowIndex < count
+                    If Not more Then
+                        For Each b In m_bands.OfType(Of ReportFooterBand)()
+                            If b.Visible Then b.Render(g, New Point(left, y), ctx) : y += b.Height
+                        Next
+                    End If
+                    If footer IsNot Nothing AndAlso footer.Visible Then footer.Render(g, New Point(left, area.Bottom - footer.Height), ctx)
+                    Return more
+                End Function)
+            Dim w = PageWidth, h2 = PageHeight
+            If Landscape Then
+                Dim t = w : w = h2 : h2 = t
+            End If
+            src.PageSize = New Size(Math.Max(100, w), Math.Max(100, h2))
+            src.Margins = Margins
+            src.Title = If(DisplayName <> "", DisplayName, If(Name <> "", Name, Me.GetType().Name))
+            Return src
+        End Function
+
         ''' <summary>A print document that draws the report.</summary>
         Public Function CreatePrintDocument() As PrintDocument
-            Dim doc As New PrintDocument()
-            doc.DocumentName = If(DisplayName <> "", DisplayName, If(Name <> "", Name, Me.GetType().Name))
+            Dim doc = CreatePageSource().CreatePrintDocument()
             doc.DefaultPageSettings.Landscape = Landscape
             doc.DefaultPageSettings.Margins = Margins
-            Try
-                For Each ps As PaperSize In doc.PrinterSettings.PaperSizes
-                    If ps.Kind = PaperKind Then
-                        doc.DefaultPageSettings.PaperSize = ps
-                        Exit For
-                    End If
-                Next
-            Catch ex As Exception
-            End Try
-            Dim rowIndex As Integer = 0
-            Dim page As Integer = 0
-            Dim reportHeaderDone As Boolean = False
-            AddHandler doc.BeginPrint, Sub(s, e)
-                                           rowIndex = 0
-                                           page = 0
-                                           reportHeaderDone = False
-                                           RaiseEvent BeforePrint(Me, e)
-                                       End Sub
-            AddHandler doc.PrintPage, Sub(s, e)
-                                          page += 1
-                                          Dim rows = GetRows()
-                                          Dim count As Integer = If(rows Is Nothing, 1, rows.Count)
-                                          Dim ctx As New RenderContext() With {.PageNumber = page}
-                                          Dim g = e.Graphics
-                                          g.PageUnit = GraphicsUnit.Display
-                                          Dim left = e.MarginBounds.Left
-                                          Dim y = e.MarginBounds.Top
-                                          Dim bottom = e.MarginBounds.Bottom
-                                          Dim footer = m_bands.OfType(Of PageFooterBand)().FirstOrDefault()
-                                          If footer IsNot Nothing AndAlso footer.Visible Then bottom -= footer.Height
-                                          If rows IsNot Nothing AndAlso rows.Count > 0 Then ctx.Row = rows(Math.Min(rowIndex, rows.Count - 1))
-                                          If Not reportHeaderDone Then
-                                              For Each b In m_bands.OfType(Of ReportHeaderBand)()
-                                                  If b.Visible Then b.Render(g, New Point(left, y), ctx) : y += b.Height
-                                              Next
-                                              reportHeaderDone = True
-                                          End If
-                                          For Each b In m_bands.OfType(Of PageHeaderBand)()
-                                              If b.Visible Then b.Render(g, New Point(left, y), ctx) : y += b.Height
-                                          Next
-                                          Dim detail = m_bands.OfType(Of DetailBand)().FirstOrDefault()
-                                          While rowIndex < count
-                                              Dim h As Integer = If(detail IsNot Nothing AndAlso detail.Visible, detail.Height, 0)
-                                              If y + h > bottom AndAlso h > 0 AndAlso y > e.MarginBounds.Top Then Exit While
-                                              ctx.Row = If(rows IsNot Nothing AndAlso rowIndex < rows.Count, rows(rowIndex), Nothing)
-                                              If detail IsNot Nothing AndAlso detail.Visible Then
-                                                  detail.RaiseBeforePrint(New PrintEventArgs())
-                                                  detail.Render(g, New Point(left, y), ctx)
-                                              End If
-                                              y += h
-                                              rowIndex += 1
-                                          End While
-                                          Dim more As Boolean = rowIndex < count
-                                          If Not more Then
-                                              For Each b In m_bands.OfType(Of ReportFooterBand)()
-                                                  If b.Visible Then b.Render(g, New Point(left, y), ctx) : y += b.Height
-                                              Next
-                                          End If
-                                          If footer IsNot Nothing AndAlso footer.Visible Then footer.Render(g, New Point(left, e.MarginBounds.Bottom - footer.Height), ctx)
-                                          e.HasMorePages = more
-                                      End Sub
             Return doc
         End Function
 
@@ -706,11 +704,11 @@ Namespace DevExpress.XtraReports.UI
         End Sub
 
         Public Sub ShowPreview()
-            SimplePreview.ShowDocument(CreatePrintDocument(), DisplayName)
+            SimplePreview.ShowPages(CreatePageSource(), DisplayName)
         End Sub
 
         Public Sub ShowPreviewDialog()
-            Dim frm = SimplePreview.ShowDocument(CreatePrintDocument(), DisplayName)
+            Dim frm = SimplePreview.ShowPages(CreatePageSource(), DisplayName)
             frm.Hide()
             frm.ShowDialog()
         End Sub

@@ -101,7 +101,7 @@ Public Class DanfeTests
                     Dim itens = rel.DataSource.Tables("ItensNfe")
                     Assert.Equal({"Parafuso sextavado", "Porca"}, itens.Rows.Cast(Of DataRow).Select(Function(l) l("Produto").ToString()).ToArray())
                     Assert.Equal({"000", "0102"}, itens.Rows.Cast(Of DataRow).Select(Function(l) l("CSTICMS").ToString()).ToArray())
-                    Assert.Equal({"10,0000", "1,50", "10,00"}, {CStr(itens.Rows(0)("qCom")), CStr(itens.Rows(0)("ValIPI")), CStr(itens.Rows(0)("PerIPI"))})
+                    Assert.Equal({"10,0000", "15,00", "2,70", "1,50", "10,00"}, {"qCom", "VBCICMS", "ValICMS", "ValIPI", "PerIPI"}.Select(Function(c) CStr(itens.Rows(0)(c))).ToArray())
                     Assert.Equal("", itens.Rows(1)("ValIPI").ToString())
                     Assert.Equal("cliente@teste.com.br", frm.strEmailCliente)
                     Assert.Equal(1, frm.intPageFinal)

@@ -3,7 +3,7 @@ Imports System.Threading
 Imports RenleTor
 
 ' The program's database work through the SQL Server stand-in (stubs/SqlServer, started by
-' stubs/services.sh): clsFuncoes' helpers, a TableAdapter, clsBanco.GerenciaTabelas on a new
+' stubs/services.sh): clsFuncoes' functions, a TableAdapter, clsBanco.GerenciaTabelas on a new
 ' database made from Schema.sql, ArquivoNfeXml's OPENXML batch, SQL errors and the online server.
 Public Class SqlServerTests
 
@@ -29,16 +29,45 @@ Public Class SqlServerTests
         End Using
     End Sub
 
+    ' Runs body on an STA thread. A failing statement shows a message box (ExecutaSQL, CriarBancoSQL) or
+    ' frmErro (clsFuncoes' functions): those are recorded and closed; other windows are left alone.
+    Private Shared Function Dialogos(body As Action) As List(Of String)
+        Dim vistos As New List(Of String)
+        Dim fim = False
+        Dim vigia As New Thread(Sub()
+                                    Do Until fim
+                                        Thread.Sleep(150)
+                                        Try
+                                            For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Name = "frmErro" OrElse x.GetType().Name.Contains("MessageBox")).ToArray()
+                                                f.Invoke(Sub()
+                                                             If f.Visible Then vistos.Add(If(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)?.GetValue(f), f.Text).ToString()) : f.Close()
+                                                         End Sub)
+                                            Next
+                                        Catch
+                                        End Try
+                                    Loop
+                                End Sub) With {.IsBackground = True}
+        vigia.Start()
+        Try
+            Sta(body)
+        Finally
+            fim = True
+        End Try
+        Return vistos
+    End Function
+
     <Fact>
     Public Sub CarregarDataTable_LeDataBitEDecimalGravadosPorInserirEAtualizar()
         modFuncoes.NanoBanco = "0"
+        Dim dt As DataTable = Nothing
         Try
-            Assert.True(clsFuncoes.Inserir("INSERT INTO Cheque (CodPed, Cliente, Valor, Vencimento, Data, RecebidoOK, CodConfig) " &
-                                           "VALUES ('1', '" & Marca & "', 1234.56, '05/03/2026', '" & New Date(2026, 2, 1) & "', 'False', 1)"))
-            Assert.True(clsFuncoes.Atualizar("UPDATE Cheque SET RecebidoOK = 'True', Recebimento = '07/03/2026 14:30:00' " &
-                                             "WHERE Cliente = '" & Marca & "' AND RecebidoOK = 'False'"))
-
-            Dim dt = clsFuncoes.CarregarDataTable("SELECT Valor, Vencimento, Data, RecebidoOK, Recebimento FROM Cheque WHERE Cliente = '" & Marca & "'")
+            Assert.Empty(Dialogos(Sub()
+                                      Assert.True(clsFuncoes.Inserir("INSERT INTO Cheque (CodPed, Cliente, Valor, Vencimento, Data, RecebidoOK, CodConfig) " &
+                                                                     "VALUES ('1', '" & Marca & "', 1234.56, '05/03/2026', '" & New Date(2026, 2, 1) & "', 'False', 1)"))
+                                      Assert.True(clsFuncoes.Atualizar("UPDATE Cheque SET RecebidoOK = 'True', Recebimento = '07/03/2026 14:30:00' " &
+                                                                       "WHERE Cliente = '" & Marca & "' AND RecebidoOK = 'False'"))
+                                      dt = clsFuncoes.CarregarDataTable("SELECT Valor, Vencimento, Data, RecebidoOK, Recebimento FROM Cheque WHERE Cliente = '" & Marca & "'")
+                                  End Sub))
 
             Assert.Equal(1, dt.Rows.Count)
             Assert.Equal(1234.56D, CDec(dt.Rows(0)("Valor")))
@@ -47,7 +76,7 @@ Public Class SqlServerTests
             Assert.True(CBool(dt.Rows(0)("RecebidoOK")))
             Assert.Equal(New Date(2026, 3, 7, 14, 30, 0), CDate(dt.Rows(0)("Recebimento")))
         Finally
-            clsFuncoes.Excluir("DELETE FROM Cheque WHERE Cliente = '" & Marca & "'")
+            Executar(modFuncoes.StringDeConexao, "DELETE FROM Cheque WHERE Cliente = '" & Marca & "'")
         End Try
     End Sub
 
@@ -101,13 +130,16 @@ Public Class SqlServerTests
                   "<det nItem=""2""><prod><cProd>B2-CODIGO-LONGO</cProd><xProd>PORCA</xProd><vProd>2.50</vProd></prod>" &
                   "<imposto><ICMS><ICMSSN102><orig>0</orig><CSOSN>102</CSOSN></ICMSSN102></ICMS></imposto></det></infNFe></NFe></nfeProc>"
 
-        Dim prod = clsFuncoes.ArquivoNfeXml(xml, "/nfeProc/NFe/infNFe/det/prod", "nItem varchar(3) '../@nItem', cProd varchar(10), xProd varchar(100), vProd varchar(18)", " where nItem = '2'")
+        Dim prod As DataTable = Nothing, det As DataTable = Nothing
+        Assert.Empty(Dialogos(Sub()
+                                  prod = clsFuncoes.ArquivoNfeXml(xml, "/nfeProc/NFe/infNFe/det/prod", "nItem varchar(3) '../@nItem', cProd varchar(10), xProd varchar(100), vProd varchar(18)", " where nItem = '2'")
+                                  det = clsFuncoes.ArquivoNfeXml(xml, "/nfeProc/NFe/infNFe/det", "", "")
+                              End Sub))
         Assert.Equal({"nItem", "cProd", "xProd", "vProd"}, prod.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName).ToArray())
         Assert.Equal(1, prod.Rows.Count)
         Assert.Equal({"2", "B2-CODIGO-", "PORCA", "2.50"}, prod.Rows(0).ItemArray.Select(Function(v) v.ToString()).ToArray())
 
         ' Without WITH: the edge table GerarDanfe walks (an attribute's value on the next row; an ICMS group's name on the row after ICMS)
-        Dim det = clsFuncoes.ArquivoNfeXml(xml, "/nfeProc/NFe/infNFe/det", "", "")
         Dim nomes = det.Rows.Cast(Of DataRow).Select(Function(r) r("localname").ToString()).ToList()
         Dim i = nomes.IndexOf("nItem", nomes.IndexOf("nItem") + 1)
         Assert.Equal("2", CStr(det.Rows(i + 1)("text")))
@@ -121,34 +153,14 @@ Public Class SqlServerTests
         Dim conexao = conexao0.Replace("Catalog=" & nome0, "Catalog=" & banco)
         modFuncoes.NanoBanco = "0"
         modFuncoes.NanoSegmento = "0"
-        Assert.True(clsFuncoes.CriarBancoSQL("CREATE DATABASE " & banco))
+        Assert.Empty(Dialogos(Sub() Assert.True(clsFuncoes.CriarBancoSQL("CREATE DATABASE " & banco))))
         Try
             Executar(conexao, File.ReadAllText(Path.Combine(Repo(), "002_RenleTor", "src", "Schema.sql")))
             modFuncoes.StringDeConexao = conexao
             modFuncoes.NomeDoBancoSql = banco
             modFuncoes.VersaoDoSistemaBanco = "1.0.0"
             Ajustes()("StringMySQL") = "server=127.0.0.1;port=3306;User Id=app_user;Password=YOUR_PASSWORD;database=renletor_mysql"
-            ' A failing statement shows a message box (ExecutaSQL) or frmErro (Atualizar): record and close those,
-            ' and leave the table refresh window, which closes itself, alone.
-            Dim erros As New List(Of String)
-            Dim fim = False
-            Dim vigia As New Thread(Sub()
-                                        Do Until fim
-                                            Thread.Sleep(150)
-                                            Try
-                                                For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Name = "frmErro" OrElse x.GetType().Name.Contains("MessageBox")).ToArray()
-                                                    f.Invoke(Sub()
-                                                                 If f.Visible Then erros.Add(f.Text) : f.Close()
-                                                             End Sub)
-                                                Next
-                                            Catch
-                                            End Try
-                                        Loop
-                                    End Sub) With {.IsBackground = True}
-            vigia.Start()
-            Sta(Sub() clsBanco.GerenciaTabelas())
-            fim = True
-            Assert.Empty(erros)
+            Assert.Empty(Dialogos(Sub() clsBanco.GerenciaTabelas()))
 
             Dim colunas = clsFuncoes.CarregarDataTable("SELECT TABLE_NAME, COLUMN_NAME, DATA_TYPE FROM INFORMATION_SCHEMA.COLUMNS").Rows.Cast(Of DataRow) _
                           .ToDictionary(Function(c) (c(0) & "." & c(1)).ToUpperInvariant(), Function(c) c(2).ToString())

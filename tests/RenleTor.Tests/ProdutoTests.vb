@@ -1,0 +1,258 @@
+Imports System.Data.SqlClient
+Imports System.Reflection
+Imports System.Threading
+
+' The product register (frmCadProduto) driven through its own buttons: save (from the NF-e screen, Tag
+' VENDA), edit, delete behind the administrator's password, the NF-e validation, the form's key handler
+' and a tax set (picked with "Tributação padrão") applied to every listed product.
+Public Class ProdutoTests
+
+    Private ReadOnly Marca As String = "ZZPROD" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
+
+    Private Shared Function Executar(sql As String, ParamArray valores() As Object) As Object
+        Using cn As New SqlConnection(RenleTor.modFuncoes.StringDeConexao), cmd As New SqlCommand(sql, cn)
+            For i = 0 To valores.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, valores(i))
+            Next
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Function Contar(sql As String, ParamArray valores() As Object) As Integer
+        Return CInt(Executar("SELECT COUNT(*) FROM " & sql, valores))
+    End Function
+
+    Private Function NovoProduto(sufixo As String) As Integer
+        Executar("INSERT INTO Produto (Nome, UnidadeMedida, Valor, ValorCusto, CodigoInterno, CodigoBarra, Grupo, Setor, Tipo, Inativo) " &
+                 "VALUES (@p0, 'UNIDADE', 15, 10, @p1, '', 'GERAL', '', 'VENDA', 'False')", Marca & " " & sufixo, Marca & sufixo)
+        Return CInt(Executar("SELECT Codigo FROM Produto WHERE CodigoInterno = @p0", Marca & sufixo))
+    End Function
+
+    ' Runs the body on the register as the program opens it (default instance, shown), then removes
+    ' whatever the test left under its mark.
+    Private Sub Rodar(tag As String, corpo As Action(Of RenleTor.frmCadProduto))
+        RenleTor.modFuncoes.NanoBanco = "0"
+        RenleTor.modFuncoes.CodConfig = 1
+        RenleTor.modFuncoes.CodUser = 1
+        RenleTor.modFuncoes.EmiteNFE = True
+        Try
+            Sta(Sub()
+                    Dim meu = GetType(RenleTor.frmCadProduto).Assembly.GetType("RenleTor.My.MyProject")
+                    Dim forms = meu.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+                    Dim f As RenleTor.frmCadProduto = forms.GetType().GetProperty("frmCadProduto").GetValue(forms)
+                    f.Tag = tag
+                    f.Show()
+                    Application.DoEvents()
+                    Try
+                        corpo(f)
+                    Finally
+                        f.Dispose()
+                    End Try
+                End Sub)
+        Finally
+            For Each t In {"Nfe", "Tributos"}
+                Executar("DELETE FROM " & t & " WHERE CodProd IN (SELECT Codigo FROM Produto WHERE Nome LIKE @p0)", Marca & "%")
+            Next
+            Executar("DELETE FROM Produto WHERE Nome LIKE @p0", Marca & "%")
+            Executar("DELETE FROM Log WHERE Antigo LIKE @p0 OR Novo LIKE @p0", "%" & Marca & "%")
+        End Try
+    End Sub
+
+    ' Answers every modal window that opens while it runs with the given action (on the window's thread).
+    Private Class Usuario
+        Implements IDisposable
+        Public ReadOnly Textos As New List(Of String)
+        Private parar As Boolean
+        Private ReadOnly th As Thread
+        Public Sub New(acao As Action(Of Form))
+            th = New Thread(Sub()
+                                Do Until parar
+                                    Thread.Sleep(150)
+                                    For Each d In Application.OpenForms.Cast(Of Form)().ToArray()
+                                        Try
+                                            If d.Visible AndAlso d.Modal Then d.Invoke(Sub()
+                                                                                         Dim campo = d.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                                                                                         If campo IsNot Nothing Then SyncLock Textos : Textos.Add(CStr(campo.GetValue(d))) : End SyncLock
+                                                                                         acao(d)
+                                                                                     End Sub)
+                                        Catch
+                                        End Try
+                                    Next
+                                Loop
+                            End Sub) With {.IsBackground = True}
+            th.Start()
+        End Sub
+        Public Function Todos() As String
+            SyncLock Textos
+                Return String.Join(vbLf, Textos)
+            End SyncLock
+        End Function
+        Public Sub Dispose() Implements IDisposable.Dispose
+            parar = True
+            th.Join(2000)
+        End Sub
+    End Class
+
+    ' Presses the first button of the window whose caption is one of the given ones.
+    Private Shared Function Apertar(c As Control, ParamArray nomes() As String) As Boolean
+        For Each filho As Control In c.Controls
+            If TypeOf filho Is Button AndAlso nomes.Contains(filho.Text.Replace("&", "")) Then DirectCast(filho, Button).PerformClick() : Return True
+            If Apertar(filho, nomes) Then Return True
+        Next
+        Return False
+    End Function
+
+    Private Shared Sub Sim(d As Form)
+        Apertar(d, "Yes", "Sim", "OK")
+    End Sub
+
+    ' The fields a new product needs when the program issues NF-e (Simples Nacional, CSOSN 102).
+    Private Sub Preencher(f As RenleTor.frmCadProduto, ncm As String)
+        f.txtNome.Text = Marca & " NOVO"
+        f.cboUniMed.Text = "UNIDADE"
+        f.cboGrp.Text = "GERAL"
+        f.txtValCus.Text = "10,00"
+        f.txtVal.Text = "15,00"
+        f.cboRegime.SelectedIndex = 1
+        f.SelecionarCombo(f.cboNfeCST, "102")
+        f.SelecionarCombo(f.cboOrigem, "0")
+        f.txtNfeNCM.Text = ncm
+        f.lueCFOP.EditValue = "5102"
+        f.SelecionarCombo(f.cboCSTPIS, "07")
+        f.SelecionarCombo(f.cboCSTCOFINS, "07")
+    End Sub
+
+    <Fact>
+    Public Sub Salvar_DaTelaDaNFe_GravaProdutoComImpostosEDevolveOCodigo()
+        Using u As New Usuario(AddressOf Sim)
+            Rodar("VENDA", Sub(f)
+                               Preencher(f, "84713012")
+                               RenleTor.modFuncoes.CodigoDoProduto = -1
+                               f.btnSalvar.PerformClick()
+                               Assert.Contains("Produto " & Marca & " NOVO cadastrado com sucesso!", u.Todos())
+                               Dim cod = CInt(Executar("SELECT Codigo FROM Produto WHERE Nome = @p0", Marca & " NOVO"))
+                               Dim interno = CStr(Executar("SELECT CodigoInterno FROM Produto WHERE Codigo = @p0", cod))
+                               Assert.Equal(cod, RenleTor.modFuncoes.CodigoDoProduto)
+                               Assert.True(f.IsDisposed)
+                               Assert.Equal(1, Contar("Nfe WHERE CodProd = @p0 AND NCM = '84713012' AND CST = '102' AND Origem = '0' AND CFOP = '5102' AND Regime = 'Simples Nacional'", cod))
+                               Assert.Equal(1, Contar("Tributos WHERE CodProd = @p0 AND CSTPIS = '07' AND CSTCOFINS = '07'", cod))
+                               Assert.Equal(1, Contar("Ordens WHERE Tabela = 'Produto' AND Cod = @p0", CInt(interno)))
+                               Assert.Equal(1, Contar("Log WHERE Motivo = 'CADASTRO' AND Novo = @p0", interno & " - " & Marca & " NOVO"))
+                               Executar("DELETE FROM Ordens WHERE Tabela = 'Produto' AND Cod = @p0", CInt(interno))
+                           End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Salvar_SemNCMQuandoEmiteNFe_AvisaENaoGrava()
+        Using u As New Usuario(AddressOf Sim)
+            Rodar(Nothing, Sub(f)
+                               Preencher(f, "")
+                               f.btnSalvar.PerformClick()
+                               Assert.Contains("Campo NCM é obrigatório!", u.Todos())
+                               Assert.Equal(0, Contar("Produto WHERE Nome = @p0", Marca & " NOVO"))
+                           End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Alterar_MudandoSoOPreco_GravaUmLogPorCampoMudado()
+        Using u As New Usuario(AddressOf Sim)
+            Dim cod = NovoProduto("A")
+            Rodar(Nothing, Sub(f)
+                               f.grd1.FocusedRowHandle = f.grd1.LocateByValue("Codigo", cod)
+                               f.btnAlterar.PerformClick()
+                               Assert.Equal(Marca & " A", f.txtNome.Text)
+                               f.txtVal.Text = "18,00"
+                               f.btnSalvar.PerformClick()
+                               Assert.Contains("Produto " & Marca & " A alterado com sucesso!", u.Todos())
+                               Assert.Equal(18D, CDec(Executar("SELECT Valor FROM Produto WHERE Codigo = @p0", cod)))
+                               Assert.Equal(1, Contar("Log WHERE Motivo = 'ALTERAÇÃO' AND (Antigo LIKE @p0 OR Novo LIKE @p0)", "%" & Marca & " A%"))
+                               Assert.Equal(1, Contar("Log WHERE Motivo = 'ALTERAÇÃO' AND Coluna = 'VALOR VENDA' AND Antigo = @p0", "15,00 - " & Marca & " A"))
+                           End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Excluir_PedeSenhaDoAdministrador_RecusaErradaEApagaComACerta()
+        Dim senha As String = "ERRADA"
+        Dim vistos As New HashSet(Of Form)
+        Using u As New Usuario(Sub(d)
+                                   If TypeOf d Is RenleTor.frmSenhaExcluir Then
+                                       ' A wrong password leaves the dialog open: the second time it is cancelled.
+                                       If Not vistos.Add(d) Then Apertar(d, "Cancelar") : Exit Sub
+                                       DirectCast(d, RenleTor.frmSenhaExcluir).txtSenha.Text = senha
+                                       Apertar(d, "OK")
+                                   Else
+                                       Sim(d)
+                                   End If
+                               End Sub)
+            Dim cod = NovoProduto("X")
+            Rodar(Nothing, Sub(f)
+                               f.grd1.FocusedRowHandle = f.grd1.LocateByValue("Codigo", cod)
+                               f.btnExcluir.PerformClick()
+                               Assert.Contains("Senha inválida!", u.Todos())
+                               Assert.Equal(1, Contar("Produto WHERE Codigo = @p0", cod))
+
+                               senha = "SPFC"
+                               f.grd1.FocusedRowHandle = f.grd1.LocateByValue("Codigo", cod)
+                               f.btnExcluir.PerformClick()
+                               Assert.Equal(0, Contar("Produto WHERE Codigo = @p0", cod))
+                               Assert.Equal(1, Contar("Log WHERE Motivo = 'EXCLUSÃO' AND Antigo = @p0", Marca & " X"))
+                               Assert.Equal(-1, f.grd1.LocateByValue("Codigo", cod))
+                           End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TeclaAltComALetraDoBotao_AcionaOBotao()
+        Using u As New Usuario(AddressOf Sim)
+            Rodar(Nothing, Sub(f)
+                               Assert.True(f.KeyPreview)
+                               f.txtNome.Text = "ALGO"
+                               f.txtNome.Focus()
+                               ' Alt+L: "&Limpar" asks and clears the fields.
+                               GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {New KeyEventArgs(Keys.Alt Or Keys.L)})
+                               Assert.Contains("Deseja realmente limpar todos os campos?", u.Todos())
+                               Assert.Equal("", f.txtNome.Text)
+                           End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TributacaoPadrao_AplicadaATodosOsListados()
+        Dim origem = NovoProduto("MODELO")
+        Executar("INSERT INTO Nfe (CodProd, CST, Origem, ModBC, ICMS, CFOP, NCM, Regime) VALUES (@p0, '00', '0', '3', '18', '5102', '22021000', 'Tributação Normal')", origem)
+        Executar("INSERT INTO Tributos (CodProd, CSTIPI, PerIPI, CodEnq, CSTPIS, PerPIS, CSTCOFINS, PerCOFINS) VALUES (@p0, '', '', '', '01', '1,65', '01', '7,60')", origem)
+        Dim comNfe = NovoProduto("TODOS 1")
+        Executar("INSERT INTO Nfe (CodProd, CST, NCM, Regime) VALUES (@p0, '102', '11111111', 'Simples Nacional')", comNfe)
+        Dim semNfe = NovoProduto("TODOS 2")
+        Using u As New Usuario(Sub(d)
+                                   If TypeOf d Is RenleTor.frmPesquisaImp Then
+                                       Dim p = DirectCast(d, RenleTor.frmPesquisaImp)
+                                       p.txtPesquisa.Text = Marca & " MODELO"
+                                       p.btnPesquisar.PerformClick()
+                                       p.GridView1.FocusedRowHandle = 0
+                                       p.btnSelecionar.PerformClick()
+                                   Else
+                                       Sim(d)
+                                   End If
+                               End Sub)
+            Rodar(Nothing, Sub(f)
+                               f.btnTribPadrao.PerformClick()
+                               Assert.Equal("22021000", f.txtNfeNCM.Text)
+                               ' Only the listed rows take the set: the products of this test, bar the model.
+                               f.grd1.SetRowCellValue(DevExpress.XtraGrid.GridControl.AutoFilterRowHandle, f.colNome, Marca & " TODOS")
+                               Assert.Equal(2, f.grd1.RowCount)
+                               f.btnInsNfeTodos.PerformClick()
+                               Assert.Contains("Dados inseridos com sucesso!", u.Todos())
+                               For Each cod In {comNfe, semNfe}
+                                   Assert.Equal(1, Contar("Nfe WHERE CodProd = @p0 AND CST = '00' AND ICMS = '18' AND NCM = '22021000' AND CFOP = '5102' AND Regime = 'Tributação Normal'", cod))
+                                   Assert.Equal(1, Contar("Tributos WHERE CodProd = @p0 AND CSTPIS = '01' AND PerPIS = '1,65' AND CSTCOFINS = '01' AND PerCOFINS = '7,60'", cod))
+                               Next
+                           End Sub)
+        End Using
+    End Sub
+
+End Class
