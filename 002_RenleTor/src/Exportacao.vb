@@ -1013,7 +1013,6 @@ Module Exportacao
                 Arquivo = Replace(Arquivo, "É", "E")
                 Arquivo = Replace(Arquivo, "Í", "I")
                 Arquivo = Replace(Arquivo, "Ã", "A")
-                Arquivo = Replace(Arquivo, "&", "E")
                 Arquivo = Replace(Arquivo, "Õ", "O")
                 Arquivo = Replace(Arquivo, "Ó", "O")
                 Arquivo = Replace(Arquivo, "Ô", "O")
@@ -1021,8 +1020,8 @@ Module Exportacao
                 Arquivo = Replace(Arquivo, "À", "A")
                 Arquivo = Replace(Arquivo, "Ë", "E")
                 Arquivo = Replace(Arquivo, "Ï", "I")
-                Arquivo = Replace(Arquivo, "Ö", "A")
-                Arquivo = Replace(Arquivo, "Ü", "E")
+                Arquivo = Replace(Arquivo, "Ö", "O")
+                Arquivo = Replace(Arquivo, "Ü", "U")
                 Arquivo = Replace(Arquivo, "Ú", "U")
                 Arquivo = Replace(Arquivo, "Ù", "U")
                 Arquivo = Replace(Arquivo, "º", "")
@@ -1036,6 +1035,7 @@ Module Exportacao
                     Case "Cancelamento"
                         frmCancelarNFe.strCaminhoDaNfe = PastaRemessas & "\" & strTpEvento & strChave & Format(CInt(strNumSeqEvento), "00") & ".xml"
                 End Select
+                Return True
             End If
         Catch ex As Exception
             MsgBox(ex.Message, vbCritical)
@@ -1043,8 +1043,8 @@ Module Exportacao
     End Function
 
     ''' <summary>
-    ''' Builds the XML that voids a range of invoice numbers. Environment, state, CNPJ and series
-    ''' come from ConfigNfe; the range, reason and key come from the Inutilizacao row with this
+    ''' Builds the XML that voids a range of invoice numbers. Environment, state and CNPJ come
+    ''' from ConfigNfe; the series, range, reason and key come from the Inutilizacao row with this
     ''' code. Errors show the exception text.
     ''' </summary>
     Function ExportarInutilizacao(ByVal parCodigo As String) As Boolean
@@ -1073,6 +1073,7 @@ Module Exportacao
                     strAno = Format(dtInutilizacao.Rows(0)("Data"), "yy")
                     strNumInicial = dtInutilizacao.Rows(0)("NumInicial").ToString
                     strNumFinal = dtInutilizacao.Rows(0)("NumFinal").ToString
+                    strSerie = dtInutilizacao.Rows(0)("Serie").ToString
                     strMotivo = dtInutilizacao.Rows(0)("Motivo").ToString
                     strChaveInutilizacao = dtInutilizacao.Rows(0)("Chave").ToString
                     ' "INUTILIZAR" is passed as a fixed literal, and the range limits are passed
@@ -1096,7 +1097,6 @@ Module Exportacao
                     strArquivo = Replace(strArquivo, "É", "E")
                     strArquivo = Replace(strArquivo, "Í", "I")
                     strArquivo = Replace(strArquivo, "Ã", "A")
-                    strArquivo = Replace(strArquivo, "&", "E")
                     strArquivo = Replace(strArquivo, "Õ", "O")
                     strArquivo = Replace(strArquivo, "Ó", "O")
                     strArquivo = Replace(strArquivo, "Ô", "O")
@@ -1104,8 +1104,8 @@ Module Exportacao
                     strArquivo = Replace(strArquivo, "À", "A")
                     strArquivo = Replace(strArquivo, "Ë", "E")
                     strArquivo = Replace(strArquivo, "Ï", "I")
-                    strArquivo = Replace(strArquivo, "Ö", "A")
-                    strArquivo = Replace(strArquivo, "Ü", "E")
+                    strArquivo = Replace(strArquivo, "Ö", "O")
+                    strArquivo = Replace(strArquivo, "Ü", "U")
                     strArquivo = Replace(strArquivo, "Ú", "U")
                     strArquivo = Replace(strArquivo, "Ù", "U")
                     strArquivo = Replace(strArquivo, "º", "")
@@ -1113,6 +1113,7 @@ Module Exportacao
                     Arquivos.SalvarArquivo(strArquivo, PastaRemessas & "\" & strChaveInutilizacao & ".xml", False)
                     ' frmInutilizacao receives the path of the file just written.
                     frmInutilizacao.strCaminhoDaNfe = PastaRemessas & "\" & strChaveInutilizacao & ".xml"
+                    Return True
                 End If
             End If
         Catch ex As Exception

@@ -37,6 +37,8 @@ Partial Public Class frmEmisaoNfe
         End If
         If strStatus <> "AGUARDANDO" Then
             Try
+                If intCodFor = "" Then intCodFor = "NULL"
+                If intCodCli = "" Then intCodCli = "NULL"
                 If strStatus = "PENDENTE" Then
                     Dim strPessoa As String = ""
                     Select Case rdgDestinatario.SelectedIndex
@@ -157,8 +159,6 @@ Partial Public Class frmEmisaoNfe
                 If strIndIEDest <> "" Then
                     strIndIEDest = strIndIEDest.Substring(0, 1)
                 End If
-                If intCodFor = "" Then intCodFor = "NULL"
-                If intCodCli = "" Then intCodCli = "NULL"
                 If parTipo = "Salvar" Then strStatus = "PENDENTE"
 
                 Dim arrCodOrdem As Array

@@ -977,7 +977,8 @@ Namespace DevExpress.XtraEditors
                 lb.Items.Add(If(it, ""))
             Next
             Dim rows As Integer = Math.Max(1, Math.Min(Properties.Items.Count, Math.Max(Properties.DropDownRows, 7)))
-            lb.Size = New Size(PopupWidth(), rows * lb.ItemHeight + 4)
+            lb.ItemHeight = Math.Max(lb.ItemHeight, Font.Height + 2)
+            lb.Size = New Size(PopupWidth(), rows * (lb.ItemHeight + 1) + 6)
             lb.SelectedIndex = SelectedIndex
             AddHandler lb.MouseClick, Sub(s, e)
                                           Dim idx = lb.IndexFromPoint(e.Location)
@@ -1090,6 +1091,8 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Function CreatePopupControl() As Control
             Dim cal As New MonthCalendar()
             cal.MaxSelectionCount = 1
+            Dim one = cal.SingleMonthSize
+            cal.Size = New Size(Math.Max(one.Width, 230) + 4, Math.Max(one.Height, 180) + 4)
             If TypeOf m_editValue Is Date Then cal.SetDate(CDate(m_editValue))
             AddHandler cal.DateSelected, Sub(s, e)
                                              ClosePopup()
@@ -1441,7 +1444,8 @@ Namespace DevExpress.XtraEditors
                 w += ch.Width
             Next
             Dim n As Integer = Math.Max(1, Math.Min(lv.Items.Count, Math.Max(Properties.DropDownRows, 7)))
-            lv.Size = New Size(Math.Max(PopupWidth(), If(Properties.PopupWidth > 0, Properties.PopupWidth, w)), n * 18 + If(Properties.ShowHeader, 26, 6))
+            Dim rowH As Integer = lv.Font.Height + 8
+            lv.Size = New Size(Math.Max(PopupWidth(), If(Properties.PopupWidth > 0, Properties.PopupWidth, w)), n * rowH + If(Properties.ShowHeader, rowH + 8, 8))
             If selected >= 0 AndAlso selected < lv.Items.Count Then lv.Items(selected).Selected = True
             AddHandler lv.MouseClick, Sub(s, e)
                                           Dim hit = lv.GetItemAt(e.X, e.Y)

@@ -878,6 +878,8 @@ Namespace DevExpress.XtraGrid
             If Not e.Handled AndAlso Not m_dgv.IsCurrentCellInEditMode Then
                 Dim item = CurrentEdit()
                 item?.RaiseKeyDown(item, e)
+                ' As in the real grid, Enter on such a cell does not move to the next row.
+                If item IsNot Nothing AndAlso e.KeyCode = Keys.Enter Then e.Handled = True
             End If
             If Not e.Handled AndAlso e.KeyCode = Keys.Space AndAlso m_dgv.CurrentCell IsNot Nothing Then
                 If TypeOf m_dgv.Columns(m_dgv.CurrentCell.ColumnIndex) Is DataGridViewCheckBoxColumn Then
