@@ -167,8 +167,11 @@ Public Class frmCadCliente
     Private Function Documento() As String
         Dim strDoc As String = txtCPF.Text.Trim
         If strDoc <> "" AndAlso strDoc.All(AddressOf Char.IsDigit) Then
-            If strDoc.Length = 11 Then strDoc = clsFuncoes.FormatarDocumentoString(strDoc, "Cpf")
-            If strDoc.Length = 14 Then strDoc = clsFuncoes.FormatarDocumentoString(strDoc, "Cnpj")
+            If strDoc.Length = 11 Then
+                strDoc = clsFuncoes.FormatarDocumentoString(strDoc, "Cpf")
+            ElseIf strDoc.Length = 14 Then
+                strDoc = clsFuncoes.FormatarDocumentoString(strDoc, "Cnpj")
+            End If
         End If
         Return strDoc
     End Function

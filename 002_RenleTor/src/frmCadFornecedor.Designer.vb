@@ -369,7 +369,6 @@ Partial Class frmCadFornecedor
         Me.txtCodMunicipio.Location = New System.Drawing.Point(590, 142)
         Me.txtCodMunicipio.Name = "txtCodMunicipio"
         Me.txtCodMunicipio.Properties.MaxLength = 7
-        Me.txtCodMunicipio.Properties.ReadOnly = True
         Me.txtCodMunicipio.Size = New System.Drawing.Size(150, 20)
         Me.txtCodMunicipio.TabIndex = 26
         Me.txtCodMunicipio.Tag = "Cód. Município"

@@ -492,7 +492,7 @@ Partial Class frmCadProduto
         '
         Me.txtObs.Location = New System.Drawing.Point(370, 114)
         Me.txtObs.Name = "txtObs"
-        Me.txtObs.Size = New System.Drawing.Size(510, 50)
+        Me.txtObs.Size = New System.Drawing.Size(510, 40)
         Me.txtObs.TabIndex = 15
         '
         'grpCalc
@@ -560,7 +560,7 @@ Partial Class frmCadProduto
         '
         Me.cboOrigem.Location = New System.Drawing.Point(510, 24)
         Me.cboOrigem.Name = "cboOrigem"
-        Me.cboOrigem.Properties.Items.AddRange(New Object() {"0 - Nacional, exceto as indicadas nos códigos 3, 4, 5 e 8", "1 - Estrangeira - Importação direta, exceto a indicada no código 6", "2 - Estrangeira - Adquirida no mercado interno, exceto a indicada no código 7", "3 - Nacional, com Conteúdo de Importação superior a 40% e inferior ou igual a 70%", "4 - Nacional, produzida conforme os processos produtivos básicos", "5 - Nacional, com Conteúdo de Importação inferior ou igual a 40%", "6 - Estrangeira - Importação direta, sem similar nacional, da lista da CAMEX", "7 - Estrangeira - Adquirida no mercado interno, sem similar nacional, da lista da CAMEX", "8 - Nacional, com Conteúdo de Importação superior a 70%"})
+        Me.cboOrigem.Properties.Items.AddRange(New Object() {"", "0 - Nacional, exceto as indicadas nos códigos 3, 4, 5 e 8", "1 - Estrangeira - Importação direta, exceto a indicada no código 6", "2 - Estrangeira - Adquirida no mercado interno, exceto a indicada no código 7", "3 - Nacional, com Conteúdo de Importação superior a 40% e inferior ou igual a 70%", "4 - Nacional, produzida conforme os processos produtivos básicos", "5 - Nacional, com Conteúdo de Importação inferior ou igual a 40%", "6 - Estrangeira - Importação direta, sem similar nacional, da lista da CAMEX", "7 - Estrangeira - Adquirida no mercado interno, sem similar nacional, da lista da CAMEX", "8 - Nacional, com Conteúdo de Importação superior a 70%"})
         Me.cboOrigem.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
         Me.cboOrigem.Size = New System.Drawing.Size(355, 20)
         Me.cboOrigem.TabIndex = 18
@@ -578,7 +578,7 @@ Partial Class frmCadProduto
         '
         Me.cboModBC.Location = New System.Drawing.Point(10, 66)
         Me.cboModBC.Name = "cboModBC"
-        Me.cboModBC.Properties.Items.AddRange(New Object() {"0 - Margem Valor Agregado (%)", "1 - Pauta (valor)", "2 - Preço Tabelado Máximo (valor)", "3 - Valor da operação"})
+        Me.cboModBC.Properties.Items.AddRange(New Object() {"", "0 - Margem Valor Agregado (%)", "1 - Pauta (valor)", "2 - Preço Tabelado Máximo (valor)", "3 - Valor da operação"})
         Me.cboModBC.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
         Me.cboModBC.Size = New System.Drawing.Size(150, 20)
         Me.cboModBC.TabIndex = 19
@@ -643,7 +643,7 @@ Partial Class frmCadProduto
         '
         Me.cboModBCST.Location = New System.Drawing.Point(10, 108)
         Me.cboModBCST.Name = "cboModBCST"
-        Me.cboModBCST.Properties.Items.AddRange(New Object() {"0 - Preço tabelado ou máximo sugerido", "1 - Lista Negativa (valor)", "2 - Lista Positiva (valor)", "3 - Lista Neutra (valor)", "4 - Margem Valor Agregado (%)", "5 - Pauta (valor)"})
+        Me.cboModBCST.Properties.Items.AddRange(New Object() {"", "0 - Preço tabelado ou máximo sugerido", "1 - Lista Negativa (valor)", "2 - Lista Positiva (valor)", "3 - Lista Neutra (valor)", "4 - Margem Valor Agregado (%)", "5 - Pauta (valor)"})
         Me.cboModBCST.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
         Me.cboModBCST.Size = New System.Drawing.Size(150, 20)
         Me.cboModBCST.TabIndex = 23
@@ -725,7 +725,7 @@ Partial Class frmCadProduto
         '
         Me.cboCSTIPI.Location = New System.Drawing.Point(10, 24)
         Me.cboCSTIPI.Name = "cboCSTIPI"
-        Me.cboCSTIPI.Properties.Items.AddRange(New Object() {"00 - Entrada com recuperação de crédito", "01 - Entrada tributada com alíquota zero", "02 - Entrada isenta", "03 - Entrada não-tributada", "04 - Entrada imune", "05 - Entrada com suspensão", "49 - Outras entradas", "50 - Saída tributada", "51 - Saída tributada com alíquota zero", "52 - Saída isenta", "53 - Saída não-tributada", "54 - Saída imune", "55 - Saída com suspensão", "99 - Outras saídas"})
+        Me.cboCSTIPI.Properties.Items.AddRange(New Object() {"", "00 - Entrada com recuperação de crédito", "01 - Entrada tributada com alíquota zero", "02 - Entrada isenta", "03 - Entrada não-tributada", "04 - Entrada imune", "05 - Entrada com suspensão", "49 - Outras entradas", "50 - Saída tributada", "51 - Saída tributada com alíquota zero", "52 - Saída isenta", "53 - Saída não-tributada", "54 - Saída imune", "55 - Saída com suspensão", "99 - Outras saídas"})
         Me.cboCSTIPI.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
         Me.cboCSTIPI.Size = New System.Drawing.Size(300, 20)
         Me.cboCSTIPI.TabIndex = 29
@@ -838,7 +838,7 @@ Partial Class frmCadProduto
         '
         Me.cboCSTPIS.Location = New System.Drawing.Point(10, 24)
         Me.cboCSTPIS.Name = "cboCSTPIS"
-        Me.cboCSTPIS.Properties.Items.AddRange(New Object() {"01 - Operação Tributável com Alíquota Básica", "02 - Operação Tributável com Alíquota Diferenciada", "03 - Operação Tributável com Alíquota por Unidade de Medida", "04 - Operação Tributável Monofásica - Revenda a Alíquota Zero", "05 - Operação Tributável por Substituição Tributária", "06 - Operação Tributável a Alíquota Zero", "07 - Operação Isenta da Contribuição", "08 - Operação sem Incidência da Contribuição", "09 - Operação com Suspensão da Contribuição", "49 - Outras Operações de Saída", "50 - Operação com Direito a Crédito - Vinculada Exclusivamente a Receita Tributada no Mercado Interno", "70 - Operação de Aquisição sem Direito a Crédito", "98 - Outras Operações de Entrada", "99 - Outras Operações"})
+        Me.cboCSTPIS.Properties.Items.AddRange(New Object() {"", "01 - Operação Tributável com Alíquota Básica", "02 - Operação Tributável com Alíquota Diferenciada", "03 - Operação Tributável com Alíquota por Unidade de Medida", "04 - Operação Tributável Monofásica - Revenda a Alíquota Zero", "05 - Operação Tributável por Substituição Tributária", "06 - Operação Tributável a Alíquota Zero", "07 - Operação Isenta da Contribuição", "08 - Operação sem Incidência da Contribuição", "09 - Operação com Suspensão da Contribuição", "49 - Outras Operações de Saída", "50 - Operação com Direito a Crédito - Vinculada Exclusivamente a Receita Tributada no Mercado Interno", "70 - Operação de Aquisição sem Direito a Crédito", "98 - Outras Operações de Entrada", "99 - Outras Operações"})
         Me.cboCSTPIS.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
         Me.cboCSTPIS.Size = New System.Drawing.Size(450, 20)
         Me.cboCSTPIS.TabIndex = 36
@@ -872,7 +872,7 @@ Partial Class frmCadProduto
         '
         Me.cboCSTCOFINS.Location = New System.Drawing.Point(10, 24)
         Me.cboCSTCOFINS.Name = "cboCSTCOFINS"
-        Me.cboCSTCOFINS.Properties.Items.AddRange(New Object() {"01 - Operação Tributável com Alíquota Básica", "02 - Operação Tributável com Alíquota Diferenciada", "03 - Operação Tributável com Alíquota por Unidade de Medida", "04 - Operação Tributável Monofásica - Revenda a Alíquota Zero", "05 - Operação Tributável por Substituição Tributária", "06 - Operação Tributável a Alíquota Zero", "07 - Operação Isenta da Contribuição", "08 - Operação sem Incidência da Contribuição", "09 - Operação com Suspensão da Contribuição", "49 - Outras Operações de Saída", "50 - Operação com Direito a Crédito - Vinculada Exclusivamente a Receita Tributada no Mercado Interno", "70 - Operação de Aquisição sem Direito a Crédito", "98 - Outras Operações de Entrada", "99 - Outras Operações"})
+        Me.cboCSTCOFINS.Properties.Items.AddRange(New Object() {"", "01 - Operação Tributável com Alíquota Básica", "02 - Operação Tributável com Alíquota Diferenciada", "03 - Operação Tributável com Alíquota por Unidade de Medida", "04 - Operação Tributável Monofásica - Revenda a Alíquota Zero", "05 - Operação Tributável por Substituição Tributária", "06 - Operação Tributável a Alíquota Zero", "07 - Operação Isenta da Contribuição", "08 - Operação sem Incidência da Contribuição", "09 - Operação com Suspensão da Contribuição", "49 - Outras Operações de Saída", "50 - Operação com Direito a Crédito - Vinculada Exclusivamente a Receita Tributada no Mercado Interno", "70 - Operação de Aquisição sem Direito a Crédito", "98 - Outras Operações de Entrada", "99 - Outras Operações"})
         Me.cboCSTCOFINS.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
         Me.cboCSTCOFINS.Size = New System.Drawing.Size(450, 20)
         Me.cboCSTCOFINS.TabIndex = 38

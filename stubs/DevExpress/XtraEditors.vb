@@ -1089,19 +1089,105 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Protected Overrides Function CreatePopupControl() As Control
-            Dim cal As New MonthCalendar()
-            cal.MaxSelectionCount = 1
-            Dim one = cal.SingleMonthSize
-            cal.Size = New Size(Math.Max(one.Width, 230) + 4, Math.Max(one.Height, 180) + 4)
-            If TypeOf m_editValue Is Date Then cal.SetDate(CDate(m_editValue))
-            AddHandler cal.DateSelected, Sub(s, e)
-                                             ClosePopup()
-                                             Dim keep As Date = If(TypeOf m_editValue Is Date, CDate(m_editValue), Date.MinValue)
-                                             EditValue = e.Start.Date.Add(keep.TimeOfDay)
-                                             Focus()
-                                         End Sub
+            Dim cal As New SimpleCalendar(If(TypeOf m_editValue Is Date, CDate(m_editValue), Date.Today))
+            cal.Font = Font
+            AddHandler cal.DatePicked, Sub(d As Date)
+                                           ClosePopup()
+                                           Dim keep As Date = If(TypeOf m_editValue Is Date, CDate(m_editValue), Date.MinValue)
+                                           EditValue = d.Date.Add(keep.TimeOfDay)
+                                           Focus()
+                                       End Sub
+            AddHandler cal.KeyDown, Sub(sender, e)
+                                        If e.KeyCode = Keys.Escape Then ClosePopup()
+                                    End Sub
             Return cal
         End Function
+    End Class
+
+    ''' <summary>Month grid shown by DateEdit's drop-down: arrows change the month, a click picks a day.</summary>
+    Friend Class SimpleCalendar
+        Inherits Control
+
+        Private m_month As Date
+        Private m_selected As Date
+        Private Const CellW As Integer = 30
+        Private Const CellH As Integer = 22
+        Private Const HeadH As Integer = 24
+
+        Public Event DatePicked(ByVal d As Date)
+
+        Public Sub New(ByVal selected As Date)
+            m_selected = selected.Date
+            m_month = New Date(selected.Year, selected.Month, 1)
+            SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.UserPaint Or ControlStyles.Selectable, True)
+            Size = New Size(CellW * 7, HeadH + 20 + CellH * 6)
+            BackColor = SystemColors.Window
+        End Sub
+
+        Private Function FirstCell() As Date
+            Return m_month.AddDays(-CInt(m_month.DayOfWeek))
+        End Function
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            Dim g = e.Graphics
+            Dim fmt = Globalization.CultureInfo.CurrentCulture.DateTimeFormat
+            g.FillRectangle(SystemBrushes.ActiveCaption, 0, 0, Width, HeadH)
+            Dim capColor = SystemColors.ActiveCaptionText
+            TextRenderer.DrawText(g, "<", Font, New Rectangle(0, 0, 24, HeadH), capColor)
+            TextRenderer.DrawText(g, ">", Font, New Rectangle(Width - 24, 0, 24, HeadH), capColor)
+            TextRenderer.DrawText(g, fmt.GetMonthName(m_month.Month) & " " & m_month.Year, Font, New Rectangle(24, 0, Width - 48, HeadH), capColor)
+            For d As Integer = 0 To 6
+                Dim n = fmt.GetAbbreviatedDayName(CType(d, DayOfWeek))
+                TextRenderer.DrawText(g, n, Font, New Rectangle(d * CellW, HeadH, CellW, 20), SystemColors.GrayText)
+            Next
+            Dim first = FirstCell()
+            For i As Integer = 0 To 41
+                Dim day = first.AddDays(i)
+                Dim r As New Rectangle((i Mod 7) * CellW, HeadH + 20 + (i \ 7) * CellH, CellW, CellH)
+                Dim fore = If(day.Month = m_month.Month, SystemColors.WindowText, SystemColors.GrayText)
+                If day = m_selected Then
+                    g.FillRectangle(SystemBrushes.Highlight, r)
+                    fore = SystemColors.HighlightText
+                End If
+                If day = Date.Today Then g.DrawRectangle(Pens.Firebrick, r.X, r.Y, r.Width - 1, r.Height - 1)
+                TextRenderer.DrawText(g, day.Day.ToString(), Font, r, fore)
+            Next
+        End Sub
+
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            MyBase.OnMouseDown(e)
+            Focus()
+            If e.Y < HeadH Then
+                If e.X < 24 Then m_month = m_month.AddMonths(-1)
+                If e.X > Width - 24 Then m_month = m_month.AddMonths(1)
+                Invalidate()
+            ElseIf e.Y >= HeadH + 20 Then
+                Dim idx = ((e.Y - HeadH - 20) \ CellH) * 7 + Math.Min(6, e.X \ CellW)
+                If idx >= 0 AndAlso idx < 42 Then RaiseEvent DatePicked(FirstCell().AddDays(idx))
+            End If
+        End Sub
+
+        Protected Overrides Function IsInputKey(keyData As Keys) As Boolean
+            Dim k = keyData And Keys.KeyCode
+            Return k = Keys.Left OrElse k = Keys.Right OrElse k = Keys.Up OrElse k = Keys.Down OrElse MyBase.IsInputKey(keyData)
+        End Function
+
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            MyBase.OnKeyDown(e)
+            Select Case e.KeyCode
+                Case Keys.Left : m_selected = m_selected.AddDays(-1)
+                Case Keys.Right : m_selected = m_selected.AddDays(1)
+                Case Keys.Up : m_selected = m_selected.AddDays(-7)
+                Case Keys.Down : m_selected = m_selected.AddDays(7)
+                Case Keys.Enter
+                    RaiseEvent DatePicked(m_selected)
+                    Return
+                Case Else
+                    Return
+            End Select
+            m_month = New Date(m_selected.Year, m_selected.Month, 1)
+            Invalidate()
+        End Sub
     End Class
 
     ''' <summary>Time editor: EditValue is a Date whose time part is shown (Properties.Mask.EditMask or "T").</summary>

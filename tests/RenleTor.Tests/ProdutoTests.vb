@@ -31,7 +31,7 @@ Public Class ProdutoTests
 
     ' Runs the body on the register as the program opens it (default instance, shown), then removes
     ' whatever the test left under its mark.
-    Private Sub Rodar(tag As String, corpo As Action(Of RenleTor.frmCadProduto))
+    Private Sub Rodar(tag As String, corpo As Action(Of Form))
         RenleTor.modFuncoes.NanoBanco = "0"
         RenleTor.modFuncoes.CodConfig = 1
         RenleTor.modFuncoes.CodUser = 1
@@ -40,7 +40,7 @@ Public Class ProdutoTests
             Sta(Sub()
                     Dim meu = GetType(RenleTor.frmCadProduto).Assembly.GetType("RenleTor.My.MyProject")
                     Dim forms = meu.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
-                    Dim f As RenleTor.frmCadProduto = forms.GetType().GetProperty("frmCadProduto").GetValue(forms)
+                    Dim f As Form = forms.GetType().GetProperty("frmCadProduto").GetValue(forms)
                     f.Tag = tag
                     f.Show()
                     Application.DoEvents()
@@ -108,19 +108,19 @@ Public Class ProdutoTests
     End Sub
 
     ' The fields a new product needs when the program issues NF-e (Simples Nacional, CSOSN 102).
-    Private Sub Preencher(f As RenleTor.frmCadProduto, ncm As String)
-        f.txtNome.Text = Marca & " NOVO"
-        f.cboUniMed.Text = "UNIDADE"
-        f.cboGrp.Text = "GERAL"
-        f.txtValCus.Text = "10,00"
-        f.txtVal.Text = "15,00"
-        f.cboRegime.SelectedIndex = 1
-        f.SelecionarCombo(f.cboNfeCST, "102")
-        f.SelecionarCombo(f.cboOrigem, "0")
-        f.txtNfeNCM.Text = ncm
-        f.lueCFOP.EditValue = "5102"
-        f.SelecionarCombo(f.cboCSTPIS, "07")
-        f.SelecionarCombo(f.cboCSTCOFINS, "07")
+    Private Sub Preencher(f As Form, ncm As String)
+        Membro(f, "txtNome").Text = Marca & " NOVO"
+        Membro(f, "cboUniMed").Text = "UNIDADE"
+        Membro(f, "cboGrp").Text = "GERAL"
+        Membro(f, "txtValCus").Text = "10,00"
+        Membro(f, "txtVal").Text = "15,00"
+        Membro(f, "cboRegime").SelectedIndex = 1
+        CallByName(f, "SelecionarCombo", CallType.Method, Membro(f, "cboNfeCST"), "102")
+        CallByName(f, "SelecionarCombo", CallType.Method, Membro(f, "cboOrigem"), "0")
+        Membro(f, "txtNfeNCM").Text = ncm
+        Membro(f, "lueCFOP").EditValue = "5102"
+        CallByName(f, "SelecionarCombo", CallType.Method, Membro(f, "cboCSTPIS"), "07")
+        CallByName(f, "SelecionarCombo", CallType.Method, Membro(f, "cboCSTCOFINS"), "07")
     End Sub
 
     <Fact>
@@ -129,7 +129,7 @@ Public Class ProdutoTests
             Rodar("VENDA", Sub(f)
                                Preencher(f, "84713012")
                                RenleTor.modFuncoes.CodigoDoProduto = -1
-                               f.btnSalvar.PerformClick()
+                               Membro(f, "btnSalvar").PerformClick()
                                Assert.Contains("Produto " & Marca & " NOVO cadastrado com sucesso!", u.Todos())
                                Dim cod = CInt(Executar("SELECT Codigo FROM Produto WHERE Nome = @p0", Marca & " NOVO"))
                                Dim interno = CStr(Executar("SELECT CodigoInterno FROM Produto WHERE Codigo = @p0", cod))
@@ -149,7 +149,7 @@ Public Class ProdutoTests
         Using u As New Usuario(AddressOf Sim)
             Rodar(Nothing, Sub(f)
                                Preencher(f, "")
-                               f.btnSalvar.PerformClick()
+                               Membro(f, "btnSalvar").PerformClick()
                                Assert.Contains("Campo NCM é obrigatório!", u.Todos())
                                Assert.Equal(0, Contar("Produto WHERE Nome = @p0", Marca & " NOVO"))
                            End Sub)
@@ -161,11 +161,11 @@ Public Class ProdutoTests
         Using u As New Usuario(AddressOf Sim)
             Dim cod = NovoProduto("A")
             Rodar(Nothing, Sub(f)
-                               f.grd1.FocusedRowHandle = f.grd1.LocateByValue("Codigo", cod)
-                               f.btnAlterar.PerformClick()
-                               Assert.Equal(Marca & " A", f.txtNome.Text)
-                               f.txtVal.Text = "18,00"
-                               f.btnSalvar.PerformClick()
+                               Membro(f, "grd1").FocusedRowHandle = Membro(f, "grd1").LocateByValue("Codigo", cod)
+                               Membro(f, "btnAlterar").PerformClick()
+                               Assert.Equal(Marca & " A", CStr(Membro(f, "txtNome").Text))
+                               Membro(f, "txtVal").Text = "18,00"
+                               Membro(f, "btnSalvar").PerformClick()
                                Assert.Contains("Produto " & Marca & " A alterado com sucesso!", u.Todos())
                                Assert.Equal(18D, CDec(Executar("SELECT Valor FROM Produto WHERE Codigo = @p0", cod)))
                                Assert.Equal(1, Contar("Log WHERE Motivo = 'ALTERAÇÃO' AND (Antigo LIKE @p0 OR Novo LIKE @p0)", "%" & Marca & " A%"))
@@ -182,7 +182,7 @@ Public Class ProdutoTests
                                    If TypeOf d Is RenleTor.frmSenhaExcluir Then
                                        ' A wrong password leaves the dialog open: the second time it is cancelled.
                                        If Not vistos.Add(d) Then Apertar(d, "Cancelar") : Exit Sub
-                                       DirectCast(d, RenleTor.frmSenhaExcluir).txtSenha.Text = senha
+                                       Membro(d, "txtSenha").Text = senha
                                        Apertar(d, "OK")
                                    Else
                                        Sim(d)
@@ -190,17 +190,17 @@ Public Class ProdutoTests
                                End Sub)
             Dim cod = NovoProduto("X")
             Rodar(Nothing, Sub(f)
-                               f.grd1.FocusedRowHandle = f.grd1.LocateByValue("Codigo", cod)
-                               f.btnExcluir.PerformClick()
+                               Membro(f, "grd1").FocusedRowHandle = Membro(f, "grd1").LocateByValue("Codigo", cod)
+                               Membro(f, "btnExcluir").PerformClick()
                                Assert.Contains("Senha inválida!", u.Todos())
                                Assert.Equal(1, Contar("Produto WHERE Codigo = @p0", cod))
 
                                senha = "SPFC"
-                               f.grd1.FocusedRowHandle = f.grd1.LocateByValue("Codigo", cod)
-                               f.btnExcluir.PerformClick()
+                               Membro(f, "grd1").FocusedRowHandle = Membro(f, "grd1").LocateByValue("Codigo", cod)
+                               Membro(f, "btnExcluir").PerformClick()
                                Assert.Equal(0, Contar("Produto WHERE Codigo = @p0", cod))
                                Assert.Equal(1, Contar("Log WHERE Motivo = 'EXCLUSÃO' AND Antigo = @p0", Marca & " X"))
-                               Assert.Equal(-1, f.grd1.LocateByValue("Codigo", cod))
+                               Assert.Equal(-1, CInt(Membro(f, "grd1").LocateByValue("Codigo", cod)))
                            End Sub)
         End Using
     End Sub
@@ -210,12 +210,12 @@ Public Class ProdutoTests
         Using u As New Usuario(AddressOf Sim)
             Rodar(Nothing, Sub(f)
                                Assert.True(f.KeyPreview)
-                               f.txtNome.Text = "ALGO"
-                               f.txtNome.Focus()
+                               Membro(f, "txtNome").Text = "ALGO"
+                               Membro(f, "txtNome").Focus()
                                ' Alt+L: "&Limpar" asks and clears the fields.
                                GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {New KeyEventArgs(Keys.Alt Or Keys.L)})
                                Assert.Contains("Deseja realmente limpar todos os campos?", u.Todos())
-                               Assert.Equal("", f.txtNome.Text)
+                               Assert.Equal("", CStr(Membro(f, "txtNome").Text))
                            End Sub)
         End Using
     End Sub
@@ -230,22 +230,21 @@ Public Class ProdutoTests
         Dim semNfe = NovoProduto("TODOS 2")
         Using u As New Usuario(Sub(d)
                                    If TypeOf d Is RenleTor.frmPesquisaImp Then
-                                       Dim p = DirectCast(d, RenleTor.frmPesquisaImp)
-                                       p.txtPesquisa.Text = Marca & " MODELO"
-                                       p.btnPesquisar.PerformClick()
-                                       p.GridView1.FocusedRowHandle = 0
-                                       p.btnSelecionar.PerformClick()
+                                       Membro(d, "txtPesquisa").Text = Marca & " MODELO"
+                                       Membro(d, "btnPesquisar").PerformClick()
+                                       Membro(d, "GridView1").FocusedRowHandle = 0
+                                       Membro(d, "btnSelecionar").PerformClick()
                                    Else
                                        Sim(d)
                                    End If
                                End Sub)
             Rodar(Nothing, Sub(f)
-                               f.btnTribPadrao.PerformClick()
-                               Assert.Equal("22021000", f.txtNfeNCM.Text)
-                               ' Only the listed rows take the set: the products of this test, bar the model.
-                               f.grd1.SetRowCellValue(DevExpress.XtraGrid.GridControl.AutoFilterRowHandle, f.colNome, Marca & " TODOS")
-                               Assert.Equal(2, f.grd1.RowCount)
-                               f.btnInsNfeTodos.PerformClick()
+                               Membro(f, "btnTribPadrao").PerformClick()
+                               Assert.Equal("22021000", CStr(Membro(f, "txtNfeNCM").Text))
+                               ' Only the listed rows take the set: the auto-filter row (handle -999997) keeps this test's two.
+                               Membro(f, "grd1").SetRowCellValue(-999997, Membro(f, "colNome"), Marca & " TODOS")
+                               Assert.Equal(2, CInt(Membro(f, "grd1").RowCount))
+                               Membro(f, "btnInsNfeTodos").PerformClick()
                                Assert.Contains("Dados inseridos com sucesso!", u.Todos())
                                For Each cod In {comNfe, semNfe}
                                    Assert.Equal(1, Contar("Nfe WHERE CodProd = @p0 AND CST = '00' AND ICMS = '18' AND NCM = '22021000' AND CFOP = '5102' AND Regime = 'Tributação Normal'", cod))

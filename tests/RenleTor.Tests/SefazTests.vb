@@ -1,19 +1,47 @@
+Imports System.Data.SqlClient
 Imports System.Reflection
 Imports System.Security.Cryptography.X509Certificates
-Imports System.Security.Cryptography.Xml
 Imports System.Xml
 
-' Signing and sending an NF-e (frmProcesNfe) and the access-key query (frmConsultaChave) against the
-' SEFAZ stand-in that stubs/services.sh starts, with the test certificate it puts in the user's store.
+' Issuing from the NF-e screen up to SEFAZ's authorisation, a signature SEFAZ refuses, and the
+' access-key query, against the SEFAZ stand-in of stubs/services.sh and its test certificate.
 Public Class SefazTests
 
     Private Shared ReadOnly Pasta As String = Path.Combine(Path.GetTempPath(), "renletor-sefaz-" & Guid.NewGuid().ToString("N").Substring(0, 8))
     Private Shared ReadOnly Sorteio As New Random()
 
+    Private Shared Function Executar(sql As String, ParamArray valores() As Object) As Object
+        Using cn As New SqlConnection(RenleTor.modFuncoes.StringDeConexao), cmd As New SqlCommand(sql, cn)
+            For i = 0 To valores.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, valores(i))
+            Next
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
     Private Shared Function Forms(nome As String) As Object
         Dim meu = GetType(RenleTor.frmProcesNfe).Assembly.GetType("RenleTor.My.MyProject")
         Dim f = meu.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
         Return f.GetType().GetProperty(nome).GetValue(f)
+    End Function
+
+    Private Shared Sub Evento(f As Object, handler As String)
+        f.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {Nothing, Nothing})
+    End Sub
+
+    ' Check digit of the key (weights 2..9 from the right) and of the CNPJ (the same rule).
+    Private Shared Function Digito(s As String) As Integer
+        Dim soma = 0
+        For i = 0 To s.Length - 1
+            soma += Val(s(i)) * (2 + (s.Length - 1 - i) Mod 8)
+        Next
+        Return If(soma Mod 11 < 2, 0, 11 - soma Mod 11)
+    End Function
+
+    Private Shared Function NovaChave() As String
+        Dim corpo = "35" & Date.Now.ToString("yyMM") & "11222333000181" & "55" & "001" & Sorteio.Next(1, 999999999).ToString("000000000") & "1" & "00012345"
+        Return corpo & Digito(corpo)
     End Function
 
     ' The serial of the test certificate that stubs/services.sh put in the user's store.
@@ -29,6 +57,7 @@ Public Class SefazTests
 
     ' The issuer's globals as the NF-e screen leaves them (homologation, layout versao).
     Private Shared Sub Preparar(versao As String)
+        RenleTor.modFuncoes.NanoBanco = "0"
         RenleTor.modFuncoes.VersaoXml = versao
         RenleTor.modFuncoes.VersaoXmlAutorizacao = versao
         RenleTor.modFuncoes.VersaoXmlConsulta = If(versao = "2.00", "2.01", "3.10")
@@ -46,27 +75,20 @@ Public Class SefazTests
         RenleTor.modFuncoes.certificate = Nothing
     End Sub
 
-    ' An NF-e of a fresh number as Exportacao writes it to PastaRemessas; returns its key.
-    Private Shared Function NotaExportada() As String
-        Dim numero = Sorteio.Next(1, 999999999)
-        Dim corpo = "35" & Date.Now.ToString("yyMM") & "11222333000181" & "55" & "001" & numero.ToString("000000000") & "1" & "00012345"
-        Dim soma = 0
-        For i = 0 To 42
-            soma += Val(corpo(i)) * (2 + (42 - i) Mod 8)
-        Next
-        Dim chave = corpo & If(soma Mod 11 < 2, 0, 11 - soma Mod 11)
+    ' An NF-e with this key as Exportacao writes it to PastaRemessas; returns the key.
+    Private Shared Function NotaExportada(chave As String) As String
         Dim xml = "<?xml version=""1.0"" encoding=""UTF-8""?>" & vbCrLf & "<NFe xmlns=""http://www.portalfiscal.inf.br/nfe"">" & vbCrLf &
             "<infNFe versao=""" & RenleTor.modFuncoes.VersaoXml & """ Id=""NFe" & chave & """>" & vbCrLf &
-            "<ide><cUF>35</cUF><cNF>00012345</cNF><natOp>VENDA</natOp><mod>55</mod><serie>1</serie><nNF>" & numero & "</nNF><dhEmi>" &
-            Date.Now.ToString("yyyy-MM-ddTHH:mm:ss") & "-03:00</dhEmi><tpNF>1</tpNF><tpEmis>1</tpEmis><cDV>" & chave.Substring(43) & "</cDV><tpAmb>2</tpAmb></ide>" & vbCrLf &
-            "<emit><CNPJ>11222333000181</CNPJ><xNome>EMPRESA TESTE LTDA</xNome></emit>" & vbCrLf & "<total><ICMSTot><vNF>100.00</vNF></ICMSTot></total>" & vbCrLf &
-            "</infNFe>" & vbCrLf & "</NFe>" & vbCrLf
+            "<ide><cUF>35</cUF><cNF>" & chave.Substring(35, 8) & "</cNF><natOp>VENDA</natOp><mod>55</mod><serie>" & CInt(chave.Substring(22, 3)) & "</serie><nNF>" &
+            CLng(chave.Substring(25, 9)) & "</nNF><dhEmi>" & Date.Now.ToString("yyyy-MM-ddTHH:mm:ss") & "-03:00</dhEmi><tpNF>1</tpNF><tpEmis>1</tpEmis><cDV>" &
+            chave.Substring(43) & "</cDV><tpAmb>2</tpAmb></ide>" & vbCrLf & "<emit><CNPJ>" & chave.Substring(6, 14) & "</CNPJ><xNome>EMPRESA TESTE LTDA</xNome></emit>" & vbCrLf &
+            "<total><ICMSTot><vNF>100.00</vNF></ICMSTot></total>" & vbCrLf & "</infNFe>" & vbCrLf & "</NFe>" & vbCrLf
         File.WriteAllText(RenleTor.modFuncoes.PastaRemessas & "/" & chave & ".xml", xml)
         Return chave
     End Function
 
     ' frmProcesNfe as frmEmisaoNfe.SalvarNotaNFE opens it; returns frmEmisaoNfe.strArquivoProcessado.
-    Private Shared Function Processar(chave As String, status As String, r As Respondedor) As String
+    Private Shared Function Processar(chave As String, status As String) As String
         Dim f As RenleTor.frmProcesNfe = Forms("frmProcesNfe")
         f.strStatus = status
         f.strChaveAcesso = chave
@@ -79,30 +101,79 @@ Public Class SefazTests
         Return CType(Forms("frmEmisaoNfe"), RenleTor.frmEmisaoNfe).strArquivoProcessado
     End Function
 
+    ' The database as the first login leaves it (clsBanco.GerenciaTabelas).
+    Private Shared Sub BancoAtualizado()
+        If RenleTor.clsFuncoes.CarregarDataTable("SELECT Column_Name FROM information_schema.Columns WHERE Table_Name = 'ConfigNfe' AND Column_Name = 'VersaoXml'").Rows.Count > 0 Then Exit Sub
+        Dim ajustes = CType(GetType(RenleTor.dsJalteTor).Assembly.GetType("RenleTor.My.MySettings").GetProperty("Default").GetValue(Nothing), System.Configuration.ApplicationSettingsBase)
+        ajustes("StringMySQL") = "server=127.0.0.1;port=3306;User Id=app_user;Password=YOUR_PASSWORD;database=renletor_mysql"
+        Dim versao = RenleTor.clsFuncoes.CarregarDataTable("SELECT VerProc FROM ConfigNfe")
+        RenleTor.modFuncoes.VersaoDoSistemaBanco = If(versao.Rows.Count > 0 AndAlso versao.Rows(0)(0).ToString <> "", versao.Rows(0)(0).ToString, "1.0.0")
+        Using r As New Respondedor("OK")
+            Sta(Sub() RenleTor.clsBanco.GerenciaTabelas())
+        End Using
+    End Sub
+
+    ' An issuer of its own (default of the store while the test runs) issues one item to a consumer.
+    ' The number the screen offers is already authorised at SEFAZ, so SalvarNotaNFE moves to the next one.
     <Fact>
-    Public Sub EmissaoAteAAutorizacao()
-        Sta(Sub()
-                Preparar("3.10")
-                Dim chave = NotaExportada()
-                Using r As New Respondedor("Fechar", "OK")
-                    Assert.Equal("OK", Processar(chave, "", r))
-                End Using
-                Dim proc As New XmlDocument()
-                proc.PreserveWhitespace = True
-                proc.Load(RenleTor.modFuncoes.PastaAutorizadas & "/" & chave & "-procNfe.xml")
-                Dim ns As New XmlNamespaceManager(proc.NameTable)
-                ns.AddNamespace("n", "http://www.portalfiscal.inf.br/nfe")
-                Assert.Equal("100", proc.SelectSingleNode("/n:nfeProc/n:protNFe/n:infProt/n:cStat", ns).InnerText)
-                Assert.Equal(chave, proc.SelectSingleNode("/n:nfeProc/n:protNFe/n:infProt/n:chNFe", ns).InnerText)
-                ' The stored NF-e keeps a valid signature of infNFe, made with the selected certificate.
-                Dim nfe As New XmlDocument()
-                nfe.PreserveWhitespace = True
-                nfe.LoadXml(proc.SelectSingleNode("/n:nfeProc/n:NFe", ns).OuterXml)
-                Dim sx As New SignedXml(nfe)
-                sx.LoadXml(CType(nfe.GetElementsByTagName("Signature", SignedXml.XmlDsigNamespaceUrl)(0), XmlElement))
-                Assert.True(sx.CheckSignature(RenleTor.modFuncoes.certificate, True))
-                Assert.Equal("#NFe" & chave, CType(sx.SignedInfo.References(0), Reference).Uri)
-            End Sub)
+    Public Sub EmissaoPelaTelaAteAAutorizacao()
+        RenleTor.modFuncoes.NanoSegmento = "1"
+        RenleTor.modFuncoes.CodConfig = 1
+        Preparar("3.10")
+        BancoAtualizado()
+        Dim raiz = "4" & Sorteio.Next(1000000, 9999999) & "0001"
+        Dim cnpj = raiz & Digito(raiz)
+        cnpj &= Digito(cnpj)
+        Executar("INSERT INTO ConfigNfe (Razao, Fantasia, CNPJ, IE, Endereco, Bairro, Numero, Cidade, CodMun, Cep, UF, CodUF, Pais, CodPais, CRT, Telefone, NatOp, Mod, Serie, TipoNF, TipoImp, TipoEmi, TipoAmb, FinNfe, ProcEmi, VerProc, ModFrete, ObsCont, TZDCce, Padrao, CodConfig, Email, SerialName, PastaBackup, IndFinal, IndPres, IdDest, VersaoXml, AutXml) " &
+                 "VALUES ('EMPRESA TESTE LTDA','TESTE',@p0,'111111111111','RUA A','CENTRO','1','SAO PAULO','3550308','01310100','SP','35','BRASIL','1058','3','1133334444','VENDA','55','1','1','1','1','2','1','0','2.0.5','9','','-03:00','False',1,0,@p1,@p2,'1','1','1','3.10','')",
+                 cnpj, SerieDoCertificado(), Pasta & "/Backup")
+        Dim emitente = CInt(Executar("SELECT Codigo FROM ConfigNfe WHERE CNPJ = @p0", cnpj))
+        Dim padrao = Executar("SELECT EmitentePadrao FROM Config WHERE Codigo = 1")
+        Executar("UPDATE Config SET EmitentePadrao = @p0 WHERE Codigo = 1", emitente.ToString())
+        Dim codInterno = "NFE" & Sorteio.Next(1000000)
+        Executar("INSERT INTO Produto (Nome, UnidadeMedida, Valor, CodigoInterno, CodigoBarra, Tipo, CodConfig) VALUES ('Produto de teste', 'UN', 100, @p0, '', 'VENDA', 1)", codInterno)
+        Dim produto = CInt(Executar("SELECT Codigo FROM Produto WHERE CodigoInterno = @p0", codInterno))
+        Executar("INSERT INTO Tributos (CodProd, CSTIPI, PerIPI, CodEnq, CSTPIS, PerPIS, CSTCOFINS, PerCOFINS) VALUES (@p0,'53','0','999','07','0','07','0')", produto)
+        Executar("INSERT INTO Nfe (CodProd, CST, Origem, ModBC, ICMS, RedBC, ModBCST, RedBCST, MVaST, CFOP, ICMSST, NCM, Cest, PerFCPUF, PerICMSUF) VALUES (@p0,'00','0','3','18','','4','','','5102','','84713012','','','')", produto)
+        Try
+            Sta(Sub()
+                    Dim f = Forms("frmEmisaoNfe")
+                    f.Tag = "CADASTRA"
+                    Dim usada As String = "", numero As String = ""
+                    Using r As New Respondedor("Fechar", "OK")
+                        f.Show()
+                        usada = Membro(f, "txtChaveDeAcesso").Text
+                        numero = Membro(f, "txtNumNF").Text
+                        Assert.Equal("OK", Processar(NotaExportada(usada), ""))
+                        For Each campo In {"txtNomeCli=CLIENTE TESTE", "txtCPF=123.456.789-09", "txtCepCli=01310-100", "txtEndCli=AVENIDA PAULISTA", "txtNumCli=1000",
+                                           "txtBairroCli=BELA VISTA", "cboUFCli=SP", "cboCidadeCli=SAO PAULO", "txtCodMunCli=3550308", "txtCodPaisCli=1058", "cboPaisCli=BRASIL"}
+                            Membro(f, campo.Split("="c)(0)).Text = campo.Split("="c)(1)
+                        Next
+                        Membro(f, "cboIndIEDest").SelectedIndex = 2
+                        Membro(f, "txtCodPro").Text = codInterno
+                        Evento(f, "txtCodPro_Leave")
+                        Membro(f, "txtQtd").Text = "1"
+                        Evento(f, "btnAdd_Click")
+                        Evento(f, "btnEmitir_ItemClick")
+                    End Using
+                    Dim nota = RenleTor.clsFuncoes.CarregarDataTable("SELECT NumNF, Chave, Status FROM TotalNfe WHERE CodEmitente = " & emitente)
+                    Assert.Equal(1, nota.Rows.Count)
+                    Assert.Equal("OK", nota.Rows(0)("Status").ToString())
+                    Assert.Equal(CLng(numero) + 1, CLng(nota.Rows(0)("NumNF")))
+                    Dim proc As New XmlDocument()
+                    proc.Load(RenleTor.modFuncoes.PastaAutorizadas.Replace("\", "/") & "/" & nota.Rows(0)("Chave").ToString() & "-procNfe.xml")
+                    Assert.Equal("100", proc.GetElementsByTagName("cStat")(0).InnerText)
+                End Sub)
+        Finally
+            For Each tabela In {"TotalNfe", "ItensNfe", "RefNfe", "VolumeNfe", "DuplicataNfe", "Ordens"}
+                Executar("DELETE FROM " & tabela & " WHERE CodEmitente = @p0", emitente)
+            Next
+            Executar("DELETE FROM Tributos WHERE CodProd = @p0", produto)
+            Executar("DELETE FROM Nfe WHERE CodProd = @p0", produto)
+            Executar("DELETE FROM Produto WHERE Codigo = @p0", produto)
+            Executar("DELETE FROM ConfigNfe WHERE Codigo = @p0", emitente)
+            Executar("UPDATE Config SET EmitentePadrao = @p0 WHERE Codigo = 1", If(padrao, DBNull.Value))
+        End Try
     End Sub
 
     ' A batch whose signed NF-e was altered after signing: SEFAZ refuses it (297) and the screen gets NOK.
@@ -110,7 +181,7 @@ Public Class SefazTests
     Public Sub AssinaturaAlteradaERecusada()
         Sta(Sub()
                 Preparar("2.00")
-                Dim chave = NotaExportada()
+                Dim chave = NotaExportada(NovaChave())
                 Dim assinatura As New RenleTor.AssinaturaDigital()
                 Dim erro As String = ""
                 assinatura.SelecionarCertificado(RenleTor.modFuncoes.CertificadoDigital, erro)
@@ -122,7 +193,7 @@ Public Class SefazTests
                                   "<enviNFe xmlns=""http://www.portalfiscal.inf.br/nfe"" versao=""2.00""><idLote>1</idLote>" & nfe & "</enviNFe>")
                 ' Sent before without an answer ("AGUARDANDO"): the stored batch is sent again.
                 Using r As New Respondedor("Fechar", "OK")
-                    Assert.Equal("NOK", Processar(chave, "AGUARDANDO", r))
+                    Assert.Equal("NOK", Processar(chave, "AGUARDANDO"))
                     Assert.Contains("297", r.Todas())
                 End Using
                 Assert.False(File.Exists(RenleTor.modFuncoes.PastaAutorizadas & "/" & chave & "-procNfe.xml"))
@@ -133,9 +204,9 @@ Public Class SefazTests
     Public Sub ConsultaPelaChave()
         Sta(Sub()
                 Preparar("3.10")
-                Dim chave = NotaExportada()
+                Dim chave = NotaExportada(NovaChave())
                 Using r As New Respondedor("Fechar", "OK")
-                    Assert.Equal("OK", Processar(chave, "", r))
+                    Assert.Equal("OK", Processar(chave, ""))
                 End Using
                 Dim f As Object = Forms("frmConsultaChave")
                 f.Show()
@@ -144,8 +215,7 @@ Public Class SefazTests
                 Assert.Contains("100 - Autorizado o uso da NF-e", Membro(f, "lblSituacao").Text)
                 Assert.Matches("Protocolo: 135\d{12}$", Membro(f, "lblProtocolo").Text)
                 ' A key of the right form that SEFAZ never authorised.
-                Dim outra = NotaExportada()
-                Membro(f, "txtChave").Text = outra
+                Membro(f, "txtChave").Text = NovaChave()
                 Membro(f, "btnConsultar").PerformClick()
                 Assert.Contains("217", Membro(f, "lblSituacao").Text)
                 f.Close()

@@ -1,0 +1,237 @@
+Imports System.Data.SqlClient
+Imports System.Security.Cryptography.X509Certificates
+Imports System.Reflection
+Imports System.Xml
+
+' The NF-e screen (frmEmisaoNfe) as the issue screen opens it: a recipient and two items typed in,
+' then Salvar (draft "PENDENTE", resumed on the next opening) or Emitir (rows saved, the XML written
+' to PastaRemessas by Exportacao). Each test works on an issuer and a store of its own.
+Public Class EmissaoNfeTests
+
+    Private Shared ReadOnly Sorteio As New Random()
+    Private Shared ReadOnly Pasta As String = Path.Combine(Path.GetTempPath(), "renletor-nfe-" & Guid.NewGuid().ToString("N").Substring(0, 8))
+
+    Private Class Cenario
+        Public CodConfig As Integer
+        Public CodEmitente As Integer
+        Public Produtos As New List(Of String)      ' codes typed in txtCodPro
+        Public CodigosAut As New List(Of String)
+    End Class
+
+    Private Shared Function Sql(comando As String, ParamArray valores() As Object) As Object
+        Using cn As New SqlConnection(RenleTor.modFuncoes.StringDeConexao), cmd As New SqlCommand(comando, cn)
+            For i = 0 To valores.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, valores(i))
+            Next
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ' The serial of the test certificate that stubs/services.sh put in the user's store.
+    Private Shared Function SerieDoCertificado() As String
+        Dim store As New X509Store(StoreName.My, StoreLocation.CurrentUser)
+        store.Open(OpenFlags.ReadOnly)
+        Try
+            Return store.Certificates.Cast(Of X509Certificate2)().First(Function(x) x.Subject.Contains("Certificado de teste")).SerialNumber
+        Finally
+            store.Close()
+        End Try
+    End Function
+
+    ' A store whose default issuer is a new ConfigNfe row (homologation, layout 3.10, the test
+    ' certificate), two products with their tax rows, and the globals the login and MDI leave set.
+    Private Shared Function Preparar() As Cenario
+        Dim c As New Cenario
+        Dim marca = "NFT" & Sorteio.Next(100000, 999999)
+        Sql("INSERT INTO Config (Empresa, Descricao, CaminhoPastaNotaNfe, Mensalista, EstoqueSomado, ValorAproximado) VALUES ('EMPRESA TESTE', @p0, '', 0, 0, 0)", marca)
+        c.CodConfig = CInt(Sql("SELECT Codigo FROM Config WHERE Descricao = @p0", marca))
+        Dim serial = SerieDoCertificado()
+        Sql("INSERT INTO ConfigNfe (Razao, Fantasia, CNPJ, IE, Endereco, Bairro, Numero, Cidade, CodMun, Cep, UF, CodUF, Pais, CodPais, CRT, Telefone, NatOp, Mod, Serie, " &
+            "TipoNF, TipoImp, TipoEmi, TipoAmb, FinNfe, ProcEmi, VerProc, ModFrete, TZDCce, SerialName, CodConfig, Padrao, VersaoXml, IndFinal, IndPres, IdDest, PastaBackup) " &
+            "VALUES (@p0, 'TESTE', '11.222.333/0001-81', '123.456.789.110', 'RUA UM', 'CENTRO', '10', 'INDAIATUBA', '3520509', '13330-000', 'SP', '35', 'BRASIL', '1058', '1', " &
+            "'1933330000', 'VENDA', '55', '1', '1', '1', '1', '2', '1', '0', '2.0.5', '9', '-03:00', @p1, @p2, 0, '3.10', '1', '1', '1', '')", marca, serial, c.CodConfig)
+        c.CodEmitente = CInt(Sql("SELECT Codigo FROM ConfigNfe WHERE Razao = @p0", marca))
+        Sql("UPDATE Config SET EmitentePadrao = @p0 WHERE Codigo = @p1", CStr(c.CodEmitente), c.CodConfig)
+        Dim tipo = RenleTor.clsFuncoes.TipoDoProduto()
+        For Each p In {New With {.Nome = "PARAFUSO SEXTAVADO 10MM", .Valor = 2.5D, .NCM = "73181500"},
+                       New With {.Nome = "Conexão galvanizada", .Valor = 0.8D, .NCM = "73079900"}}
+            Dim aut = CStr(Sorteio.Next(900000000, 999999999))
+            Dim codigo = marca & "-" & c.Produtos.Count
+            Sql("INSERT INTO Produto (Nome, UnidadeMedida, Valor, ValorCusto, CodigoBarra, Desconto, Tipo, TipoProduto, CodConfig, CodigoPeca, CodigoAut, Inativo) " &
+                "VALUES (@p0, 'UN', @p1, 0, '', 0, 'REVENDA', @p2, @p3, @p4, @p5, 0)", p.Nome, p.Valor, tipo, c.CodConfig, codigo, aut)
+            Sql("INSERT INTO Tributos (CodProd, CSTIPI, PerIPI, CodEnq, CSTPIS, PerPIS, CSTCOFINS, PerCOFINS) VALUES (@p0, '', '', '', '01', '1,65', '01', '7,60')", CInt(aut))
+            Sql("INSERT INTO Nfe (CodProd, EXTIPI, CST, Origem, ModBC, ICMS, RedBC, ModBCST, RedBCST, MVaST, ICMSST, NCM, CFOP, Cest, CalculoCred) " &
+                "VALUES (@p0, '', '102', '0', '3', '0', '', '4', '', '', '', @p1, '5102', '', '')", CInt(aut), p.NCM)
+            c.Produtos.Add(codigo)
+            c.CodigosAut.Add(aut)
+        Next
+        RenleTor.modFuncoes.CodConfig = c.CodConfig
+        RenleTor.modFuncoes.NanoBanco = "0"
+        RenleTor.modFuncoes.NanoSegmento = "0"
+        RenleTor.modFuncoes.Mensalista = False
+        RenleTor.modFuncoes.NomeEmpresa = "EMPRESA TESTE"
+        RenleTor.modFuncoes.EmpresaBeltetor = "BELTETOR"
+        RenleTor.modFuncoes.ValidarCep = False
+        RenleTor.modFuncoes.DeOlhoNoImposto = False
+        RenleTor.modFuncoes.PorValorAproximado = ""
+        RenleTor.modFuncoes.PastaRemessas = Pasta & "/Remessas"
+        ' The program joins folders with "\": the web-service list is read from that exact name.
+        Dim servicos = Pasta & "/WebServices"
+        Directory.CreateDirectory(Pasta)
+        For Each nome In {"WebServices.xml", "WebServices_3.10.xml"}
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, nome), servicos & "\" & nome, True)
+        Next
+        Return c
+    End Function
+
+    Private Shared Sub Apagar(c As Cenario)
+        For Each tabela In {"TotalNfe", "ItensNfe", "RefNfe", "VolumeNfe", "DuplicataNfe"}
+            Sql("DELETE FROM " & tabela & " WHERE CodEmitente = @p0", c.CodEmitente)
+        Next
+        Sql("DELETE FROM Ordens WHERE CodEmitente = @p0", c.CodEmitente)
+        For Each aut In c.CodigosAut
+            Sql("DELETE FROM Tributos WHERE CodProd = @p0", CInt(aut))
+            Sql("DELETE FROM Nfe WHERE CodProd = @p0", CInt(aut))
+            Sql("DELETE FROM Produto WHERE CodigoAut = @p0", aut)
+        Next
+        Sql("DELETE FROM ConfigNfe WHERE Codigo = @p0", c.CodEmitente)
+        Sql("DELETE FROM Config WHERE Codigo = @p0", c.CodConfig)
+    End Sub
+
+    ' The screen as MDI.ChecarBotao opens it from "Emitir NF-e" (default instance, Tag CADASTRA).
+    Private Shared Function Abrir() As RenleTor.frmEmisaoNfe
+        Dim meu = GetType(RenleTor.frmEmisaoNfe).Assembly.GetType("RenleTor.My.MyProject")
+        Dim forms = meu.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
+        Dim f As RenleTor.frmEmisaoNfe = forms.GetType().GetProperty("frmEmisaoNfe").GetValue(forms)
+        f.Tag = "CADASTRA"
+        f.Show()
+        Return f
+    End Function
+
+    Private Shared Sub Evento(f As Object, handler As String)
+        f.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {Nothing, Nothing})
+    End Sub
+
+    ' A recipient typed in on the Destinatário tab and two items added on the Produtos tab.
+    Private Shared Sub Preencher(f As RenleTor.frmEmisaoNfe, c As Cenario)
+        Membro(f, "txtNomeCli").Text = "JOAO DA SILVA"
+        Membro(f, "txtCPF").Text = "529.982.247-25"
+        Membro(f, "txtEndCli").Text = "RUA DOS TESTES"
+        Membro(f, "txtNumCli").Text = "123"
+        Membro(f, "txtBairroCli").Text = "JARDIM AMERICA"
+        Membro(f, "txtCepCli").Text = "13.330-250"
+        Membro(f, "cboUFCli").Text = "SP"
+        Membro(f, "cboCidadeCli").Text = "INDAIATUBA"
+        Membro(f, "txtCodMunCli").Text = "3520509"
+        Membro(f, "cboPaisCli").Text = "BRASIL"
+        Membro(f, "txtCodPaisCli").Text = "1058"
+        Membro(f, "cboIndIEDest").SelectedIndex = 2
+        For i = 0 To c.Produtos.Count - 1
+            Membro(f, "txtCodPro").Text = c.Produtos(i)
+            Evento(f, "txtCodPro_Leave")
+            Membro(f, "txtQtd").Text = If(i = 0, "4", "10")
+            Evento(f, "btnAdd_Click")
+        Next
+    End Sub
+
+    ' Salvar keeps the NF-e as PENDENTE with its items and number; the next opening of the screen
+    ' brings the draft back, and saving it again keeps it (a typed-in recipient has no CodCli).
+    <Fact>
+    Public Sub RascunhoSalvoERetomado()
+        Sta(Sub()
+                Dim c = Preparar()
+                Try
+                    Using r As New Respondedor("OK")
+                        Dim f = Abrir()
+                        Preencher(f, c)
+                        Assert.Equal(2, CType(Membro(f, "tbItens"), DataTable).Rows.Count)
+                        Dim numero = Membro(f, "txtNumNF").Text
+                        Evento(f, "btnSalvar_ItemClick")
+                        Assert.Contains("Nota salva com sucesso!", r.Todas())
+                        Assert.Equal("PENDENTE", Sql("SELECT Status FROM TotalNfe WHERE CodEmitente = @p0", c.CodEmitente))
+                        Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM ItensNfe WHERE CodEmitente = @p0", c.CodEmitente)))
+                        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM Ordens WHERE Tabela = 'Nfe' AND CodEmitente = @p0", c.CodEmitente)))
+
+                        Dim g = Abrir()
+                        Assert.NotSame(f, g)
+                        Assert.Equal("JOAO DA SILVA", Membro(g, "txtNomeCli").Text)
+                        Assert.Equal(numero, Membro(g, "txtNumNF").Text)
+                        Assert.Equal(2, CType(Membro(g, "tbItens"), DataTable).Rows.Count)
+                        Assert.Equal(18.0, CDbl(Membro(g, "txtTotalNota").Text))
+                        r.Mensagens.Clear()
+                        Evento(g, "btnSalvar_ItemClick")
+                        Assert.Contains("Nota salva com sucesso!", r.Todas())
+                        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM TotalNfe WHERE Status = 'PENDENTE' AND CodEmitente = @p0", c.CodEmitente)))
+                    End Using
+                Finally
+                    Apagar(c)
+                End Try
+            End Sub)
+    End Sub
+
+    ' Emitir saves the NF-e and Exportacao writes PastaRemessas\<chave>.xml, read back here; the
+    ' transmission window that follows is closed from outside whatever it answers.
+    <Fact>
+    Public Sub EmissaoAteOXml()
+        Sta(Sub()
+                Dim c = Preparar()
+                Try
+                    Dim arquivo As String
+                    Using r As New Respondedor("Fechar", "OK")
+                        Dim f = Abrir()
+                        Preencher(f, c)
+                        Evento(f, "btnEmitir_ItemClick")
+                        arquivo = f.strCaminhoDaNfe
+                    End Using
+                    ' PastaRemessas\<chave>.xml, the key made of UF, year/month, CNPJ, model, series,
+                    ' number, emission type, code and its modulo-11 check digit.
+                    Assert.StartsWith(RenleTor.modFuncoes.PastaRemessas & "\", arquivo)
+                    Dim chave = arquivo.Substring(arquivo.Length - 48, 44)
+                    Assert.Equal("35" & Date.Today.ToString("yyMM") & "11222333000181" & "55001", chave.Substring(0, 25))
+                    Dim soma = 0
+                    For i = 0 To 42
+                        soma += Val(chave(i)) * (2 + (42 - i) Mod 8)
+                    Next
+                    Assert.Equal(If(soma Mod 11 < 2, 0, 11 - soma Mod 11), CInt(Val(chave(43))))
+                    Dim xml As New XmlDocument()
+                    Using conteudo = File.OpenRead(arquivo)
+                        xml.Load(conteudo)
+                    End Using
+                    Dim ns As New XmlNamespaceManager(xml.NameTable)
+                    ns.AddNamespace("n", "http://www.portalfiscal.inf.br/nfe")
+                    Assert.Equal("NFe" & chave, xml.SelectSingleNode("/n:NFe/n:infNFe/@Id", ns).Value)
+                    Dim itens = xml.SelectNodes("/n:NFe/n:infNFe/n:det", ns)
+                    Assert.Equal(2, itens.Count)
+                    Assert.Equal("Conexão galvanizada", itens(1).SelectSingleNode("n:prod/n:xProd", ns).InnerText)
+                    Assert.Equal("10.00", itens(0).SelectSingleNode("n:prod/n:vProd", ns).InnerText)
+                    Assert.Equal("18.00", xml.SelectSingleNode("/n:NFe/n:infNFe/n:total/n:ICMSTot/n:vProd", ns).InnerText)
+                    Assert.Equal("18.00", xml.SelectSingleNode("/n:NFe/n:infNFe/n:total/n:ICMSTot/n:vNF", ns).InnerText)
+                    Assert.Equal("52998224725", xml.SelectSingleNode("/n:NFe/n:infNFe/n:dest/n:CPF", ns).InnerText)
+                Finally
+                    Apagar(c)
+                End Try
+            End Sub)
+    End Sub
+
+    ' Emitir with no recipient stops at the screen's own check and saves nothing.
+    <Fact>
+    Public Sub EmitirSemDestinatario()
+        Sta(Sub()
+                Dim c = Preparar()
+                Try
+                    Using r As New Respondedor("OK")
+                        Dim f = Abrir()
+                        Preencher(f, c)
+                        Membro(f, "txtNomeCli").Text = ""
+                        Evento(f, "btnEmitir_ItemClick")
+                        Assert.Contains("Campo Nome do destinatário é obrigatório!", r.Todas())
+                    End Using
+                    Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM TotalNfe WHERE CodEmitente = @p0", c.CodEmitente)))
+                Finally
+                    Apagar(c)
+                End Try
+            End Sub)
+    End Sub
+
+End Class
