@@ -435,7 +435,7 @@ Partial Public Class clsFuncoes
 
     End Function
 
-    Public Shared Function BackupSql(ByVal strSQL As String, ByVal bolBackup As Boolean) As Boolean
+    Public Shared Function BackupSql(ByVal strSQL As String, ByVal bolBackup As Boolean, ByVal ParamArray valores() As Object) As Boolean
 
         Dim ConexaoSql
 
@@ -450,6 +450,10 @@ Partial Public Class clsFuncoes
             ConexaoSql.open()
 
             Dim cm As New SqlCommand(strSQL, ConexaoSql)
+            ' Values go as @p0, @p1... in the order given.
+            For i As Integer = 0 To valores.Length - 1
+                cm.Parameters.AddWithValue("@p" & i, valores(i))
+            Next
             cm.ExecuteNonQuery()
             cm.UpdatedRowSource = UpdateRowSource.Both
             ConexaoSql.close()

@@ -211,10 +211,14 @@ Partial Public Class clsFuncoes
     End Try
   End Function
 
-  Public Shared Function DataTableOnline(ByVal parCmdSql As String) As DataTable
+  Public Shared Function DataTableOnline(ByVal parCmdSql As String, ByVal ParamArray valores() As Object) As DataTable
     Dim cnn As New SqlConnection(StringOnline)
     parCmdSql = "SET DATEFORMAT dmy " & parCmdSql
     Dim da As New SqlClient.SqlDataAdapter(parCmdSql, cnn)
+    ' Values go as @p0, @p1... in the order given.
+    For i As Integer = 0 To valores.Length - 1
+      da.SelectCommand.Parameters.AddWithValue("@p" & i, valores(i))
+    Next
     Dim dt As New DataTable
     Try
       da.Fill(dt)

@@ -1,7 +1,6 @@
-' Shell: members its callers use; the form's own issue makes it work.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmConInut
-    Inherits System.Windows.Forms.Form
+    Inherits DevExpress.XtraEditors.XtraForm
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -19,19 +18,310 @@ Partial Class frmConInut
     Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.
+    'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
+        Me.Bar1 = New DevExpress.XtraBars.Bar()
+        Me.btnImprimir = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarSubItem1 = New DevExpress.XtraBars.BarSubItem()
+        Me.BarButtonItem1 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem2 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem3 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem4 = New DevExpress.XtraBars.BarButtonItem()
+        Me.btnFechar = New DevExpress.XtraBars.BarButtonItem()
+        Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
+        Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl()
+        Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        Me.dtInicial = New DevExpress.XtraEditors.DateEdit()
+        Me.LabelControl2 = New DevExpress.XtraEditors.LabelControl()
+        Me.dtFinal = New DevExpress.XtraEditors.DateEdit()
+        Me.btnPesquisar = New DevExpress.XtraEditors.SimpleButton()
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.colData = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colSerie = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colNumInicial = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colNumFinal = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colQtd = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colMotivo = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colStatus = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.salvar = New System.Windows.Forms.SaveFileDialog()
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl1.SuspendLayout()
+        CType(Me.dtInicial.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dtFinal.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
+        '
+        'BarManager1
+        '
+        Me.BarManager1.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.Bar1})
+        Me.BarManager1.DockControls.Add(Me.barDockControlTop)
+        Me.BarManager1.DockControls.Add(Me.barDockControlBottom)
+        Me.BarManager1.DockControls.Add(Me.barDockControlLeft)
+        Me.BarManager1.DockControls.Add(Me.barDockControlRight)
+        Me.BarManager1.Form = Me
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnImprimir, Me.BarSubItem1, Me.BarButtonItem1, Me.BarButtonItem2, Me.BarButtonItem3, Me.BarButtonItem4, Me.btnFechar})
+        Me.BarManager1.MaxItemId = 7
+        '
+        'Bar1
+        '
+        Me.Bar1.BarName = "Ferramentas"
+        Me.Bar1.DockCol = 0
+        Me.Bar1.DockRow = 0
+        Me.Bar1.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
+        Me.Bar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(DevExpress.XtraBars.BarLinkUserDefines.PaintStyle, Me.btnImprimir, DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph), New DevExpress.XtraBars.LinkPersistInfo(DevExpress.XtraBars.BarLinkUserDefines.PaintStyle, Me.BarSubItem1, DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph), New DevExpress.XtraBars.LinkPersistInfo(DevExpress.XtraBars.BarLinkUserDefines.PaintStyle, Me.btnFechar, True, DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph)})
+        Me.Bar1.Text = "Ferramentas"
+        '
+        'btnImprimir
+        '
+        Me.btnImprimir.Caption = "&Imprimir"
+        Me.btnImprimir.Glyph = My.Resources.Resources.Impressora
+        Me.btnImprimir.Id = 0
+        Me.btnImprimir.Name = "btnImprimir"
+        '
+        'BarSubItem1
+        '
+        Me.BarSubItem1.Caption = "E&xportar"
+        Me.BarSubItem1.Glyph = My.Resources.Resources.Exportar
+        Me.BarSubItem1.Id = 1
+        Me.BarSubItem1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.BarButtonItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.BarButtonItem2), New DevExpress.XtraBars.LinkPersistInfo(Me.BarButtonItem3), New DevExpress.XtraBars.LinkPersistInfo(Me.BarButtonItem4)})
+        Me.BarSubItem1.Name = "BarSubItem1"
+        '
+        'BarButtonItem1
+        '
+        Me.BarButtonItem1.Caption = "Documento RTF"
+        Me.BarButtonItem1.Glyph = My.Resources.Resources.word8
+        Me.BarButtonItem1.Id = 2
+        Me.BarButtonItem1.Name = "BarButtonItem1"
+        '
+        'BarButtonItem2
+        '
+        Me.BarButtonItem2.Caption = "Planilha Excel (XLS)"
+        Me.BarButtonItem2.Glyph = My.Resources.Resources.excel8
+        Me.BarButtonItem2.Id = 3
+        Me.BarButtonItem2.Name = "BarButtonItem2"
+        '
+        'BarButtonItem3
+        '
+        Me.BarButtonItem3.Caption = "Documento PDF"
+        Me.BarButtonItem3.Glyph = My.Resources.Resources.acroread
+        Me.BarButtonItem3.Id = 4
+        Me.BarButtonItem3.Name = "BarButtonItem3"
+        '
+        'BarButtonItem4
+        '
+        Me.BarButtonItem4.Caption = "Página HTML"
+        Me.BarButtonItem4.Glyph = My.Resources.Resources.HTTP
+        Me.BarButtonItem4.Id = 5
+        Me.BarButtonItem4.Name = "BarButtonItem4"
+        '
+        'btnFechar
+        '
+        Me.btnFechar.Caption = "&Fechar"
+        Me.btnFechar.Glyph = My.Resources.Resources.Comando_Fechar_32x32
+        Me.btnFechar.Id = 6
+        Me.btnFechar.Name = "btnFechar"
+        '
+        'PanelControl1
+        '
+        Me.PanelControl1.Controls.Add(Me.LabelControl1)
+        Me.PanelControl1.Controls.Add(Me.dtInicial)
+        Me.PanelControl1.Controls.Add(Me.LabelControl2)
+        Me.PanelControl1.Controls.Add(Me.dtFinal)
+        Me.PanelControl1.Controls.Add(Me.btnPesquisar)
+        Me.PanelControl1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.PanelControl1.Name = "PanelControl1"
+        Me.PanelControl1.Size = New System.Drawing.Size(900, 44)
+        Me.PanelControl1.TabIndex = 0
+        '
+        'LabelControl1
+        '
+        Me.LabelControl1.Location = New System.Drawing.Point(12, 15)
+        Me.LabelControl1.Name = "LabelControl1"
+        Me.LabelControl1.TabIndex = 0
+        Me.LabelControl1.Text = "Período:"
+        '
+        'dtInicial
+        '
+        Me.dtInicial.Location = New System.Drawing.Point(68, 12)
+        Me.dtInicial.Name = "dtInicial"
+        Me.dtInicial.Size = New System.Drawing.Size(100, 20)
+        Me.dtInicial.TabIndex = 1
+        '
+        'LabelControl2
+        '
+        Me.LabelControl2.Location = New System.Drawing.Point(176, 15)
+        Me.LabelControl2.Name = "LabelControl2"
+        Me.LabelControl2.TabIndex = 2
+        Me.LabelControl2.Text = "até"
+        '
+        'dtFinal
+        '
+        Me.dtFinal.Location = New System.Drawing.Point(200, 12)
+        Me.dtFinal.Name = "dtFinal"
+        Me.dtFinal.Size = New System.Drawing.Size(100, 20)
+        Me.dtFinal.TabIndex = 3
+        '
+        'btnPesquisar
+        '
+        Me.btnPesquisar.Location = New System.Drawing.Point(310, 10)
+        Me.btnPesquisar.Name = "btnPesquisar"
+        Me.btnPesquisar.Size = New System.Drawing.Size(90, 24)
+        Me.btnPesquisar.TabIndex = 4
+        Me.btnPesquisar.Text = "&Pesquisar"
+        '
+        'GridControl1
+        '
+        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.TabIndex = 1
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        '
+        'GridView1
+        '
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colData, Me.colSerie, Me.colNumInicial, Me.colNumFinal, Me.colQtd, Me.colMotivo, Me.colStatus})
+        Me.GridView1.GridControl = Me.GridControl1
+        Me.GridView1.Name = "GridView1"
+        Me.GridView1.OptionsBehavior.Editable = False
+        Me.GridView1.OptionsView.ShowFooter = True
+        Me.GridView1.OptionsView.ShowGroupPanel = False
+        '
+        'colData
+        '
+        Me.colData.Caption = "Data"
+        Me.colData.DisplayFormat.FormatString = "d"
+        Me.colData.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.colData.FieldName = "Data"
+        Me.colData.Name = "colData"
+        Me.colData.SummaryItem.DisplayFormat = "{0} faixas"
+        Me.colData.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
+        Me.colData.Visible = True
+        Me.colData.VisibleIndex = 0
+        Me.colData.Width = 75
+        '
+        'colSerie
+        '
+        Me.colSerie.Caption = "Série"
+        Me.colSerie.FieldName = "Serie"
+        Me.colSerie.Name = "colSerie"
+        Me.colSerie.Visible = True
+        Me.colSerie.VisibleIndex = 1
+        Me.colSerie.Width = 45
+        '
+        'colNumInicial
+        '
+        Me.colNumInicial.Caption = "Número inicial"
+        Me.colNumInicial.FieldName = "NumInicial"
+        Me.colNumInicial.Name = "colNumInicial"
+        Me.colNumInicial.Visible = True
+        Me.colNumInicial.VisibleIndex = 2
+        Me.colNumInicial.Width = 90
+        '
+        'colNumFinal
+        '
+        Me.colNumFinal.Caption = "Número final"
+        Me.colNumFinal.FieldName = "NumFinal"
+        Me.colNumFinal.Name = "colNumFinal"
+        Me.colNumFinal.Visible = True
+        Me.colNumFinal.VisibleIndex = 3
+        Me.colNumFinal.Width = 90
+        '
+        'colQtd
+        '
+        Me.colQtd.Caption = "Quantidade"
+        Me.colQtd.FieldName = "Qtd"
+        Me.colQtd.Name = "colQtd"
+        Me.colQtd.SummaryItem.DisplayFormat = "{0} números"
+        Me.colQtd.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+        Me.colQtd.Visible = True
+        Me.colQtd.VisibleIndex = 4
+        Me.colQtd.Width = 80
+        '
+        'colMotivo
+        '
+        Me.colMotivo.Caption = "Motivo"
+        Me.colMotivo.FieldName = "Motivo"
+        Me.colMotivo.Name = "colMotivo"
+        Me.colMotivo.Visible = True
+        Me.colMotivo.VisibleIndex = 5
+        Me.colMotivo.Width = 300
+        '
+        'colStatus
+        '
+        Me.colStatus.Caption = "Situação"
+        Me.colStatus.FieldName = "Status"
+        Me.colStatus.Name = "colStatus"
+        Me.colStatus.Visible = True
+        Me.colStatus.VisibleIndex = 6
+        Me.colStatus.Width = 80
+        '
+        'salvar
+        '
+        Me.salvar.Filter = "Todos os arquivos|*.*"
+        Me.salvar.Title = "Exportar relatório de inutilizações"
         '
         'frmConInut
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(900, 560)
+        Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.PanelControl1)
+        Me.Controls.Add(Me.barDockControlLeft)
+        Me.Controls.Add(Me.barDockControlRight)
+        Me.Controls.Add(Me.barDockControlBottom)
+        Me.Controls.Add(Me.barDockControlTop)
         Me.Name = "frmConInut"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Consulta de Inutilizações"
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl1.ResumeLayout(False)
+        Me.PanelControl1.PerformLayout()
+        CType(Me.dtInicial.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtFinal.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents Bar1 As DevExpress.XtraBars.Bar
+    Friend WithEvents btnImprimir As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItem1 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem4 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnFechar As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtInicial As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtFinal As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents btnPesquisar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colData As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSerie As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNumInicial As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNumFinal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colQtd As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colMotivo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colStatus As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents salvar As System.Windows.Forms.SaveFileDialog
 End Class

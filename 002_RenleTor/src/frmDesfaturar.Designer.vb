@@ -1,7 +1,6 @@
-' Shell: members its callers use; the form's own issue makes it work.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmDesfaturar
-    Inherits System.Windows.Forms.Form
+    Inherits DevExpress.XtraEditors.XtraForm
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -19,19 +18,168 @@ Partial Class frmDesfaturar
     Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.
+    'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.lblAviso = New DevExpress.XtraEditors.LabelControl()
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.colCodOrdem = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colCodEmitente = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colNumNF = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colDEmi = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colNomeDest = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colVNF = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colStatus = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.btnExcluir = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnExcluirTodas = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnFechar = New DevExpress.XtraEditors.SimpleButton()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
+        '
+        'lblAviso
+        '
+        Me.lblAviso.Location = New System.Drawing.Point(8, 10)
+        Me.lblAviso.Name = "lblAviso"
+        Me.lblAviso.Size = New System.Drawing.Size(600, 13)
+        Me.lblAviso.Text = "NF-e emitidas em ambiente de homologação (sem valor fiscal):"
+        '
+        'GridControl1
+        '
+        Me.GridControl1.Location = New System.Drawing.Point(8, 30)
+        Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.Size = New System.Drawing.Size(604, 238)
+        Me.GridControl1.TabIndex = 1
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        '
+        'GridView1
+        '
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colCodOrdem, Me.colCodEmitente, Me.colNumNF, Me.colDEmi, Me.colNomeDest, Me.colVNF, Me.colStatus})
+        Me.GridView1.GridControl = Me.GridControl1
+        Me.GridView1.Name = "GridView1"
+        Me.GridView1.OptionsBehavior.Editable = False
+        Me.GridView1.OptionsView.ShowGroupPanel = False
+        '
+        'colCodOrdem
+        '
+        Me.colCodOrdem.Caption = "Ordem"
+        Me.colCodOrdem.FieldName = "CodOrdem"
+        Me.colCodOrdem.Name = "colCodOrdem"
+        Me.colCodOrdem.Visible = True
+        Me.colCodOrdem.VisibleIndex = 0
+        Me.colCodOrdem.Width = 50
+        '
+        'colCodEmitente
+        '
+        Me.colCodEmitente.Caption = "Emitente"
+        Me.colCodEmitente.FieldName = "CodEmitente"
+        Me.colCodEmitente.Name = "colCodEmitente"
+        Me.colCodEmitente.Visible = True
+        Me.colCodEmitente.VisibleIndex = 1
+        Me.colCodEmitente.Width = 60
+        '
+        'colNumNF
+        '
+        Me.colNumNF.Caption = "Número"
+        Me.colNumNF.FieldName = "NumNF"
+        Me.colNumNF.Name = "colNumNF"
+        Me.colNumNF.Visible = True
+        Me.colNumNF.VisibleIndex = 2
+        Me.colNumNF.Width = 80
+        '
+        'colDEmi
+        '
+        Me.colDEmi.Caption = "Emissão"
+        Me.colDEmi.FieldName = "DEmi"
+        Me.colDEmi.Name = "colDEmi"
+        Me.colDEmi.Visible = True
+        Me.colDEmi.VisibleIndex = 3
+        Me.colDEmi.Width = 80
+        '
+        'colNomeDest
+        '
+        Me.colNomeDest.Caption = "Destinatário"
+        Me.colNomeDest.FieldName = "NomeDest"
+        Me.colNomeDest.Name = "colNomeDest"
+        Me.colNomeDest.Visible = True
+        Me.colNomeDest.VisibleIndex = 4
+        Me.colNomeDest.Width = 200
+        '
+        'colVNF
+        '
+        Me.colVNF.Caption = "Valor"
+        Me.colVNF.FieldName = "VNF"
+        Me.colVNF.Name = "colVNF"
+        Me.colVNF.Visible = True
+        Me.colVNF.VisibleIndex = 5
+        Me.colVNF.Width = 70
+        '
+        'colStatus
+        '
+        Me.colStatus.Caption = "Situação"
+        Me.colStatus.FieldName = "Status"
+        Me.colStatus.Name = "colStatus"
+        Me.colStatus.Visible = True
+        Me.colStatus.VisibleIndex = 6
+        Me.colStatus.Width = 70
+        '
+        'btnExcluir
+        '
+        Me.btnExcluir.Location = New System.Drawing.Point(262, 276)
+        Me.btnExcluir.Name = "btnExcluir"
+        Me.btnExcluir.Size = New System.Drawing.Size(130, 23)
+        Me.btnExcluir.TabIndex = 10
+        Me.btnExcluir.Text = "Excluir selecionada"
+        '
+        'btnExcluirTodas
+        '
+        Me.btnExcluirTodas.Location = New System.Drawing.Point(402, 276)
+        Me.btnExcluirTodas.Name = "btnExcluirTodas"
+        Me.btnExcluirTodas.Size = New System.Drawing.Size(120, 23)
+        Me.btnExcluirTodas.TabIndex = 11
+        Me.btnExcluirTodas.Text = "Excluir todas"
+        '
+        'btnFechar
+        '
+        Me.btnFechar.Location = New System.Drawing.Point(532, 276)
+        Me.btnFechar.Name = "btnFechar"
+        Me.btnFechar.Size = New System.Drawing.Size(80, 23)
+        Me.btnFechar.TabIndex = 12
+        Me.btnFechar.Text = "Fechar"
         '
         'frmDesfaturar
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(420, 200)
+        Me.CancelButton = Me.btnFechar
+        Me.ClientSize = New System.Drawing.Size(620, 307)
+        Me.Controls.Add(Me.btnFechar)
+        Me.Controls.Add(Me.btnExcluirTodas)
+        Me.Controls.Add(Me.btnExcluir)
+        Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.lblAviso)
         Me.Name = "frmDesfaturar"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Excluir NF-e de Teste"
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents lblAviso As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colCodOrdem As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCodEmitente As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNumNF As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDEmi As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNomeDest As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colVNF As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colStatus As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnExcluir As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnExcluirTodas As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnFechar As DevExpress.XtraEditors.SimpleButton
 End Class

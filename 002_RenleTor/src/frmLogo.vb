@@ -11,7 +11,7 @@ Public Class frmLogo
 
 
         If ofdImagem.FileName <> "" Then
-            picLogo.Image.Dispose()
+            If picLogo.Image IsNot Nothing Then picLogo.Image.Dispose()
             picLogo.Image = Image.FromFile(ofdImagem.FileName)
         End If
 
@@ -27,12 +27,13 @@ Public Class frmLogo
     Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton1.Click
 
         Dim img As New Bitmap(picLogo.Image)
-        img.Save("C:\RenleTor\Arquivos\logo.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+        VerificarPasta(PastaRemessas.Replace("Remessas", "Arquivos"))
+        img.Save(PastaRemessas.Replace("Remessas", "Arquivos") & "\logo.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
 
     End Sub
     Private Sub frmLogo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        picLogo.Image = Image.FromFile("C:\RenleTor\Arquivos\logo.jpg")
+        If System.IO.File.Exists(PastaRemessas.Replace("Remessas", "Arquivos") & "\logo.jpg") Then picLogo.Image = Image.FromFile(PastaRemessas.Replace("Remessas", "Arquivos") & "\logo.jpg")
 
     End Sub
 

@@ -645,11 +645,6 @@ Namespace DevExpress.LookAndFeel
 
         Public Sub New(ByVal owner As Object)
             Me.Owner = owner
-            If s_default IsNot Nothing Then AddHandler s_default.StyleChanged, AddressOf OnDefaultChanged
-        End Sub
-
-        Private Sub OnDefaultChanged(ByVal sender As Object, ByVal e As EventArgs)
-            If m_useDefault Then RaiseEvent StyleChanged(Me, EventArgs.Empty)
         End Sub
 
         Public ReadOnly Property Owner As Object

@@ -115,7 +115,7 @@ Public Class Engine
                 r.NewDatabase = Catalog
                 Return r
             Case "BACKUP"
-                Backup(s)
+                Backup(s, params)
                 Return r
             Case "START", "COMMIT", "ROLLBACK"
                 Run(Translator.Render(s), r)
@@ -251,7 +251,11 @@ Public Class Engine
 
     ' BACKUP DATABASE name TO DISK = 'path': a mariadb-dump of that database written to path.
     ' A Windows path keeps its folders under the dump folder ("C:\Backup\x.bak" -> <dump>/Backup/x.bak).
-    Private Sub Backup(s As List(Of Tok))
+    ' The path may also come as a parameter (TO DISK = @p0).
+    Private Sub Backup(s As List(Of Tok), params As List(Of Param))
+        Dim varAt = s.FindIndex(Function(x) x.Kind = TK.Var)
+        Dim prm = If(varAt < 0 OrElse params Is Nothing, Nothing, params.FirstOrDefault(Function(y) String.Equals(y.Name, s(varAt).Text, StringComparison.OrdinalIgnoreCase)))
+        If prm IsNot Nothing Then s(varAt) = New Tok(TK.Str, CStr(prm.Value), s(varAt).Space)
         Dim nameAt = If(s.Count > 1 AndAlso s(1).IsWord("DATABASE"), 2, -1)
         Dim pathAt = s.FindIndex(Function(x) x.Kind = TK.Str)
         If nameAt < 0 OrElse pathAt < 0 Then Throw New SqlFault(102, "Incorrect syntax near 'BACKUP'.", 15)

@@ -69,6 +69,7 @@ Public Class EventoTests
         For Each g In globais
             g.Key.SetValue(Nothing, g.Value)
         Next
+        Directory.Delete(Pasta, True)
     End Sub
 
     ' An NF-e of this issuer authorised by SEFAZ through frmProcesNfe; returns its key.
@@ -115,7 +116,7 @@ Public Class EventoTests
                 Dim f As RenleTor.frmCancelarNFe = Forms("frmCancelarNFe")
                 f.strChave = chave : f.strCodOrdem = CodOrdem.ToString() : f.strNumNF = "1" : f.strUF = "SP"
                 f.Show()
-                Membro(f, "memJustificativa").Text = "Pedido cancelado"
+                Membro(f, "memJustificativa").Text = "Pedido desfeito"
                 Using r As New Respondedor("OK")
                     Membro(f, "btnCancelarNfe").PerformClick()
                     Assert.Contains("NF-e cancelada!", r.Todas())
@@ -124,7 +125,7 @@ Public Class EventoTests
                 Dim proc = Processado(RenleTor.modFuncoes.PastaAutorizadas & "/Cancelamento/110111" & chave & "01-procEven.xml")
                 Assert.Equal("procEventoNFe", proc.DocumentElement.Name)
                 Assert.Equal("135", Campo(proc, "cStat"))
-                Assert.Equal("Pedido cancelado", Campo(proc, "xJust"))
+                Assert.Equal("Pedido desfeito", Campo(proc, "xJust"))
                 ' A second try stops on the NF-e screen's check, which names the file just written.
                 Using r As New Respondedor("OK")
                     Assert.True(GetType(RenleTor.frmEmisaoNfe).GetMethod("VerificarCancelamento", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, {CodOrdem.ToString()}))
@@ -141,7 +142,7 @@ Public Class EventoTests
                 Dim f As RenleTor.frmCancelarNFe = Forms("frmCancelarNFe")
                 f.strChave = NotaAutorizada(False) : f.strCodOrdem = CodOrdem.ToString() : f.strNumNF = "1" : f.strUF = "SP"
                 f.Show()
-                Membro(f, "memJustificativa").Text = "Desistencia   "
+                Membro(f, "memJustificativa").Text = " Pedido desfeit "
                 Using r As New Respondedor("OK")
                     Membro(f, "btnCancelarNfe").PerformClick()
                     Assert.Contains("de 15 a 255 caracteres", r.Todas())
