@@ -149,6 +149,12 @@ sefaz_start() {
         mdb "$SQL_DATABASE" -e "UPDATE ConfigNfe SET SerialName = '$(cat "$CERT_DIR/serial.txt")'"
     fi
     if mdb -e "select CaminhoPastaNotaNfe from $SQL_DATABASE.Config limit 0" >/dev/null 2>&1; then
+        # Mono resolves backslash paths only when they are absolute: the seed's relative folders are
+        # made absolute under the working folder.
+        for coluna in CaminhoPastaNfe CaminhoPastaNotaNfe CaminhoPastaXML CaminhoPastaPDF; do
+            mdb "$SQL_DATABASE" -e "UPDATE Config SET $coluna = CONCAT('${RENLETOR_WORKDIR:-$RUN}/', $coluna)
+                WHERE $coluna <> '' AND $coluna NOT LIKE '/%' AND $coluna NOT LIKE '%:%'" 2>/dev/null || true
+        done
         # WebServices.xml / WebServices_3.10.xml into each configured PastaWebServices (the sibling of Remessas).
         (mdb "$SQL_DATABASE" -N -e "SELECT DISTINCT CaminhoPastaNotaNfe FROM Config WHERE CaminhoPastaNotaNfe <> ''" 2>/dev/null || true) |
             while IFS= read -r pasta; do

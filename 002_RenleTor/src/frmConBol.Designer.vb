@@ -59,7 +59,7 @@ Partial Class frmConBol
         Me.colVencimento.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.colVencimento.FieldName = "Vencimento"
         Me.colVencimento.Name = "colVencimento"
-        Me.colVencimento.SummaryItem.DisplayFormat = "{0} boletos"
+        Me.colVencimento.SummaryItem.DisplayFormat = "Boletos: {0}"
         Me.colVencimento.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
         Me.colVencimento.Visible = True
         Me.colVencimento.VisibleIndex = 0

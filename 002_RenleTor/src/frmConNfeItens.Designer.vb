@@ -135,6 +135,34 @@ Partial Class frmConNfeItens
         Me.btnFechar.Id = 6
         Me.btnFechar.Name = "btnFechar"
         '
+        'barDockControlTop
+        '
+        Me.barDockControlTop.CausesValidation = False
+        Me.barDockControlTop.Dock = System.Windows.Forms.DockStyle.Top
+        Me.barDockControlTop.Location = New System.Drawing.Point(0, 0)
+        Me.barDockControlTop.Size = New System.Drawing.Size(900, 26)
+        '
+        'barDockControlBottom
+        '
+        Me.barDockControlBottom.CausesValidation = False
+        Me.barDockControlBottom.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.barDockControlBottom.Location = New System.Drawing.Point(0, 560)
+        Me.barDockControlBottom.Size = New System.Drawing.Size(900, 0)
+        '
+        'barDockControlLeft
+        '
+        Me.barDockControlLeft.CausesValidation = False
+        Me.barDockControlLeft.Dock = System.Windows.Forms.DockStyle.Left
+        Me.barDockControlLeft.Location = New System.Drawing.Point(0, 26)
+        Me.barDockControlLeft.Size = New System.Drawing.Size(0, 534)
+        '
+        'barDockControlRight
+        '
+        Me.barDockControlRight.CausesValidation = False
+        Me.barDockControlRight.Dock = System.Windows.Forms.DockStyle.Right
+        Me.barDockControlRight.Location = New System.Drawing.Point(900, 26)
+        Me.barDockControlRight.Size = New System.Drawing.Size(0, 534)
+        '
         'PanelControl1
         '
         Me.PanelControl1.Controls.Add(Me.LabelControl1)
@@ -213,7 +241,7 @@ Partial Class frmConNfeItens
         Me.colNumNF.Caption = "NF-e"
         Me.colNumNF.FieldName = "NumNF"
         Me.colNumNF.Name = "colNumNF"
-        Me.colNumNF.SummaryItem.DisplayFormat = "{0} itens"
+        Me.colNumNF.SummaryItem.DisplayFormat = "Itens: {0}"
         Me.colNumNF.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
         Me.colNumNF.Visible = True
         Me.colNumNF.VisibleIndex = 0

@@ -484,12 +484,12 @@ Partial Public Class frmEmisaoNfe
     End Sub
 
     Private Sub cboCidadeCli_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboCidadeCli.Leave
-        ' When a code is found, it is written back to the client record (index 0) or the supplier
-        ' record. NanoBanco "0" goes through Atualizar and any other value through
+        ' When a code is found, it is written back to the picked client record (index 0) or
+        ' supplier record. NanoBanco "0" goes through Atualizar and any other value through
         ' AtualizarAccess. Single quotes are doubled to keep the SQL literal intact.
         txtCodMunCli.Text = CodigoMunicipio(Me.cboCidadeCli.Text, Me.cboUFCli.Text)
 
-        If txtCodMunCli.Text <> "" Then
+        If txtCodMunCli.Text <> "" And If(rdgDestinatario.SelectedIndex = 0, intCodCli, intCodFor) <> "" Then
             If rdgDestinatario.SelectedIndex = 0 Then
                 If NanoBanco = "0" Then
                     Atualizar("UPDATE Cliente set CodMunicipio = '" & Replace(Me.txtCodMunCli.Text, "'", "''") & "' where Codigo = " & intCodCli)

@@ -227,10 +227,6 @@ Partial Class frmEmisaoNfe
         Me.txtTotal = New DevExpress.XtraGauges.Win.Gauges.Digital.DigitalGauge()
         Me.DigitalBackgroundLayerComponent1 = New DevExpress.XtraGauges.Win.Gauges.Digital.DigitalBackgroundLayerComponent()
         Me.LabelControl118 = New DevExpress.XtraEditors.LabelControl()
-        Me.GaugeControl2 = New DevExpress.XtraGauges.Win.GaugeControl()
-        Me.txtTotProd = New DevExpress.XtraGauges.Win.Gauges.Digital.DigitalGauge()
-        Me.DigitalBackgroundLayerComponent2 = New DevExpress.XtraGauges.Win.Gauges.Digital.DigitalBackgroundLayerComponent()
-        Me.LabelControl119 = New DevExpress.XtraEditors.LabelControl()
         Me.gauMobra = New DevExpress.XtraGauges.Win.GaugeControl()
         Me.txtTotalItens = New DevExpress.XtraGauges.Win.Gauges.Digital.DigitalGauge()
         Me.DigitalBackgroundLayerComponent3 = New DevExpress.XtraGauges.Win.Gauges.Digital.DigitalBackgroundLayerComponent()
@@ -238,6 +234,10 @@ Partial Class frmEmisaoNfe
         Me.GaugeControl3 = New DevExpress.XtraGauges.Win.GaugeControl()
         Me.txtTotalAproximado = New DevExpress.XtraGauges.Win.Gauges.Digital.DigitalGauge()
         Me.DigitalBackgroundLayerComponent4 = New DevExpress.XtraGauges.Win.Gauges.Digital.DigitalBackgroundLayerComponent()
+        Me.LabelControl119 = New DevExpress.XtraEditors.LabelControl()
+        Me.GaugeControl2 = New DevExpress.XtraGauges.Win.GaugeControl()
+        Me.txtTotProd = New DevExpress.XtraGauges.Win.Gauges.Digital.DigitalGauge()
+        Me.DigitalBackgroundLayerComponent2 = New DevExpress.XtraGauges.Win.Gauges.Digital.DigitalBackgroundLayerComponent()
         Me.pcLinha = New DevExpress.XtraEditors.PanelControl()
         Me.grpVal = New DevExpress.XtraEditors.GroupControl()
         Me.lblDesc = New System.Windows.Forms.Label()
@@ -670,12 +670,12 @@ Partial Class frmEmisaoNfe
         CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtTotal, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DigitalBackgroundLayerComponent1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.txtTotProd, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.DigitalBackgroundLayerComponent2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtTotalItens, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DigitalBackgroundLayerComponent3, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtTotalAproximado, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DigitalBackgroundLayerComponent4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTotProd, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DigitalBackgroundLayerComponent2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pcLinha, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.grpVal, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtDesconto.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -922,12 +922,12 @@ Partial Class frmEmisaoNfe
         '
         'PanelControl11
         '
-        Me.PanelControl11.Controls.Add(Me.rdgNfe)
-        Me.PanelControl11.Controls.Add(Me.Panel2)
-        Me.PanelControl11.Controls.Add(Me.lblCodPed)
-        Me.PanelControl11.Controls.Add(Me.txtCodPed)
-        Me.PanelControl11.Controls.Add(Me.btnConsulta)
         Me.PanelControl11.Controls.Add(Me.Panel1)
+        Me.PanelControl11.Controls.Add(Me.btnConsulta)
+        Me.PanelControl11.Controls.Add(Me.txtCodPed)
+        Me.PanelControl11.Controls.Add(Me.lblCodPed)
+        Me.PanelControl11.Controls.Add(Me.Panel2)
+        Me.PanelControl11.Controls.Add(Me.rdgNfe)
         Me.PanelControl11.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelControl11.Name = "PanelControl11"
         Me.PanelControl11.Size = New System.Drawing.Size(1010, 46)
@@ -994,9 +994,9 @@ Partial Class frmEmisaoNfe
         '
         'tabEmitente
         '
-        Me.tabEmitente.Controls.Add(Me.lblEmitente)
-        Me.tabEmitente.Controls.Add(Me.btnSelecionar)
         Me.tabEmitente.Controls.Add(Me.pnlEmitente)
+        Me.tabEmitente.Controls.Add(Me.btnSelecionar)
+        Me.tabEmitente.Controls.Add(Me.lblEmitente)
         Me.tabEmitente.Name = "tabEmitente"
         Me.tabEmitente.Size = New System.Drawing.Size(1004, 532)
         Me.tabEmitente.Text = "Emitentes"
@@ -1386,16 +1386,16 @@ Partial Class frmEmisaoNfe
         '
         'PanelControl5
         '
-        Me.PanelControl5.Controls.Add(Me.LabelControl1)
-        Me.PanelControl5.Controls.Add(Me.txtNome)
-        Me.PanelControl5.Controls.Add(Me.LabelControl5)
-        Me.PanelControl5.Controls.Add(Me.txtFant)
-        Me.PanelControl5.Controls.Add(Me.LabelControl2)
-        Me.PanelControl5.Controls.Add(Me.txtCNPJ)
-        Me.PanelControl5.Controls.Add(Me.LabelControl3)
-        Me.PanelControl5.Controls.Add(Me.txtIE)
-        Me.PanelControl5.Controls.Add(Me.LabelControl4)
         Me.PanelControl5.Controls.Add(Me.txtCRT)
+        Me.PanelControl5.Controls.Add(Me.LabelControl4)
+        Me.PanelControl5.Controls.Add(Me.txtIE)
+        Me.PanelControl5.Controls.Add(Me.LabelControl3)
+        Me.PanelControl5.Controls.Add(Me.txtCNPJ)
+        Me.PanelControl5.Controls.Add(Me.LabelControl2)
+        Me.PanelControl5.Controls.Add(Me.txtFant)
+        Me.PanelControl5.Controls.Add(Me.LabelControl5)
+        Me.PanelControl5.Controls.Add(Me.txtNome)
+        Me.PanelControl5.Controls.Add(Me.LabelControl1)
         Me.PanelControl5.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelControl5.Name = "PanelControl5"
         Me.PanelControl5.Size = New System.Drawing.Size(1004, 40)
@@ -1473,26 +1473,26 @@ Partial Class frmEmisaoNfe
         '
         'PanelControl1
         '
-        Me.PanelControl1.Controls.Add(Me.LabelControl11)
-        Me.PanelControl1.Controls.Add(Me.txtEnd)
-        Me.PanelControl1.Controls.Add(Me.LabelControl6)
-        Me.PanelControl1.Controls.Add(Me.txtNum)
-        Me.PanelControl1.Controls.Add(Me.LabelControl16)
-        Me.PanelControl1.Controls.Add(Me.txtBairro)
-        Me.PanelControl1.Controls.Add(Me.LabelControl45)
-        Me.PanelControl1.Controls.Add(Me.txtCep)
-        Me.PanelControl1.Controls.Add(Me.LabelControl14)
-        Me.PanelControl1.Controls.Add(Me.cboUF)
-        Me.PanelControl1.Controls.Add(Me.LabelControl15)
-        Me.PanelControl1.Controls.Add(Me.cboCidade)
-        Me.PanelControl1.Controls.Add(Me.LabelControl43)
-        Me.PanelControl1.Controls.Add(Me.txtCodMun)
-        Me.PanelControl1.Controls.Add(Me.LabelControl13)
-        Me.PanelControl1.Controls.Add(Me.cboPais)
-        Me.PanelControl1.Controls.Add(Me.LabelControl44)
-        Me.PanelControl1.Controls.Add(Me.txtCodPais)
-        Me.PanelControl1.Controls.Add(Me.LabelControl21)
         Me.PanelControl1.Controls.Add(Me.txtTel1)
+        Me.PanelControl1.Controls.Add(Me.LabelControl21)
+        Me.PanelControl1.Controls.Add(Me.txtCodPais)
+        Me.PanelControl1.Controls.Add(Me.LabelControl44)
+        Me.PanelControl1.Controls.Add(Me.cboPais)
+        Me.PanelControl1.Controls.Add(Me.LabelControl13)
+        Me.PanelControl1.Controls.Add(Me.txtCodMun)
+        Me.PanelControl1.Controls.Add(Me.LabelControl43)
+        Me.PanelControl1.Controls.Add(Me.cboCidade)
+        Me.PanelControl1.Controls.Add(Me.LabelControl15)
+        Me.PanelControl1.Controls.Add(Me.cboUF)
+        Me.PanelControl1.Controls.Add(Me.LabelControl14)
+        Me.PanelControl1.Controls.Add(Me.txtCep)
+        Me.PanelControl1.Controls.Add(Me.LabelControl45)
+        Me.PanelControl1.Controls.Add(Me.txtBairro)
+        Me.PanelControl1.Controls.Add(Me.LabelControl16)
+        Me.PanelControl1.Controls.Add(Me.txtNum)
+        Me.PanelControl1.Controls.Add(Me.LabelControl6)
+        Me.PanelControl1.Controls.Add(Me.txtEnd)
+        Me.PanelControl1.Controls.Add(Me.LabelControl11)
         Me.PanelControl1.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelControl1.Name = "PanelControl1"
         Me.PanelControl1.Size = New System.Drawing.Size(1004, 68)
@@ -1642,12 +1642,12 @@ Partial Class frmEmisaoNfe
         '
         'pnlCont
         '
-        Me.pnlCont.Controls.Add(Me.LabelControl39)
-        Me.pnlCont.Controls.Add(Me.dtCont)
-        Me.pnlCont.Controls.Add(Me.LabelControl60)
-        Me.pnlCont.Controls.Add(Me.txtHCont)
-        Me.pnlCont.Controls.Add(Me.LabelControl38)
         Me.pnlCont.Controls.Add(Me.memJustCont)
+        Me.pnlCont.Controls.Add(Me.LabelControl38)
+        Me.pnlCont.Controls.Add(Me.txtHCont)
+        Me.pnlCont.Controls.Add(Me.LabelControl60)
+        Me.pnlCont.Controls.Add(Me.dtCont)
+        Me.pnlCont.Controls.Add(Me.LabelControl39)
         Me.pnlCont.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.pnlCont.Name = "pnlCont"
         Me.pnlCont.Size = New System.Drawing.Size(1004, 40)
@@ -1704,49 +1704,49 @@ Partial Class frmEmisaoNfe
         '
         'PanelControl2
         '
-        Me.PanelControl2.Controls.Add(Me.LabelControl7)
-        Me.PanelControl2.Controls.Add(Me.txtModelo)
-        Me.PanelControl2.Controls.Add(Me.LabelControl8)
-        Me.PanelControl2.Controls.Add(Me.txtSerie)
-        Me.PanelControl2.Controls.Add(Me.LabelControl9)
-        Me.PanelControl2.Controls.Add(Me.txtNumNF)
-        Me.PanelControl2.Controls.Add(Me.LabelControl24)
-        Me.PanelControl2.Controls.Add(Me.txtCodNF)
-        Me.PanelControl2.Controls.Add(Me.LabelControl25)
-        Me.PanelControl2.Controls.Add(Me.txtDV)
-        Me.PanelControl2.Controls.Add(Me.LabelControl89)
-        Me.PanelControl2.Controls.Add(Me.txtChaveDeAcesso)
-        Me.PanelControl2.Controls.Add(Me.LabelControl26)
-        Me.PanelControl2.Controls.Add(Me.dtDEmi)
-        Me.PanelControl2.Controls.Add(Me.chkDataEmissao)
-        Me.PanelControl2.Controls.Add(Me.LabelControl95)
-        Me.PanelControl2.Controls.Add(Me.dtEntSai)
-        Me.PanelControl2.Controls.Add(Me.chkDataEntSai)
-        Me.PanelControl2.Controls.Add(Me.LabelControl88)
-        Me.PanelControl2.Controls.Add(Me.cboIndPag)
-        Me.PanelControl2.Controls.Add(Me.LabelControl22)
-        Me.PanelControl2.Controls.Add(Me.txtVersaoProc)
-        Me.PanelControl2.Controls.Add(Me.LabelControl10)
-        Me.PanelControl2.Controls.Add(Me.cboTipoNf)
-        Me.PanelControl2.Controls.Add(Me.LabelControl12)
-        Me.PanelControl2.Controls.Add(Me.cboTipoImp)
-        Me.PanelControl2.Controls.Add(Me.LabelControl17)
-        Me.PanelControl2.Controls.Add(Me.cboTipoEmi)
-        Me.PanelControl2.Controls.Add(Me.LabelControl18)
-        Me.PanelControl2.Controls.Add(Me.cboTipoAmb)
-        Me.PanelControl2.Controls.Add(Me.LabelControl19)
-        Me.PanelControl2.Controls.Add(Me.cboFinalidade)
-        Me.PanelControl2.Controls.Add(Me.LabelControl27)
-        Me.PanelControl2.Controls.Add(Me.cboNat)
-        Me.PanelControl2.Controls.Add(Me.btnNatOpe)
-        Me.PanelControl2.Controls.Add(Me.LabelControl20)
-        Me.PanelControl2.Controls.Add(Me.cboProcEmi)
-        Me.PanelControl2.Controls.Add(Me.LabelControl93)
-        Me.PanelControl2.Controls.Add(Me.cboIdDest)
-        Me.PanelControl2.Controls.Add(Me.LabelControl94)
-        Me.PanelControl2.Controls.Add(Me.cboIndFinal)
-        Me.PanelControl2.Controls.Add(Me.LabelControl92)
         Me.PanelControl2.Controls.Add(Me.cboIndPres)
+        Me.PanelControl2.Controls.Add(Me.LabelControl92)
+        Me.PanelControl2.Controls.Add(Me.cboIndFinal)
+        Me.PanelControl2.Controls.Add(Me.LabelControl94)
+        Me.PanelControl2.Controls.Add(Me.cboIdDest)
+        Me.PanelControl2.Controls.Add(Me.LabelControl93)
+        Me.PanelControl2.Controls.Add(Me.cboProcEmi)
+        Me.PanelControl2.Controls.Add(Me.LabelControl20)
+        Me.PanelControl2.Controls.Add(Me.btnNatOpe)
+        Me.PanelControl2.Controls.Add(Me.cboNat)
+        Me.PanelControl2.Controls.Add(Me.LabelControl27)
+        Me.PanelControl2.Controls.Add(Me.cboFinalidade)
+        Me.PanelControl2.Controls.Add(Me.LabelControl19)
+        Me.PanelControl2.Controls.Add(Me.cboTipoAmb)
+        Me.PanelControl2.Controls.Add(Me.LabelControl18)
+        Me.PanelControl2.Controls.Add(Me.cboTipoEmi)
+        Me.PanelControl2.Controls.Add(Me.LabelControl17)
+        Me.PanelControl2.Controls.Add(Me.cboTipoImp)
+        Me.PanelControl2.Controls.Add(Me.LabelControl12)
+        Me.PanelControl2.Controls.Add(Me.cboTipoNf)
+        Me.PanelControl2.Controls.Add(Me.LabelControl10)
+        Me.PanelControl2.Controls.Add(Me.txtVersaoProc)
+        Me.PanelControl2.Controls.Add(Me.LabelControl22)
+        Me.PanelControl2.Controls.Add(Me.cboIndPag)
+        Me.PanelControl2.Controls.Add(Me.LabelControl88)
+        Me.PanelControl2.Controls.Add(Me.chkDataEntSai)
+        Me.PanelControl2.Controls.Add(Me.dtEntSai)
+        Me.PanelControl2.Controls.Add(Me.LabelControl95)
+        Me.PanelControl2.Controls.Add(Me.chkDataEmissao)
+        Me.PanelControl2.Controls.Add(Me.dtDEmi)
+        Me.PanelControl2.Controls.Add(Me.LabelControl26)
+        Me.PanelControl2.Controls.Add(Me.txtChaveDeAcesso)
+        Me.PanelControl2.Controls.Add(Me.LabelControl89)
+        Me.PanelControl2.Controls.Add(Me.txtDV)
+        Me.PanelControl2.Controls.Add(Me.LabelControl25)
+        Me.PanelControl2.Controls.Add(Me.txtCodNF)
+        Me.PanelControl2.Controls.Add(Me.LabelControl24)
+        Me.PanelControl2.Controls.Add(Me.txtNumNF)
+        Me.PanelControl2.Controls.Add(Me.LabelControl9)
+        Me.PanelControl2.Controls.Add(Me.txtSerie)
+        Me.PanelControl2.Controls.Add(Me.LabelControl8)
+        Me.PanelControl2.Controls.Add(Me.txtModelo)
+        Me.PanelControl2.Controls.Add(Me.LabelControl7)
         Me.PanelControl2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.PanelControl2.Name = "PanelControl2"
         Me.PanelControl2.Size = New System.Drawing.Size(1004, 155)
@@ -1855,12 +1855,12 @@ Partial Class frmEmisaoNfe
         Me.dtDEmi.Properties.EditFormat.FormatString = "dd/MM/yyyy HH:mm:ss"
         Me.dtDEmi.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.dtDEmi.Properties.Mask.EditMask = "dd/MM/yyyy HH:mm:ss"
-        Me.dtDEmi.Size = New System.Drawing.Size(130, 20)
+        Me.dtDEmi.Size = New System.Drawing.Size(140, 20)
         Me.dtDEmi.TabIndex = 6
         '
         'chkDataEmissao
         '
-        Me.chkDataEmissao.Location = New System.Drawing.Point(213, 38)
+        Me.chkDataEmissao.Location = New System.Drawing.Point(223, 38)
         Me.chkDataEmissao.Name = "chkDataEmissao"
         Me.chkDataEmissao.Properties.Caption = "Fixar"
         Me.chkDataEmissao.Size = New System.Drawing.Size(50, 19)
@@ -1868,26 +1868,26 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl95
         '
-        Me.LabelControl95.Location = New System.Drawing.Point(277, 41)
+        Me.LabelControl95.Location = New System.Drawing.Point(287, 41)
         Me.LabelControl95.Name = "LabelControl95"
         Me.LabelControl95.Size = New System.Drawing.Size(100, 13)
         Me.LabelControl95.Text = "Entrada/saída"
         '
         'dtEntSai
         '
-        Me.dtEntSai.Location = New System.Drawing.Point(381, 38)
+        Me.dtEntSai.Location = New System.Drawing.Point(391, 38)
         Me.dtEntSai.Name = "dtEntSai"
         Me.dtEntSai.Properties.DisplayFormat.FormatString = "dd/MM/yyyy HH:mm"
         Me.dtEntSai.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.dtEntSai.Properties.EditFormat.FormatString = "dd/MM/yyyy HH:mm"
         Me.dtEntSai.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.dtEntSai.Properties.Mask.EditMask = "dd/MM/yyyy HH:mm"
-        Me.dtEntSai.Size = New System.Drawing.Size(115, 20)
+        Me.dtEntSai.Size = New System.Drawing.Size(120, 20)
         Me.dtEntSai.TabIndex = 8
         '
         'chkDataEntSai
         '
-        Me.chkDataEntSai.Location = New System.Drawing.Point(510, 38)
+        Me.chkDataEntSai.Location = New System.Drawing.Point(525, 38)
         Me.chkDataEntSai.Name = "chkDataEntSai"
         Me.chkDataEntSai.Properties.Caption = "Fixar"
         Me.chkDataEntSai.Size = New System.Drawing.Size(50, 19)
@@ -1895,31 +1895,31 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl88
         '
-        Me.LabelControl88.Location = New System.Drawing.Point(574, 41)
+        Me.LabelControl88.Location = New System.Drawing.Point(589, 41)
         Me.LabelControl88.Name = "LabelControl88"
         Me.LabelControl88.Size = New System.Drawing.Size(73, 13)
         Me.LabelControl88.Text = "Pagamento"
         '
         'cboIndPag
         '
-        Me.cboIndPag.Location = New System.Drawing.Point(651, 38)
+        Me.cboIndPag.Location = New System.Drawing.Point(666, 38)
         Me.cboIndPag.Name = "cboIndPag"
         Me.cboIndPag.Properties.Items.AddRange(New Object() {"0 - A VISTA", "1 - A PRAZO", "2 - OUTROS"})
-        Me.cboIndPag.Size = New System.Drawing.Size(100, 20)
+        Me.cboIndPag.Size = New System.Drawing.Size(95, 20)
         Me.cboIndPag.TabIndex = 10
         '
         'LabelControl22
         '
-        Me.LabelControl22.Location = New System.Drawing.Point(765, 41)
+        Me.LabelControl22.Location = New System.Drawing.Point(775, 41)
         Me.LabelControl22.Name = "LabelControl22"
         Me.LabelControl22.Size = New System.Drawing.Size(84, 13)
         Me.LabelControl22.Text = "Versão proc."
         '
         'txtVersaoProc
         '
-        Me.txtVersaoProc.Location = New System.Drawing.Point(853, 38)
+        Me.txtVersaoProc.Location = New System.Drawing.Point(863, 38)
         Me.txtVersaoProc.Name = "txtVersaoProc"
-        Me.txtVersaoProc.Size = New System.Drawing.Size(60, 20)
+        Me.txtVersaoProc.Size = New System.Drawing.Size(50, 20)
         Me.txtVersaoProc.TabIndex = 11
         '
         'LabelControl10
@@ -2093,19 +2093,19 @@ Partial Class frmEmisaoNfe
         '
         'PanelControl4
         '
-        Me.PanelControl4.Controls.Add(Me.rdgDestinatario)
-        Me.PanelControl4.Controls.Add(Me.LabelControl42)
-        Me.PanelControl4.Controls.Add(Me.txtNomeCli)
-        Me.PanelControl4.Controls.Add(Me.btnCadCli)
-        Me.PanelControl4.Controls.Add(Me.LabelControl103)
-        Me.PanelControl4.Controls.Add(Me.rdgDocCli)
-        Me.PanelControl4.Controls.Add(Me.LabelControl41)
-        Me.PanelControl4.Controls.Add(Me.txtCPF)
-        Me.PanelControl4.Controls.Add(Me.chkCPF)
-        Me.PanelControl4.Controls.Add(Me.LabelControl40)
-        Me.PanelControl4.Controls.Add(Me.txtIECli)
-        Me.PanelControl4.Controls.Add(Me.LabelControl96)
         Me.PanelControl4.Controls.Add(Me.cboIndIEDest)
+        Me.PanelControl4.Controls.Add(Me.LabelControl96)
+        Me.PanelControl4.Controls.Add(Me.txtIECli)
+        Me.PanelControl4.Controls.Add(Me.LabelControl40)
+        Me.PanelControl4.Controls.Add(Me.chkCPF)
+        Me.PanelControl4.Controls.Add(Me.txtCPF)
+        Me.PanelControl4.Controls.Add(Me.LabelControl41)
+        Me.PanelControl4.Controls.Add(Me.rdgDocCli)
+        Me.PanelControl4.Controls.Add(Me.LabelControl103)
+        Me.PanelControl4.Controls.Add(Me.btnCadCli)
+        Me.PanelControl4.Controls.Add(Me.txtNomeCli)
+        Me.PanelControl4.Controls.Add(Me.LabelControl42)
+        Me.PanelControl4.Controls.Add(Me.rdgDestinatario)
         Me.PanelControl4.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelControl4.Name = "PanelControl4"
         Me.PanelControl4.Size = New System.Drawing.Size(1004, 76)
@@ -2215,26 +2215,26 @@ Partial Class frmEmisaoNfe
         '
         'PanelControl3
         '
-        Me.PanelControl3.Controls.Add(Me.LabelControl33)
-        Me.PanelControl3.Controls.Add(Me.txtEndCli)
-        Me.PanelControl3.Controls.Add(Me.LabelControl35)
-        Me.PanelControl3.Controls.Add(Me.txtNumCli)
-        Me.PanelControl3.Controls.Add(Me.LabelControl30)
-        Me.PanelControl3.Controls.Add(Me.txtBairroCli)
-        Me.PanelControl3.Controls.Add(Me.LabelControl28)
-        Me.PanelControl3.Controls.Add(Me.txtCepCli)
-        Me.PanelControl3.Controls.Add(Me.LabelControl31)
-        Me.PanelControl3.Controls.Add(Me.cboUFCli)
-        Me.PanelControl3.Controls.Add(Me.LabelControl29)
-        Me.PanelControl3.Controls.Add(Me.cboCidadeCli)
-        Me.PanelControl3.Controls.Add(Me.LabelControl36)
-        Me.PanelControl3.Controls.Add(Me.txtCodMunCli)
-        Me.PanelControl3.Controls.Add(Me.LabelControl34)
-        Me.PanelControl3.Controls.Add(Me.cboPaisCli)
-        Me.PanelControl3.Controls.Add(Me.LabelControl37)
-        Me.PanelControl3.Controls.Add(Me.txtCodPaisCli)
-        Me.PanelControl3.Controls.Add(Me.LabelControl32)
         Me.PanelControl3.Controls.Add(Me.txtTelCli)
+        Me.PanelControl3.Controls.Add(Me.LabelControl32)
+        Me.PanelControl3.Controls.Add(Me.txtCodPaisCli)
+        Me.PanelControl3.Controls.Add(Me.LabelControl37)
+        Me.PanelControl3.Controls.Add(Me.cboPaisCli)
+        Me.PanelControl3.Controls.Add(Me.LabelControl34)
+        Me.PanelControl3.Controls.Add(Me.txtCodMunCli)
+        Me.PanelControl3.Controls.Add(Me.LabelControl36)
+        Me.PanelControl3.Controls.Add(Me.cboCidadeCli)
+        Me.PanelControl3.Controls.Add(Me.LabelControl29)
+        Me.PanelControl3.Controls.Add(Me.cboUFCli)
+        Me.PanelControl3.Controls.Add(Me.LabelControl31)
+        Me.PanelControl3.Controls.Add(Me.txtCepCli)
+        Me.PanelControl3.Controls.Add(Me.LabelControl28)
+        Me.PanelControl3.Controls.Add(Me.txtBairroCli)
+        Me.PanelControl3.Controls.Add(Me.LabelControl30)
+        Me.PanelControl3.Controls.Add(Me.txtNumCli)
+        Me.PanelControl3.Controls.Add(Me.LabelControl35)
+        Me.PanelControl3.Controls.Add(Me.txtEndCli)
+        Me.PanelControl3.Controls.Add(Me.LabelControl33)
         Me.PanelControl3.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelControl3.Name = "PanelControl3"
         Me.PanelControl3.Size = New System.Drawing.Size(1004, 96)
@@ -2298,7 +2298,7 @@ Partial Class frmEmisaoNfe
         '
         Me.txtCepCli.Location = New System.Drawing.Point(285, 38)
         Me.txtCepCli.Name = "txtCepCli"
-        Me.txtCepCli.Properties.MaxLength = 9
+        Me.txtCepCli.Properties.MaxLength = 10
         Me.txtCepCli.Size = New System.Drawing.Size(80, 20)
         Me.txtCepCli.TabIndex = 3
         Me.txtCepCli.Tag = "CEP"
@@ -2395,11 +2395,11 @@ Partial Class frmEmisaoNfe
         '
         'PanelControl13
         '
-        Me.PanelControl13.Controls.Add(Me.LabelControl101)
-        Me.PanelControl13.Controls.Add(Me.txtComplementoCli)
-        Me.PanelControl13.Controls.Add(Me.LabelControl102)
-        Me.PanelControl13.Controls.Add(Me.txtEmailCli)
         Me.PanelControl13.Controls.Add(Me.btnSalvarCli)
+        Me.PanelControl13.Controls.Add(Me.txtEmailCli)
+        Me.PanelControl13.Controls.Add(Me.LabelControl102)
+        Me.PanelControl13.Controls.Add(Me.txtComplementoCli)
+        Me.PanelControl13.Controls.Add(Me.LabelControl101)
         Me.PanelControl13.Dock = System.Windows.Forms.DockStyle.Fill
         Me.PanelControl13.Name = "PanelControl13"
         Me.PanelControl13.Size = New System.Drawing.Size(1004, 71)
@@ -2454,18 +2454,18 @@ Partial Class frmEmisaoNfe
         '
         'grpItens
         '
-        Me.grpItens.Controls.Add(Me.LabelControl104)
-        Me.grpItens.Controls.Add(Me.txtCodPro)
-        Me.grpItens.Controls.Add(Me.LabelControl105)
-        Me.grpItens.Controls.Add(Me.txtNomePro)
-        Me.grpItens.Controls.Add(Me.LabelControl106)
-        Me.grpItens.Controls.Add(Me.txtQtd)
-        Me.grpItens.Controls.Add(Me.LabelControl107)
-        Me.grpItens.Controls.Add(Me.txtValor)
-        Me.grpItens.Controls.Add(Me.btnAdd)
-        Me.grpItens.Controls.Add(Me.btnDelete)
-        Me.grpItens.Controls.Add(Me.btnDetalhar)
         Me.grpItens.Controls.Add(Me.btnCadProd)
+        Me.grpItens.Controls.Add(Me.btnDetalhar)
+        Me.grpItens.Controls.Add(Me.btnDelete)
+        Me.grpItens.Controls.Add(Me.btnAdd)
+        Me.grpItens.Controls.Add(Me.txtValor)
+        Me.grpItens.Controls.Add(Me.LabelControl107)
+        Me.grpItens.Controls.Add(Me.txtQtd)
+        Me.grpItens.Controls.Add(Me.LabelControl106)
+        Me.grpItens.Controls.Add(Me.txtNomePro)
+        Me.grpItens.Controls.Add(Me.LabelControl105)
+        Me.grpItens.Controls.Add(Me.txtCodPro)
+        Me.grpItens.Controls.Add(Me.LabelControl104)
         Me.grpItens.Dock = System.Windows.Forms.DockStyle.Top
         Me.grpItens.Name = "grpItens"
         Me.grpItens.Size = New System.Drawing.Size(1004, 61)
@@ -2568,15 +2568,15 @@ Partial Class frmEmisaoNfe
         'GroupControl1
         '
         Me.GroupControl1.Controls.Add(Me.grpVal)
-        Me.GroupControl1.Controls.Add(Me.LabelControl117)
-        Me.GroupControl1.Controls.Add(Me.GaugeControl1)
-        Me.GroupControl1.Controls.Add(Me.LabelControl118)
+        Me.GroupControl1.Controls.Add(Me.pcLinha)
         Me.GroupControl1.Controls.Add(Me.GaugeControl2)
         Me.GroupControl1.Controls.Add(Me.LabelControl119)
-        Me.GroupControl1.Controls.Add(Me.gauMobra)
-        Me.GroupControl1.Controls.Add(Me.lblTotalAproximado)
         Me.GroupControl1.Controls.Add(Me.GaugeControl3)
-        Me.GroupControl1.Controls.Add(Me.pcLinha)
+        Me.GroupControl1.Controls.Add(Me.lblTotalAproximado)
+        Me.GroupControl1.Controls.Add(Me.gauMobra)
+        Me.GroupControl1.Controls.Add(Me.LabelControl118)
+        Me.GroupControl1.Controls.Add(Me.GaugeControl1)
+        Me.GroupControl1.Controls.Add(Me.LabelControl117)
         Me.GroupControl1.Dock = System.Windows.Forms.DockStyle.Right
         Me.GroupControl1.Name = "GroupControl1"
         Me.GroupControl1.Size = New System.Drawing.Size(232, 400)
@@ -2619,48 +2619,17 @@ Partial Class frmEmisaoNfe
         Me.LabelControl118.Location = New System.Drawing.Point(10, 82)
         Me.LabelControl118.Name = "LabelControl118"
         Me.LabelControl118.Size = New System.Drawing.Size(127, 13)
-        Me.LabelControl118.Text = "Total sem desconto"
-        '
-        'GaugeControl2
-        '
-        Me.GaugeControl2.BackColor = System.Drawing.Color.Transparent
-        Me.GaugeControl2.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
-        Me.GaugeControl2.Gauges.AddRange(New DevExpress.XtraGauges.Base.IGauge() {Me.txtTotProd})
-        Me.GaugeControl2.Location = New System.Drawing.Point(10, 98)
-        Me.GaugeControl2.Name = "GaugeControl2"
-        Me.GaugeControl2.Size = New System.Drawing.Size(210, 34)
-        Me.GaugeControl2.TabIndex = 1
-        '
-        'txtTotProd
-        '
-        Me.txtTotProd.BackgroundLayers.AddRange(New DevExpress.XtraGauges.Win.Gauges.Digital.DigitalBackgroundLayerComponent() {Me.DigitalBackgroundLayerComponent2})
-        Me.txtTotProd.Bounds = New System.Drawing.Rectangle(0, 0, 210, 34)
-        Me.txtTotProd.DigitCount = 9
-        Me.txtTotProd.Name = "txtTotProd"
-        Me.txtTotProd.Text = "0,00"
-        '
-        'DigitalBackgroundLayerComponent2
-        '
-        Me.DigitalBackgroundLayerComponent2.Name = "DigitalBackgroundLayerComponent2"
-        Me.DigitalBackgroundLayerComponent2.ShapeType = DevExpress.XtraGauges.Core.Model.DigitalBackgroundShapeSetType.Style1
-        Me.DigitalBackgroundLayerComponent2.ZOrder = 1000
-        '
-        'LabelControl119
-        '
-        Me.LabelControl119.Location = New System.Drawing.Point(10, 136)
-        Me.LabelControl119.Name = "LabelControl119"
-        Me.LabelControl119.Size = New System.Drawing.Size(127, 13)
-        Me.LabelControl119.Text = "Quantidade de itens"
+        Me.LabelControl118.Text = "Quantidade de itens"
         '
         'gauMobra
         '
         Me.gauMobra.BackColor = System.Drawing.Color.Transparent
         Me.gauMobra.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
         Me.gauMobra.Gauges.AddRange(New DevExpress.XtraGauges.Base.IGauge() {Me.txtTotalItens})
-        Me.gauMobra.Location = New System.Drawing.Point(10, 152)
+        Me.gauMobra.Location = New System.Drawing.Point(10, 98)
         Me.gauMobra.Name = "gauMobra"
         Me.gauMobra.Size = New System.Drawing.Size(210, 34)
-        Me.gauMobra.TabIndex = 2
+        Me.gauMobra.TabIndex = 1
         '
         'txtTotalItens
         '
@@ -2678,7 +2647,7 @@ Partial Class frmEmisaoNfe
         '
         'lblTotalAproximado
         '
-        Me.lblTotalAproximado.Location = New System.Drawing.Point(10, 190)
+        Me.lblTotalAproximado.Location = New System.Drawing.Point(10, 136)
         Me.lblTotalAproximado.Name = "lblTotalAproximado"
         Me.lblTotalAproximado.Size = New System.Drawing.Size(142, 13)
         Me.lblTotalAproximado.Text = "Tributos aproximados"
@@ -2688,10 +2657,10 @@ Partial Class frmEmisaoNfe
         Me.GaugeControl3.BackColor = System.Drawing.Color.Transparent
         Me.GaugeControl3.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
         Me.GaugeControl3.Gauges.AddRange(New DevExpress.XtraGauges.Base.IGauge() {Me.txtTotalAproximado})
-        Me.GaugeControl3.Location = New System.Drawing.Point(10, 206)
+        Me.GaugeControl3.Location = New System.Drawing.Point(10, 152)
         Me.GaugeControl3.Name = "GaugeControl3"
         Me.GaugeControl3.Size = New System.Drawing.Size(210, 34)
-        Me.GaugeControl3.TabIndex = 3
+        Me.GaugeControl3.TabIndex = 2
         '
         'txtTotalAproximado
         '
@@ -2707,6 +2676,39 @@ Partial Class frmEmisaoNfe
         Me.DigitalBackgroundLayerComponent4.ShapeType = DevExpress.XtraGauges.Core.Model.DigitalBackgroundShapeSetType.Style1
         Me.DigitalBackgroundLayerComponent4.ZOrder = 1000
         '
+        'LabelControl119
+        '
+        Me.LabelControl119.Location = New System.Drawing.Point(10, 190)
+        Me.LabelControl119.Name = "LabelControl119"
+        Me.LabelControl119.Size = New System.Drawing.Size(127, 13)
+        Me.LabelControl119.Text = "Total sem desconto"
+        Me.LabelControl119.Visible = False
+        '
+        'GaugeControl2
+        '
+        Me.GaugeControl2.BackColor = System.Drawing.Color.Transparent
+        Me.GaugeControl2.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.GaugeControl2.Gauges.AddRange(New DevExpress.XtraGauges.Base.IGauge() {Me.txtTotProd})
+        Me.GaugeControl2.Location = New System.Drawing.Point(10, 206)
+        Me.GaugeControl2.Name = "GaugeControl2"
+        Me.GaugeControl2.Size = New System.Drawing.Size(210, 34)
+        Me.GaugeControl2.TabIndex = 3
+        Me.GaugeControl2.Visible = False
+        '
+        'txtTotProd
+        '
+        Me.txtTotProd.BackgroundLayers.AddRange(New DevExpress.XtraGauges.Win.Gauges.Digital.DigitalBackgroundLayerComponent() {Me.DigitalBackgroundLayerComponent2})
+        Me.txtTotProd.Bounds = New System.Drawing.Rectangle(0, 0, 210, 34)
+        Me.txtTotProd.DigitCount = 9
+        Me.txtTotProd.Name = "txtTotProd"
+        Me.txtTotProd.Text = "0,00"
+        '
+        'DigitalBackgroundLayerComponent2
+        '
+        Me.DigitalBackgroundLayerComponent2.Name = "DigitalBackgroundLayerComponent2"
+        Me.DigitalBackgroundLayerComponent2.ShapeType = DevExpress.XtraGauges.Core.Model.DigitalBackgroundShapeSetType.Style1
+        Me.DigitalBackgroundLayerComponent2.ZOrder = 1000
+        '
         'pcLinha
         '
         Me.pcLinha.Location = New System.Drawing.Point(10, 244)
@@ -2716,11 +2718,11 @@ Partial Class frmEmisaoNfe
         '
         'grpVal
         '
-        Me.grpVal.Controls.Add(Me.lblDesc)
-        Me.grpVal.Controls.Add(Me.txtDesconto)
-        Me.grpVal.Controls.Add(Me.lblPor)
-        Me.grpVal.Controls.Add(Me.lblValDesc)
         Me.grpVal.Controls.Add(Me.txtValorDesconto)
+        Me.grpVal.Controls.Add(Me.lblValDesc)
+        Me.grpVal.Controls.Add(Me.lblPor)
+        Me.grpVal.Controls.Add(Me.txtDesconto)
+        Me.grpVal.Controls.Add(Me.lblDesc)
         Me.grpVal.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.grpVal.Name = "grpVal"
         Me.grpVal.Size = New System.Drawing.Size(228, 86)
@@ -3332,29 +3334,29 @@ Partial Class frmEmisaoNfe
         '
         'PanelControl6
         '
-        Me.PanelControl6.Controls.Add(Me.LabelControl62)
-        Me.PanelControl6.Controls.Add(Me.cboTipoRef)
-        Me.PanelControl6.Controls.Add(Me.LabelControl61)
-        Me.PanelControl6.Controls.Add(Me.txtChaveRef)
-        Me.PanelControl6.Controls.Add(Me.LabelControl63)
-        Me.PanelControl6.Controls.Add(Me.txtSerieRef)
-        Me.PanelControl6.Controls.Add(Me.LabelControl64)
-        Me.PanelControl6.Controls.Add(Me.txtNumRef)
-        Me.PanelControl6.Controls.Add(Me.LabelControl65)
-        Me.PanelControl6.Controls.Add(Me.cboUFRef)
-        Me.PanelControl6.Controls.Add(Me.LabelControl68)
-        Me.PanelControl6.Controls.Add(Me.txtCNPJRef)
-        Me.PanelControl6.Controls.Add(Me.LabelControl67)
-        Me.PanelControl6.Controls.Add(Me.txtMesAnoRef)
-        Me.PanelControl6.Controls.Add(Me.LabelControl66)
-        Me.PanelControl6.Controls.Add(Me.txtModeloRef)
-        Me.PanelControl6.Controls.Add(Me.LabelControl90)
-        Me.PanelControl6.Controls.Add(Me.txtNumECF)
-        Me.PanelControl6.Controls.Add(Me.LabelControl91)
-        Me.PanelControl6.Controls.Add(Me.txtNumCOO)
-        Me.PanelControl6.Controls.Add(Me.btnAddRef)
-        Me.PanelControl6.Controls.Add(Me.btnExcluirRef)
         Me.PanelControl6.Controls.Add(Me.txtValidaRef)
+        Me.PanelControl6.Controls.Add(Me.btnExcluirRef)
+        Me.PanelControl6.Controls.Add(Me.btnAddRef)
+        Me.PanelControl6.Controls.Add(Me.txtNumCOO)
+        Me.PanelControl6.Controls.Add(Me.LabelControl91)
+        Me.PanelControl6.Controls.Add(Me.txtNumECF)
+        Me.PanelControl6.Controls.Add(Me.LabelControl90)
+        Me.PanelControl6.Controls.Add(Me.txtModeloRef)
+        Me.PanelControl6.Controls.Add(Me.LabelControl66)
+        Me.PanelControl6.Controls.Add(Me.txtMesAnoRef)
+        Me.PanelControl6.Controls.Add(Me.LabelControl67)
+        Me.PanelControl6.Controls.Add(Me.txtCNPJRef)
+        Me.PanelControl6.Controls.Add(Me.LabelControl68)
+        Me.PanelControl6.Controls.Add(Me.cboUFRef)
+        Me.PanelControl6.Controls.Add(Me.LabelControl65)
+        Me.PanelControl6.Controls.Add(Me.txtNumRef)
+        Me.PanelControl6.Controls.Add(Me.LabelControl64)
+        Me.PanelControl6.Controls.Add(Me.txtSerieRef)
+        Me.PanelControl6.Controls.Add(Me.LabelControl63)
+        Me.PanelControl6.Controls.Add(Me.txtChaveRef)
+        Me.PanelControl6.Controls.Add(Me.LabelControl61)
+        Me.PanelControl6.Controls.Add(Me.cboTipoRef)
+        Me.PanelControl6.Controls.Add(Me.LabelControl62)
         Me.PanelControl6.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelControl6.Name = "PanelControl6"
         Me.PanelControl6.Size = New System.Drawing.Size(1004, 99)
@@ -3679,15 +3681,15 @@ Partial Class frmEmisaoNfe
         '
         'PanelControl8
         '
-        Me.PanelControl8.Controls.Add(Me.LabelControl23)
-        Me.PanelControl8.Controls.Add(Me.cboModFrete)
-        Me.PanelControl8.Controls.Add(Me.LabelControl83)
-        Me.PanelControl8.Controls.Add(Me.txtNomeTrans)
-        Me.PanelControl8.Controls.Add(Me.btnCadTransp)
-        Me.PanelControl8.Controls.Add(Me.LabelControl82)
-        Me.PanelControl8.Controls.Add(Me.txtCNPJTrans)
-        Me.PanelControl8.Controls.Add(Me.LabelControl81)
         Me.PanelControl8.Controls.Add(Me.txtIETrans)
+        Me.PanelControl8.Controls.Add(Me.LabelControl81)
+        Me.PanelControl8.Controls.Add(Me.txtCNPJTrans)
+        Me.PanelControl8.Controls.Add(Me.LabelControl82)
+        Me.PanelControl8.Controls.Add(Me.btnCadTransp)
+        Me.PanelControl8.Controls.Add(Me.txtNomeTrans)
+        Me.PanelControl8.Controls.Add(Me.LabelControl83)
+        Me.PanelControl8.Controls.Add(Me.cboModFrete)
+        Me.PanelControl8.Controls.Add(Me.LabelControl23)
         Me.PanelControl8.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelControl8.Name = "PanelControl8"
         Me.PanelControl8.Size = New System.Drawing.Size(1004, 99)
@@ -3762,16 +3764,16 @@ Partial Class frmEmisaoNfe
         '
         'PanelControl7
         '
-        Me.PanelControl7.Controls.Add(Me.LabelControl76)
-        Me.PanelControl7.Controls.Add(Me.txtEndTrans)
-        Me.PanelControl7.Controls.Add(Me.LabelControl77)
-        Me.PanelControl7.Controls.Add(Me.txtNumTrans)
-        Me.PanelControl7.Controls.Add(Me.LabelControl78)
-        Me.PanelControl7.Controls.Add(Me.txtBairroTrans)
-        Me.PanelControl7.Controls.Add(Me.LabelControl72)
-        Me.PanelControl7.Controls.Add(Me.cboUFTrans)
-        Me.PanelControl7.Controls.Add(Me.LabelControl73)
         Me.PanelControl7.Controls.Add(Me.cboCidadeTrans)
+        Me.PanelControl7.Controls.Add(Me.LabelControl73)
+        Me.PanelControl7.Controls.Add(Me.cboUFTrans)
+        Me.PanelControl7.Controls.Add(Me.LabelControl72)
+        Me.PanelControl7.Controls.Add(Me.txtBairroTrans)
+        Me.PanelControl7.Controls.Add(Me.LabelControl78)
+        Me.PanelControl7.Controls.Add(Me.txtNumTrans)
+        Me.PanelControl7.Controls.Add(Me.LabelControl77)
+        Me.PanelControl7.Controls.Add(Me.txtEndTrans)
+        Me.PanelControl7.Controls.Add(Me.LabelControl76)
         Me.PanelControl7.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelControl7.Name = "PanelControl7"
         Me.PanelControl7.Size = New System.Drawing.Size(1004, 68)
@@ -3850,12 +3852,12 @@ Partial Class frmEmisaoNfe
         '
         'PanelControl9
         '
-        Me.PanelControl9.Controls.Add(Me.LabelControl74)
-        Me.PanelControl9.Controls.Add(Me.txtPlacaTrans)
-        Me.PanelControl9.Controls.Add(Me.LabelControl71)
-        Me.PanelControl9.Controls.Add(Me.cboUFVeiculo)
-        Me.PanelControl9.Controls.Add(Me.LabelControl75)
         Me.PanelControl9.Controls.Add(Me.txtRNTC)
+        Me.PanelControl9.Controls.Add(Me.LabelControl75)
+        Me.PanelControl9.Controls.Add(Me.cboUFVeiculo)
+        Me.PanelControl9.Controls.Add(Me.LabelControl71)
+        Me.PanelControl9.Controls.Add(Me.txtPlacaTrans)
+        Me.PanelControl9.Controls.Add(Me.LabelControl74)
         Me.PanelControl9.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelControl9.Name = "PanelControl9"
         Me.PanelControl9.Size = New System.Drawing.Size(1004, 40)
@@ -3908,20 +3910,20 @@ Partial Class frmEmisaoNfe
         '
         'PanelControl10
         '
-        Me.PanelControl10.Controls.Add(Me.LabelControl79)
-        Me.PanelControl10.Controls.Add(Me.txtQtdeVol)
-        Me.PanelControl10.Controls.Add(Me.LabelControl80)
-        Me.PanelControl10.Controls.Add(Me.txtEspVol)
-        Me.PanelControl10.Controls.Add(Me.LabelControl84)
-        Me.PanelControl10.Controls.Add(Me.txtMarcaVol)
-        Me.PanelControl10.Controls.Add(Me.LabelControl85)
-        Me.PanelControl10.Controls.Add(Me.txtNumVol)
-        Me.PanelControl10.Controls.Add(Me.LabelControl86)
-        Me.PanelControl10.Controls.Add(Me.txtPesoLiqVol)
-        Me.PanelControl10.Controls.Add(Me.LabelControl87)
-        Me.PanelControl10.Controls.Add(Me.txtPesoBrutoVol)
-        Me.PanelControl10.Controls.Add(Me.btnAddVol)
         Me.PanelControl10.Controls.Add(Me.btnExcluirVol)
+        Me.PanelControl10.Controls.Add(Me.btnAddVol)
+        Me.PanelControl10.Controls.Add(Me.txtPesoBrutoVol)
+        Me.PanelControl10.Controls.Add(Me.LabelControl87)
+        Me.PanelControl10.Controls.Add(Me.txtPesoLiqVol)
+        Me.PanelControl10.Controls.Add(Me.LabelControl86)
+        Me.PanelControl10.Controls.Add(Me.txtNumVol)
+        Me.PanelControl10.Controls.Add(Me.LabelControl85)
+        Me.PanelControl10.Controls.Add(Me.txtMarcaVol)
+        Me.PanelControl10.Controls.Add(Me.LabelControl84)
+        Me.PanelControl10.Controls.Add(Me.txtEspVol)
+        Me.PanelControl10.Controls.Add(Me.LabelControl80)
+        Me.PanelControl10.Controls.Add(Me.txtQtdeVol)
+        Me.PanelControl10.Controls.Add(Me.LabelControl79)
         Me.PanelControl10.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelControl10.Name = "PanelControl10"
         Me.PanelControl10.Size = New System.Drawing.Size(1004, 71)
@@ -4122,40 +4124,40 @@ Partial Class frmEmisaoNfe
         '
         'GroupControl3
         '
-        Me.GroupControl3.Controls.Add(Me.LabelControl55)
-        Me.GroupControl3.Controls.Add(Me.txtTotalProduto)
-        Me.GroupControl3.Controls.Add(Me.LabelControl58)
-        Me.GroupControl3.Controls.Add(Me.txtBC)
-        Me.GroupControl3.Controls.Add(Me.LabelControl57)
-        Me.GroupControl3.Controls.Add(Me.txtICMS)
-        Me.GroupControl3.Controls.Add(Me.LabelControl56)
-        Me.GroupControl3.Controls.Add(Me.txtBCST)
-        Me.GroupControl3.Controls.Add(Me.LabelControl47)
-        Me.GroupControl3.Controls.Add(Me.txtICMSST)
-        Me.GroupControl3.Controls.Add(Me.LabelControl51)
-        Me.GroupControl3.Controls.Add(Me.txtIPI)
-        Me.GroupControl3.Controls.Add(Me.LabelControl50)
-        Me.GroupControl3.Controls.Add(Me.txtPIS)
-        Me.GroupControl3.Controls.Add(Me.LabelControl59)
-        Me.GroupControl3.Controls.Add(Me.txtCOFINS)
-        Me.GroupControl3.Controls.Add(Me.LabelControl52)
-        Me.GroupControl3.Controls.Add(Me.txtII)
-        Me.GroupControl3.Controls.Add(Me.LabelControl97)
-        Me.GroupControl3.Controls.Add(Me.txtTotalFCP)
-        Me.GroupControl3.Controls.Add(Me.LabelControl54)
-        Me.GroupControl3.Controls.Add(Me.txtFrete)
-        Me.GroupControl3.Controls.Add(Me.LabelControl53)
-        Me.GroupControl3.Controls.Add(Me.txtSeguro)
-        Me.GroupControl3.Controls.Add(Me.LabelControl49)
-        Me.GroupControl3.Controls.Add(Me.txtDespesas)
-        Me.GroupControl3.Controls.Add(Me.LabelControl46)
-        Me.GroupControl3.Controls.Add(Me.txtValDesc)
-        Me.GroupControl3.Controls.Add(Me.LabelControl48)
-        Me.GroupControl3.Controls.Add(Me.txtTotalNota)
-        Me.GroupControl3.Controls.Add(Me.LabelControl98)
-        Me.GroupControl3.Controls.Add(Me.txtTotalICMSUFDest)
-        Me.GroupControl3.Controls.Add(Me.LabelControl99)
         Me.GroupControl3.Controls.Add(Me.txtTotalICMSUFRemet)
+        Me.GroupControl3.Controls.Add(Me.LabelControl99)
+        Me.GroupControl3.Controls.Add(Me.txtTotalICMSUFDest)
+        Me.GroupControl3.Controls.Add(Me.LabelControl98)
+        Me.GroupControl3.Controls.Add(Me.txtTotalNota)
+        Me.GroupControl3.Controls.Add(Me.LabelControl48)
+        Me.GroupControl3.Controls.Add(Me.txtValDesc)
+        Me.GroupControl3.Controls.Add(Me.LabelControl46)
+        Me.GroupControl3.Controls.Add(Me.txtDespesas)
+        Me.GroupControl3.Controls.Add(Me.LabelControl49)
+        Me.GroupControl3.Controls.Add(Me.txtSeguro)
+        Me.GroupControl3.Controls.Add(Me.LabelControl53)
+        Me.GroupControl3.Controls.Add(Me.txtFrete)
+        Me.GroupControl3.Controls.Add(Me.LabelControl54)
+        Me.GroupControl3.Controls.Add(Me.txtTotalFCP)
+        Me.GroupControl3.Controls.Add(Me.LabelControl97)
+        Me.GroupControl3.Controls.Add(Me.txtII)
+        Me.GroupControl3.Controls.Add(Me.LabelControl52)
+        Me.GroupControl3.Controls.Add(Me.txtCOFINS)
+        Me.GroupControl3.Controls.Add(Me.LabelControl59)
+        Me.GroupControl3.Controls.Add(Me.txtPIS)
+        Me.GroupControl3.Controls.Add(Me.LabelControl50)
+        Me.GroupControl3.Controls.Add(Me.txtIPI)
+        Me.GroupControl3.Controls.Add(Me.LabelControl51)
+        Me.GroupControl3.Controls.Add(Me.txtICMSST)
+        Me.GroupControl3.Controls.Add(Me.LabelControl47)
+        Me.GroupControl3.Controls.Add(Me.txtBCST)
+        Me.GroupControl3.Controls.Add(Me.LabelControl56)
+        Me.GroupControl3.Controls.Add(Me.txtICMS)
+        Me.GroupControl3.Controls.Add(Me.LabelControl57)
+        Me.GroupControl3.Controls.Add(Me.txtBC)
+        Me.GroupControl3.Controls.Add(Me.LabelControl58)
+        Me.GroupControl3.Controls.Add(Me.txtTotalProduto)
+        Me.GroupControl3.Controls.Add(Me.LabelControl55)
         Me.GroupControl3.Dock = System.Windows.Forms.DockStyle.Top
         Me.GroupControl3.Name = "GroupControl3"
         Me.GroupControl3.Size = New System.Drawing.Size(1004, 142)
@@ -4402,20 +4404,20 @@ Partial Class frmEmisaoNfe
         '
         'pnlFatura
         '
-        Me.pnlFatura.Controls.Add(Me.LabelControl108)
-        Me.pnlFatura.Controls.Add(Me.txtNumFatura)
-        Me.pnlFatura.Controls.Add(Me.LabelControl109)
-        Me.pnlFatura.Controls.Add(Me.txtValOrigFatura)
-        Me.pnlFatura.Controls.Add(Me.LabelControl110)
-        Me.pnlFatura.Controls.Add(Me.txtValDescFatura)
-        Me.pnlFatura.Controls.Add(Me.LabelControl111)
-        Me.pnlFatura.Controls.Add(Me.txtValLiqFatura)
-        Me.pnlFatura.Controls.Add(Me.LabelControl112)
-        Me.pnlFatura.Controls.Add(Me.dtDataDup)
-        Me.pnlFatura.Controls.Add(Me.LabelControl100)
-        Me.pnlFatura.Controls.Add(Me.txtDias)
-        Me.pnlFatura.Controls.Add(Me.LabelControl113)
         Me.pnlFatura.Controls.Add(Me.seParcela)
+        Me.pnlFatura.Controls.Add(Me.LabelControl113)
+        Me.pnlFatura.Controls.Add(Me.txtDias)
+        Me.pnlFatura.Controls.Add(Me.LabelControl100)
+        Me.pnlFatura.Controls.Add(Me.dtDataDup)
+        Me.pnlFatura.Controls.Add(Me.LabelControl112)
+        Me.pnlFatura.Controls.Add(Me.txtValLiqFatura)
+        Me.pnlFatura.Controls.Add(Me.LabelControl111)
+        Me.pnlFatura.Controls.Add(Me.txtValDescFatura)
+        Me.pnlFatura.Controls.Add(Me.LabelControl110)
+        Me.pnlFatura.Controls.Add(Me.txtValOrigFatura)
+        Me.pnlFatura.Controls.Add(Me.LabelControl109)
+        Me.pnlFatura.Controls.Add(Me.txtNumFatura)
+        Me.pnlFatura.Controls.Add(Me.LabelControl108)
         Me.pnlFatura.Dock = System.Windows.Forms.DockStyle.Top
         Me.pnlFatura.Name = "pnlFatura"
         Me.pnlFatura.Size = New System.Drawing.Size(1004, 68)
@@ -4529,13 +4531,13 @@ Partial Class frmEmisaoNfe
         '
         'pnlDuplicata
         '
-        Me.pnlDuplicata.Controls.Add(Me.LabelControl114)
-        Me.pnlDuplicata.Controls.Add(Me.txtNumDuplicata)
-        Me.pnlDuplicata.Controls.Add(Me.LabelControl115)
-        Me.pnlDuplicata.Controls.Add(Me.txtValDuplicata)
-        Me.pnlDuplicata.Controls.Add(Me.btnAddDup)
-        Me.pnlDuplicata.Controls.Add(Me.btnExcluirDup)
         Me.pnlDuplicata.Controls.Add(Me.txtValidaDup)
+        Me.pnlDuplicata.Controls.Add(Me.btnExcluirDup)
+        Me.pnlDuplicata.Controls.Add(Me.btnAddDup)
+        Me.pnlDuplicata.Controls.Add(Me.txtValDuplicata)
+        Me.pnlDuplicata.Controls.Add(Me.LabelControl115)
+        Me.pnlDuplicata.Controls.Add(Me.txtNumDuplicata)
+        Me.pnlDuplicata.Controls.Add(Me.LabelControl114)
         Me.pnlDuplicata.Dock = System.Windows.Forms.DockStyle.Top
         Me.pnlDuplicata.Name = "pnlDuplicata"
         Me.pnlDuplicata.Size = New System.Drawing.Size(1004, 43)
@@ -4669,11 +4671,11 @@ Partial Class frmEmisaoNfe
         '
         'XtraTabPage8
         '
-        Me.XtraTabPage8.Controls.Add(Me.LabelControl69)
-        Me.XtraTabPage8.Controls.Add(Me.memFisco)
-        Me.XtraTabPage8.Controls.Add(Me.LabelControl70)
-        Me.XtraTabPage8.Controls.Add(Me.memContribuinte)
         Me.XtraTabPage8.Controls.Add(Me.btnCadInf)
+        Me.XtraTabPage8.Controls.Add(Me.memContribuinte)
+        Me.XtraTabPage8.Controls.Add(Me.LabelControl70)
+        Me.XtraTabPage8.Controls.Add(Me.memFisco)
+        Me.XtraTabPage8.Controls.Add(Me.LabelControl69)
         Me.XtraTabPage8.Name = "XtraTabPage8"
         Me.XtraTabPage8.Size = New System.Drawing.Size(1004, 532)
         Me.XtraTabPage8.Text = "Informações adicionais"
@@ -4726,11 +4728,11 @@ Partial Class frmEmisaoNfe
         '
         'PanelControl12
         '
-        Me.PanelControl12.Controls.Add(Me.rdgDoc)
-        Me.PanelControl12.Controls.Add(Me.LabelControl116)
-        Me.PanelControl12.Controls.Add(Me.txtCPFAut)
-        Me.PanelControl12.Controls.Add(Me.btnAddCPF)
         Me.PanelControl12.Controls.Add(Me.btnExcluirCPF)
+        Me.PanelControl12.Controls.Add(Me.btnAddCPF)
+        Me.PanelControl12.Controls.Add(Me.txtCPFAut)
+        Me.PanelControl12.Controls.Add(Me.LabelControl116)
+        Me.PanelControl12.Controls.Add(Me.rdgDoc)
         Me.PanelControl12.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelControl12.Name = "PanelControl12"
         Me.PanelControl12.Size = New System.Drawing.Size(1004, 44)
@@ -5328,12 +5330,12 @@ Partial Class frmEmisaoNfe
         CType(Me.txtDesconto.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.grpVal, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pcLinha, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DigitalBackgroundLayerComponent2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtTotProd, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DigitalBackgroundLayerComponent4, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtTotalAproximado, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DigitalBackgroundLayerComponent3, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtTotalItens, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.DigitalBackgroundLayerComponent2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.txtTotProd, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DigitalBackgroundLayerComponent1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtTotal, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()

@@ -18,7 +18,7 @@ Public Class frmLogo
 
         ' The 180 x 151 target matches the size of picLogo, so the stored picture already fits the
         ' frame.
-        picLogo.Image = ResizeImage(picLogo.Image, 180, 151)
+        If picLogo.Image IsNot Nothing Then picLogo.Image = ResizeImage(picLogo.Image, 180, 151)
         picLogo.BackColor = Color.White
 
     End Sub

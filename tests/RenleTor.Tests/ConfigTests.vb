@@ -1,6 +1,7 @@
 Imports System.Data.SqlClient
 Imports System.Drawing
 Imports System.Reflection
+Imports System.Security.Cryptography.X509Certificates
 Imports System.Threading
 Imports System.Xml
 
@@ -182,6 +183,7 @@ Public Class ConfigTests
 
     ' The user at frmLogo: Carregar, the picture's name typed in the file dialog, then Salvar and close.
     Private Shared Sub Usar(d As Form, origem As String, destino As String)
+        Console.WriteLine("USAR " & d.GetType().FullName & " " & d.Text)
         If TypeOf d Is RenleTor.frmLogo Then
             Dim pic = CType(Membro(d, "picLogo"), PictureBox)
             If pic.Image Is Nothing Then
@@ -193,7 +195,7 @@ Public Class ConfigTests
             End If
         Else
             ' The file dialog: the name goes in its name box and the dialog is accepted.
-            Dim caixa = Controles(d).FirstOrDefault(Function(c) TypeOf c Is ComboBox AndAlso c.Name.ToLower().Contains("filename"))
+            Dim caixa = Controles(d).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
             If caixa Is Nothing Then d.Close() : Exit Sub
             caixa.Text = origem
             CType(Controles(d).First(Function(c) TypeOf c Is Button AndAlso {"Open", "Abrir"}.Contains(c.Text.Replace("&", ""))), Button).PerformClick()
@@ -232,6 +234,11 @@ Public Class ConfigTests
     <Fact>
     Public Sub GerarArquivo_GeraOXmlDaNotaEscolhida()
         Rodar(Sub()
+                  ' The screen signs nothing on Salvar but asks for the issuer's certificate: the test one.
+                  Dim loja As New X509Store(StoreName.My, StoreLocation.CurrentUser)
+                  loja.Open(OpenFlags.ReadOnly)
+                  Sql("UPDATE ConfigNfe SET SerialName = @p0 WHERE Codigo = @p1", loja.Certificates.Cast(Of X509Certificate2)().First(Function(x) x.Subject.Contains("Certificado de teste")).SerialNumber, CodEmitente)
+                  loja.Close()
                   Dim aut = CStr(Sorteio.Next(900000000, 999999999))
                   Sql("INSERT INTO Produto (Nome, UnidadeMedida, Valor, ValorCusto, CodigoBarra, Desconto, Tipo, TipoProduto, CodConfig, CodigoPeca, CodigoAut, Inativo) " &
                       "VALUES ('ARRUELA LISA', 'UN', 2.5, 0, '', 0, 'REVENDA', @p0, @p1, @p2, @p3, 0)", RenleTor.clsFuncoes.TipoDoProduto(), CodConfig, Marca, aut)
@@ -291,7 +298,7 @@ Public Class ConfigTests
                       Assert.Equal("1 registro(s)", Membro(f, "lblRegistros").Text)
                       Membro(f, "txtSql").Text = "select Nada from TabelaQueNaoExiste"
                       Clicar(f, "btnExecutar")
-                      Assert.Contains("TabelaQueNaoExiste", r.Todas())
+                      Assert.Contains("TabelaQueNaoExiste", r.Todas(), StringComparison.OrdinalIgnoreCase)
                       Assert.Equal("", Membro(f, "lblRegistros").Text)
                       f.Close()
                   End Using

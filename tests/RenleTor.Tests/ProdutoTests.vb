@@ -71,6 +71,7 @@ Public Class ProdutoTests
                                     Thread.Sleep(150)
                                     For Each d In Application.OpenForms.Cast(Of Form)().ToArray()
                                         Try
+                                            Console.WriteLine("FORM " & d.GetType().Name & " vis=" & d.Visible & " modal=" & d.Modal)
                                             If d.Visible AndAlso d.Modal Then d.Invoke(Sub()
                                                                                          Dim campo = d.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
                                                                                          If campo IsNot Nothing Then SyncLock Textos : Textos.Add(CStr(campo.GetValue(d))) : End SyncLock
@@ -160,6 +161,8 @@ Public Class ProdutoTests
     Public Sub Alterar_MudandoSoOPreco_GravaUmLogPorCampoMudado()
         Using u As New Usuario(AddressOf Sim)
             Dim cod = NovoProduto("A")
+            Executar("INSERT INTO Nfe (CodProd, CST, Origem, NCM, CFOP, Regime) VALUES (@p0, '102', '0', '84713012', '5102', 'Simples Nacional')", cod)
+            Executar("INSERT INTO Tributos (CodProd, CSTIPI, CSTPIS, CSTCOFINS) VALUES (@p0, '', '07', '07')", cod)
             Rodar(Nothing, Sub(f)
                                Membro(f, "grd1").FocusedRowHandle = Membro(f, "grd1").LocateByValue("Codigo", cod)
                                Membro(f, "btnAlterar").PerformClick()
@@ -180,8 +183,12 @@ Public Class ProdutoTests
         Dim vistos As New HashSet(Of Form)
         Using u As New Usuario(Sub(d)
                                    If TypeOf d Is RenleTor.frmSenhaExcluir Then
-                                       ' A wrong password leaves the dialog open: the second time it is cancelled.
-                                       If Not vistos.Add(d) Then Apertar(d, "Cancelar") : Exit Sub
+                                       ' A wrong password leaves the dialog open (emptied after the message): then it is cancelled.
+                                       If vistos.Contains(d) Then
+                                           If CStr(Membro(d, "txtSenha").Text) = "" Then Apertar(d, "Cancelar")
+                                           Exit Sub
+                                       End If
+                                       vistos.Add(d)
                                        Membro(d, "txtSenha").Text = senha
                                        Apertar(d, "OK")
                                    Else
