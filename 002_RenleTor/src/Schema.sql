@@ -496,8 +496,8 @@ CREATE TABLE Futuro (
 );
 
 CREATE TABLE Grupo (
-    Codigo int NULL,
-    Nome int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    Codigo int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    Nome varchar(80) NOT NULL UNIQUE,
     Tipo varchar(1) NULL,
     PortaImpressora varchar(80) NULL
 );

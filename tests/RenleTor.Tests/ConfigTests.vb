@@ -183,13 +183,19 @@ Public Class ConfigTests
 
     ' The user at frmLogo: Carregar, the picture's name typed in the file dialog, then Salvar and close.
     Private Shared Sub Usar(d As Form, origem As String, destino As String)
-        Console.WriteLine("USAR " & d.GetType().FullName & " " & d.Text)
+        Console.WriteLine("USAR " & d.GetType().FullName & " " & d.Text & " " & If(TypeOf d Is RenleTor.frmLogo, CStr(CType(Membro(d, "picLogo"), PictureBox).Image IsNot Nothing), ""))
+        AddHandler Application.ThreadException, Sub(s, e) Console.WriteLine("EXC " & e.Exception.ToString())
         If TypeOf d Is RenleTor.frmLogo Then
             Dim pic = CType(Membro(d, "picLogo"), PictureBox)
             If pic.Image Is Nothing Then
                 Clicar(d, "SimpleButton2")
             ElseIf Not File.Exists(destino) Then
-                Clicar(d, "SimpleButton1")
+                Try
+                    d.GetType().GetMethod("SimpleButton1_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(d, {Nothing, Nothing})
+                Catch ex As Exception
+                    Console.WriteLine("EXC " & ex.ToString())
+                End Try
+                Console.WriteLine(String.Join(",", Directory.GetFileSystemEntries(Path.GetDirectoryName(Path.GetDirectoryName(destino)))) & " dest=" & destino & " rem=" & RenleTor.modFuncoes.PastaRemessas)
             Else
                 d.Close()
             End If

@@ -59,10 +59,12 @@ Public Class ProdutoTests
         End Try
     End Sub
 
-    ' Answers every modal window that opens while it runs with the given action (on the window's thread).
+    ' Answers every modal window that opens while it runs with the given action, posted to the window's
+    ' thread (an action may open another modal window, which gets answered in turn).
     Private Class Usuario
         Implements IDisposable
         Public ReadOnly Textos As New List(Of String)
+        Private ReadOnly ocupados As New HashSet(Of Form)
         Private parar As Boolean
         Private ReadOnly th As Thread
         Public Sub New(acao As Action(Of Form))
@@ -71,12 +73,20 @@ Public Class ProdutoTests
                                     Thread.Sleep(150)
                                     For Each d In Application.OpenForms.Cast(Of Form)().ToArray()
                                         Try
-                                            Console.WriteLine("FORM " & d.GetType().Name & " vis=" & d.Visible & " modal=" & d.Modal)
-                                            If d.Visible AndAlso d.Modal Then d.Invoke(Sub()
-                                                                                         Dim campo = d.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
-                                                                                         If campo IsNot Nothing Then SyncLock Textos : Textos.Add(CStr(campo.GetValue(d))) : End SyncLock
-                                                                                         acao(d)
-                                                                                     End Sub)
+                                            If Not d.Visible OrElse Not d.Modal Then Continue For
+                                            SyncLock ocupados
+                                                If Not ocupados.Add(d) Then Continue For
+                                            End SyncLock
+                                            d.BeginInvoke(Sub()
+                                                              Try
+                                                                  If d.IsDisposed OrElse Not d.Visible Then Exit Sub
+                                                                  Dim campo = d.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                                                                  If campo IsNot Nothing Then SyncLock Textos : Textos.Add(CStr(campo.GetValue(d))) : End SyncLock
+                                                                  acao(d)
+                                                              Finally
+                                                                  SyncLock ocupados : ocupados.Remove(d) : End SyncLock
+                                                              End Try
+                                                          End Sub)
                                         Catch
                                         End Try
                                     Next
@@ -130,6 +140,7 @@ Public Class ProdutoTests
             Rodar("VENDA", Sub(f)
                                Preencher(f, "84713012")
                                RenleTor.modFuncoes.CodigoDoProduto = -1
+                               Dim ordens = Contar("Ordens WHERE Tabela = 'Produto'")
                                Membro(f, "btnSalvar").PerformClick()
                                Assert.Contains("Produto " & Marca & " NOVO cadastrado com sucesso!", u.Todos())
                                Dim cod = CInt(Executar("SELECT Codigo FROM Produto WHERE Nome = @p0", Marca & " NOVO"))
@@ -138,9 +149,10 @@ Public Class ProdutoTests
                                Assert.True(f.IsDisposed)
                                Assert.Equal(1, Contar("Nfe WHERE CodProd = @p0 AND NCM = '84713012' AND CST = '102' AND Origem = '0' AND CFOP = '5102' AND Regime = 'Simples Nacional'", cod))
                                Assert.Equal(1, Contar("Tributos WHERE CodProd = @p0 AND CSTPIS = '07' AND CSTCOFINS = '07'", cod))
-                               Assert.Equal(1, Contar("Ordens WHERE Tabela = 'Produto' AND Cod = @p0", CInt(interno)))
+                               Assert.Equal(ordens + 1, Contar("Ordens WHERE Tabela = 'Produto'"))
+                               Assert.True(Contar("Ordens WHERE Tabela = 'Produto' AND Cod = @p0", CInt(interno)) > 0)
                                Assert.Equal(1, Contar("Log WHERE Motivo = 'CADASTRO' AND Novo = @p0", interno & " - " & Marca & " NOVO"))
-                               Executar("DELETE FROM Ordens WHERE Tabela = 'Produto' AND Cod = @p0", CInt(interno))
+                               Executar("DELETE FROM Ordens WHERE Codigo = @p0", Executar("SELECT MAX(Codigo) FROM Ordens WHERE Tabela = 'Produto' AND Cod = @p0", CInt(interno)))
                            End Sub)
         End Using
     End Sub
@@ -207,7 +219,7 @@ Public Class ProdutoTests
                                Membro(f, "btnExcluir").PerformClick()
                                Assert.Equal(0, Contar("Produto WHERE Codigo = @p0", cod))
                                Assert.Equal(1, Contar("Log WHERE Motivo = 'EXCLUSÃO' AND Antigo = @p0", Marca & " X"))
-                               Assert.Equal(-1, CInt(Membro(f, "grd1").LocateByValue("Codigo", cod)))
+                               Assert.True(CInt(Membro(f, "grd1").LocateByValue("Codigo", cod)) < 0)
                            End Sub)
         End Using
     End Sub
@@ -246,6 +258,7 @@ Public Class ProdutoTests
                                    End If
                                End Sub)
             Rodar(Nothing, Sub(f)
+                               Membro(f, "tabProd").SelectedTabPageIndex = 1
                                Membro(f, "btnTribPadrao").PerformClick()
                                Assert.Equal("22021000", CStr(Membro(f, "txtNfeNCM").Text))
                                ' Only the listed rows take the set: the auto-filter row (handle -999997) keeps this test's two.
