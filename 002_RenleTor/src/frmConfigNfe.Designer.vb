@@ -131,6 +131,7 @@ Partial Class frmConfigNfe
         '
         'XtraTabControl1
         '
+        Me.XtraTabControl1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.XtraTabControl1.Location = New System.Drawing.Point(8, 8)
         Me.XtraTabControl1.Name = "XtraTabControl1"
         Me.XtraTabControl1.SelectedTabPage = Me.tabIdentificacao
@@ -580,6 +581,7 @@ Partial Class frmConfigNfe
         '
         'btnSalvar
         '
+        Me.btnSalvar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnSalvar.Location = New System.Drawing.Point(410, 266)
         Me.btnSalvar.Name = "btnSalvar"
         Me.btnSalvar.Size = New System.Drawing.Size(80, 23)
@@ -588,6 +590,7 @@ Partial Class frmConfigNfe
         '
         'btnFechar
         '
+        Me.btnFechar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnFechar.Location = New System.Drawing.Point(500, 266)
         Me.btnFechar.Name = "btnFechar"
         Me.btnFechar.Size = New System.Drawing.Size(80, 23)
@@ -596,6 +599,7 @@ Partial Class frmConfigNfe
         '
         'GroupControl1
         '
+        Me.GroupControl1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.GroupControl1.Controls.AddRange(New System.Windows.Forms.Control() {Me.btnNovo, Me.GridControl1})
         Me.GroupControl1.Location = New System.Drawing.Point(8, 300)
         Me.GroupControl1.Name = "GroupControl1"

@@ -136,9 +136,9 @@ Public Class frmConfigNfe
             ' A new issuer starts as a copy of the NF-e settings of the one shown before (numbering,
             ' CC-e texts, indicators), then takes the fields typed here.
             If intModelo = 0 Then Exit Sub
-            If Not clsSqlParametros.Executar("INSERT INTO ConfigNfe (Pais, CodPais, CRT, NatOp, Mod, Serie, TipoNF, TipoImp, TipoEmi, TipoAmb, FinNfe, ProcEmi, VerProc, ModFrete, VersaoCce, TZDCce, " &
+            If Not clsSqlParametros.Executar("INSERT INTO ConfigNfe (Pais, CodPais, CRT, NatOp, [Mod], Serie, TipoNF, TipoImp, TipoEmi, TipoAmb, FinNfe, ProcEmi, VerProc, ModFrete, VersaoCce, TZDCce, " &
                                              "TipoEventoCce, DescEventoCce, CondUsoCce, TipoAmbCce, Email, VersaoXml, IndFinal, IndPres, IdDest, Mensalista, Padrao, CodConfig) " &
-                                             "SELECT Pais, CodPais, CRT, NatOp, Mod, Serie, TipoNF, TipoImp, TipoEmi, TipoAmb, FinNfe, ProcEmi, VerProc, ModFrete, VersaoCce, TZDCce, " &
+                                             "SELECT Pais, CodPais, CRT, NatOp, [Mod], Serie, TipoNF, TipoImp, TipoEmi, TipoAmb, FinNfe, ProcEmi, VerProc, ModFrete, VersaoCce, TZDCce, " &
                                              "TipoEventoCce, DescEventoCce, CondUsoCce, TipoAmbCce, Email, VersaoXml, IndFinal, IndPres, IdDest, Mensalista, @p0, @p1 FROM ConfigNfe where Codigo = @p2", False, CodConfig, intModelo) Then Exit Sub
             intCodigo = CInt(clsSqlParametros.CarregarTabela("SELECT MAX(Codigo) AS Codigo FROM ConfigNfe").Rows(0)("Codigo"))
         End If

@@ -1074,7 +1074,8 @@ Namespace DevExpress.XtraBars
                 If b.IsStatusBar Then
                     strip = New StatusStrip() With {.SizingGrip = False}
                 ElseIf b.IsMainMenu Then
-                    strip = New MenuStrip()
+                    ' A plain strip: a MenuStrip would take the Alt key from the form's editors.
+                    strip = New ToolStrip() With {.GripStyle = ToolStripGripStyle.Hidden, .RenderMode = ToolStripRenderMode.System}
                 Else
                     strip = New ToolStrip() With {.GripStyle = ToolStripGripStyle.Hidden}
                 End If

@@ -885,6 +885,15 @@ Namespace DevExpress.XtraEditors
             MyBase.OnKeyDown(e)
         End Sub
 
+        ' Alt+Down is taken for menu keys before KeyDown on some platforms, so it is caught here too.
+        Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
+            If keyData = (Keys.Alt Or Keys.Down) Then
+                ShowPopup()
+                Return True
+            End If
+            Return MyBase.ProcessCmdKey(msg, keyData)
+        End Function
+
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
             MyBase.OnMouseDown(e)
             If IsTextReadOnly() AndAlso e.Button = MouseButtons.Left AndAlso (Date.Now - m_closedAt).TotalMilliseconds > 200 Then ShowPopup()

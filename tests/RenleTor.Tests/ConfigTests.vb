@@ -25,6 +25,20 @@ Public Class ConfigTests
         End Using
     End Function
 
+    ' The first row's values joined with "|".
+    Private Shared Function Linha(comando As String, ParamArray valores() As Object) As String
+        Using cn As New SqlConnection(RenleTor.modFuncoes.StringDeConexao), cmd As New SqlCommand(comando, cn)
+            For i = 0 To valores.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, valores(i))
+            Next
+            cn.Open()
+            Using dr = cmd.ExecuteReader()
+                dr.Read()
+                Return String.Join("|", Enumerable.Range(0, dr.FieldCount).Select(Function(i) dr(i).ToString()))
+            End Using
+        End Using
+    End Function
+
     Private Shared Function Abrir(nome As String) As Form
         Dim meu = GetType(RenleTor.MDI).Assembly.GetType("RenleTor.My.MyProject")
         Dim forms = meu.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
@@ -67,9 +81,11 @@ Public Class ConfigTests
                 While dr.Read() : padroes.Add(dr.GetInt32(0)) : End While
             End Using
         End Using
+        Dim trabalho = Environment.CurrentDirectory
         Try
             Sta(corpo)
         Finally
+            Environment.CurrentDirectory = trabalho
             For Each t In {"TotalNfe", "ItensNfe", "RefNfe", "VolumeNfe", "DuplicataNfe", "Ordens"}
                 Sql("DELETE FROM " & t & " WHERE CodConfig = @p0", CodConfig)
             Next
@@ -81,6 +97,10 @@ Public Class ConfigTests
                 Sql("UPDATE ConfigNfe SET Padrao = 1 WHERE Codigo = @p0", c)
             Next
             Try
+                ' The logo test's file, named relative to the folder (see there).
+                Environment.CurrentDirectory = Pasta
+                File.Delete("Arquivos\logo.jpg")
+                Environment.CurrentDirectory = trabalho
                 Directory.Delete(Pasta, True)
             Catch
             End Try
@@ -102,9 +122,7 @@ Public Class ConfigTests
                       Clicar(f, "btnSalvar")
                       Assert.Contains("Configurações do emitente salvas com sucesso!", r.Todas())
                       f.Close()
-                      Assert.Equal("7|1|RJ|33|True", String.Join("|", Sql("SELECT Serie FROM ConfigNfe WHERE Codigo = @p0", CodEmitente), Sql("SELECT TipoAmb FROM ConfigNfe WHERE Codigo = @p0", CodEmitente),
-                                                                   Sql("SELECT UF FROM ConfigNfe WHERE Codigo = @p0", CodEmitente), Sql("SELECT CodUF FROM ConfigNfe WHERE Codigo = @p0", CodEmitente),
-                                                                   Sql("SELECT Padrao FROM ConfigNfe WHERE Codigo = @p0", CodEmitente)))
+                      Assert.Equal("7|1|RJ|33|True", Linha("SELECT Serie, TipoAmb, UF, CodUF, Padrao FROM ConfigNfe WHERE Codigo = @p0", CodEmitente))
                       Dim nfe = Abrir("frmEmisaoNfe")
                       Assert.Equal("7", Membro(nfe, "txtSerie").Text)
                       Assert.Equal("1 - Produção", Membro(nfe, "cboTipoAmb").Text)
@@ -130,10 +148,8 @@ Public Class ConfigTests
                       Clicar(f, "btnSalvar")
                       f.Close()
                   End Using
-                  Dim novo = CInt(Sql("SELECT Codigo FROM ConfigNfe WHERE Razao = @p0", Marca & " FILIAL"))
-                  Assert.Equal("1|1|1|3.10|9|0|2|" & CodConfig, String.Join("|", {"IndFinal", "IndPres", "IdDest", "VersaoXml", "ModFrete", "ProcEmi", "TipoAmb", "CodConfig"}.Select(Function(c) Sql("SELECT " & c & " FROM ConfigNfe WHERE Codigo = @p0", novo))))
-                  Assert.Equal("11.222.333/0002-62", Sql("SELECT CNPJ FROM ConfigNfe WHERE Codigo = @p0", novo))
-                  Assert.False(CBool(Sql("SELECT Padrao FROM ConfigNfe WHERE Codigo = @p0", novo)))
+                  Assert.Equal("11.222.333/0002-62|1|1|1|3.10|9|0|2|False|" & CodConfig,
+                               Linha("SELECT CNPJ, IndFinal, IndPres, IdDest, VersaoXml, ModFrete, ProcEmi, TipoAmb, Padrao, CodConfig FROM ConfigNfe WHERE Razao = @p0", Marca & " FILIAL"))
               End Sub)
     End Sub
 
@@ -148,7 +164,11 @@ Public Class ConfigTests
         End Using
         Try
             Rodar(Sub()
-                      Dim destino = Pasta & "/Arquivos\logo.jpg"
+                      ' A folder relative to the working folder, as Config keeps it ("NFe\Remessas"); the
+                      ' program joins names with "\", which Linux keeps in the file name.
+                      Environment.CurrentDirectory = Pasta
+                      RenleTor.modFuncoes.PastaRemessas = "Remessas"
+                      Dim passos As New List(Of String)
                       Dim parar = False
                       Dim usuario As New Thread(Sub()
                                                     Do Until parar
@@ -156,7 +176,7 @@ Public Class ConfigTests
                                                         Try
                                                             ' Only the window on top: a click that opens another dialog returns later.
                                                             Dim d = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Visible AndAlso x.Modal)
-                                                            If d IsNot Nothing Then d.BeginInvoke(New Action(Sub() Usar(d, origem, destino)))
+                                                            If d IsNot Nothing Then d.BeginInvoke(New Action(Sub() Usar(d, origem, passos)))
                                                         Catch
                                                         End Try
                                                     Loop
@@ -170,10 +190,12 @@ Public Class ConfigTests
                           parar = True
                           usuario.Join(2000)
                       End Try
-                      Assert.True(File.Exists(destino))
-                      Using logo = Image.FromFile(destino)
-                          Assert.Equal(New Size(180, 151), logo.Size)
-                          Assert.Equal(Imaging.ImageFormat.Jpeg.Guid, logo.RawFormat.Guid)
+                      Assert.Equal({"Carregar", "Abrir", "Salvar"}, passos)
+                      Dim logo = RenleTor.modFuncoes.PastaRemessas.Replace("Remessas", "Arquivos") & "\logo.jpg"
+                      Assert.True(File.Exists(logo))
+                      Using img = Image.FromFile(logo)
+                          Assert.Equal(New Size(180, 151), img.Size)
+                          Assert.Equal(Imaging.ImageFormat.Jpeg.Guid, img.RawFormat.Guid)
                       End Using
                   End Sub)
         Finally
@@ -182,28 +204,22 @@ Public Class ConfigTests
     End Sub
 
     ' The user at frmLogo: Carregar, the picture's name typed in the file dialog, then Salvar and close.
-    Private Shared Sub Usar(d As Form, origem As String, destino As String)
-        Console.WriteLine("USAR " & d.GetType().FullName & " " & d.Text & " " & If(TypeOf d Is RenleTor.frmLogo, CStr(CType(Membro(d, "picLogo"), PictureBox).Image IsNot Nothing), ""))
-        AddHandler Application.ThreadException, Sub(s, e) Console.WriteLine("EXC " & e.Exception.ToString())
+    Private Shared Sub Usar(d As Form, origem As String, passos As List(Of String))
         If TypeOf d Is RenleTor.frmLogo Then
-            Dim pic = CType(Membro(d, "picLogo"), PictureBox)
-            If pic.Image Is Nothing Then
+            If CType(Membro(d, "picLogo"), PictureBox).Image Is Nothing Then
+                If passos.Contains("Carregar") Then Exit Sub
+                passos.Add("Carregar")
                 Clicar(d, "SimpleButton2")
-            ElseIf Not File.Exists(destino) Then
-                Try
-                    d.GetType().GetMethod("SimpleButton1_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(d, {Nothing, Nothing})
-                Catch ex As Exception
-                    Console.WriteLine("EXC " & ex.ToString())
-                End Try
-                Console.WriteLine(String.Join(",", Directory.GetFileSystemEntries(Path.GetDirectoryName(Path.GetDirectoryName(destino)))) & " dest=" & destino & " rem=" & RenleTor.modFuncoes.PastaRemessas)
+            ElseIf Not passos.Contains("Salvar") Then
+                passos.Add("Salvar")
+                Clicar(d, "SimpleButton1")
             Else
                 d.Close()
             End If
-        Else
-            ' The file dialog: the name goes in its name box and the dialog is accepted.
-            Dim caixa = Controles(d).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
-            If caixa Is Nothing Then d.Close() : Exit Sub
-            caixa.Text = origem
+        ElseIf Not passos.Contains("Abrir") Then
+            ' The file dialog: the name goes in its editable name box and the dialog is accepted.
+            passos.Add("Abrir")
+            Controles(d).OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = origem
             CType(Controles(d).First(Function(c) TypeOf c Is Button AndAlso {"Open", "Abrir"}.Contains(c.Text.Replace("&", ""))), Button).PerformClick()
         End If
     End Sub
