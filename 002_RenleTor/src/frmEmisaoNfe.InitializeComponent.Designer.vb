@@ -234,7 +234,6 @@ Partial Class frmEmisaoNfe
         Me.GaugeControl3 = New DevExpress.XtraGauges.Win.GaugeControl()
         Me.txtTotalAproximado = New DevExpress.XtraGauges.Win.Gauges.Digital.DigitalGauge()
         Me.DigitalBackgroundLayerComponent4 = New DevExpress.XtraGauges.Win.Gauges.Digital.DigitalBackgroundLayerComponent()
-        Me.LabelControl119 = New DevExpress.XtraEditors.LabelControl()
         Me.GaugeControl2 = New DevExpress.XtraGauges.Win.GaugeControl()
         Me.txtTotProd = New DevExpress.XtraGauges.Win.Gauges.Digital.DigitalGauge()
         Me.DigitalBackgroundLayerComponent2 = New DevExpress.XtraGauges.Win.Gauges.Digital.DigitalBackgroundLayerComponent()
@@ -1836,7 +1835,7 @@ Partial Class frmEmisaoNfe
         Me.txtChaveDeAcesso.Location = New System.Drawing.Point(696, 10)
         Me.txtChaveDeAcesso.Name = "txtChaveDeAcesso"
         Me.txtChaveDeAcesso.Properties.ReadOnly = True
-        Me.txtChaveDeAcesso.Size = New System.Drawing.Size(280, 20)
+        Me.txtChaveDeAcesso.Size = New System.Drawing.Size(250, 20)
         Me.txtChaveDeAcesso.TabIndex = 5
         '
         'LabelControl26
@@ -1949,34 +1948,34 @@ Partial Class frmEmisaoNfe
         Me.cboTipoImp.Location = New System.Drawing.Point(225, 66)
         Me.cboTipoImp.Name = "cboTipoImp"
         Me.cboTipoImp.Properties.Items.AddRange(New Object() {"1 - Retrato", "2 - Paisagem"})
-        Me.cboTipoImp.Size = New System.Drawing.Size(100, 20)
+        Me.cboTipoImp.Size = New System.Drawing.Size(95, 20)
         Me.cboTipoImp.TabIndex = 13
         '
         'LabelControl17
         '
-        Me.LabelControl17.Location = New System.Drawing.Point(339, 69)
+        Me.LabelControl17.Location = New System.Drawing.Point(334, 69)
         Me.LabelControl17.Name = "LabelControl17"
         Me.LabelControl17.Size = New System.Drawing.Size(55, 13)
         Me.LabelControl17.Text = "Emissão"
         '
         'cboTipoEmi
         '
-        Me.cboTipoEmi.Location = New System.Drawing.Point(398, 66)
+        Me.cboTipoEmi.Location = New System.Drawing.Point(393, 66)
         Me.cboTipoEmi.Name = "cboTipoEmi"
         Me.cboTipoEmi.Properties.Items.AddRange(New Object() {"1 - Normal", "2 - Contingência FS", "3 - Contingência SCAN", "4 - Contingência DPEC", "5 - Contingência FS-DA", "6 - Contingência SVC-AN", "7 - Contingência SVC-RS"})
-        Me.cboTipoEmi.Size = New System.Drawing.Size(160, 20)
+        Me.cboTipoEmi.Size = New System.Drawing.Size(140, 20)
         Me.cboTipoEmi.TabIndex = 14
         '
         'LabelControl18
         '
-        Me.LabelControl18.Location = New System.Drawing.Point(572, 69)
+        Me.LabelControl18.Location = New System.Drawing.Point(547, 69)
         Me.LabelControl18.Name = "LabelControl18"
         Me.LabelControl18.Size = New System.Drawing.Size(62, 13)
         Me.LabelControl18.Text = "Ambiente"
         '
         'cboTipoAmb
         '
-        Me.cboTipoAmb.Location = New System.Drawing.Point(638, 66)
+        Me.cboTipoAmb.Location = New System.Drawing.Point(613, 66)
         Me.cboTipoAmb.Name = "cboTipoAmb"
         Me.cboTipoAmb.Properties.Items.AddRange(New Object() {"1 - Produção", "2 - Homologação"})
         Me.cboTipoAmb.Size = New System.Drawing.Size(120, 20)
@@ -1984,17 +1983,17 @@ Partial Class frmEmisaoNfe
         '
         'LabelControl19
         '
-        Me.LabelControl19.Location = New System.Drawing.Point(772, 69)
+        Me.LabelControl19.Location = New System.Drawing.Point(747, 69)
         Me.LabelControl19.Name = "LabelControl19"
         Me.LabelControl19.Size = New System.Drawing.Size(66, 13)
         Me.LabelControl19.Text = "Finalidade"
         '
         'cboFinalidade
         '
-        Me.cboFinalidade.Location = New System.Drawing.Point(842, 66)
+        Me.cboFinalidade.Location = New System.Drawing.Point(817, 66)
         Me.cboFinalidade.Name = "cboFinalidade"
         Me.cboFinalidade.Properties.Items.AddRange(New Object() {"1 - NF-e normal", "2 - NF-e complementar", "3 - NF-e de ajuste"})
-        Me.cboFinalidade.Size = New System.Drawing.Size(150, 20)
+        Me.cboFinalidade.Size = New System.Drawing.Size(140, 20)
         Me.cboFinalidade.TabIndex = 16
         '
         'LabelControl27
@@ -2484,74 +2483,74 @@ Partial Class frmEmisaoNfe
         Me.txtCodPro.Location = New System.Drawing.Point(58, 28)
         Me.txtCodPro.Name = "txtCodPro"
         Me.txtCodPro.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.txtCodPro.Size = New System.Drawing.Size(100, 20)
+        Me.txtCodPro.Size = New System.Drawing.Size(90, 20)
         Me.txtCodPro.TabIndex = 0
         Me.txtCodPro.Tag = "Código do produto"
         '
         'LabelControl105
         '
-        Me.LabelControl105.Location = New System.Drawing.Point(172, 31)
+        Me.LabelControl105.Location = New System.Drawing.Point(162, 31)
         Me.LabelControl105.Name = "LabelControl105"
         Me.LabelControl105.Size = New System.Drawing.Size(55, 13)
         Me.LabelControl105.Text = "Produto"
         '
         'txtNomePro
         '
-        Me.txtNomePro.Location = New System.Drawing.Point(231, 28)
+        Me.txtNomePro.Location = New System.Drawing.Point(221, 28)
         Me.txtNomePro.Name = "txtNomePro"
-        Me.txtNomePro.Size = New System.Drawing.Size(200, 20)
+        Me.txtNomePro.Size = New System.Drawing.Size(170, 20)
         Me.txtNomePro.TabIndex = 1
         Me.txtNomePro.Tag = "Produto"
         '
         'LabelControl106
         '
-        Me.LabelControl106.Location = New System.Drawing.Point(445, 31)
+        Me.LabelControl106.Location = New System.Drawing.Point(405, 31)
         Me.LabelControl106.Name = "LabelControl106"
         Me.LabelControl106.Size = New System.Drawing.Size(30, 13)
         Me.LabelControl106.Text = "Qtd."
         '
         'txtQtd
         '
-        Me.txtQtd.Location = New System.Drawing.Point(479, 28)
+        Me.txtQtd.Location = New System.Drawing.Point(439, 28)
         Me.txtQtd.Name = "txtQtd"
-        Me.txtQtd.Size = New System.Drawing.Size(60, 20)
+        Me.txtQtd.Size = New System.Drawing.Size(55, 20)
         Me.txtQtd.TabIndex = 2
         Me.txtQtd.Tag = "Quantidade"
         '
         'LabelControl107
         '
-        Me.LabelControl107.Location = New System.Drawing.Point(553, 31)
+        Me.LabelControl107.Location = New System.Drawing.Point(508, 31)
         Me.LabelControl107.Name = "LabelControl107"
         Me.LabelControl107.Size = New System.Drawing.Size(37, 13)
         Me.LabelControl107.Text = "Valor"
         '
         'txtValor
         '
-        Me.txtValor.Location = New System.Drawing.Point(594, 28)
+        Me.txtValor.Location = New System.Drawing.Point(549, 28)
         Me.txtValor.Name = "txtValor"
-        Me.txtValor.Size = New System.Drawing.Size(70, 20)
+        Me.txtValor.Size = New System.Drawing.Size(65, 20)
         Me.txtValor.TabIndex = 3
         Me.txtValor.Tag = "Valor"
         '
         'btnAdd
         '
-        Me.btnAdd.Location = New System.Drawing.Point(678, 27)
+        Me.btnAdd.Location = New System.Drawing.Point(628, 27)
         Me.btnAdd.Name = "btnAdd"
-        Me.btnAdd.Size = New System.Drawing.Size(62, 23)
+        Me.btnAdd.Size = New System.Drawing.Size(58, 23)
         Me.btnAdd.TabIndex = 4
         Me.btnAdd.Text = "Incluir"
         '
         'btnDelete
         '
-        Me.btnDelete.Location = New System.Drawing.Point(754, 27)
+        Me.btnDelete.Location = New System.Drawing.Point(700, 27)
         Me.btnDelete.Name = "btnDelete"
-        Me.btnDelete.Size = New System.Drawing.Size(62, 23)
+        Me.btnDelete.Size = New System.Drawing.Size(58, 23)
         Me.btnDelete.TabIndex = 5
         Me.btnDelete.Text = "Excluir"
         '
         'btnDetalhar
         '
-        Me.btnDetalhar.Location = New System.Drawing.Point(830, 27)
+        Me.btnDetalhar.Location = New System.Drawing.Point(772, 27)
         Me.btnDetalhar.Name = "btnDetalhar"
         Me.btnDetalhar.Size = New System.Drawing.Size(62, 23)
         Me.btnDetalhar.TabIndex = 6
@@ -2559,7 +2558,7 @@ Partial Class frmEmisaoNfe
         '
         'btnCadProd
         '
-        Me.btnCadProd.Location = New System.Drawing.Point(906, 27)
+        Me.btnCadProd.Location = New System.Drawing.Point(848, 27)
         Me.btnCadProd.Name = "btnCadProd"
         Me.btnCadProd.Size = New System.Drawing.Size(66, 23)
         Me.btnCadProd.TabIndex = 7
@@ -2570,7 +2569,6 @@ Partial Class frmEmisaoNfe
         Me.GroupControl1.Controls.Add(Me.grpVal)
         Me.GroupControl1.Controls.Add(Me.pcLinha)
         Me.GroupControl1.Controls.Add(Me.GaugeControl2)
-        Me.GroupControl1.Controls.Add(Me.LabelControl119)
         Me.GroupControl1.Controls.Add(Me.GaugeControl3)
         Me.GroupControl1.Controls.Add(Me.lblTotalAproximado)
         Me.GroupControl1.Controls.Add(Me.gauMobra)
@@ -2675,14 +2673,6 @@ Partial Class frmEmisaoNfe
         Me.DigitalBackgroundLayerComponent4.Name = "DigitalBackgroundLayerComponent4"
         Me.DigitalBackgroundLayerComponent4.ShapeType = DevExpress.XtraGauges.Core.Model.DigitalBackgroundShapeSetType.Style1
         Me.DigitalBackgroundLayerComponent4.ZOrder = 1000
-        '
-        'LabelControl119
-        '
-        Me.LabelControl119.Location = New System.Drawing.Point(10, 190)
-        Me.LabelControl119.Name = "LabelControl119"
-        Me.LabelControl119.Size = New System.Drawing.Size(127, 13)
-        Me.LabelControl119.Text = "Total sem desconto"
-        Me.LabelControl119.Visible = False
         '
         'GaugeControl2
         '
@@ -5475,5 +5465,4 @@ Partial Class frmEmisaoNfe
     Friend WithEvents LabelControl116 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LabelControl117 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LabelControl118 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LabelControl119 As DevExpress.XtraEditors.LabelControl
 End Class

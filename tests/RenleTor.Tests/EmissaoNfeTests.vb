@@ -41,8 +41,7 @@ Public Class EmissaoNfeTests
 
     ' A store whose default issuer is a new ConfigNfe row (homologation, layout 3.10, the test
     ' certificate), two products with their tax rows, and the globals the login and MDI leave set.
-    Private Shared Function Preparar() As Cenario
-        Dim c As New Cenario
+    Private Shared Sub Preparar(c As Cenario)
         Dim marca = "NFT" & Sorteio.Next(100000, 999999)
         Sql("INSERT INTO Config (Empresa, Descricao, CaminhoPastaNotaNfe, Mensalista, EstoqueSomado, ValorAproximado) VALUES ('EMPRESA TESTE', @p0, '', 0, 0, 0)", marca)
         c.CodConfig = CInt(Sql("SELECT Codigo FROM Config WHERE Descricao = @p0", marca))
@@ -82,21 +81,20 @@ Public Class EmissaoNfeTests
         For Each nome In {"WebServices.xml", "WebServices_3.10.xml"}
             File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, nome), servicos & "\" & nome, True)
         Next
-        Return c
-    End Function
+    End Sub
 
     Private Shared Sub Apagar(c As Cenario)
-        For Each tabela In {"TotalNfe", "ItensNfe", "RefNfe", "VolumeNfe", "DuplicataNfe"}
-            Sql("DELETE FROM " & tabela & " WHERE CodEmitente = @p0", c.CodEmitente)
-        Next
-        Sql("DELETE FROM Ordens WHERE CodEmitente = @p0", c.CodEmitente)
+        If c.CodEmitente <> 0 Then
+            For Each tabela In {"TotalNfe", "ItensNfe", "RefNfe", "VolumeNfe", "DuplicataNfe", "Ordens", "ConfigNfe"}
+                Sql("DELETE FROM " & tabela & If(tabela = "ConfigNfe", " WHERE Codigo = @p0", " WHERE CodEmitente = @p0"), c.CodEmitente)
+            Next
+        End If
         For Each aut In c.CodigosAut
             Sql("DELETE FROM Tributos WHERE CodProd = @p0", CInt(aut))
             Sql("DELETE FROM Nfe WHERE CodProd = @p0", CInt(aut))
             Sql("DELETE FROM Produto WHERE CodigoAut = @p0", aut)
         Next
-        Sql("DELETE FROM ConfigNfe WHERE Codigo = @p0", c.CodEmitente)
-        Sql("DELETE FROM Config WHERE Codigo = @p0", c.CodConfig)
+        If c.CodConfig <> 0 Then Sql("DELETE FROM Config WHERE Codigo = @p0", c.CodConfig)
     End Sub
 
     ' The screen as MDI.ChecarBotao opens it from "Emitir NF-e" (default instance, Tag CADASTRA).
@@ -140,8 +138,9 @@ Public Class EmissaoNfeTests
     <Fact>
     Public Sub RascunhoSalvoERetomado()
         Sta(Sub()
-                Dim c = Preparar()
+                Dim c As New Cenario
                 Try
+                    Preparar(c)
                     Using r As New Respondedor("OK")
                         Dim f = Abrir()
                         Preencher(f, c)
@@ -175,8 +174,9 @@ Public Class EmissaoNfeTests
     <Fact>
     Public Sub EmissaoAteOXml()
         Sta(Sub()
-                Dim c = Preparar()
+                Dim c As New Cenario
                 Try
+                    Preparar(c)
                     Dim arquivo As String
                     Using r As New Respondedor("Fechar", "OK")
                         Dim f = Abrir()
@@ -218,8 +218,9 @@ Public Class EmissaoNfeTests
     <Fact>
     Public Sub EmitirSemDestinatario()
         Sta(Sub()
-                Dim c = Preparar()
+                Dim c As New Cenario
                 Try
+                    Preparar(c)
                     Using r As New Respondedor("OK")
                         Dim f = Abrir()
                         Preencher(f, c)
