@@ -4,6 +4,7 @@ Imports System.Threading
 
 ' Customers, suppliers and carriers (frmCadCliente, frmCadFornecedor): registered in their forms and
 ' picked from the NF-e screen, which reads the chosen row back through CodigoDoCliente/CodigoDoFornecedor.
+<Collection("Programa")>
 Public Class CadastroTests
     Implements IDisposable
 

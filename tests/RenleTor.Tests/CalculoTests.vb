@@ -6,6 +6,7 @@ Imports System.Threading
 ' and interstate share from the product's Tributos/Nfe rows through the calculators; the item detail
 ' (btnDetalhar -> frmDetProduto) recomputes an item and writes it back to the screen's grid; the product
 ' picker, the nature-of-operation register and the additional-information text feed the screen.
+<Collection("Programa")>
 Public Class CalculoTests
 
     Private ReadOnly CodInterno As String = "CALC" & Guid.NewGuid().ToString("N").Substring(0, 8)
@@ -78,24 +79,11 @@ Public Class CalculoTests
         Return CDec(r(coluna).ToString)
     End Function
 
-    ' The database as the first login leaves it (clsBanco.GerenciaTabelas adds the Nfe/ItensNfe
-    ' columns of the later NF-e layouts that the item rows read).
-    Private Shared Sub BancoAtualizado()
-        If RenleTor.clsFuncoes.CarregarDataTable("SELECT Column_Name FROM information_schema.Columns WHERE Table_Name = 'Nfe' AND Column_Name = 'Cest'").Rows.Count > 0 Then Exit Sub
-        Dim ajustes = CType(GetType(RenleTor.dsJalteTor).Assembly.GetType("RenleTor.My.MySettings").GetProperty("Default").GetValue(Nothing), System.Configuration.ApplicationSettingsBase)
-        ajustes("StringMySQL") = "server=127.0.0.1;port=3306;User Id=app_user;Password=YOUR_PASSWORD;database=renletor_mysql"
-        Dim versao = RenleTor.clsFuncoes.CarregarDataTable("SELECT VerProc FROM ConfigNfe")
-        RenleTor.modFuncoes.VersaoDoSistemaBanco = If(versao.Rows.Count > 0 AndAlso versao.Rows(0)(0).ToString <> "", versao.Rows(0)(0).ToString, "1.0.0")
-        Using r As New Respondedor("OK")
-            Sta(Sub() RenleTor.clsBanco.GerenciaTabelas())
-        End Using
-    End Sub
 
     ' Runs a test on the screen (Commerce segment) with a product of its own.
     Private Sub Rodar(corpo As Action(Of Object))
         RenleTor.modFuncoes.NanoBanco = "0"
         RenleTor.modFuncoes.NanoSegmento = "1"
-        BancoAtualizado()
         Executar("INSERT INTO Produto (Nome, UnidadeMedida, Valor, CodigoInterno, CodigoBarra, Tipo, CodConfig) VALUES ('Produto de teste', 'UN', 1000, @p0, '', 'VENDA', 1)", CodInterno)
         CodProd = CInt(Executar("SELECT Codigo FROM Produto WHERE CodigoInterno = @p0", CodInterno))
         Try

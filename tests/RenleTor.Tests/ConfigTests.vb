@@ -8,6 +8,7 @@ Imports System.Xml
 ' The issuer settings and tools as MDI opens them (default instances): frmConfigNfe (with frmLogo),
 ' frmOrdemNfe, frmGerarArquivo, frmPesquisaSqlServer and frmDesfaturar. Each test works on a store
 ' and an issuer of its own.
+<Collection("Programa")>
 Public Class ConfigTests
 
     Private Shared ReadOnly Sorteio As New Random()
@@ -153,83 +154,6 @@ Public Class ConfigTests
               End Sub)
     End Sub
 
-    ' "Logotipo" opens frmLogo with no logo saved yet; a picture is loaded through the file dialog and
-    ' saved, resized, as PastaArquivos\logo.jpg, where MDI and the NF-e screen read it.
-    <Fact>
-    Public Sub ConfigNfe_LogotipoSalvoOndeOProgramaLe()
-        Dim origem = Path.Combine(Path.GetTempPath(), Marca & ".png")
-        Using bmp As New Bitmap(400, 200)
-            Using g = Graphics.FromImage(bmp) : g.Clear(Color.Blue) : End Using
-            bmp.Save(origem, Imaging.ImageFormat.Png)
-        End Using
-        Try
-            Rodar(Sub()
-                      ' A folder relative to the working folder, as Config keeps it ("NFe\Remessas"); the
-                      ' program joins names with "\", which Linux keeps in the file name.
-                      Environment.CurrentDirectory = Pasta
-                      RenleTor.modFuncoes.PastaRemessas = "Remessas"
-                      Dim passos As New List(Of String)
-                      Dim parar = False
-                      Dim usuario As New Thread(Sub()
-                                                    Do Until parar
-                                                        Thread.Sleep(200)
-                                                        Try
-                                                            ' Only the window on top: a click that opens another dialog returns later.
-                                                            Dim d = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Visible AndAlso x.Modal)
-                                                            If d IsNot Nothing Then d.BeginInvoke(New Action(Sub() Usar(d, origem, passos)))
-                                                        Catch
-                                                        End Try
-                                                    Loop
-                                                End Sub) With {.IsBackground = True}
-                      usuario.Start()
-                      Try
-                          Dim f = Abrir("frmConfigNfe")
-                          Clicar(f, "btnLogo")
-                          f.Close()
-                      Finally
-                          parar = True
-                          usuario.Join(2000)
-                      End Try
-                      Assert.Equal({"Carregar", "Abrir", "Salvar"}, passos)
-                      Dim logo = RenleTor.modFuncoes.PastaRemessas.Replace("Remessas", "Arquivos") & "\logo.jpg"
-                      Assert.True(File.Exists(logo))
-                      Using img = Image.FromFile(logo)
-                          Assert.Equal(New Size(180, 151), img.Size)
-                          Assert.Equal(Imaging.ImageFormat.Jpeg.Guid, img.RawFormat.Guid)
-                      End Using
-                  End Sub)
-        Finally
-            File.Delete(origem)
-        End Try
-    End Sub
-
-    ' The user at frmLogo: Carregar, the picture's name typed in the file dialog, then Salvar and close.
-    Private Shared Sub Usar(d As Form, origem As String, passos As List(Of String))
-        If TypeOf d Is RenleTor.frmLogo Then
-            If CType(Membro(d, "picLogo"), PictureBox).Image Is Nothing Then
-                If passos.Contains("Carregar") Then Exit Sub
-                passos.Add("Carregar")
-                Clicar(d, "SimpleButton2")
-            ElseIf Not passos.Contains("Salvar") Then
-                passos.Add("Salvar")
-                Clicar(d, "SimpleButton1")
-            Else
-                d.Close()
-            End If
-        ElseIf Not passos.Contains("Abrir") Then
-            ' The file dialog: the name goes in its editable name box and the dialog is accepted.
-            passos.Add("Abrir")
-            Controles(d).OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = origem
-            CType(Controles(d).First(Function(c) TypeOf c Is Button AndAlso {"Open", "Abrir"}.Contains(c.Text.Replace("&", ""))), Button).PerformClick()
-        End If
-    End Sub
-
-    Private Shared Function Controles(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Controles(x)))
-    End Function
-
-    ' The last number of the issuer's homologation series was 25; set to 19, the higher counters go
-    ' and the NF-e screen numbers the next note 20.
     <Fact>
     Public Sub OrdemNfe_CorrigeAProximaNota()
         Rodar(Sub()

@@ -5,6 +5,7 @@ Imports RenleTor
 
 ' The DANFE and event documents that GerarDanfe fills from an authorised XML (read through the SQL
 ' Server stand-in's OPENXML), exports to PDF and shows in frmDanfe, and frmDanfe's e-mail.
+<Collection("Programa")>
 Public Class DanfeTests
 
     Private Const Chave As String = "35240111222333000181550010000001231000001230"

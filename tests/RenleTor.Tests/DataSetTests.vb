@@ -2,6 +2,7 @@ Imports System.Data.SqlClient
 
 ' The typed DataSet's one job in the program: frmCadProduto fills its CFOP list with
 ' CFOPTableAdapter.Fill(DsJalteTor.CFOP), reading the CFOP table of the program's database.
+<Collection("Programa")>
 Public Class DataSetTests
 
     Private Shared Function Conexao() As String

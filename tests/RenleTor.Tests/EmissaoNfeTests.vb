@@ -6,6 +6,7 @@ Imports System.Xml
 ' The NF-e screen (frmEmisaoNfe) as the issue screen opens it: a recipient and two items typed in,
 ' then Salvar (draft "PENDENTE", resumed on the next opening) or Emitir (rows saved, the XML written
 ' to PastaRemessas by Exportacao). Each test works on an issuer and a store of its own.
+<Collection("Programa")>
 Public Class EmissaoNfeTests
 
     Private Shared ReadOnly Sorteio As New Random()

@@ -1,6 +1,7 @@
 ' Cancelling an NF-e, the correction letter (CC-e) and voiding numbers, through frmCancelarNFe,
 ' frmEmissaoCce and frmInutilizacao against the SQL and SEFAZ stand-ins (stubs/services.sh), with an
 ' issuer of their own (a fresh CNPJ each run, so the SEFAZ stand-in's memory never gets in the way).
+<Collection("Programa")>
 Public Class EventoTests
     Implements IDisposable
 
@@ -31,12 +32,6 @@ Public Class EventoTests
     ' The issuer as the NF-e screen leaves it loaded (homologation, layout 3.10), in ConfigNfe.
     Public Sub New()
         RenleTor.modFuncoes.NanoBanco = "0"
-        If Sql("SELECT COUNT(*) FROM information_schema.Columns WHERE Table_Name = 'Cce' AND Column_Name = 'StatusEmitente'") = 0 Then
-            RenleTor.modFuncoes.VersaoDoSistemaBanco = "1.0.0"
-            Using r As New Respondedor("OK")
-                Sta(Sub() RenleTor.clsBanco.GerenciaTabelas())
-            End Using
-        End If
         Dim store As New System.Security.Cryptography.X509Certificates.X509Store("My", System.Security.Cryptography.X509Certificates.StoreLocation.CurrentUser)
         store.Open(System.Security.Cryptography.X509Certificates.OpenFlags.ReadOnly)
         Dim serie = store.Certificates.Cast(Of System.Security.Cryptography.X509Certificates.X509Certificate2)().First(Function(c) c.Subject.Contains("Certificado de teste")).SerialNumber

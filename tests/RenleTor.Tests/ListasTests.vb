@@ -1,5 +1,6 @@
 ' The NF-e lists (frmConNfeTotal, frmConNfeItens, frmConCce, frmConInut), each through its own search
 ' against the SQL Server stand-in, with rows of an issuer of their own in March 2001 and one in April.
+<Collection("Programa")>
 Public Class ListasTests
     Implements IDisposable
 
@@ -22,12 +23,6 @@ Public Class ListasTests
         RenleTor.modFuncoes.NanoBanco = "0"
         RenleTor.modFuncoes.CodEmitente = Emitente.ToString()
         RenleTor.modFuncoes.StatusEmitente = "HOMOLOGAÇÃO"
-        If RenleTor.clsFuncoes.CarregarDataTable("SELECT Column_Name FROM information_schema.Columns WHERE Table_Name = 'Cce' AND Column_Name = 'StatusEmitente'").Rows.Count = 0 Then
-            RenleTor.modFuncoes.VersaoDoSistemaBanco = "1.0.0"
-            Using r As New Respondedor("OK")
-                Sta(Sub() RenleTor.clsBanco.GerenciaTabelas())
-            End Using
-        End If
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

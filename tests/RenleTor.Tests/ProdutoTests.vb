@@ -5,6 +5,7 @@ Imports System.Threading
 ' The product register (frmCadProduto) driven through its own buttons: save (from the NF-e screen, Tag
 ' VENDA), edit, delete behind the administrator's password, the NF-e validation, the form's key handler
 ' and a tax set (picked with "Tributação padrão") applied to every listed product.
+<Collection("Programa")>
 Public Class ProdutoTests
 
     Private ReadOnly Marca As String = "ZZPROD" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()

@@ -5,6 +5,7 @@ Imports System.Xml
 
 ' Issuing from the NF-e screen up to SEFAZ's authorisation, a signature SEFAZ refuses, and the
 ' access-key query, against the SEFAZ stand-in of stubs/services.sh and its test certificate.
+<Collection("Programa")>
 Public Class SefazTests
 
     Private Shared ReadOnly Pasta As String = Path.Combine(Path.GetTempPath(), "renletor-sefaz-" & Guid.NewGuid().ToString("N").Substring(0, 8))
@@ -101,17 +102,6 @@ Public Class SefazTests
         Return CType(Forms("frmEmisaoNfe"), RenleTor.frmEmisaoNfe).strArquivoProcessado
     End Function
 
-    ' The database as the first login leaves it (clsBanco.GerenciaTabelas).
-    Private Shared Sub BancoAtualizado()
-        If RenleTor.clsFuncoes.CarregarDataTable("SELECT Column_Name FROM information_schema.Columns WHERE Table_Name = 'ConfigNfe' AND Column_Name = 'VersaoXml'").Rows.Count > 0 Then Exit Sub
-        Dim ajustes = CType(GetType(RenleTor.dsJalteTor).Assembly.GetType("RenleTor.My.MySettings").GetProperty("Default").GetValue(Nothing), System.Configuration.ApplicationSettingsBase)
-        ajustes("StringMySQL") = "server=127.0.0.1;port=3306;User Id=app_user;Password=YOUR_PASSWORD;database=renletor_mysql"
-        Dim versao = RenleTor.clsFuncoes.CarregarDataTable("SELECT VerProc FROM ConfigNfe")
-        RenleTor.modFuncoes.VersaoDoSistemaBanco = If(versao.Rows.Count > 0 AndAlso versao.Rows(0)(0).ToString <> "", versao.Rows(0)(0).ToString, "1.0.0")
-        Using r As New Respondedor("OK")
-            Sta(Sub() RenleTor.clsBanco.GerenciaTabelas())
-        End Using
-    End Sub
 
     ' An issuer of its own (default of the store while the test runs) issues one item to a consumer.
     ' The number the screen offers is already authorised at SEFAZ, so SalvarNotaNFE moves to the next one.
@@ -120,7 +110,6 @@ Public Class SefazTests
         RenleTor.modFuncoes.NanoSegmento = "1"
         RenleTor.modFuncoes.CodConfig = 1
         Preparar("3.10")
-        BancoAtualizado()
         Dim raiz = "4" & Sorteio.Next(1000000, 9999999) & "0001"
         Dim cnpj = raiz & Digito(raiz)
         cnpj &= Digito(cnpj)

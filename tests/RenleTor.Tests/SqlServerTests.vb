@@ -5,6 +5,7 @@ Imports RenleTor
 ' The program's database work through the SQL Server stand-in (stubs/SqlServer, started by
 ' stubs/services.sh): clsFuncoes' functions, a TableAdapter, clsBanco.GerenciaTabelas on a new
 ' database made from Schema.sql, ArquivoNfeXml's OPENXML batch, SQL errors and the online server.
+<Collection("Programa")>
 Public Class SqlServerTests
 
     Private Shared ReadOnly Marca As String = "T" & Guid.NewGuid().ToString("N").Substring(0, 8)

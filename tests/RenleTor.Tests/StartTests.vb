@@ -5,6 +5,7 @@ Imports RenleTor
 ' The program's start: frmLogin (ConfigBanco.txt mode, ValidarUsuario, GerenciaTabelas with
 ' frmAtualizarTabelas on a new database), the main window's settings load and exit, and the
 ' CPF/CNPJ check the screens call.
+<Collection("Programa")>
 Public Class StartTests
     Implements IDisposable
 

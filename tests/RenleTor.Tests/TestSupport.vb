@@ -3,6 +3,18 @@ Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
+' Every test class runs against the shared database as the first login leaves it.
+<CollectionDefinition("Programa")>
+Public Class ColecaoPrograma
+    Implements ICollectionFixture(Of BancoDoPrograma)
+End Class
+
+Public Class BancoDoPrograma
+    Public Sub New()
+        BancoAtualizado()
+    End Sub
+End Class
+
 ' What the tests share: running the program's forms on a thread of their own, and answering its modal
 ' dialogs (MsgBox, ShowDialog) from outside, as a user would.
 Public Module TestSupport
@@ -21,6 +33,20 @@ Public Module TestSupport
         t.Start()
         If Not t.Join(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("test body did not finish")
         If erro IsNot Nothing Then Throw New Exception(erro.Message, erro)
+    End Sub
+
+    ' The shared database brought up to date once, as frmLogin does at the first login
+    ' (clsBanco.GerenciaTabelas, with the reference tables read from this machine's MariaDB).
+    Public Sub BancoAtualizado()
+        RenleTor.modFuncoes.NanoBanco = "0"
+        Dim versao = RenleTor.clsFuncoes.CarregarDataTable("SELECT VerProc FROM ConfigNfe WHERE Codigo = 1")
+        If versao.Rows.Count > 0 AndAlso versao.Rows(0)(0).ToString = "2.0.5" Then Exit Sub
+        Dim ajustes = CType(GetType(RenleTor.dsJalteTor).Assembly.GetType("RenleTor.My.MySettings").GetProperty("Default").GetValue(Nothing), System.Configuration.ApplicationSettingsBase)
+        ajustes("StringMySQL") = "server=127.0.0.1;port=3306;User Id=app_user;Password=YOUR_PASSWORD;database=renletor_mysql"
+        RenleTor.modFuncoes.VersaoDoSistemaBanco = If(versao.Rows.Count > 0 AndAlso versao.Rows(0)(0).ToString <> "", versao.Rows(0)(0).ToString, "1.0.0")
+        Using r As New Respondedor("OK")
+            Sta(Sub() RenleTor.clsBanco.GerenciaTabelas())
+        End Using
     End Sub
 
     ' A Friend member (control, field or property) of the program's forms, as the form's own code sees it.

@@ -3,6 +3,7 @@ Imports System.Net
 
 ' The updater's job from its start button: download the three .gz files from the address in its
 ' settings (pointed here at a local server), unpack them beside it, remove the .gz.
+<Collection("Programa")>
 Public Class UpdaterTests
 
     Private Shared Function Gzip(dados As Byte()) As Byte()

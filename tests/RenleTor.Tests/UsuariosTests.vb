@@ -1,6 +1,7 @@
 ' Users, password, backup, licence activation and the vendor's bills (frmUsuarios, frmSenha, frmBackUP,
 ' frmDigitaCnpj, frmConBol), each through its own code against the SQL Server stand-in, whose online
 ' catalogue (the licence server) always refuses.
+<Collection("Programa")>
 Public Class UsuariosTests
     Implements IDisposable
 
