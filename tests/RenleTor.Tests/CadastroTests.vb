@@ -53,20 +53,6 @@ Public Class CadastroTests
         f.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {Nothing, Nothing})
     End Sub
 
-    ' The user, on another thread: acts on the first visible form of type T.
-    Private Shared Function Usuario(Of T As Form)(acao As Action(Of T)) As Thread
-        Dim th As New Thread(Sub()
-                                 For tentativa = 1 To 100
-                                     Thread.Sleep(100)
-                                     Dim d = Application.OpenForms.OfType(Of T)().FirstOrDefault()
-                                     If d Is Nothing OrElse Not d.Visible Then Continue For
-                                     d.Invoke(Sub() acao(d))
-                                     Exit For
-                                 Next
-                             End Sub) With {.IsBackground = True}
-        th.Start()
-        Return th
-    End Function
 
     Private Sub Preencher(f As Form, nome As String, documento As String)
         Membro(f, "txtNome").Text = nome

@@ -49,20 +49,6 @@ Public Class CalculoTests
         f.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {Nothing, Nothing})
     End Sub
 
-    ' The user, on another thread: acts on the first dialog of type T that the screen opens.
-    Private Shared Function Usuario(Of T As Form)(acao As Action(Of T)) As Thread
-        Dim th As New Thread(Sub()
-                                 For tentativa = 1 To 100
-                                     Thread.Sleep(100)
-                                     Dim d = Application.OpenForms.OfType(Of T)().FirstOrDefault()
-                                     If d Is Nothing OrElse Not d.Visible Then Continue For
-                                     d.Invoke(Sub() acao(d))
-                                     Exit For
-                                 Next
-                             End Sub) With {.IsBackground = True}
-        th.Start()
-        Return th
-    End Function
 
     ' Types the test product's code (1000,00 each), quantity 1 and presses Adicionar; returns the item.
     Private Function Item(f As Object, crt As String) As DataRow

@@ -78,7 +78,7 @@ Public Class EmissaoNfeTests
         RenleTor.modFuncoes.PastaRemessas = Pasta & "/Remessas"
         ' The program joins folders with "\": the web-service list is read from that exact name.
         Dim servicos = Pasta & "/WebServices"
-        Directory.CreateDirectory(Pasta)
+        Directory.CreateDirectory(servicos)
         For Each nome In {"WebServices.xml", "WebServices_3.10.xml"}
             File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, nome), servicos & "\" & nome, True)
         Next

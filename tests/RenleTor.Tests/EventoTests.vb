@@ -32,6 +32,7 @@ Public Class EventoTests
     ' The issuer as the NF-e screen leaves it loaded (homologation, layout 3.10), in ConfigNfe.
     Public Sub New()
         RenleTor.modFuncoes.NanoBanco = "0"
+        RenleTor.modFuncoes.CodConfig = 1
         Dim store As New System.Security.Cryptography.X509Certificates.X509Store("My", System.Security.Cryptography.X509Certificates.StoreLocation.CurrentUser)
         store.Open(System.Security.Cryptography.X509Certificates.OpenFlags.ReadOnly)
         Dim serie = store.Certificates.Cast(Of System.Security.Cryptography.X509Certificates.X509Certificate2)().First(Function(c) c.Subject.Contains("Certificado de teste")).SerialNumber

@@ -49,6 +49,26 @@ Public Module TestSupport
         End Using
     End Sub
 
+    ' The user, on another thread: acts once on the first visible form of type T. A failure there is
+    ' reported and left to the test's own checks, so it can't end the whole run.
+    Public Function Usuario(Of T As Form)(acao As Action(Of T)) As Thread
+        Dim th As New Thread(Sub()
+                                 For tentativa = 1 To 100
+                                     Thread.Sleep(100)
+                                     Try
+                                         Dim d = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                         If d Is Nothing OrElse Not d.Visible Then Continue For
+                                         d.Invoke(Sub() acao(d))
+                                     Catch ex As Exception
+                                         Console.Error.WriteLine("Usuario(" & GetType(T).Name & "): " & ex.ToString())
+                                     End Try
+                                     Exit For
+                                 Next
+                             End Sub) With {.IsBackground = True}
+        th.Start()
+        Return th
+    End Function
+
     ' A Friend member (control, field or property) of the program's forms, as the form's own code sees it.
     Public Function Membro(o As Object, nome As String) As Object
         Dim flags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.IgnoreCase
