@@ -39,14 +39,27 @@ display() {
 }
 
 run_tests() {
-  local dir="$BIN/RenleTor.Tests/debug" xml="$ART/test-results.xml"
-  rm -f "$xml"
-  ( cd "$dir" && mono xunit.console.exe RenleTor.Tests.dll -noshadow -parallel none -xml "$xml" "$@" ) || true
-  [ -f "$xml" ] || { echo "0 passed, 1 failed"; return 1; }
-  python3 - "$xml" <<'PY'
-import sys, xml.etree.ElementTree as ET
-a = ET.parse(sys.argv[1]).getroot().find('assembly')
-passed, failed = int(a.get('passed')), int(a.get('failed')) + int(a.get('errors', 0))
+  # One runner process per test class: the program keeps its session in shared globals and default
+  # form instances, so each class starts from a fresh program.
+  local dir="$BIN/RenleTor.Tests/debug" res="$ART/test-results" classe
+  rm -rf "$res"; mkdir -p "$res"
+  for classe in $(sed -n 's/^Public Class \([A-Za-z]*Tests\)\s*$/\1/p' "$ROOT"/tests/RenleTor.Tests/*.vb); do
+    ( cd "$dir" && timeout 300 mono xunit.console.exe RenleTor.Tests.dll -noshadow -parallel none \
+        -class "RenleTor.Tests.$classe" -xml "$res/$classe.xml" "$@" ) || true
+    [ -f "$res/$classe.xml" ] || echo "$classe: the runner ended without results"
+  done
+  python3 - "$res" $(sed -n 's/^Public Class \([A-Za-z]*Tests\)\s*$/\1/p' "$ROOT"/tests/RenleTor.Tests/*.vb) <<'PY'
+import sys, os, xml.etree.ElementTree as ET
+res, classes = sys.argv[1], sys.argv[2:]
+passed = failed = 0
+for c in classes:
+    f = os.path.join(res, c + ".xml")
+    if not os.path.exists(f):
+        failed += 1
+        continue
+    a = ET.parse(f).getroot().find('assembly')
+    passed += int(a.get('passed'))
+    failed += int(a.get('failed')) + int(a.get('errors', 0))
 print(f"{passed} passed, {failed} failed")
 sys.exit(1 if failed or passed == 0 else 0)
 PY
