@@ -45,7 +45,7 @@ run_tests() {
   rm -rf "$res"; mkdir -p "$res"
   for classe in $(sed -n 's/^Public Class \([A-Za-z]*Tests\)\s*$/\1/p' "$ROOT"/tests/RenleTor.Tests/*.vb); do
     ( cd "$dir" && timeout 300 mono xunit.console.exe RenleTor.Tests.dll -noshadow -parallel none \
-        -class "RenleTor.Tests.$classe" -xml "$res/$classe.xml" "$@" ) || true
+        -appdomains denied -class "RenleTor.Tests.$classe" -xml "$res/$classe.xml" "$@" ) || true
     [ -f "$res/$classe.xml" ] || echo "$classe: the runner ended without results"
   done
   python3 - "$res" $(sed -n 's/^Public Class \([A-Za-z]*Tests\)\s*$/\1/p' "$ROOT"/tests/RenleTor.Tests/*.vb) <<'PY'

@@ -15,6 +15,7 @@ Public Class EmissaoNfeTests
     Private Class Cenario
         Public CodConfig As Integer
         Public CodEmitente As Integer
+        Public Serie As Integer = Sorteio.Next(100, 900)    ' a series of its own: SEFAZ knows no key of it yet
         Public Produtos As New List(Of String)      ' codes typed in txtCodPro
         Public CodigosAut As New List(Of String)
     End Class
@@ -50,7 +51,7 @@ Public Class EmissaoNfeTests
         Sql("INSERT INTO ConfigNfe (Razao, Fantasia, CNPJ, IE, Endereco, Bairro, Numero, Cidade, CodMun, Cep, UF, CodUF, Pais, CodPais, CRT, Telefone, NatOp, Mod, Serie, " &
             "TipoNF, TipoImp, TipoEmi, TipoAmb, FinNfe, ProcEmi, VerProc, ModFrete, TZDCce, SerialName, CodConfig, Padrao, VersaoXml, IndFinal, IndPres, IdDest, PastaBackup) " &
             "VALUES (@p0, 'TESTE', '11.222.333/0001-81', '123.456.789.110', 'RUA UM', 'CENTRO', '10', 'INDAIATUBA', '3520509', '13330-000', 'SP', '35', 'BRASIL', '1058', '1', " &
-            "'1933330000', 'VENDA', '55', '1', '1', '1', '1', '2', '1', '0', '2.0.5', '9', '-03:00', @p1, @p2, 0, '3.10', '1', '1', '1', '')", marca, serial, c.CodConfig)
+            "'1933330000', 'VENDA', '55', @p3, '1', '1', '1', '2', '1', '0', '2.0.5', '9', '-03:00', @p1, @p2, 0, '3.10', '1', '1', '1', '')", marca, serial, c.CodConfig, c.Serie.ToString())
         c.CodEmitente = CInt(Sql("SELECT Codigo FROM ConfigNfe WHERE Razao = @p0", marca))
         Sql("UPDATE Config SET EmitentePadrao = @p0 WHERE Codigo = @p1", CStr(c.CodEmitente), c.CodConfig)
         Dim tipo = RenleTor.clsFuncoes.TipoDoProduto()
@@ -189,7 +190,7 @@ Public Class EmissaoNfeTests
                     ' number, emission type, code and its modulo-11 check digit.
                     Assert.StartsWith(RenleTor.modFuncoes.PastaRemessas & "\", arquivo)
                     Dim chave = arquivo.Substring(arquivo.Length - 48, 44)
-                    Assert.Equal("35" & Date.Today.ToString("yyMM") & "11222333000181" & "55001", chave.Substring(0, 25))
+                    Assert.Equal("35" & Date.Today.ToString("yyMM") & "11222333000181" & "55" & c.Serie.ToString("000"), chave.Substring(0, 25))
                     Dim soma = 0
                     For i = 0 To 42
                         soma += Val(chave(i)) * (2 + (42 - i) Mod 8)
