@@ -126,16 +126,35 @@ sefaz_build() {
 }
 # A self-signed test certificate made once (never committed), put with its key into Mono's
 # CurrentUser My store; its serial goes to run/certificado/serial.txt and to ConfigNfe.SerialName.
+chave_completa() {
+    python3 - "$1" <<'PY'
+import re, subprocess, sys
+t = subprocess.run(["openssl", "rsa", "-in", sys.argv[1], "-noout", "-text"], capture_output=True, text=True).stdout
+campos = dict(re.findall(r"^(\w+):\s*\n((?:\s+[0-9a-f:]+\n)+)", t, re.M))
+def tamanho(nome): return len(bytes.fromhex(re.sub(r"[^0-9a-f]", "", campos[nome])).lstrip(b"\0"))
+completa = tamanho("privateExponent") == 256 and all(tamanho(n) == 128 for n in ("prime1", "prime2", "exponent1", "exponent2", "coefficient"))
+sys.exit(0 if completa else 1)
+PY
+}
 certificado_criar() {
     if [ ! -f "$CERT_DIR/certificado.pfx" ]; then
         mkdir -p "$CERT_DIR"
-        openssl req -x509 -newkey rsa:2048 -nodes -days 730 -keyout "$CERT_DIR/chave.pem" -out "$CERT_DIR/certificado.pem" \
+        # Mono's key store drops a key whose private numbers are shorter than their full length: draw again.
+        until openssl genrsa -out "$CERT_DIR/chave.pem" 2048 2>/dev/null && chave_completa "$CERT_DIR/chave.pem"; do :; done
+        openssl req -x509 -new -key "$CERT_DIR/chave.pem" -nodes -days 730 -out "$CERT_DIR/certificado.pem" \
             -subj "/C=BR/O=ICP-Brasil/OU=Certificado de teste/CN=EMPRESA TESTE LTDA:11222333000181" 2>/dev/null
         openssl x509 -in "$CERT_DIR/certificado.pem" -outform DER -out "$CERT_DIR/certificado.cer"
         # Mono reads only the older PKCS#12 ciphers.
         openssl pkcs12 -export -inkey "$CERT_DIR/chave.pem" -in "$CERT_DIR/certificado.pem" -out "$CERT_DIR/certificado.pfx" \
             -passout "pass:$CERT_PASSWORD" -certpbe PBE-SHA1-3DES -keypbe PBE-SHA1-3DES -macalg sha1
     fi
+    # One test certificate in the store: those made for other working folders are taken out.
+    local f
+    for f in "$HOME"/.config/.mono/certs/My/*.cer; do
+        [ -f "$f" ] || continue
+        if openssl x509 -inform DER -in "$f" -noout -subject 2>/dev/null | grep -q "Certificado de teste" \
+            && ! cmp -s "$f" "$CERT_DIR/certificado.cer"; then rm -f "$f"; fi
+    done
     certmgr -add -c My "$CERT_DIR/certificado.cer" >/dev/null
     certmgr -importKey -c -p "$CERT_PASSWORD" My "$CERT_DIR/certificado.pfx" >/dev/null
     openssl x509 -in "$CERT_DIR/certificado.pem" -noout -serial | cut -d= -f2 >"$CERT_DIR/serial.txt"
