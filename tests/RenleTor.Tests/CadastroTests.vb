@@ -12,29 +12,19 @@ Public Class CadastroTests
     Private Const Cpf As String = "418.726.390-03"
     Private Const Cnpj As String = "27.865.757/0001-02"
 
-    Private Shared Function Executar(sql As String, ParamArray valores() As Object) As Object
-        Using cn As New SqlConnection(RenleTor.modFuncoes.StringDeConexao), cmd As New SqlCommand(sql, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     Public Sub New()
         RenleTor.modFuncoes.NanoBanco = "0"
         RenleTor.modFuncoes.NanoSegmento = "1"
         RenleTor.modFuncoes.ValidarCep = False
         Apagar()
         ' A city of the test's own, so the municipality code is looked up from it.
-        Executar("INSERT INTO Cidade (Nome, UF, CodIBGE) VALUES (@p0, 'SP', '3599999')", "CIDADE " & Marca)
+        Sql("INSERT INTO Cidade (Nome, UF, CodIBGE) VALUES (@p0, 'SP', '3599999')", "CIDADE " & Marca)
     End Sub
 
     Private Sub Apagar()
-        Executar("DELETE FROM Cliente WHERE Nome LIKE @p0 OR CPF = @p1", "%" & Marca, Cpf)
-        Executar("DELETE FROM Fornecedor WHERE Nome LIKE @p0 OR CPF = @p1", "%" & Marca, Cnpj)
-        Executar("DELETE FROM Cidade WHERE Nome = @p0", "CIDADE " & Marca)
+        Sql("DELETE FROM Cliente WHERE Nome LIKE @p0 OR CPF = @p1", "%" & Marca, Cpf)
+        Sql("DELETE FROM Fornecedor WHERE Nome LIKE @p0 OR CPF = @p1", "%" & Marca, Cnpj)
+        Sql("DELETE FROM Cidade WHERE Nome = @p0", "CIDADE " & Marca)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -48,10 +38,6 @@ Public Class CadastroTests
         Dim forms = meu.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
         Return forms.GetType().GetProperty("frmEmisaoNfe").GetValue(forms)
     End Function
-
-    Private Shared Sub Evento(f As Object, handler As String)
-        f.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {Nothing, Nothing})
-    End Sub
 
 
     Private Sub Preencher(f As Form, nome As String, documento As String)
@@ -79,7 +65,7 @@ Public Class CadastroTests
                     Evento(f, "txtNomeCli_ButtonClick")
                     u.Join()
 
-                    Dim cod = CInt(Executar("SELECT Codigo FROM Cliente WHERE Nome = @p0 AND CPF = @p1", "CLIENTE " & Marca, Cpf))
+                    Dim cod = CInt(Sql("SELECT Codigo FROM Cliente WHERE Nome = @p0 AND CPF = @p1", "CLIENTE " & Marca, Cpf))
                     Assert.Equal(cod, CInt(RenleTor.modFuncoes.CodigoDoCliente))
                     Assert.Equal("CLIENTE " & Marca, Membro(f, "txtNomeCli").Text)
                     Assert.Equal(Cpf, Membro(f, "txtCPF").Text)
@@ -106,7 +92,7 @@ Public Class CadastroTests
     <Fact>
     Public Sub Transportadora_CadastradaNoModoTransportadoraEEscolhidaNoFrete()
         ' A supplier of the same mark, which the carrier list must leave out.
-        Executar("INSERT INTO Fornecedor (Nome, CPF, Tipo) VALUES (@p0, '', 'F')", "FORNECEDOR " & Marca)
+        Sql("INSERT INTO Fornecedor (Nome, CPF, Tipo) VALUES (@p0, '', 'F')", "FORNECEDOR " & Marca)
         Sta(Sub()
                 Dim cad As New RenleTor.frmCadFornecedor
                 cad.Tag = "Transportadora"
@@ -118,7 +104,7 @@ Public Class CadastroTests
                     Assert.Contains("sucesso", r.Todas())
                 End Using
                 cad.Close()
-                Assert.Equal("T", Executar("SELECT Tipo FROM Fornecedor WHERE CPF = @p0", Cnpj))
+                Assert.Equal("T", Sql("SELECT Tipo FROM Fornecedor WHERE CPF = @p0", Cnpj))
 
                 Dim f = Tela()
                 Try
@@ -154,7 +140,7 @@ Public Class CadastroTests
                 Assert.Equal(System.Drawing.Color.Salmon, Membro(cad, "txtCPF").Properties.Appearance.BackColor)
                 cad.Close()
             End Sub)
-        Assert.Equal(0, CInt(Executar("SELECT COUNT(*) FROM Cliente WHERE Nome = @p0", "CLIENTE " & Marca)))
+        Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM Cliente WHERE Nome = @p0", "CLIENTE " & Marca)))
     End Sub
 
 End Class

@@ -12,30 +12,20 @@ Public Class CalculoTests
     Private ReadOnly CodInterno As String = "CALC" & Guid.NewGuid().ToString("N").Substring(0, 8)
     Private CodProd As Integer
 
-    Private Shared Function Executar(sql As String, ParamArray valores() As Object) As Object
-        Using cn As New SqlConnection(RenleTor.modFuncoes.StringDeConexao), cmd As New SqlCommand(sql, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     ' The product's tax rows as frmCadProduto stores them (codes and rates as text).
     Private Sub Produto(cstIpi As String, perIpi As String, cstPis As String, perPis As String, cstCofins As String, perCofins As String,
                         cst As String, icms As String, redBC As String, mvaST As String, icmsST As String, Optional perICMSUF As String = "", Optional perFCPUF As String = "")
         Apagar()
-        Executar("INSERT INTO Tributos (CodProd, CSTIPI, PerIPI, CodEnq, CSTPIS, PerPIS, CSTCOFINS, PerCOFINS) VALUES (@p0,@p1,@p2,'999',@p3,@p4,@p5,@p6)",
+        Sql("INSERT INTO Tributos (CodProd, CSTIPI, PerIPI, CodEnq, CSTPIS, PerPIS, CSTCOFINS, PerCOFINS) VALUES (@p0,@p1,@p2,'999',@p3,@p4,@p5,@p6)",
                  CodProd, cstIpi, perIpi, cstPis, perPis, cstCofins, perCofins)
-        Executar("INSERT INTO Nfe (CodProd, CST, Origem, ModBC, ICMS, RedBC, ModBCST, RedBCST, MVaST, CFOP, ICMSST, NCM, Cest, PerFCPUF, PerICMSUF) " &
+        Sql("INSERT INTO Nfe (CodProd, CST, Origem, ModBC, ICMS, RedBC, ModBCST, RedBCST, MVaST, CFOP, ICMSST, NCM, Cest, PerFCPUF, PerICMSUF) " &
                  "VALUES (@p0,@p1,'0','3',@p2,@p3,'4','',@p4,'5102',@p5,'84713012','0100100',@p6,@p7)",
                  CodProd, cst, icms, redBC, mvaST, icmsST, perFCPUF, perICMSUF)
     End Sub
 
     Private Sub Apagar()
-        Executar("DELETE FROM Tributos WHERE CodProd = @p0", CodProd)
-        Executar("DELETE FROM Nfe WHERE CodProd = @p0", CodProd)
+        Sql("DELETE FROM Tributos WHERE CodProd = @p0", CodProd)
+        Sql("DELETE FROM Nfe WHERE CodProd = @p0", CodProd)
     End Sub
 
     ' The screen as the program reaches it: the default instance on this (STA) thread.
@@ -44,10 +34,6 @@ Public Class CalculoTests
         Dim forms = meu.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
         Return forms.GetType().GetProperty("frmEmisaoNfe").GetValue(forms)
     End Function
-
-    Private Shared Sub Evento(f As Object, handler As String)
-        f.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {Nothing, Nothing})
-    End Sub
 
 
     ' Types the test product's code (1000,00 each), quantity 1 and presses Adicionar; returns the item.
@@ -70,8 +56,8 @@ Public Class CalculoTests
     Private Sub Rodar(corpo As Action(Of Object))
         RenleTor.modFuncoes.NanoBanco = "0"
         RenleTor.modFuncoes.NanoSegmento = "1"
-        Executar("INSERT INTO Produto (Nome, UnidadeMedida, Valor, CodigoInterno, CodigoBarra, Tipo, CodConfig) VALUES ('Produto de teste', 'UN', 1000, @p0, '', 'VENDA', 1)", CodInterno)
-        CodProd = CInt(Executar("SELECT Codigo FROM Produto WHERE CodigoInterno = @p0", CodInterno))
+        Sql("INSERT INTO Produto (Nome, UnidadeMedida, Valor, CodigoInterno, CodigoBarra, Tipo, CodConfig) VALUES ('Produto de teste', 'UN', 1000, @p0, '', 'VENDA', 1)", CodInterno)
+        CodProd = CInt(Sql("SELECT Codigo FROM Produto WHERE CodigoInterno = @p0", CodInterno))
         Try
             Sta(Sub()
                     Dim f = Tela()
@@ -83,7 +69,7 @@ Public Class CalculoTests
                 End Sub)
         Finally
             Apagar()
-            Executar("DELETE FROM Produto WHERE Codigo = @p0", CodProd)
+            Sql("DELETE FROM Produto WHERE Codigo = @p0", CodProd)
         End Try
     End Sub
 
@@ -210,8 +196,8 @@ Public Class CalculoTests
     <Fact>
     Public Sub NaturezaEDadosAdicionais_GravadosNosDialogosChegamATela()
         Dim natureza = "VENDA " & CodInterno
-        Dim emitente = Executar("SELECT MIN(Codigo) FROM ConfigNfe")
-        Dim obs0 = Executar("SELECT ObsCont FROM ConfigNfe WHERE Codigo = @p0", emitente)
+        Dim emitente = Sql("SELECT MIN(Codigo) FROM ConfigNfe")
+        Dim obs0 = Sql("SELECT ObsCont FROM ConfigNfe WHERE Codigo = @p0", emitente)
         Try
             Rodar(Sub(f)
                       Dim u = Usuario(Of RenleTor.frmCadNatOpe)(
@@ -233,12 +219,12 @@ Public Class CalculoTests
                           End Sub)
                       Evento(f, "btnCadInf_Click")
                       u.Join(5000)
-                      Assert.Equal("Texto " & natureza, Executar("SELECT ObsCont FROM ConfigNfe WHERE Codigo = @p0", emitente))
+                      Assert.Equal("Texto " & natureza, Sql("SELECT ObsCont FROM ConfigNfe WHERE Codigo = @p0", emitente))
                       Assert.Equal("Texto " & natureza, Membro(f, "memContribuinte").Text)
                   End Sub)
         Finally
-            Executar("DELETE FROM NatOpe WHERE Descricao = @p0", natureza)
-            Executar("UPDATE ConfigNfe SET ObsCont = @p0 WHERE Codigo = @p1", If(obs0, DBNull.Value), emitente)
+            Sql("DELETE FROM NatOpe WHERE Descricao = @p0", natureza)
+            Sql("UPDATE ConfigNfe SET ObsCont = @p0 WHERE Codigo = @p1", If(obs0, DBNull.Value), emitente)
         End Try
     End Sub
 

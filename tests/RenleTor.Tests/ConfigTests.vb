@@ -16,16 +16,6 @@ Public Class ConfigTests
     Private ReadOnly Pasta As String = Path.Combine(Path.GetTempPath(), "renletor-cfg-" & Guid.NewGuid().ToString("N").Substring(0, 8))
     Private CodConfig, CodEmitente As Integer
 
-    Private Shared Function Sql(comando As String, ParamArray valores() As Object) As Object
-        Using cn As New SqlConnection(RenleTor.modFuncoes.StringDeConexao), cmd As New SqlCommand(comando, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     ' The first row's values joined with "|".
     Private Shared Function Linha(comando As String, ParamArray valores() As Object) As String
         Using cn As New SqlConnection(RenleTor.modFuncoes.StringDeConexao), cmd As New SqlCommand(comando, cn)

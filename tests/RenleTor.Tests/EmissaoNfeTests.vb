@@ -20,16 +20,6 @@ Public Class EmissaoNfeTests
         Public CodigosAut As New List(Of String)
     End Class
 
-    Private Shared Function Sql(comando As String, ParamArray valores() As Object) As Object
-        Using cn As New SqlConnection(RenleTor.modFuncoes.StringDeConexao), cmd As New SqlCommand(comando, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     ' The serial of the test certificate that stubs/services.sh put in the user's store.
     Private Shared Function SerieDoCertificado() As String
         Dim store As New X509Store(StoreName.My, StoreLocation.CurrentUser)
@@ -108,10 +98,6 @@ Public Class EmissaoNfeTests
         f.Show()
         Return f
     End Function
-
-    Private Shared Sub Evento(f As Object, handler As String)
-        f.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {Nothing, Nothing})
-    End Sub
 
     ' A recipient typed in on the Destinatário tab and two items added on the Produtos tab.
     Private Shared Sub Preencher(f As RenleTor.frmEmisaoNfe, c As Cenario)

@@ -13,16 +13,6 @@ Public Class EventoTests
     Private ReadOnly globais As Dictionary(Of Reflection.FieldInfo, Object) =
         GetType(RenleTor.modFuncoes).GetFields().ToDictionary(Function(f) f, Function(f) f.GetValue(Nothing))
 
-    Private Shared Function Sql(comando As String, ParamArray valores() As Object) As Object
-        Using cn As New SqlClient.SqlConnection(RenleTor.modFuncoes.StringDeConexao), cmd As New SqlClient.SqlCommand(comando, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     Private Shared Function Forms(nome As String) As Object
         Dim meu = GetType(RenleTor.frmProcesNfe).Assembly.GetType("RenleTor.My.MyProject")
         Dim f = meu.GetProperty("Forms", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(Nothing)

@@ -10,24 +10,14 @@ Public Class ProdutoTests
 
     Private ReadOnly Marca As String = "ZZPROD" & Guid.NewGuid().ToString("N").Substring(0, 6).ToUpper()
 
-    Private Shared Function Executar(sql As String, ParamArray valores() As Object) As Object
-        Using cn As New SqlConnection(RenleTor.modFuncoes.StringDeConexao), cmd As New SqlCommand(sql, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
-    Private Shared Function Contar(sql As String, ParamArray valores() As Object) As Integer
-        Return CInt(Executar("SELECT COUNT(*) FROM " & sql, valores))
+    Private Shared Function Contar(resto As String, ParamArray valores() As Object) As Integer
+        Return CInt(Sql("SELECT COUNT(*) FROM " & resto, valores))
     End Function
 
     Private Function NovoProduto(sufixo As String) As Integer
-        Executar("INSERT INTO Produto (Nome, UnidadeMedida, Valor, ValorCusto, CodigoInterno, CodigoBarra, Grupo, Setor, Tipo, Inativo) " &
+        Sql("INSERT INTO Produto (Nome, UnidadeMedida, Valor, ValorCusto, CodigoInterno, CodigoBarra, Grupo, Setor, Tipo, Inativo) " &
                  "VALUES (@p0, 'UNIDADE', 15, 10, @p1, '', 'GERAL', '', 'VENDA', 'False')", Marca & " " & sufixo, Marca & sufixo)
-        Return CInt(Executar("SELECT Codigo FROM Produto WHERE CodigoInterno = @p0", Marca & sufixo))
+        Return CInt(Sql("SELECT Codigo FROM Produto WHERE CodigoInterno = @p0", Marca & sufixo))
     End Function
 
     ' Runs the body on the register as the program opens it (default instance, shown), then removes
@@ -53,10 +43,10 @@ Public Class ProdutoTests
                 End Sub)
         Finally
             For Each t In {"Nfe", "Tributos"}
-                Executar("DELETE FROM " & t & " WHERE CodProd IN (SELECT Codigo FROM Produto WHERE Nome LIKE @p0)", Marca & "%")
+                Sql("DELETE FROM " & t & " WHERE CodProd IN (SELECT Codigo FROM Produto WHERE Nome LIKE @p0)", Marca & "%")
             Next
-            Executar("DELETE FROM Produto WHERE Nome LIKE @p0", Marca & "%")
-            Executar("DELETE FROM Log WHERE Antigo LIKE @p0 OR Novo LIKE @p0", "%" & Marca & "%")
+            Sql("DELETE FROM Produto WHERE Nome LIKE @p0", Marca & "%")
+            Sql("DELETE FROM Log WHERE Antigo LIKE @p0 OR Novo LIKE @p0", "%" & Marca & "%")
         End Try
     End Sub
 
@@ -144,8 +134,8 @@ Public Class ProdutoTests
                                Dim ordens = Contar("Ordens WHERE Tabela = 'Produto'")
                                Membro(f, "btnSalvar").PerformClick()
                                Assert.Contains("Produto " & Marca & " NOVO cadastrado com sucesso!", u.Todos())
-                               Dim cod = CInt(Executar("SELECT Codigo FROM Produto WHERE Nome = @p0", Marca & " NOVO"))
-                               Dim interno = CStr(Executar("SELECT CodigoInterno FROM Produto WHERE Codigo = @p0", cod))
+                               Dim cod = CInt(Sql("SELECT Codigo FROM Produto WHERE Nome = @p0", Marca & " NOVO"))
+                               Dim interno = CStr(Sql("SELECT CodigoInterno FROM Produto WHERE Codigo = @p0", cod))
                                Assert.Equal(cod, RenleTor.modFuncoes.CodigoDoProduto)
                                Assert.True(f.IsDisposed)
                                Assert.Equal(1, Contar("Nfe WHERE CodProd = @p0 AND NCM = '84713012' AND CST = '102' AND Origem = '0' AND CFOP = '5102' AND Regime = 'Simples Nacional'", cod))
@@ -153,7 +143,7 @@ Public Class ProdutoTests
                                Assert.Equal(ordens + 1, Contar("Ordens WHERE Tabela = 'Produto'"))
                                Assert.True(Contar("Ordens WHERE Tabela = 'Produto' AND Cod = @p0", CInt(interno)) > 0)
                                Assert.Equal(1, Contar("Log WHERE Motivo = 'CADASTRO' AND Novo = @p0", interno & " - " & Marca & " NOVO"))
-                               Executar("DELETE FROM Ordens WHERE Codigo = @p0", Executar("SELECT MAX(Codigo) FROM Ordens WHERE Tabela = 'Produto' AND Cod = @p0", CInt(interno)))
+                               Sql("DELETE FROM Ordens WHERE Codigo = @p0", Sql("SELECT MAX(Codigo) FROM Ordens WHERE Tabela = 'Produto' AND Cod = @p0", CInt(interno)))
                            End Sub)
         End Using
     End Sub
@@ -174,8 +164,8 @@ Public Class ProdutoTests
     Public Sub Alterar_MudandoSoOPreco_GravaUmLogPorCampoMudado()
         Using u As New Usuario(AddressOf Sim)
             Dim cod = NovoProduto("A")
-            Executar("INSERT INTO Nfe (CodProd, CST, Origem, NCM, CFOP, Regime) VALUES (@p0, '102', '0', '84713012', '5102', 'Simples Nacional')", cod)
-            Executar("INSERT INTO Tributos (CodProd, CSTIPI, CSTPIS, CSTCOFINS) VALUES (@p0, '', '07', '07')", cod)
+            Sql("INSERT INTO Nfe (CodProd, CST, Origem, NCM, CFOP, Regime) VALUES (@p0, '102', '0', '84713012', '5102', 'Simples Nacional')", cod)
+            Sql("INSERT INTO Tributos (CodProd, CSTIPI, CSTPIS, CSTCOFINS) VALUES (@p0, '', '07', '07')", cod)
             Rodar(Nothing, Sub(f)
                                Membro(f, "grd1").FocusedRowHandle = Membro(f, "grd1").LocateByValue("Codigo", cod)
                                Membro(f, "btnAlterar").PerformClick()
@@ -183,7 +173,7 @@ Public Class ProdutoTests
                                Membro(f, "txtVal").Text = "18,00"
                                Membro(f, "btnSalvar").PerformClick()
                                Assert.Contains("Produto " & Marca & " A alterado com sucesso!", u.Todos())
-                               Assert.Equal(18D, CDec(Executar("SELECT Valor FROM Produto WHERE Codigo = @p0", cod)))
+                               Assert.Equal(18D, CDec(Sql("SELECT Valor FROM Produto WHERE Codigo = @p0", cod)))
                                Assert.Equal(1, Contar("Log WHERE Motivo = 'ALTERAÇÃO' AND (Antigo LIKE @p0 OR Novo LIKE @p0)", "%" & Marca & " A%"))
                                Assert.Equal(1, Contar("Log WHERE Motivo = 'ALTERAÇÃO' AND Coluna = 'VALOR VENDA' AND Antigo = @p0", "15,00 - " & Marca & " A"))
                            End Sub)
@@ -243,10 +233,10 @@ Public Class ProdutoTests
     <Fact>
     Public Sub TributacaoPadrao_AplicadaATodosOsListados()
         Dim origem = NovoProduto("MODELO")
-        Executar("INSERT INTO Nfe (CodProd, CST, Origem, ModBC, ICMS, CFOP, NCM, Regime) VALUES (@p0, '00', '0', '3', '18', '5102', '22021000', 'Tributação Normal')", origem)
-        Executar("INSERT INTO Tributos (CodProd, CSTIPI, PerIPI, CodEnq, CSTPIS, PerPIS, CSTCOFINS, PerCOFINS) VALUES (@p0, '', '', '', '01', '1,65', '01', '7,60')", origem)
+        Sql("INSERT INTO Nfe (CodProd, CST, Origem, ModBC, ICMS, CFOP, NCM, Regime) VALUES (@p0, '00', '0', '3', '18', '5102', '22021000', 'Tributação Normal')", origem)
+        Sql("INSERT INTO Tributos (CodProd, CSTIPI, PerIPI, CodEnq, CSTPIS, PerPIS, CSTCOFINS, PerCOFINS) VALUES (@p0, '', '', '', '01', '1,65', '01', '7,60')", origem)
         Dim comNfe = NovoProduto("TODOS 1")
-        Executar("INSERT INTO Nfe (CodProd, CST, NCM, Regime) VALUES (@p0, '102', '11111111', 'Simples Nacional')", comNfe)
+        Sql("INSERT INTO Nfe (CodProd, CST, NCM, Regime) VALUES (@p0, '102', '11111111', 'Simples Nacional')", comNfe)
         Dim semNfe = NovoProduto("TODOS 2")
         Using u As New Usuario(Sub(d)
                                    If TypeOf d Is RenleTor.frmPesquisaImp Then

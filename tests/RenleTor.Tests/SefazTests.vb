@@ -11,25 +11,11 @@ Public Class SefazTests
     Private Shared ReadOnly Pasta As String = Path.Combine(Path.GetTempPath(), "renletor-sefaz-" & Guid.NewGuid().ToString("N").Substring(0, 8))
     Private Shared ReadOnly Sorteio As New Random()
 
-    Private Shared Function Executar(sql As String, ParamArray valores() As Object) As Object
-        Using cn As New SqlConnection(RenleTor.modFuncoes.StringDeConexao), cmd As New SqlCommand(sql, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     Private Shared Function Forms(nome As String) As Object
         Dim meu = GetType(RenleTor.frmProcesNfe).Assembly.GetType("RenleTor.My.MyProject")
         Dim f = meu.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
         Return f.GetType().GetProperty(nome).GetValue(f)
     End Function
-
-    Private Shared Sub Evento(f As Object, handler As String)
-        f.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {Nothing, Nothing})
-    End Sub
 
     ' Check digit of the key (weights 2..9 from the right) and of the CNPJ (the same rule).
     Private Shared Function Digito(s As String) As Integer
@@ -113,17 +99,17 @@ Public Class SefazTests
         Dim raiz = "4" & Sorteio.Next(1000000, 9999999) & "0001"
         Dim cnpj = raiz & Digito(raiz)
         cnpj &= Digito(cnpj)
-        Executar("INSERT INTO ConfigNfe (Razao, Fantasia, CNPJ, IE, Endereco, Bairro, Numero, Cidade, CodMun, Cep, UF, CodUF, Pais, CodPais, CRT, Telefone, NatOp, Mod, Serie, TipoNF, TipoImp, TipoEmi, TipoAmb, FinNfe, ProcEmi, VerProc, ModFrete, ObsCont, TZDCce, Padrao, CodConfig, Email, SerialName, PastaBackup, IndFinal, IndPres, IdDest, VersaoXml, AutXml) " &
+        Sql("INSERT INTO ConfigNfe (Razao, Fantasia, CNPJ, IE, Endereco, Bairro, Numero, Cidade, CodMun, Cep, UF, CodUF, Pais, CodPais, CRT, Telefone, NatOp, Mod, Serie, TipoNF, TipoImp, TipoEmi, TipoAmb, FinNfe, ProcEmi, VerProc, ModFrete, ObsCont, TZDCce, Padrao, CodConfig, Email, SerialName, PastaBackup, IndFinal, IndPres, IdDest, VersaoXml, AutXml) " &
                  "VALUES ('EMPRESA TESTE LTDA','TESTE',@p0,'111111111111','RUA A','CENTRO','1','SAO PAULO','3550308','01310100','SP','35','BRASIL','1058','3','1133334444','VENDA','55','1','1','1','1','2','1','0','2.0.5','9','','-03:00','False',1,0,@p1,@p2,'1','1','1','3.10','')",
                  cnpj, SerieDoCertificado(), Pasta & "/Backup")
-        Dim emitente = CInt(Executar("SELECT Codigo FROM ConfigNfe WHERE CNPJ = @p0", cnpj))
-        Dim padrao = Executar("SELECT EmitentePadrao FROM Config WHERE Codigo = 1")
-        Executar("UPDATE Config SET EmitentePadrao = @p0 WHERE Codigo = 1", emitente.ToString())
+        Dim emitente = CInt(Sql("SELECT Codigo FROM ConfigNfe WHERE CNPJ = @p0", cnpj))
+        Dim padrao = Sql("SELECT EmitentePadrao FROM Config WHERE Codigo = 1")
+        Sql("UPDATE Config SET EmitentePadrao = @p0 WHERE Codigo = 1", emitente.ToString())
         Dim codInterno = "NFE" & Sorteio.Next(1000000)
-        Executar("INSERT INTO Produto (Nome, UnidadeMedida, Valor, CodigoInterno, CodigoBarra, Tipo, CodConfig) VALUES ('Produto de teste', 'UN', 100, @p0, '', 'VENDA', 1)", codInterno)
-        Dim produto = CInt(Executar("SELECT Codigo FROM Produto WHERE CodigoInterno = @p0", codInterno))
-        Executar("INSERT INTO Tributos (CodProd, CSTIPI, PerIPI, CodEnq, CSTPIS, PerPIS, CSTCOFINS, PerCOFINS) VALUES (@p0,'53','0','999','07','0','07','0')", produto)
-        Executar("INSERT INTO Nfe (CodProd, CST, Origem, ModBC, ICMS, RedBC, ModBCST, RedBCST, MVaST, CFOP, ICMSST, NCM, Cest, PerFCPUF, PerICMSUF) VALUES (@p0,'00','0','3','18','','4','','','5102','','84713012','','','')", produto)
+        Sql("INSERT INTO Produto (Nome, UnidadeMedida, Valor, CodigoInterno, CodigoBarra, Tipo, CodConfig) VALUES ('Produto de teste', 'UN', 100, @p0, '', 'VENDA', 1)", codInterno)
+        Dim produto = CInt(Sql("SELECT Codigo FROM Produto WHERE CodigoInterno = @p0", codInterno))
+        Sql("INSERT INTO Tributos (CodProd, CSTIPI, PerIPI, CodEnq, CSTPIS, PerPIS, CSTCOFINS, PerCOFINS) VALUES (@p0,'53','0','999','07','0','07','0')", produto)
+        Sql("INSERT INTO Nfe (CodProd, CST, Origem, ModBC, ICMS, RedBC, ModBCST, RedBCST, MVaST, CFOP, ICMSST, NCM, Cest, PerFCPUF, PerICMSUF) VALUES (@p0,'00','0','3','18','','4','','','5102','','84713012','','','')", produto)
         Try
             Sta(Sub()
                     Dim f = Forms("frmEmisaoNfe")
@@ -155,13 +141,13 @@ Public Class SefazTests
                 End Sub)
         Finally
             For Each tabela In {"TotalNfe", "ItensNfe", "RefNfe", "VolumeNfe", "DuplicataNfe", "Ordens"}
-                Executar("DELETE FROM " & tabela & " WHERE CodEmitente = @p0", emitente)
+                Sql("DELETE FROM " & tabela & " WHERE CodEmitente = @p0", emitente)
             Next
-            Executar("DELETE FROM Tributos WHERE CodProd = @p0", produto)
-            Executar("DELETE FROM Nfe WHERE CodProd = @p0", produto)
-            Executar("DELETE FROM Produto WHERE Codigo = @p0", produto)
-            Executar("DELETE FROM ConfigNfe WHERE Codigo = @p0", emitente)
-            Executar("UPDATE Config SET EmitentePadrao = @p0 WHERE Codigo = 1", If(padrao, DBNull.Value))
+            Sql("DELETE FROM Tributos WHERE CodProd = @p0", produto)
+            Sql("DELETE FROM Nfe WHERE CodProd = @p0", produto)
+            Sql("DELETE FROM Produto WHERE Codigo = @p0", produto)
+            Sql("DELETE FROM ConfigNfe WHERE Codigo = @p0", emitente)
+            Sql("UPDATE Config SET EmitentePadrao = @p0 WHERE Codigo = 1", If(padrao, DBNull.Value))
         End Try
     End Sub
 

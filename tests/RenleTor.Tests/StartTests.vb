@@ -36,28 +36,18 @@ Public Class StartTests
         modFuncoes.SistemaBloqueado = False
     End Sub
 
-    Private Shared Function Executar(sql As String, ParamArray valores() As Object) As Object
-        Using cn As New SqlConnection(modFuncoes.StringDeConexao), cmd As New SqlCommand(sql, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     ' A store (Config) and a user of it; returns the store's code.
     Private Shared Function CriarLojaEUsuario(mensalista As Boolean) As Integer
-        Executar("INSERT INTO Config (Empresa, Descricao, CaminhoPastaNfe, CaminhoPastaNotaNfe, ImpostoPorItem, ValorAproximado, PorValorAproximado, EstoqueSomado, Mensalista) " &
+        Sql("INSERT INTO Config (Empresa, Descricao, CaminhoPastaNfe, CaminhoPastaNotaNfe, ImpostoPorItem, ValorAproximado, PorValorAproximado, EstoqueSomado, Mensalista) " &
                  "VALUES (@p0, @p1, 'NFe\CliProdEmissor', 'NFe\Remessas', 'True', 'False', '', 'False', @p2)", "EMPRESA " & Marca, "LOJA " & Marca, mensalista)
-        Dim codigo = CInt(Executar("SELECT MAX(Codigo) FROM Config WHERE Descricao = @p0", "LOJA " & Marca))
-        Executar("INSERT INTO Usuario (Login, Nome, Nivel, Senha, CodConfig) VALUES (@p0, @p1, 'MASTER', 'segredo', @p2)", Marca, "USUARIO " & Marca, codigo)
+        Dim codigo = CInt(Sql("SELECT MAX(Codigo) FROM Config WHERE Descricao = @p0", "LOJA " & Marca))
+        Sql("INSERT INTO Usuario (Login, Nome, Nivel, Senha, CodConfig) VALUES (@p0, @p1, 'MASTER', 'segredo', @p2)", Marca, "USUARIO " & Marca, codigo)
         Return codigo
     End Function
 
     Private Shared Sub ApagarLojaEUsuario()
-        Executar("DELETE FROM Usuario WHERE Login = @p0", Marca)
-        Executar("DELETE FROM Config WHERE Descricao = @p0", "LOJA " & Marca)
+        Sql("DELETE FROM Usuario WHERE Login = @p0", Marca)
+        Sql("DELETE FROM Config WHERE Descricao = @p0", "LOJA " & Marca)
     End Sub
 
     ' Types login and password into frmLogin and presses Entrar, as the user does.
@@ -120,7 +110,7 @@ Public Class StartTests
                             Assert.False(frm.Visible)
                             Assert.Equal("USUARIO " & Marca, modFuncoes.UserNano)
                             Assert.Equal(loja, modFuncoes.CodConfig)
-                            Assert.Equal("2.0.5", Executar("SELECT VerProc FROM ConfigNfe"))
+                            Assert.Equal("2.0.5", Sql("SELECT VerProc FROM ConfigNfe"))
                             Dim faixa = Membro(m, "RibbonControl")
                             Assert.Equal(5, faixa.Pages.Count)
                             Assert.True(Membro(m, "RibbonPage1").Visible)
@@ -241,7 +231,7 @@ Public Class StartTests
         Try
             modFuncoes.StringDeConexao = conexao0.Replace("Catalog=" & nome0, "Catalog=" & banco)
             modFuncoes.NomeDoBancoSql = banco
-            Executar(File.ReadAllText(Path.Combine(Repo(), "002_RenleTor", "src", "Schema.sql")))
+            Sql(File.ReadAllText(Path.Combine(Repo(), "002_RenleTor", "src", "Schema.sql")))
             Sta(Sub()
                     Dim mensagens As String
                     Using r As New Respondedor("OK")
@@ -251,12 +241,12 @@ Public Class StartTests
                     Try
                         Assert.NotNull(Principal())
                         Assert.Contains("Atualização de Tabelas", mensagens)
-                        Assert.Equal("2.0.5", Executar("SELECT VerProc FROM ConfigNfe"))
-                        Assert.Equal(551, CInt(Executar("SELECT COUNT(*) FROM CFOP")))
-                        Assert.Equal(244, CInt(Executar("SELECT COUNT(*) FROM Pais")))
-                        Assert.Equal("3520509", Executar("SELECT CodIBGE FROM Cidade WHERE Nome = @p0", "CIDADE " & Marca))
-                        Assert.Equal(13.45D, CDec(Executar("SELECT AliqNac FROM TabelaIBPT WHERE NCM = @p0", Marca.Substring(0, 8))))
-                        Assert.Equal("0", Executar("SELECT Tipo FROM TabelaIBPT WHERE NCM = @p0", Marca.Substring(0, 8)))
+                        Assert.Equal("2.0.5", Sql("SELECT VerProc FROM ConfigNfe"))
+                        Assert.Equal(551, CInt(Sql("SELECT COUNT(*) FROM CFOP")))
+                        Assert.Equal(244, CInt(Sql("SELECT COUNT(*) FROM Pais")))
+                        Assert.Equal("3520509", Sql("SELECT CodIBGE FROM Cidade WHERE Nome = @p0", "CIDADE " & Marca))
+                        Assert.Equal(13.45D, CDec(Sql("SELECT AliqNac FROM TabelaIBPT WHERE NCM = @p0", Marca.Substring(0, 8))))
+                        Assert.Equal("0", Sql("SELECT Tipo FROM TabelaIBPT WHERE NCM = @p0", Marca.Substring(0, 8)))
                     Finally
                         Sair()
                     End Try
@@ -264,7 +254,7 @@ Public Class StartTests
         Finally
             modFuncoes.StringDeConexao = conexao0
             modFuncoes.NomeDoBancoSql = nome0
-            Executar("DROP DATABASE " & banco)
+            Sql("DROP DATABASE " & banco)
             Using cn As New MySqlConnection(mysql), cmd As New MySqlCommand("DELETE FROM Cidade WHERE Nome = @n; DELETE FROM TabelaIBPT WHERE NCM = @ncm", cn)
                 cmd.Parameters.AddWithValue("@n", "CIDADE " & Marca)
                 cmd.Parameters.AddWithValue("@ncm", Marca.Substring(0, 8))

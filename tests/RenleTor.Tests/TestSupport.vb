@@ -69,6 +69,22 @@ Public Module TestSupport
         Return th
     End Function
 
+    ' A statement on the program's database with its values as @p0, @p1...; the first value it returns.
+    Public Function Sql(comando As String, ParamArray valores() As Object) As Object
+        Using cn As New SqlClient.SqlConnection(RenleTor.modFuncoes.StringDeConexao), cmd As New SqlClient.SqlCommand(comando, cn)
+            For i = 0 To valores.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, valores(i))
+            Next
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ' Runs one of a form's event handlers, as its control would.
+    Public Sub Evento(f As Object, handler As String)
+        f.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {Nothing, Nothing})
+    End Sub
+
     ' A Friend member (control, field or property) of the program's forms, as the form's own code sees it.
     Public Function Membro(o As Object, nome As String) As Object
         Dim flags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.IgnoreCase

@@ -9,16 +9,6 @@ Public Class UsuariosTests
     Private ReadOnly globais As Dictionary(Of Reflection.FieldInfo, Object) =
         GetType(RenleTor.modFuncoes).GetFields().ToDictionary(Function(f) f, Function(f) f.GetValue(Nothing))
 
-    Private Shared Function Sql(comando As String, ParamArray valores() As Object) As Object
-        Using cn As New SqlClient.SqlConnection(RenleTor.modFuncoes.StringDeConexao), cmd As New SqlClient.SqlCommand(comando, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     Public Sub New()
         RenleTor.modFuncoes.NanoBanco = "0"
         RenleTor.modFuncoes.CodConfig = 1
