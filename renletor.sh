@@ -34,7 +34,10 @@ build() {
 display() {
   if [ -z "${DISPLAY:-}" ]; then
     export DISPLAY=:77
-    pgrep -f "Xvfb :77" >/dev/null || { Xvfb :77 -screen 0 1280x1024x24 >/dev/null 2>&1 & sleep 1; }
+    # -noreset: each test class is a runner process of its own, and a server that resets when the
+    # last client leaves refuses the next one for a moment.
+    pgrep -f "Xvfb :77" >/dev/null || { Xvfb :77 -noreset -screen 0 1280x1024x24 >/dev/null 2>&1 & }
+    for _ in $(seq 50); do [ -S /tmp/.X11-unix/X77 ] && break; sleep 0.2; done
   fi
 }
 
