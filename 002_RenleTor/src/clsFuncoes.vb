@@ -654,4 +654,28 @@ Partial Public Class clsFuncoes
 
     End Function
 
+    ''' <summary>
+    ''' Exports a list's grid as in the product list: a cancelled dialog leaves the name empty and
+    ''' nothing is exported; the extension is appended to the name typed.
+    ''' </summary>
+    Friend Shared Sub ExportarGrade(ByVal grade As DevExpress.XtraGrid.GridControl, ByVal salvar As SaveFileDialog, ByVal Extensao As String)
+        salvar.FileName = ""
+        salvar.ShowDialog()
+        If salvar.FileName = "" Then Exit Sub
+        Select Case Extensao
+            Case ".rtf"
+                grade.ExportToRtf(salvar.FileName & Extensao)
+            Case ".xls"
+                grade.ExportToXls(salvar.FileName & Extensao)
+            Case ".pdf"
+                grade.ExportToPdf(salvar.FileName & Extensao)
+            Case ".html"
+                grade.ExportToHtml(salvar.FileName & Extensao)
+        End Select
+        MsgBox("Exportação Concluída!", MsgBoxStyle.Information)
+        If MsgBox("Deseja abrir o arquivo?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            Call System.Diagnostics.Process.Start(salvar.FileName & Extensao)
+        End If
+    End Sub
+
 End Class

@@ -43,24 +43,7 @@ Public Class frmConCce
     End Sub
 
     Private Sub ExportarDados(ByVal Extensao As String)
-        ' As in the product list: a cancelled dialog leaves the name empty and nothing is exported.
-        salvar.FileName = ""
-        salvar.ShowDialog()
-        If salvar.FileName = "" Then Exit Sub
-        Select Case Extensao
-            Case ".rtf"
-                GridControl1.ExportToRtf(salvar.FileName & Extensao)
-            Case ".xls"
-                GridControl1.ExportToXls(salvar.FileName & Extensao)
-            Case ".pdf"
-                GridControl1.ExportToPdf(salvar.FileName & Extensao)
-            Case ".html"
-                GridControl1.ExportToHtml(salvar.FileName & Extensao)
-        End Select
-        MsgBox("Exportação Concluída!", MsgBoxStyle.Information)
-        If MsgBox("Deseja abrir o arquivo?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-            Call System.Diagnostics.Process.Start(salvar.FileName & Extensao)
-        End If
+        clsFuncoes.ExportarGrade(GridControl1, salvar, Extensao)
     End Sub
 
     Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem1.ItemClick
