@@ -192,23 +192,13 @@ Public Class DanfeTests
         End Sub
     End Class
 
-    Private Shared Sub Executar(sql As String, ParamArray valores() As Object)
-        Using cn As New SqlConnection(modFuncoes.StringDeConexao), cmd As New SqlCommand(sql, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     ' As from MDI's "DANFE" button (parLogo False: nothing exported yet), then "Enviar" on the
     ' e-mail panel: the customer gets the XML and a PDF of the document.
     <Fact>
     Public Sub FrmDanfe_Enviar_MandaXmlEPdfAoEmailDoCliente()
         Using pastas As New Pastas(), sink As New SinkSmtp()
             Dim xml = pastas.Gravar(Chave & "-procNfe.xml", NfeXml())
-            Executar("INSERT INTO Email (Servidor, Email, Senha) VALUES (@p0, @p1, @p2)", "127.0.0.1:" & sink.Porta, "emitente@teste.com.br", "segredo")
+            Sql("INSERT INTO Email (Servidor, Email, Senha) VALUES (@p0, @p1, @p2)", "127.0.0.1:" & sink.Porta, "emitente@teste.com.br", "segredo")
             Try
                 Sta(Sub()
                         GerarDanfe.GerarDanfe(xml, False)
@@ -226,7 +216,7 @@ Public Class DanfeTests
                 Assert.Contains($"filename={Chave}-procNfe.xml", msg)
                 Assert.Contains($"filename={Chave}-procNfe.pdf", msg)
             Finally
-                Executar("DELETE FROM Email WHERE Email = @p0", "emitente@teste.com.br")
+                Sql("DELETE FROM Email WHERE Email = @p0", "emitente@teste.com.br")
             End Try
         End Using
     End Sub

@@ -9,16 +9,6 @@ Public Class ListasTests
     Private ReadOnly globais As Dictionary(Of Reflection.FieldInfo, Object) =
         GetType(RenleTor.modFuncoes).GetFields().ToDictionary(Function(f) f, Function(f) f.GetValue(Nothing))
 
-    Private Shared Sub Sql(comando As String, ParamArray valores() As Object)
-        Using cn As New SqlClient.SqlConnection(RenleTor.modFuncoes.StringDeConexao), cmd As New SqlClient.SqlCommand(comando, cn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            cn.Open()
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     Public Sub New()
         RenleTor.modFuncoes.NanoBanco = "0"
         RenleTor.modFuncoes.CodEmitente = Emitente.ToString()
