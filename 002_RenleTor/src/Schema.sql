@@ -726,7 +726,9 @@ CREATE TABLE Pedido (
     TipoItens varchar(10) NULL,
     CodConfig int NULL,
     CodigoPeca varchar(100) NULL,
-    CodigoProduto varchar(100) NULL
+    CodigoProduto varchar(100) NULL,
+    Cod int NULL,
+    Autorizado bit NULL
 );
 
 CREATE TABLE ProdOpc (
@@ -924,7 +926,8 @@ CREATE TABLE Total (
     Cod int NULL,
     CodigoPedido varchar(100) NULL,
     Status varchar(100) NULL,
-    CPF varchar(100) NULL
+    CPF varchar(100) NULL,
+    Desconto varchar(30) NULL
 );
 
 CREATE TABLE TotalConsig (

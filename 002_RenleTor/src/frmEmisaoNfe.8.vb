@@ -172,7 +172,7 @@ Partial Public Class frmEmisaoNfe
                                     If modFuncoes.NomeEmpresa.Contains(modFuncoes.EmpresaBeltetor) Then
                                         clsFuncoes.Atualizar("Update Total set CodNFe = " & strCodOrdem & " where Total.CodigoPedido = '" & strCodCli & "' and CodConfig = " & CodConfig)
                                     Else
-                                        clsFuncoes.Atualizar("Update Total set CodNFe = " & strCodOrdem & " where Total.Cod = '" & strCodCli & "' and CodConfig = " & CodConfig)
+                                        clsFuncoes.Atualizar("Update Total set CodNFe = " & strCodOrdem & " where Total.Codigo = '" & strCodCli & "' and CodConfig = " & CodConfig)
                                     End If
                                 Case "1"
                                     Select Case rdgNfe.SelectedIndex

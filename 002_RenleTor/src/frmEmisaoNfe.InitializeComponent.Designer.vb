@@ -4501,6 +4501,7 @@ Partial Class frmEmisaoNfe
         Me.txtDias.Name = "txtDias"
         Me.txtDias.Size = New System.Drawing.Size(50, 20)
         Me.txtDias.TabIndex = 5
+        Me.txtDias.Text = "30"
         '
         'LabelControl113
         '
