@@ -86,10 +86,15 @@ sqlserver_start() {
         for _ in $(seq 1 60); do port_open $SQL_PORT && break; sleep 0.5; done
         port_open $SQL_PORT || { cat "$RUN/sqlserver.log"; return 1; }
     fi
-    # The program's database, created from the T-SQL schema through the stand-in's translation.
+    # The program's database, created from the T-SQL schema through the stand-in's translation, with the
+    # back-office's data right after it (stubs/BackOffice: the system that shares this database in SQL
+    # Server mode). The stand-in creates the database for each script it runs, so both go in as one
+    # script: a failure leaves no database, and the next start tries again.
     if ! mdb -e "use $SQL_DATABASE" >/dev/null 2>&1; then
-        mono "$SQL_EXE" --socket "$MDB_SOCK" --create-database "$SQL_DATABASE" \
-            --run-script "$REPO/002_RenleTor/src/Schema.sql"
+        { cat "$REPO/002_RenleTor/src/Schema.sql"; printf '\nGO\n'; cat "$REPO/stubs/BackOffice/BackOffice.sql"; } \
+            >"$RUN/$SQL_DATABASE-novo.sql"
+        mono "$SQL_EXE" --socket "$MDB_SOCK" --create-database "$SQL_DATABASE" --run-script "$RUN/$SQL_DATABASE-novo.sql"
+        rm -f "$RUN/$SQL_DATABASE-novo.sql"
     fi
 }
 
@@ -160,13 +165,41 @@ certificado_criar() {
     openssl x509 -in "$CERT_DIR/certificado.pem" -noout -serial | cut -d= -f2 >"$CERT_DIR/serial.txt"
     echo "test certificate serial (ConfigNfe.SerialName): $(cat "$CERT_DIR/serial.txt")"
 }
+# The certificate's serial (every ConfigNfe row) and the back-office's placeholder logo (issuer 1, when it
+# has none) go to ConfigNfe.SerialName and ConfigNfe.LogoTipo. Those columns exist once the first login
+# has brought the schema up to date (clsBanco.GerenciaTabelas); before that login a background job polls
+# for them (every 0.2 s, at most 30 minutes), writes both as soon as the migration has added them, and ends.
+EMITENTE_PID="$RUN/emitente.pid"
+emitente_colunas() { mdb -e "select SerialName, LogoTipo from $SQL_DATABASE.ConfigNfe limit 0" >/dev/null 2>&1; }
+emitente_gravar() {
+    mdb "$SQL_DATABASE" -e "UPDATE ConfigNfe SET SerialName = '$(cat "$CERT_DIR/serial.txt")';
+        UPDATE ConfigNfe SET LogoTipo = 0x$(od -An -v -tx1 "$REPO/stubs/BackOffice/logo.png" | tr -d ' \n')
+        WHERE Codigo = 1 AND LogoTipo IS NULL"
+}
+emitente_certificado() {
+    emitente_parar
+    if emitente_colunas; then emitente_gravar; return; fi
+    # Probes that fail are conditions (no set -e exit); the job's output goes to a log, not the caller's.
+    (
+        fim=$((SECONDS + 1800))
+        while [ $SECONDS -lt $fim ]; do
+            if emitente_colunas; then
+                emitente_gravar && echo "$(date '+%F %T') ConfigNfe.SerialName and LogoTipo written"
+                break
+            fi
+            sleep 0.2
+        done
+        rm -f "$EMITENTE_PID"
+    ) >>"$RUN/emitente.log" 2>&1 </dev/null &
+    echo $! >"$EMITENTE_PID"
+}
+emitente_parar() {
+    if [ -f "$EMITENTE_PID" ]; then kill "$(cat "$EMITENTE_PID")" 2>/dev/null || true; rm -f "$EMITENTE_PID"; fi
+}
 sefaz_start() {
     [ -f "$SEFAZ_BIN/WebServices.exe" ] || sefaz_build
     certificado_criar
-    # SerialName exists once the first login has brought the schema up to date (clsBanco.GerenciaTabelas).
-    if mdb -e "select SerialName from $SQL_DATABASE.ConfigNfe limit 0" >/dev/null 2>&1; then
-        mdb "$SQL_DATABASE" -e "UPDATE ConfigNfe SET SerialName = '$(cat "$CERT_DIR/serial.txt")'"
-    fi
+    emitente_certificado
     if mdb -e "select CaminhoPastaNotaNfe from $SQL_DATABASE.Config limit 0" >/dev/null 2>&1; then
         # Mono resolves backslash paths only when they are absolute: the seed's relative folders are
         # made absolute under the working folder.
@@ -191,6 +224,7 @@ sefaz_start() {
     port_open $SEFAZ_PORT || { cat "$RUN/sefaz.log"; return 1; }
 }
 sefaz_stop() {
+    emitente_parar
     if [ -f "$RUN/sefaz.pid" ]; then kill "$(cat "$RUN/sefaz.pid")" 2>/dev/null || true; rm -f "$RUN/sefaz.pid"; fi
 }
 
