@@ -1,6 +1,4 @@
 Imports System.Data.SqlClient
-Imports System.Security.Cryptography.X509Certificates
-Imports System.Reflection
 Imports System.Xml
 
 ' The NF-e screen (frmEmisaoNfe) as the issue screen opens it: a recipient and two items typed in,
@@ -20,30 +18,13 @@ Public Class EmissaoNfeTests
         Public CodigosAut As New List(Of String)
     End Class
 
-    ' The serial of the test certificate that stubs/services.sh put in the user's store.
-    Private Shared Function SerieDoCertificado() As String
-        Dim store As New X509Store(StoreName.My, StoreLocation.CurrentUser)
-        store.Open(OpenFlags.ReadOnly)
-        Try
-            Return store.Certificates.Cast(Of X509Certificate2)().First(Function(x) x.Subject.Contains("Certificado de teste")).SerialNumber
-        Finally
-            store.Close()
-        End Try
-    End Function
-
     ' A store whose default issuer is a new ConfigNfe row (homologation, layout 3.10, the test
     ' certificate), two products with their tax rows, and the globals the login and MDI leave set.
     Private Shared Sub Preparar(c As Cenario)
         Dim marca = "NFT" & Sorteio.Next(100000, 999999)
         Sql("INSERT INTO Config (Empresa, Descricao, CaminhoPastaNotaNfe, Mensalista, EstoqueSomado, ValorAproximado) VALUES ('EMPRESA TESTE', @p0, '', 0, 0, 0)", marca)
         c.CodConfig = CInt(Sql("SELECT Codigo FROM Config WHERE Descricao = @p0", marca))
-        Dim serial = SerieDoCertificado()
-        Sql("INSERT INTO ConfigNfe (Razao, Fantasia, CNPJ, IE, Endereco, Bairro, Numero, Cidade, CodMun, Cep, UF, CodUF, Pais, CodPais, CRT, Telefone, NatOp, Mod, Serie, " &
-            "TipoNF, TipoImp, TipoEmi, TipoAmb, FinNfe, ProcEmi, VerProc, ModFrete, TZDCce, SerialName, CodConfig, Padrao, VersaoXml, IndFinal, IndPres, IdDest, PastaBackup) " &
-            "VALUES (@p0, 'TESTE', '11.222.333/0001-81', '123.456.789.110', 'RUA UM', 'CENTRO', '10', 'INDAIATUBA', '3520509', '13330-000', 'SP', '35', 'BRASIL', '1058', '1', " &
-            "'1933330000', 'VENDA', '55', @p3, '1', '1', '1', '2', '1', '0', '2.0.5', '9', '-03:00', @p1, @p2, 0, '3.10', '1', '1', '1', '')", marca, serial, c.CodConfig, c.Serie.ToString())
-        c.CodEmitente = CInt(Sql("SELECT Codigo FROM ConfigNfe WHERE Razao = @p0", marca))
-        Sql("UPDATE Config SET EmitentePadrao = @p0 WHERE Codigo = @p1", CStr(c.CodEmitente), c.CodConfig)
+        c.CodEmitente = EmitenteDeTeste(marca, c.CodConfig, c.Serie)
         Dim tipo = RenleTor.clsFuncoes.TipoDoProduto()
         For Each p In {New With {.Nome = "PARAFUSO SEXTAVADO 10MM", .Valor = 2.5D, .NCM = "73181500"},
                        New With {.Nome = "Conexão galvanizada", .Valor = 0.8D, .NCM = "73079900"}}
@@ -89,16 +70,6 @@ Public Class EmissaoNfeTests
         If c.CodConfig <> 0 Then Sql("DELETE FROM Config WHERE Codigo = @p0", c.CodConfig)
     End Sub
 
-    ' The screen as MDI.ChecarBotao opens it from "Emitir NF-e" (default instance, Tag CADASTRA).
-    Private Shared Function Abrir() As RenleTor.frmEmisaoNfe
-        Dim meu = GetType(RenleTor.frmEmisaoNfe).Assembly.GetType("RenleTor.My.MyProject")
-        Dim forms = meu.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
-        Dim f As RenleTor.frmEmisaoNfe = forms.GetType().GetProperty("frmEmisaoNfe").GetValue(forms)
-        f.Tag = "CADASTRA"
-        f.Show()
-        Return f
-    End Function
-
     ' A recipient typed in on the Destinatário tab and two items added on the Produtos tab.
     Private Shared Sub Preencher(f As RenleTor.frmEmisaoNfe, c As Cenario)
         Membro(f, "txtNomeCli").Text = "JOAO DA SILVA"
@@ -130,7 +101,7 @@ Public Class EmissaoNfeTests
                 Try
                     Preparar(c)
                     Using r As New Respondedor("OK")
-                        Dim f = Abrir()
+                        Dim f = TelaDeEmissao()
                         Preencher(f, c)
                         Assert.Equal(2, CType(Membro(f, "tbItens"), DataTable).Rows.Count)
                         Dim numero = Membro(f, "txtNumNF").Text
@@ -140,7 +111,7 @@ Public Class EmissaoNfeTests
                         Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM ItensNfe WHERE CodEmitente = @p0", c.CodEmitente)))
                         Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM Ordens WHERE Tabela = 'Nfe' AND CodEmitente = @p0", c.CodEmitente)))
 
-                        Dim g = Abrir()
+                        Dim g = TelaDeEmissao()
                         Assert.NotSame(f, g)
                         Assert.Equal("JOAO DA SILVA", Membro(g, "txtNomeCli").Text)
                         Assert.Equal(numero, Membro(g, "txtNumNF").Text)
@@ -167,7 +138,7 @@ Public Class EmissaoNfeTests
                     Preparar(c)
                     Dim arquivo As String
                     Using r As New Respondedor("Fechar", "OK")
-                        Dim f = Abrir()
+                        Dim f = TelaDeEmissao()
                         Preencher(f, c)
                         Evento(f, "btnEmitir_ItemClick")
                         arquivo = f.strCaminhoDaNfe
@@ -210,7 +181,7 @@ Public Class EmissaoNfeTests
                 Try
                     Preparar(c)
                     Using r As New Respondedor("OK")
-                        Dim f = Abrir()
+                        Dim f = TelaDeEmissao()
                         Preencher(f, c)
                         Membro(f, "txtNomeCli").Text = ""
                         Evento(f, "btnEmitir_ItemClick")

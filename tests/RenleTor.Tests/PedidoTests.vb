@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports System.Security.Cryptography.X509Certificates
-
 ' An invoiced order of the back-office (Total, its Pedido items, ContaReceber installments) brought
 ' into the NF-e screen in its default "Pedido" mode, segment "0": typing its number in Nº Pedido and
 ' leaving the field loads the customer, the items with their taxes and the installments.
@@ -16,16 +13,6 @@ Public Class PedidoTests
         Public CodPedido As Integer
         Public CodigoAut As String
     End Class
-
-    Private Shared Function SerieDoCertificado() As String
-        Dim store As New X509Store(StoreName.My, StoreLocation.CurrentUser)
-        store.Open(OpenFlags.ReadOnly)
-        Try
-            Return store.Certificates.Cast(Of X509Certificate2)().First(Function(x) x.Subject.Contains("Certificado de teste")).SerialNumber
-        Finally
-            store.Close()
-        End Try
-    End Function
 
     ' A valid CPF of its own, with its mask: the order finds its customer by it.
     Private Shared Function NovoCpf() As String
@@ -46,12 +33,7 @@ Public Class PedidoTests
         Dim marca = "PED" & Sorteio.Next(100000, 999999)
         Sql("INSERT INTO Config (Empresa, Descricao, CaminhoPastaNotaNfe, Mensalista, EstoqueSomado, ValorAproximado) VALUES ('EMPRESA TESTE', @p0, '', 0, 0, 0)", marca)
         c.CodConfig = CInt(Sql("SELECT Codigo FROM Config WHERE Descricao = @p0", marca))
-        Sql("INSERT INTO ConfigNfe (Razao, Fantasia, CNPJ, IE, Endereco, Bairro, Numero, Cidade, CodMun, Cep, UF, CodUF, Pais, CodPais, CRT, Telefone, NatOp, Mod, Serie, " &
-            "TipoNF, TipoImp, TipoEmi, TipoAmb, FinNfe, ProcEmi, VerProc, ModFrete, TZDCce, SerialName, CodConfig, Padrao, VersaoXml, IndFinal, IndPres, IdDest, PastaBackup) " &
-            "VALUES (@p0, 'TESTE', '11.222.333/0001-81', '123.456.789.110', 'RUA UM', 'CENTRO', '10', 'INDAIATUBA', '3520509', '13330-000', 'SP', '35', 'BRASIL', '1058', '1', " &
-            "'1933330000', 'VENDA', '55', @p3, '1', '1', '1', '2', '1', '0', '2.0.5', '9', '-03:00', @p1, @p2, 0, '3.10', '1', '1', '1', '')", marca, SerieDoCertificado(), c.CodConfig, Sorteio.Next(100, 900).ToString())
-        c.CodEmitente = CInt(Sql("SELECT Codigo FROM ConfigNfe WHERE Razao = @p0", marca))
-        Sql("UPDATE Config SET EmitentePadrao = @p0 WHERE Codigo = @p1", CStr(c.CodEmitente), c.CodConfig)
+        c.CodEmitente = EmitenteDeTeste(marca, c.CodConfig, Sorteio.Next(100, 900))
         Dim cpf = NovoCpf()
         Sql("INSERT INTO Cliente (Nome, RG, CPF, Endereco, Numero, Bairro, Cep, Cidade, Estado, Telefone, CodMunicipio, CodPais, NomePais, CodConfig, Inativo) " &
             "VALUES (@p0, '', @p1, 'RUA DOS TESTES', '123', 'CENTRO', '13330-250', 'INDAIATUBA', 'SP', '1933330000', '3520509', '1058', 'BRASIL', @p2, 0)", "JOAO " & marca, cpf, c.CodConfig)
@@ -96,16 +78,6 @@ Public Class PedidoTests
         Next
     End Sub
 
-    ' The screen as MDI opens it from "Emitir NF-e" (default instance, Tag CADASTRA, mode Pedido).
-    Private Shared Function Abrir() As RenleTor.frmEmisaoNfe
-        Dim meu = GetType(RenleTor.frmEmisaoNfe).Assembly.GetType("RenleTor.My.MyProject")
-        Dim forms = meu.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
-        Dim f As RenleTor.frmEmisaoNfe = forms.GetType().GetProperty("frmEmisaoNfe").GetValue(forms)
-        f.Tag = "CADASTRA"
-        f.Show()
-        Return f
-    End Function
-
     ' Nº Pedido typed and left, as a user does.
     Private Shared Sub Digitar(f As RenleTor.frmEmisaoNfe, c As Cenario)
         Membro(f, "txtCodPed").Text = CStr(c.CodPedido)
@@ -121,7 +93,7 @@ Public Class PedidoTests
                 Try
                     Preparar(c)
                     Using r As New Respondedor("OK")
-                        Dim f = Abrir()
+                        Dim f = TelaDeEmissao()
                         Digitar(f, c)
                         Assert.Equal("", r.Todas())
                         Assert.StartsWith("JOAO PED", Membro(f, "txtNomeCli").Text)
@@ -152,12 +124,12 @@ Public Class PedidoTests
                 Try
                     Preparar(c)
                     Using r As New Respondedor("Fechar", "OK")
-                        Dim f = Abrir()
+                        Dim f = TelaDeEmissao()
                         Digitar(f, c)
                         Evento(f, "btnEmitir_ItemClick")
                         Assert.Equal("OK", Sql("SELECT Status FROM TotalNfe WHERE CodEmitente = @p0", c.CodEmitente))
                         r.Mensagens.Clear()
-                        Dim g = Abrir()
+                        Dim g = TelaDeEmissao()
                         Digitar(g, c)
                         Assert.Contains("Pedido Nº " & c.CodPedido & " já usado em uma NF-e!", r.Todas())
                         Assert.Equal("", Membro(g, "txtCodPed").Text)
@@ -177,7 +149,7 @@ Public Class PedidoTests
                 Dim c As New Cenario
                 Try
                     Preparar(c, "7891234567890")
-                    Dim f = Abrir()
+                    Dim f = TelaDeEmissao()
                     Using r As New Respondedor("Não", "OK")
                         Digitar(f, c)
                         Assert.Contains("Código de Barras Inválido", r.Todas())

@@ -1,6 +1,5 @@
 Imports System.Data.SqlClient
 Imports System.Reflection
-Imports System.Security.Cryptography.X509Certificates
 Imports System.Xml
 
 ' Issuing from the NF-e screen up to SEFAZ's authorisation, a signature SEFAZ refuses, and the
@@ -29,17 +28,6 @@ Public Class SefazTests
     Private Shared Function NovaChave() As String
         Dim corpo = "35" & Date.Now.ToString("yyMM") & "11222333000181" & "55" & "001" & Sorteio.Next(1, 999999999).ToString("000000000") & "1" & "00012345"
         Return corpo & Digito(corpo)
-    End Function
-
-    ' The serial of the test certificate that stubs/services.sh put in the user's store.
-    Private Shared Function SerieDoCertificado() As String
-        Dim store As New X509Store(StoreName.My, StoreLocation.CurrentUser)
-        store.Open(OpenFlags.ReadOnly)
-        Try
-            Return store.Certificates.Cast(Of X509Certificate2)().First(Function(c) c.Subject.Contains("Certificado de teste")).SerialNumber
-        Finally
-            store.Close()
-        End Try
     End Function
 
     ' The issuer's globals as the NF-e screen leaves them (homologation, layout versao).

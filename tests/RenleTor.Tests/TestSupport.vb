@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports System.Security.Cryptography.X509Certificates
 Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -67,6 +68,39 @@ Public Module TestSupport
                              End Sub) With {.IsBackground = True}
         th.Start()
         Return th
+    End Function
+
+    ' The serial of the test certificate that stubs/services.sh put in the user's store.
+    Public Function SerieDoCertificado() As String
+        Dim store As New X509Store(StoreName.My, StoreLocation.CurrentUser)
+        store.Open(OpenFlags.ReadOnly)
+        Try
+            Return store.Certificates.Cast(Of X509Certificate2)().First(Function(x) x.Subject.Contains("Certificado de teste")).SerialNumber
+        Finally
+            store.Close()
+        End Try
+    End Function
+
+    ' A new ConfigNfe row named razao (homologation, layout 3.10, series serie, the test certificate),
+    ' made the default issuer of store codConfig; returns its Codigo.
+    Public Function EmitenteDeTeste(razao As String, codConfig As Integer, serie As Integer) As Integer
+        Sql("INSERT INTO ConfigNfe (Razao, Fantasia, CNPJ, IE, Endereco, Bairro, Numero, Cidade, CodMun, Cep, UF, CodUF, Pais, CodPais, CRT, Telefone, NatOp, Mod, Serie, " &
+            "TipoNF, TipoImp, TipoEmi, TipoAmb, FinNfe, ProcEmi, VerProc, ModFrete, TZDCce, SerialName, CodConfig, Padrao, VersaoXml, IndFinal, IndPres, IdDest, PastaBackup) " &
+            "VALUES (@p0, 'TESTE', '11.222.333/0001-81', '123.456.789.110', 'RUA UM', 'CENTRO', '10', 'INDAIATUBA', '3520509', '13330-000', 'SP', '35', 'BRASIL', '1058', '1', " &
+            "'1933330000', 'VENDA', '55', @p3, '1', '1', '1', '2', '1', '0', '2.0.5', '9', '-03:00', @p1, @p2, 0, '3.10', '1', '1', '1', '')", razao, SerieDoCertificado(), codConfig, serie.ToString())
+        Dim codigo = CInt(Sql("SELECT Codigo FROM ConfigNfe WHERE Razao = @p0", razao))
+        Sql("UPDATE Config SET EmitentePadrao = @p0 WHERE Codigo = @p1", CStr(codigo), codConfig)
+        Return codigo
+    End Function
+
+    ' The NF-e screen as MDI.ChecarBotao opens it from "Emitir NF-e" (default instance, Tag CADASTRA).
+    Public Function TelaDeEmissao() As RenleTor.frmEmisaoNfe
+        Dim meu = GetType(RenleTor.frmEmisaoNfe).Assembly.GetType("RenleTor.My.MyProject")
+        Dim forms = meu.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
+        Dim f As RenleTor.frmEmisaoNfe = forms.GetType().GetProperty("frmEmisaoNfe").GetValue(forms)
+        f.Tag = "CADASTRA"
+        f.Show()
+        Return f
     End Function
 
     ' A statement on the program's database with its values as @p0, @p1...; the first value it returns.
