@@ -261,6 +261,7 @@ Partial Class frmDanfe
         Me.Controls.Add(Me.barDockControlRight)
         Me.Controls.Add(Me.barDockControlBottom)
         Me.Controls.Add(Me.barDockControlTop)
+        Me.ControlBox = False
         Me.Name = "frmDanfe"
         Me.Text = "DANFE"
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()

@@ -89,14 +89,6 @@ Public Class frmDanfe
         Me.Hide()
     End Sub
 
-    ' The form is the MDI's docked child for the whole session: closing it only hides it.
-    Private Sub frmDanfe_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If e.CloseReason = CloseReason.UserClosing Then
-            e.Cancel = True
-            Me.Hide()
-        End If
-    End Sub
-
     Private Sub btnEnviarEmail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEnviarEmail.Click
         EnviarEmail()
     End Sub

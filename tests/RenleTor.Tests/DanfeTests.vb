@@ -8,10 +8,10 @@ Imports RenleTor
 <Collection("Programa")>
 Public Class DanfeTests
 
-    Private Const Chave As String = "35240111222333000181550010000001231000001230"
+    Friend Const Chave As String = "35240111222333000181550010000001231000001230"
 
     ' A work tree like the one CarregarEmitente makes: Autorizadas, Notas and Backup folders.
-    Private Class Pastas
+    Friend Class Pastas
         Implements IDisposable
         Public ReadOnly Raiz As String = Path.Combine(Path.GetTempPath(), "danfe_" & Guid.NewGuid().ToString("N"))
         Private ReadOnly antes() As String = {modFuncoes.PastaAutorizadas, modFuncoes.PastaNotas, modFuncoes.PastaBackup, modFuncoes.PastaArquivos}
@@ -48,7 +48,7 @@ Public Class DanfeTests
     End Function
 
     ' An authorised NF-e 3.10 (nfeProc) with two items, one with ICMS00 and IPI, one Simples Nacional.
-    Private Shared Function NfeXml() As String
+    Friend Shared Function NfeXml() As String
         Return "<?xml version=""1.0"" encoding=""UTF-8""?><nfeProc xmlns=""http://www.portalfiscal.inf.br/nfe"" versao=""3.10""><NFe xmlns=""http://www.portalfiscal.inf.br/nfe"">" &
             $"<infNFe Id=""NFe{Chave}"" versao=""3.10""><ide><cUF>35</cUF><natOp>Venda de mercadoria</natOp><indPag>1</indPag><mod>55</mod><serie>1</serie><nNF>123</nNF>" &
             "<dhEmi>2024-01-15T10:00:00-03:00</dhEmi><dhSaiEnt>2024-01-15T11:30:00-03:00</dhSaiEnt><tpNF>1</tpNF><tpAmb>2</tpAmb></ide>" &

@@ -181,6 +181,39 @@ Public Class StartTests
         End Try
     End Sub
 
+    ' A DANFE shown inside the main window, then the main window closed: No keeps both open, Yes
+    ' closes every form. Bounded, so a form that refuses its closing fails the test instead of hanging.
+    <Fact>
+    Public Sub Sair_ComDanfeAberto_FechaTodasAsTelasComSim()
+        CriarLojaEUsuario(False)
+        Try
+            Using pastas As New DanfeTests.Pastas()
+                Dim xml = pastas.Gravar(DanfeTests.Chave & "-procNfe.xml", DanfeTests.NfeXml())
+                Sta(Sub()
+                        Using New Respondedor("OK")
+                            Entrar(Marca, "segredo")
+                        End Using
+                        Dim m = Principal()
+                        Assert.True(GerarDanfe.GerarDanfe(xml, False))
+                        Dim danfe = Application.OpenForms.OfType(Of frmDanfe)().Single()
+                        Assert.Same(m, danfe.MdiParent)
+                        Using New Respondedor("No", "Não")
+                            m.Close()
+                        End Using
+                        Assert.True(m.Visible AndAlso danfe.Visible)
+                        Using New Respondedor("Yes", "Sim")
+                            m.Close()
+                        End Using
+                        Application.DoEvents()
+                        Assert.True(m.IsDisposed AndAlso danfe.IsDisposed)
+                        Assert.Empty(Application.OpenForms.Cast(Of Form)())
+                    End Sub, 60)
+            End Using
+        Finally
+            ApagarLojaEUsuario()
+        End Try
+    End Sub
+
     ' A subscriber's online check at the 10th second: the licence server refuses, so nothing local changes.
     <Fact>
     Public Sub Verificar_ServidorDeLicencaRecusa_AssinanteContinua()

@@ -20,8 +20,9 @@ End Class
 ' dialogs (MsgBox, ShowDialog) from outside, as a user would.
 Public Module TestSupport
 
-    ' Runs a test body on a new STA thread (fresh default form instances), rethrowing its failure.
-    Public Sub Sta(body As Action)
+    ' Runs a test body on a new STA thread (fresh default form instances), rethrowing its failure; a
+    ' body still running after the limit fails the test and is left behind (background thread).
+    Public Sub Sta(body As Action, Optional segundos As Integer = 180)
         Dim erro As Exception = Nothing
         Dim t As New Thread(Sub()
                                 Try
@@ -29,10 +30,10 @@ Public Module TestSupport
                                 Catch ex As Exception
                                     erro = ex
                                 End Try
-                            End Sub)
+                            End Sub) With {.IsBackground = True}
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
-        If Not t.Join(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("test body did not finish")
+        If Not t.Join(TimeSpan.FromSeconds(segundos)) Then Throw New TimeoutException("test body did not finish")
         If erro IsNot Nothing Then Throw New Exception(erro.Message, erro)
     End Sub
 
