@@ -30,9 +30,7 @@ Public Class CalculoTests
 
     ' The screen as the program reaches it: the default instance on this (STA) thread.
     Private Shared Function Tela() As Object
-        Dim meu = GetType(RenleTor.frmEmisaoNfe).Assembly.GetType("RenleTor.My.MyProject")
-        Dim forms = meu.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
-        Return forms.GetType().GetProperty("frmEmisaoNfe").GetValue(forms)
+        Return FormPadrao("frmEmisaoNfe")
     End Function
 
 

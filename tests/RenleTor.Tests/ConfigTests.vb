@@ -31,9 +31,7 @@ Public Class ConfigTests
     End Function
 
     Private Shared Function Abrir(nome As String) As Form
-        Dim meu = GetType(RenleTor.MDI).Assembly.GetType("RenleTor.My.MyProject")
-        Dim forms = meu.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
-        Dim f As Form = forms.GetType().GetProperty(nome).GetValue(forms)
+        Dim f As Form = FormPadrao(nome)
         If nome = "frmEmisaoNfe" Then f.Tag = "CADASTRA"
         f.Show()
         Application.DoEvents()

@@ -68,9 +68,7 @@ Public Class DanfeTests
 
     ' The default frmDanfe of the running thread, as GerarDanfe reaches it.
     Private Shared Function FrmDanfe() As Object
-        Dim projeto = GetType(GerarDanfe).Assembly.GetType("RenleTor.My.MyProject")
-        Dim forms = projeto.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
-        Return Membro(forms, "frmDanfe")
+        Return FormPadrao("frmDanfe")
     End Function
 
     Private Shared Function Texto(relatorio As ReportDocument, nome As String) As String

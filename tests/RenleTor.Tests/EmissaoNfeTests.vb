@@ -22,46 +22,21 @@ Public Class EmissaoNfeTests
     ' certificate), two products with their tax rows, and the globals the login and MDI leave set.
     Private Shared Sub Preparar(c As Cenario)
         Dim marca = "NFT" & Sorteio.Next(100000, 999999)
-        Sql("INSERT INTO Config (Empresa, Descricao, CaminhoPastaNotaNfe, Mensalista, EstoqueSomado, ValorAproximado) VALUES ('EMPRESA TESTE', @p0, '', 0, 0, 0)", marca)
-        c.CodConfig = CInt(Sql("SELECT Codigo FROM Config WHERE Descricao = @p0", marca))
-        c.CodEmitente = EmitenteDeTeste(marca, c.CodConfig, c.Serie)
-        Dim tipo = RenleTor.clsFuncoes.TipoDoProduto()
+        c.CodConfig = LojaDeTeste(marca, c.Serie, Pasta, c.CodEmitente)
         For Each p In {New With {.Nome = "PARAFUSO SEXTAVADO 10MM", .Valor = 2.5D, .NCM = "73181500"},
                        New With {.Nome = "Conexão galvanizada", .Valor = 0.8D, .NCM = "73079900"}}
             Dim aut = CStr(Sorteio.Next(900000000, 999999999))
             Dim codigo = marca & "-" & c.Produtos.Count
-            Sql("INSERT INTO Produto (Nome, UnidadeMedida, Valor, ValorCusto, CodigoBarra, Desconto, Tipo, TipoProduto, CodConfig, CodigoPeca, CodigoAut, Inativo) " &
-                "VALUES (@p0, 'UN', @p1, 0, '', 0, 'REVENDA', @p2, @p3, @p4, @p5, 0)", p.Nome, p.Valor, tipo, c.CodConfig, codigo, aut)
-            Sql("INSERT INTO Tributos (CodProd, CSTIPI, PerIPI, CodEnq, CSTPIS, PerPIS, CSTCOFINS, PerCOFINS) VALUES (@p0, '', '', '', '01', '1,65', '01', '7,60')", CInt(aut))
-            Sql("INSERT INTO Nfe (CodProd, EXTIPI, CST, Origem, ModBC, ICMS, RedBC, ModBCST, RedBCST, MVaST, ICMSST, NCM, CFOP, Cest, CalculoCred) " &
-                "VALUES (@p0, '', '102', '0', '3', '0', '', '4', '', '', '', @p1, '5102', '', '')", CInt(aut), p.NCM)
+            ProdutoDeTeste(p.Nome, p.Valor, "", c.CodConfig, codigo, aut, p.NCM)
             c.Produtos.Add(codigo)
             c.CodigosAut.Add(aut)
         Next
-        RenleTor.modFuncoes.CodConfig = c.CodConfig
-        RenleTor.modFuncoes.NanoBanco = "0"
-        RenleTor.modFuncoes.NanoSegmento = "0"
         RenleTor.modFuncoes.Mensalista = False
-        RenleTor.modFuncoes.NomeEmpresa = "EMPRESA TESTE"
-        RenleTor.modFuncoes.EmpresaBeltetor = "BELTETOR"
         RenleTor.modFuncoes.ValidarCep = False
-        RenleTor.modFuncoes.DeOlhoNoImposto = False
-        RenleTor.modFuncoes.PorValorAproximado = ""
-        RenleTor.modFuncoes.PastaRemessas = Pasta & "/Remessas"
-        ' The program joins folders with "\": the web-service list is read from that exact name.
-        Dim servicos = Pasta & "/WebServices"
-        Directory.CreateDirectory(servicos)
-        For Each nome In {"WebServices.xml", "WebServices_3.10.xml"}
-            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, nome), servicos & "\" & nome, True)
-        Next
     End Sub
 
     Private Shared Sub Apagar(c As Cenario)
-        If c.CodEmitente <> 0 Then
-            For Each tabela In {"TotalNfe", "ItensNfe", "RefNfe", "VolumeNfe", "DuplicataNfe", "Ordens", "ConfigNfe"}
-                Sql("DELETE FROM " & tabela & If(tabela = "ConfigNfe", " WHERE Codigo = @p0", " WHERE CodEmitente = @p0"), c.CodEmitente)
-            Next
-        End If
+        If c.CodEmitente <> 0 Then ApagarEmitente(c.CodEmitente)
         For Each aut In c.CodigosAut
             Sql("DELETE FROM Tributos WHERE CodProd = @p0", CInt(aut))
             Sql("DELETE FROM Nfe WHERE CodProd = @p0", CInt(aut))

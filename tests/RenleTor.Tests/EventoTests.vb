@@ -13,12 +13,6 @@ Public Class EventoTests
     Private ReadOnly globais As Dictionary(Of Reflection.FieldInfo, Object) =
         GetType(RenleTor.modFuncoes).GetFields().ToDictionary(Function(f) f, Function(f) f.GetValue(Nothing))
 
-    Private Shared Function Forms(nome As String) As Object
-        Dim meu = GetType(RenleTor.frmProcesNfe).Assembly.GetType("RenleTor.My.MyProject")
-        Dim f = meu.GetProperty("Forms", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(Nothing)
-        Return f.GetType().GetProperty(nome).GetValue(f)
-    End Function
-
     ' The issuer as the NF-e screen leaves it loaded (homologation, layout 3.10), in ConfigNfe.
     Public Sub New()
         RenleTor.modFuncoes.NanoBanco = "0"
@@ -71,7 +65,7 @@ Public Class EventoTests
         File.WriteAllText(RenleTor.modFuncoes.PastaRemessas & "/" & chave & ".xml",
             "<?xml version=""1.0"" encoding=""UTF-8""?><NFe xmlns=""" & Ns & """><infNFe versao=""3.10"" Id=""NFe" & chave & """><ide><cUF>35</cUF><cNF>00012345</cNF><mod>55</mod><serie>1</serie><nNF>" & numero &
             "</nNF><dhEmi>" & Date.Now.ToString("yyyy-MM-ddTHH:mm:ss") & "-03:00</dhEmi><tpEmis>1</tpEmis><cDV>" & chave.Substring(43) & "</cDV><tpAmb>2</tpAmb></ide><emit><CNPJ>" & Cnpj & "</CNPJ></emit></infNFe></NFe>")
-        Dim f As RenleTor.frmProcesNfe = Forms("frmProcesNfe")
+        Dim f As RenleTor.frmProcesNfe = FormPadrao("frmProcesNfe")
         f.strStatus = ""
         f.strChaveAcesso = chave
         f.intCodNF = 1
@@ -99,7 +93,7 @@ Public Class EventoTests
     Public Sub CancelamentoDeNfeAutorizada()
         Sta(Sub()
                 Dim chave = NotaAutorizada()
-                Dim f As RenleTor.frmCancelarNFe = Forms("frmCancelarNFe")
+                Dim f As RenleTor.frmCancelarNFe = FormPadrao("frmCancelarNFe")
                 f.strChave = chave : f.strCodOrdem = CodOrdem.ToString() : f.strNumNF = "1" : f.strUF = "SP"
                 f.Show()
                 Membro(f, "memJustificativa").Text = "Pedido desfeito"
@@ -125,7 +119,7 @@ Public Class EventoTests
     <Fact>
     Public Sub JustificativaCurtaRecusada()
         Sta(Sub()
-                Dim f As RenleTor.frmCancelarNFe = Forms("frmCancelarNFe")
+                Dim f As RenleTor.frmCancelarNFe = FormPadrao("frmCancelarNFe")
                 f.strChave = NotaAutorizada(False) : f.strCodOrdem = CodOrdem.ToString() : f.strNumNF = "1" : f.strUF = "SP"
                 f.Show()
                 Membro(f, "memJustificativa").Text = " Pedido desfeit "
@@ -146,7 +140,7 @@ Public Class EventoTests
                 Dim chave = NotaAutorizada()
                 Sql("INSERT INTO TotalNfe (CodOrdem, NumNF, Chave, CodConfig, CodEmitente, StatusEmitente) VALUES (@p0, '1', @p1, 1, @p2, 'HOMOLOGAÇÃO')", CodOrdem, chave, CInt(RenleTor.modFuncoes.CodEmitente))
                 For seq = 1 To 2
-                    Dim f As RenleTor.frmEmissaoCce = Forms("frmEmissaoCce")
+                    Dim f As RenleTor.frmEmissaoCce = FormPadrao("frmEmissaoCce")
                     f.strCodOrdem = CodOrdem.ToString()
                     f.Show()
                     Membro(f, "memCorrecao").Text = "Onde se le CFOP 5102 leia-se CFOP 5405 (" & seq & ")"
@@ -160,7 +154,7 @@ Public Class EventoTests
                     Assert.StartsWith("A Carta de Correcao e disciplinada", Campo(proc, "xCondUso"))
                 Next
                 Sql("UPDATE TotalNfe SET Chave = @p0 WHERE CodOrdem = @p1", NotaAutorizada(False), CodOrdem)
-                Dim g As RenleTor.frmEmissaoCce = Forms("frmEmissaoCce")
+                Dim g As RenleTor.frmEmissaoCce = FormPadrao("frmEmissaoCce")
                 g.strCodOrdem = CodOrdem.ToString()
                 g.Show()
                 Membro(g, "memCorrecao").Text = "Onde se le CFOP 5102 leia-se CFOP 5405"
@@ -178,7 +172,7 @@ Public Class EventoTests
     Public Sub InutilizacaoDeNumeros()
         Sta(Sub()
                 For tentativa = 1 To 2
-                    Dim f As RenleTor.frmInutilizacao = Forms("frmInutilizacao")
+                    Dim f As RenleTor.frmInutilizacao = FormPadrao("frmInutilizacao")
                     f.Show()
                     Membro(f, "txtSerie").Text = "1"
                     Membro(f, "txtNumInicial").Text = "5"

@@ -31,19 +31,12 @@ Public Class PedidoTests
     ' CodigoAut) and an invoiced order of two units at 12,50 with two installments.
     Private Shared Sub Preparar(c As Cenario, Optional codigoBarra As String = "")
         Dim marca = "PED" & Sorteio.Next(100000, 999999)
-        Sql("INSERT INTO Config (Empresa, Descricao, CaminhoPastaNotaNfe, Mensalista, EstoqueSomado, ValorAproximado) VALUES ('EMPRESA TESTE', @p0, '', 0, 0, 0)", marca)
-        c.CodConfig = CInt(Sql("SELECT Codigo FROM Config WHERE Descricao = @p0", marca))
-        c.CodEmitente = EmitenteDeTeste(marca, c.CodConfig, Sorteio.Next(100, 900))
+        c.CodConfig = LojaDeTeste(marca, Sorteio.Next(100, 900), Pasta, c.CodEmitente)
         Dim cpf = NovoCpf()
         Sql("INSERT INTO Cliente (Nome, RG, CPF, Endereco, Numero, Bairro, Cep, Cidade, Estado, Telefone, CodMunicipio, CodPais, NomePais, CodConfig, Inativo) " &
             "VALUES (@p0, '', @p1, 'RUA DOS TESTES', '123', 'CENTRO', '13330-250', 'INDAIATUBA', 'SP', '1933330000', '3520509', '1058', 'BRASIL', @p2, 0)", "JOAO " & marca, cpf, c.CodConfig)
         c.CodigoAut = CStr(Sorteio.Next(900000000, 999999999))
-        Sql("INSERT INTO Produto (Nome, UnidadeMedida, Valor, ValorCusto, CodigoBarra, Desconto, Tipo, TipoProduto, CodConfig, CodigoPeca, CodigoAut, Inativo) " &
-            "VALUES (@p0, 'UN', 12.5, 0, @p1, 0, 'REVENDA', @p2, @p3, @p0, @p4, 0)", marca, codigoBarra, RenleTor.clsFuncoes.TipoDoProduto(), c.CodConfig, c.CodigoAut)
-        Dim produto = CInt(Sql("SELECT Codigo FROM Produto WHERE CodigoAut = @p0", c.CodigoAut))
-        Sql("INSERT INTO Tributos (CodProd, CSTIPI, PerIPI, CodEnq, CSTPIS, PerPIS, CSTCOFINS, PerCOFINS) VALUES (@p0, '', '', '', '01', '1,65', '01', '7,60')", CInt(c.CodigoAut))
-        Sql("INSERT INTO Nfe (CodProd, EXTIPI, CST, Origem, ModBC, ICMS, RedBC, ModBCST, RedBCST, MVaST, ICMSST, NCM, CFOP, Cest, CalculoCred) " &
-            "VALUES (@p0, '', '102', '0', '3', '0', '', '4', '', '', '', '73181500', '5102', '', '')", CInt(c.CodigoAut))
+        Dim produto = ProdutoDeTeste(marca, 12.5D, codigoBarra, c.CodConfig, marca, c.CodigoAut, "73181500")
         Sql("INSERT INTO Total (Data, Total, Desconto, CodConfig, Status, CPF, CodigoPedido) VALUES (@p0, 25, '', @p1, 'Faturado', @p2, @p3)", Date.Today, c.CodConfig, cpf, marca)
         c.CodPedido = CInt(Sql("SELECT Codigo FROM Total WHERE CodigoPedido = @p0", marca))
         Sql("INSERT INTO Pedido (Cod, Qtd, Produto, ValorUnitario, ValorTotal, CodigoPeca, CodigoProduto, Autorizado, CodConfig) VALUES (@p0, 2, @p1, 12.5, 25, @p1, @p2, 1, @p3)",
@@ -51,26 +44,10 @@ Public Class PedidoTests
         For i = 1 To 2
             Sql("INSERT INTO ContaReceber (Cod, Vencimeto, ValorParcela, CodConfig) VALUES (@p0, @p1, 12.5, @p2)", c.CodPedido, Date.Today.AddMonths(i), c.CodConfig)
         Next
-        RenleTor.modFuncoes.CodConfig = c.CodConfig
-        RenleTor.modFuncoes.NanoBanco = "0"
-        RenleTor.modFuncoes.NanoSegmento = "0"
-        RenleTor.modFuncoes.NomeEmpresa = "EMPRESA TESTE"
-        RenleTor.modFuncoes.EmpresaBeltetor = "BELTETOR"
-        RenleTor.modFuncoes.DeOlhoNoImposto = False
-        RenleTor.modFuncoes.PorValorAproximado = ""
-        RenleTor.modFuncoes.PastaRemessas = Pasta & "/Remessas"
-        ' The program joins folders with "\": the web-service list is read from that exact name.
-        Directory.CreateDirectory(Pasta & "/WebServices")
-        For Each nome In {"WebServices.xml", "WebServices_3.10.xml"}
-            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, nome), Pasta & "/WebServices\" & nome, True)
-        Next
     End Sub
 
     Private Shared Sub Apagar(c As Cenario)
-        For Each tabela In {"TotalNfe", "ItensNfe", "RefNfe", "VolumeNfe", "DuplicataNfe", "Ordens"}
-            Sql("DELETE FROM " & tabela & " WHERE CodEmitente = @p0", c.CodEmitente)
-        Next
-        Sql("DELETE FROM ConfigNfe WHERE Codigo = @p0", c.CodEmitente)
+        ApagarEmitente(c.CodEmitente)
         Sql("DELETE FROM Tributos WHERE CodProd = @p0", CInt(c.CodigoAut))
         Sql("DELETE FROM Nfe WHERE CodProd = @p0", CInt(c.CodigoAut))
         For Each tabela In {"Produto", "Cliente", "Total", "Pedido", "ContaReceber", "Config"}

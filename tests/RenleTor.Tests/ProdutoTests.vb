@@ -29,9 +29,7 @@ Public Class ProdutoTests
         RenleTor.modFuncoes.EmiteNFE = True
         Try
             Sta(Sub()
-                    Dim meu = GetType(RenleTor.frmCadProduto).Assembly.GetType("RenleTor.My.MyProject")
-                    Dim forms = meu.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
-                    Dim f As Form = forms.GetType().GetProperty("frmCadProduto").GetValue(forms)
+                    Dim f As Form = FormPadrao("frmCadProduto")
                     f.Tag = tag
                     f.Show()
                     Application.DoEvents()

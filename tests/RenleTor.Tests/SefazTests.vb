@@ -10,12 +10,6 @@ Public Class SefazTests
     Private Shared ReadOnly Pasta As String = Path.Combine(Path.GetTempPath(), "renletor-sefaz-" & Guid.NewGuid().ToString("N").Substring(0, 8))
     Private Shared ReadOnly Sorteio As New Random()
 
-    Private Shared Function Forms(nome As String) As Object
-        Dim meu = GetType(RenleTor.frmProcesNfe).Assembly.GetType("RenleTor.My.MyProject")
-        Dim f = meu.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
-        Return f.GetType().GetProperty(nome).GetValue(f)
-    End Function
-
     ' Check digit of the key (weights 2..9 from the right) and of the CNPJ (the same rule).
     Private Shared Function Digito(s As String) As Integer
         Dim soma = 0
@@ -64,7 +58,7 @@ Public Class SefazTests
 
     ' frmProcesNfe as frmEmisaoNfe.SalvarNotaNFE opens it; returns frmEmisaoNfe.strArquivoProcessado.
     Private Shared Function Processar(chave As String, status As String) As String
-        Dim f As RenleTor.frmProcesNfe = Forms("frmProcesNfe")
+        Dim f As RenleTor.frmProcesNfe = FormPadrao("frmProcesNfe")
         f.strStatus = status
         f.strChaveAcesso = chave
         f.Tag = "NFe"
@@ -73,7 +67,7 @@ Public Class SefazTests
         f.strTipoAmb = "2"
         f.strCaminhoNfe = RenleTor.modFuncoes.PastaRemessas & "\" & chave & ".xml"
         f.ShowDialog()
-        Return CType(Forms("frmEmisaoNfe"), RenleTor.frmEmisaoNfe).strArquivoProcessado
+        Return CType(FormPadrao("frmEmisaoNfe"), RenleTor.frmEmisaoNfe).strArquivoProcessado
     End Function
 
 
@@ -100,7 +94,7 @@ Public Class SefazTests
         Sql("INSERT INTO Nfe (CodProd, CST, Origem, ModBC, ICMS, RedBC, ModBCST, RedBCST, MVaST, CFOP, ICMSST, NCM, Cest, PerFCPUF, PerICMSUF) VALUES (@p0,'00','0','3','18','','4','','','5102','','84713012','','','')", produto)
         Try
             Sta(Sub()
-                    Dim f = Forms("frmEmisaoNfe")
+                    Dim f = FormPadrao("frmEmisaoNfe")
                     f.Tag = "CADASTRA"
                     Dim usada As String = "", numero As String = ""
                     Using r As New Respondedor("Fechar", "OK")
@@ -171,7 +165,7 @@ Public Class SefazTests
                 Using r As New Respondedor("Fechar", "OK")
                     Assert.Equal("OK", Processar(chave, ""))
                 End Using
-                Dim f As Object = Forms("frmConsultaChave")
+                Dim f As Object = FormPadrao("frmConsultaChave")
                 f.Show()
                 Membro(f, "txtChave").Text = chave
                 Membro(f, "btnConsultar").PerformClick()

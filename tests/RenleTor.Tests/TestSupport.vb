@@ -94,11 +94,57 @@ Public Module TestSupport
         Return codigo
     End Function
 
+    ' A store (Config) named marca whose default issuer is a new test issuer of series serie, with the
+    ' globals a login to it leaves and the web-service lists the NF-e screen reads under pasta.
+    ' Returns the store's code; the issuer's goes to codEmitente.
+    Public Function LojaDeTeste(marca As String, serie As Integer, pasta As String, ByRef codEmitente As Integer) As Integer
+        Sql("INSERT INTO Config (Empresa, Descricao, CaminhoPastaNotaNfe, Mensalista, EstoqueSomado, ValorAproximado) VALUES ('EMPRESA TESTE', @p0, '', 0, 0, 0)", marca)
+        Dim codConfig = CInt(Sql("SELECT Codigo FROM Config WHERE Descricao = @p0", marca))
+        codEmitente = EmitenteDeTeste(marca, codConfig, serie)
+        RenleTor.modFuncoes.CodConfig = codConfig
+        RenleTor.modFuncoes.NanoBanco = "0"
+        RenleTor.modFuncoes.NanoSegmento = "0"
+        RenleTor.modFuncoes.NomeEmpresa = "EMPRESA TESTE"
+        RenleTor.modFuncoes.EmpresaBeltetor = "BELTETOR"
+        RenleTor.modFuncoes.DeOlhoNoImposto = False
+        RenleTor.modFuncoes.PorValorAproximado = ""
+        RenleTor.modFuncoes.PastaRemessas = pasta & "/Remessas"
+        ' The program joins folders with "\": the web-service list is read from that exact name.
+        Directory.CreateDirectory(pasta & "/WebServices")
+        For Each nome In {"WebServices.xml", "WebServices_3.10.xml"}
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, nome), pasta & "/WebServices\" & nome, True)
+        Next
+        Return codConfig
+    End Function
+
+    ' A product of store codConfig with the tax rows keyed by its CodigoAut (ICMS CSOSN 102, CFOP 5102,
+    ' PIS and COFINS 01); returns its Codigo.
+    Public Function ProdutoDeTeste(nome As String, valor As Decimal, codigoBarra As String, codConfig As Integer, codigoPeca As String, codigoAut As String, ncm As String) As Integer
+        Sql("INSERT INTO Produto (Nome, UnidadeMedida, Valor, ValorCusto, CodigoBarra, Desconto, Tipo, TipoProduto, CodConfig, CodigoPeca, CodigoAut, Inativo) " &
+            "VALUES (@p0, 'UN', @p1, 0, @p2, 0, 'REVENDA', @p3, @p4, @p5, @p6, 0)", nome, valor, codigoBarra, RenleTor.clsFuncoes.TipoDoProduto(), codConfig, codigoPeca, codigoAut)
+        Sql("INSERT INTO Tributos (CodProd, CSTIPI, PerIPI, CodEnq, CSTPIS, PerPIS, CSTCOFINS, PerCOFINS) VALUES (@p0, '', '', '', '01', '1,65', '01', '7,60')", CInt(codigoAut))
+        Sql("INSERT INTO Nfe (CodProd, EXTIPI, CST, Origem, ModBC, ICMS, RedBC, ModBCST, RedBCST, MVaST, ICMSST, NCM, CFOP, Cest, CalculoCred) " &
+            "VALUES (@p0, '', '102', '0', '3', '0', '', '4', '', '', '', @p1, '5102', '', '')", CInt(codigoAut), ncm)
+        Return CInt(Sql("SELECT Codigo FROM Produto WHERE CodigoAut = @p0", codigoAut))
+    End Function
+
+    ' Removes a test issuer with the NF-e rows it issued.
+    Public Sub ApagarEmitente(codEmitente As Integer)
+        For Each tabela In {"TotalNfe", "ItensNfe", "RefNfe", "VolumeNfe", "DuplicataNfe", "Ordens", "ConfigNfe"}
+            Sql("DELETE FROM " & tabela & If(tabela = "ConfigNfe", " WHERE Codigo = @p0", " WHERE CodEmitente = @p0"), codEmitente)
+        Next
+    End Sub
+
+    ' A form's default instance on the running thread (My.Forms), as the program's own code reaches it.
+    Public Function FormPadrao(nome As String) As Object
+        Dim meu = GetType(RenleTor.MDI).Assembly.GetType("RenleTor.My.MyProject")
+        Dim forms = meu.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
+        Return forms.GetType().GetProperty(nome).GetValue(forms)
+    End Function
+
     ' The NF-e screen as MDI.ChecarBotao opens it from "Emitir NF-e" (default instance, Tag CADASTRA).
     Public Function TelaDeEmissao() As RenleTor.frmEmisaoNfe
-        Dim meu = GetType(RenleTor.frmEmisaoNfe).Assembly.GetType("RenleTor.My.MyProject")
-        Dim forms = meu.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
-        Dim f As RenleTor.frmEmisaoNfe = forms.GetType().GetProperty("frmEmisaoNfe").GetValue(forms)
+        Dim f As RenleTor.frmEmisaoNfe = FormPadrao("frmEmisaoNfe")
         f.Tag = "CADASTRA"
         f.Show()
         Return f
