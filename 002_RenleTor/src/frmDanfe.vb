@@ -89,6 +89,15 @@ Public Class frmDanfe
         Me.Hide()
     End Sub
 
+    ' Shown again after a Fechar, the DANFE comes in front of the screens opened meanwhile, once its
+    ' window is on screen; through the back, since the show already puts it first among the children.
+    Private Sub frmDanfe_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Me.Visible Then Me.BeginInvoke(New MethodInvoker(Sub()
+                                                               Me.SendToBack()
+                                                               Me.BringToFront()
+                                                           End Sub))
+    End Sub
+
     Private Sub btnEnviarEmail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEnviarEmail.Click
         EnviarEmail()
     End Sub

@@ -197,6 +197,12 @@ Public Class StartTests
                         Assert.True(GerarDanfe.GerarDanfe(xml, False))
                         Dim danfe = Application.OpenForms.OfType(Of frmDanfe)().Single()
                         Assert.Same(m, danfe.MdiParent)
+                        ' Fechar, a screen opened later, then the next DANFE comes in front of it.
+                        Membro(danfe, "btnFechar").PerformClick()
+                        Membro(m, "btnConsultar").PerformClick()
+                        Assert.True(GerarDanfe.GerarDanfe(xml, False))
+                        Application.DoEvents()
+                        Assert.Equal(m.MdiChildren.Where(Function(f) f.Visible).Max(Function(f) NaPilha(f)), NaPilha(danfe))
                         Using New Respondedor("No", "Não")
                             m.Close()
                         End Using
@@ -213,6 +219,24 @@ Public Class StartTests
             ApagarLojaEUsuario()
         End Try
     End Sub
+
+    <Runtime.InteropServices.DllImport("libX11")>
+    Private Shared Function XOpenDisplay(nome As IntPtr) As IntPtr
+    End Function
+    <Runtime.InteropServices.DllImport("libX11")>
+    Private Shared Function XQueryTree(tela As IntPtr, janela As IntPtr, ByRef raiz As IntPtr, ByRef pai As IntPtr, ByRef filhos As IntPtr, ByRef n As Integer) As Integer
+    End Function
+
+    ' Where a form's frame stands among its siblings on the screen, counted from the bottom (X11 stacking).
+    Private Shared Function NaPilha(f As Form) As Integer
+        Dim tela = XOpenDisplay(IntPtr.Zero), raiz, moldura, area, acima, filhos As IntPtr, n As Integer
+        XQueryTree(tela, f.Handle, raiz, moldura, filhos, n)
+        XQueryTree(tela, moldura, raiz, area, filhos, n)
+        XQueryTree(tela, area, raiz, acima, filhos, n)
+        Dim pilha(n - 1) As IntPtr
+        Runtime.InteropServices.Marshal.Copy(filhos, pilha, 0, n)
+        Return Array.IndexOf(pilha, moldura)
+    End Function
 
     ' A subscriber's online check at the 10th second: the licence server refuses, so nothing local changes.
     <Fact>
