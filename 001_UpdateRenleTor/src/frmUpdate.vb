@@ -77,10 +77,11 @@ Public Class frmUpdate
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            bolErro = True
         Finally
-            streamFonte.Close()
-            streamDescompactado.Close()
-            streamDestino.Close()
+            If streamFonte IsNot Nothing Then streamFonte.Close()
+            If streamDescompactado IsNot Nothing Then streamDescompactado.Close()
+            If streamDestino IsNot Nothing Then streamDestino.Close()
         End Try
     End Sub
 
@@ -109,6 +110,7 @@ Public Class frmUpdate
         Next
 
         For intContador = 0 To 3
+            If bolErro Then Exit For
             Try
                 Select Case intContador
                     Case 1
@@ -131,9 +133,11 @@ Public Class frmUpdate
         IO.File.Delete(My.Application.Info.DirectoryPath & "\RenleTor.pdb.gz")
         IO.File.Delete(My.Application.Info.DirectoryPath & "\RenleTor.xml.gz")
 
-        bolOK = True
+        If Not bolErro Then
+            bolOK = True
 
-        MsgBox("O sistema foi atualizado com sucesso!", MsgBoxStyle.Information)
+            MsgBox("O sistema foi atualizado com sucesso!", MsgBoxStyle.Information)
+        End If
     End Sub
 
     Private Sub btnok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnok.Click
@@ -141,7 +145,7 @@ Public Class frmUpdate
             Try
                 Process.Start(My.Application.Info.DirectoryPath & "\RenleTor.exe")
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.Information)
             End Try
         End If
         Me.Close()

@@ -56,6 +56,30 @@ Public Class UpdaterTests
         End Try
     End Sub
 
+    ' A download that fails (no server at the address) leaves the installed program as it was.
+    <Fact>
+    Public Sub Iniciar_DownloadFalha_MantemOProgramaInstalado()
+        Dim exe = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RenleTor.exe")
+        Dim antes = File.ReadAllBytes(exe)
+        Dim ajustes = CType(GetType(UpdateRenleTor.frmUpdate).Assembly.GetType("UpdateRenleTor.My.MySettings").GetProperty("Default").GetValue(Nothing), System.Configuration.ApplicationSettingsBase)
+        ajustes("EnderecoAtualizacao") = "http://127.0.0.1:18766/"
+        Sta(Sub()
+                Using r As New Respondedor("OK")
+                    Dim f As New UpdateRenleTor.frmUpdate()
+                    f.Show()
+                    CType(Membro(f, "btnIniciar"), Button).PerformClick()
+                    Dim limite = Now.AddSeconds(60)
+                    Do While CType(Membro(f, "bwWork"), ComponentModel.BackgroundWorker).IsBusy AndAlso Now < limite
+                        Application.DoEvents()
+                        Threading.Thread.Sleep(50)
+                    Loop
+                    Assert.DoesNotContain("O sistema foi atualizado com sucesso!", r.Todas())
+                    If Not f.IsDisposed Then f.Close()
+                End Using
+            End Sub)
+        Assert.Equal(antes, File.ReadAllBytes(exe))
+    End Sub
+
     <Fact>
     Public Sub Iniciar_ComORenleTorAberto_Recusa()
         Dim falso = Path.Combine(Path.GetTempPath(), "RenleTor")
