@@ -171,6 +171,7 @@ Partial Public Class MDI
             Else
                 MsgBox("CONFIGURE A TABELA CONFIG DO BANCO DE DADOS!", MsgBoxStyle.Information)
                 ' The program cannot run without its Config row, so the window closes.
+                SistemaBloqueado = True
                 Me.Close()
                 Exit Sub
             End If
@@ -327,7 +328,8 @@ Partial Public Class MDI
     Private Function GetSkinImage(ByVal button As SimpleButton, ByVal width As Integer, ByVal height As Integer, ByVal indent As Integer) As Bitmap
         Dim res As New Bitmap(width, height)
         Using g As Graphics = Graphics.FromImage(res)
-            Dim skinEl As New DevExpress.Utils.Drawing.StyleObjectInfoArgs(New GraphicsCache(g))
+            Dim cache As New GraphicsCache(g)
+            Dim skinEl As New DevExpress.Utils.Drawing.StyleObjectInfoArgs(cache)
             skinEl.Bounds = New Rectangle(0, 0, width, height)
             button.LookAndFeel.Painter.GroupPanel.DrawObject(skinEl)
             button.LookAndFeel.Painter.Border.DrawObject(skinEl)
@@ -336,6 +338,7 @@ Partial Public Class MDI
             ' larger than twice the indent.
             skinEl.Bounds = New Rectangle(indent, indent, width - indent * 2, height - indent * 2)
             button.LookAndFeel.Painter.Button.DrawObject(skinEl)
+            cache.Dispose()
         End Using
         Return res
     End Function
