@@ -259,6 +259,8 @@ Partial Public Class MDI
         frmDanfe.Hide()
         frmEmisaoNfe.Close()
         frmInutilizacao.Close()
+        frmConsultaChave.Close()
+        frmConsultaChave2.Close()
         pnlPrincipal.Visible = True
     End Sub
 
