@@ -275,6 +275,7 @@ Partial Public Class clsAtualizarTabelas
         ' Both batches go through this single call, so each is sent as one text made of its insert
         ' statements joined by line breaks rather than row by row.
         clsFuncoes.Inserir(sql)
+        ret = True
         Return ret
     End Function
 
