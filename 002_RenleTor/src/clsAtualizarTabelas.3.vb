@@ -7,7 +7,7 @@ Partial Public Class clsAtualizarTabelas
     ''' <summary>
     ''' Inserts one fixed batch of CFOP rows into the CFOP table. The batch is chosen by parCFOP,
     ''' which must be "1", "2" or "3". All three batches together cover codes 1101 to 7949, sent as
-    ''' 551 INSERT statements. Nothing here checks which rows already exist, so the caller decides
+    ''' 549 INSERT statements. Nothing here checks which rows already exist, so the caller decides
     ''' which batches run and how often. Running a batch a second time sends the same statements
     ''' again, and what the table does with them depends on its own keys. The inserts run one after
     ''' another on the calling thread, so the caller waits until the whole batch is done.
@@ -22,7 +22,7 @@ Partial Public Class clsAtualizarTabelas
         ' or empty parCFOP matches no Case either. There is no Case Else, so any value other than
         ' the three listed sends no statement and leaves the table as it was.
         Select Case CFOP
-            ' Batch 1 sends 201 INSERT statements in ascending code order, from 1101 up to 2906.
+            ' Batch 1 sends 200 INSERT statements in ascending code order, from 1101 up to 2906.
             ' Batch 2 starts at 2907 and batch 3 at 6111, each right after the last code of the
             ' batch before. Keep the codes in order across the three Case blocks, so that running
             ' all three still gives one unbroken, ascending list.
@@ -253,7 +253,6 @@ Partial Public Class clsAtualizarTabelas
                 InserirAccess("insert into CFOP(NatOper, CFOP)VALUES('RESSARCIMENTO DE ICMS RETIDO POR SUBSTITUIÇÃO TRIBUTÁRIA','2603')")
                 InserirAccess("insert into CFOP(NatOper, CFOP)VALUES('COMPRA DE COMBUSTÍVEL OU LUBRIFICANTE PARA INDUSTRIALIZAÇÃO SUBSEQÜENTE','2651')")
                 InserirAccess("insert into CFOP(NatOper, CFOP)VALUES('COMPRA DE COMBUSTÍVEL OU LUBRIFICANTE PARA COMERCIALIZAÇÃO','2652')")
-                InserirAccess("insert into CFOP(NatOper, CFOP)VALUES('COMPRA DE COMBUSTÍVEL OU LUBRIFICANTE PARA COMERCIALIZAÇÃO','2652')")
                 InserirAccess("insert into CFOP(NatOper, CFOP)VALUES('COMPRA DE COMBUSTÍVEL OU LUBRIFICANTE POR CONSUMIDOR OU USUÁRIO FINAL','2653')")
                 InserirAccess("insert into CFOP(NatOper, CFOP)VALUES('TRANSFERÊNCIA DE COMBUSTÍVEL OU LUBRIFICANTE PARA INDUSTRIALIZAÇÃO','2658')")
                 InserirAccess("insert into CFOP(NatOper, CFOP)VALUES('TRANSFERÊNCIA DE COMBUSTÍVEL OU LUBRIFICANTE PARA COMERCIALIZAÇÃO','2659')")
@@ -270,6 +269,7 @@ Partial Public Class clsAtualizarTabelas
                 ' This is the last row of batch 1. After batch 1 alone, the table holds 1101 to
                 ' 2906, and 2907 onward is missing until batch 2 runs.
                 InserirAccess("insert into CFOP(NatOper, CFOP)VALUES('RETORNO DE MERCADORIA REMETIDA PARA DEPÓSITO FECHADO OU ARMAZÉM GERAL','2906')")
+                ok = True
             ' Batch 2 sends 201 INSERT statements, from 2907 up to 6110. It covers the rest of the
             ' 2xxx codes, all of the 3xxx and 5xxx codes, and the first part of the 6xxx codes.
             Case "2"
@@ -499,7 +499,8 @@ Partial Public Class clsAtualizarTabelas
                 ' This is the last row of batch 2. After batches 1 and 2, the table holds
                 ' everything up to 6110, but not 6111 onward.
                 InserirAccess("insert into CFOP(NatOper, CFOP)VALUES('VENDA DE MERCADORIA, ADQUIRIDA OU RECEBIDA DE TERCEIROS, DESTINADA À ZONA FRANCA DE MANAUS OU ÁREAS','6110')")
-            ' Batch 3 sends 149 INSERT statements, from 6111 up to 7949. It picks up right after
+                ok = True
+            ' Batch 3 sends 148 INSERT statements, from 6111 up to 7949. It picks up right after
             ' the 6110 of batch 2 and ends on the last code of the whole list.
             Case "3"
                 InserirAccess("insert into CFOP(NatOper, CFOP)VALUES('VENDA DE PRODUÇÃO DO ESTABELECIMENTO REMETIDA ANTERIORMENTE EM CONSIGNAÇÃO INDUSTRIAL','6111')")
@@ -567,7 +568,6 @@ Partial Public Class clsAtualizarTabelas
                 InserirAccess("insert into CFOP(NatOper, CFOP)VALUES('DEVOLUÇÃO DE BEM DO ATIVO IMOBILIZADO, EM OPERAÇÃO COM MERCADORIA SUJEITA AO REGIME DE SUBSTITUIÇÃO','6412')")
                 InserirAccess("insert into CFOP(NatOper, CFOP)VALUES('DEVOLUÇÃO DE MERCADORIA DESTINADA AO USO OU CONSUMO, EM OPERAÇÃO COM MERCADORIA SUJEITA AO REGIME DE','6413')")
                 InserirAccess("insert into CFOP(NatOper, CFOP)VALUES('REMESSA DE PRODUÇÃO DO ESTABELECIMENTO PARA VENDA FORA DO ESTABELECIMENTO, QUANDO O PRODUTO ESTIVER','6414')")
-                InserirAccess("insert into CFOP(NatOper, CFOP)VALUES('','')")
                 InserirAccess("insert into CFOP(NatOper, CFOP)VALUES('REMESSA DE MERCADORIA ADQUIRIDA OU RECEBIDA DE TERCEIROS PARA VENDA FORA DO ESTABELECIMENTO, QUANDO','6415')")
                 InserirAccess("insert into CFOP(NatOper, CFOP)VALUES('REMESSA DE PRODUÇÃO DO ESTABELECIMENTO, COM FIM ESPECÍFICO DE EXPORTAÇÃO','6501')")
                 InserirAccess("insert into CFOP(NatOper, CFOP)VALUES('REMESSA DE MERCADORIA ADQUIRIDA OU RECEBIDA DE TERCEIROS, COM FIM ESPECÍFICO DE EXPORTAÇÃO','6502')")
@@ -661,6 +661,7 @@ Partial Public Class clsAtualizarTabelas
                 ' 7949 is the highest code in all three batches. After this row, batch 3 ends and
                 ' the Select Case exits.
                 InserirAccess("insert into CFOP(NatOper, CFOP)VALUES('OUTRA SAÍDA DE MERCADORIA OU PRESTAÇÃO DE SERVIÇO NÃO ESPECIFICADO','7949')")
+                ok = True
         End Select
         Return ok
     End Function
