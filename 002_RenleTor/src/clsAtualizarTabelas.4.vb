@@ -163,6 +163,7 @@ Partial Public Class clsAtualizarTabelas
                 clsFuncoes.InserirAccess("insert into PAIS(Nome, Sigla, CodIBGE)VALUES('LIECHTENSTEIN','','4405')")
                 clsFuncoes.InserirAccess("insert into PAIS(Nome, Sigla, CodIBGE)VALUES('LITUANIA, REPÚBLICA DA','','4421')")
                 clsFuncoes.InserirAccess("insert into PAIS(Nome, Sigla, CodIBGE)VALUES('LUXEMBURGO','','4456')")
+                InserirPaisAccess = True
             ' Batch 2 starts at MACAU (4472), right after the last code of batch 1 (4456). The two
             ' ranges do not overlap, so running both batches once inserts each code a single time.
             Case "2"
@@ -295,12 +296,12 @@ Partial Public Class clsAtualizarTabelas
                 clsFuncoes.InserirAccess("insert into PAIS(Nome, Sigla, CodIBGE)VALUES('PROVISAO','','9903')")
                 clsFuncoes.InserirAccess("insert into PAIS(Nome, Sigla, CodIBGE)VALUES('BANCOS','','9950')")
                 clsFuncoes.InserirAccess("insert into PAIS(Nome, Sigla, CodIBGE)VALUES('ORGANIZACOES','','9970')")
+                InserirPaisAccess = True
 
         End Select
-        ' This returns the function's own implicit result variable, and nothing in this method
-        ' assigns it. Every path therefore returns the Boolean default, False, whether or not rows
-        ' were inserted. Callers cannot use the return value to tell which batch ran or whether it
-        ' succeeded.
+        ' This returns the function's own implicit result variable. It is set to True once every
+        ' insert of batch "1" or "2" has run. Any other value leaves it at the Boolean default,
+        ' False. A failing insert throws, so no value is returned in that case.
         Return InserirPaisAccess
     End Function
 
