@@ -207,7 +207,6 @@ Partial Public Class clsAtualizarTabelas
                        "insert into CFOP(NatOper, CFOP)VALUES('RESSARCIMENTO DE ICMS RETIDO POR SUBSTITUIÇÃO TRIBUTÁRIA','2603')" & vbCrLf & _
                        "insert into CFOP(NatOper, CFOP)VALUES('COMPRA DE COMBUSTÍVEL OU LUBRIFICANTE PARA INDUSTRIALIZAÇÃO SUBSEQÜENTE','2651')" & vbCrLf & _
                        "insert into CFOP(NatOper, CFOP)VALUES('COMPRA DE COMBUSTÍVEL OU LUBRIFICANTE PARA COMERCIALIZAÇÃO','2652')" & vbCrLf & _
-                       "insert into CFOP(NatOper, CFOP)VALUES('COMPRA DE COMBUSTÍVEL OU LUBRIFICANTE PARA COMERCIALIZAÇÃO','2652')" & vbCrLf & _
                        "insert into CFOP(NatOper, CFOP)VALUES('COMPRA DE COMBUSTÍVEL OU LUBRIFICANTE POR CONSUMIDOR OU USUÁRIO FINAL','2653')" & vbCrLf & _
                        "insert into CFOP(NatOper, CFOP)VALUES('TRANSFERÊNCIA DE COMBUSTÍVEL OU LUBRIFICANTE PARA INDUSTRIALIZAÇÃO','2658')" & vbCrLf & _
                        "insert into CFOP(NatOper, CFOP)VALUES('TRANSFERÊNCIA DE COMBUSTÍVEL OU LUBRIFICANTE PARA COMERCIALIZAÇÃO','2659')" & vbCrLf & _
@@ -516,7 +515,6 @@ Partial Public Class clsAtualizarTabelas
                        "insert into CFOP(NatOper, CFOP)VALUES('DEVOLUÇÃO DE BEM DO ATIVO IMOBILIZADO, EM OPERAÇÃO COM MERCADORIA SUJEITA AO REGIME DE SUBSTITUIÇÃO','6412')" & vbCrLf & _
                        "insert into CFOP(NatOper, CFOP)VALUES('DEVOLUÇÃO DE MERCADORIA DESTINADA AO USO OU CONSUMO, EM OPERAÇÃO COM MERCADORIA SUJEITA AO REGIME DE','6413')" & vbCrLf & _
                        "insert into CFOP(NatOper, CFOP)VALUES('REMESSA DE PRODUÇÃO DO ESTABELECIMENTO PARA VENDA FORA DO ESTABELECIMENTO, QUANDO O PRODUTO ESTIVER','6414')" & vbCrLf & _
-                       "insert into CFOP(NatOper, CFOP)VALUES('','')" & vbCrLf & _
                        "insert into CFOP(NatOper, CFOP)VALUES('REMESSA DE MERCADORIA ADQUIRIDA OU RECEBIDA DE TERCEIROS PARA VENDA FORA DO ESTABELECIMENTO, QUANDO','6415')" & vbCrLf & _
                        "insert into CFOP(NatOper, CFOP)VALUES('REMESSA DE PRODUÇÃO DO ESTABELECIMENTO, COM FIM ESPECÍFICO DE EXPORTAÇÃO','6501')" & vbCrLf & _
                        "insert into CFOP(NatOper, CFOP)VALUES('REMESSA DE MERCADORIA ADQUIRIDA OU RECEBIDA DE TERCEIROS, COM FIM ESPECÍFICO DE EXPORTAÇÃO','6502')" & vbCrLf & _
@@ -610,9 +608,9 @@ Partial Public Class clsAtualizarTabelas
         ' string holding every INSERT of the chosen batch. There is no Try block in this method,
         ' so any exception thrown by Inserir reaches the caller unchanged. Whether a failing
         ' statement stops the statements after it depends on Inserir and the database, not on
-        ' anything here. The Boolean result of this function does not depend on what Inserir does,
-        ' because no value is ever assigned to the function name and no Return appears.
+        ' anything here. The result is True once Inserir has run.
         clsFuncoes.Inserir(vSQL)
+        Return True
 
     End Function
 

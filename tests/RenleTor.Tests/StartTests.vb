@@ -299,7 +299,7 @@ Public Class StartTests
                         Assert.NotNull(Principal())
                         Assert.Contains("Atualização de Tabelas", mensagens)
                         Assert.Equal("2.0.5", Sql("SELECT VerProc FROM ConfigNfe"))
-                        Assert.Equal(551, CInt(Sql("SELECT COUNT(*) FROM CFOP")))
+                        Assert.Equal(549, CInt(Sql("SELECT COUNT(*) FROM CFOP")))
                         Assert.Equal(244, CInt(Sql("SELECT COUNT(*) FROM Pais")))
                         Assert.Equal("3520509", Sql("SELECT CodIBGE FROM Cidade WHERE Nome = @p0", "CIDADE " & Marca))
                         Assert.Equal(13.45D, CDec(Sql("SELECT AliqNac FROM TabelaIBPT WHERE NCM = @p0", Marca.Substring(0, 8))))
