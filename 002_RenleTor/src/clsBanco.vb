@@ -15,15 +15,20 @@ Public Class clsBanco
         Try
 
             Dim con As Object
-            Dim cmd As SqlCommand
+            Dim cmd As SqlCommand = Nothing
 
             con = New SqlConnection(modFuncoes.StringDeConexao)
 
-            con.open()
-            cmd = New SqlCommand(strSQL, con)
-            cmd.ExecuteNonQuery()
-            cmd.UpdatedRowSource = UpdateRowSource.Both
-            con.close()
+            Try
+                con.open()
+                cmd = New SqlCommand(strSQL, con)
+                cmd.ExecuteNonQuery()
+                cmd.UpdatedRowSource = UpdateRowSource.Both
+            Finally
+                If cmd IsNot Nothing Then cmd.Dispose()
+                con.close()
+                con.Dispose()
+            End Try
 
             ExecutaSQL = True
 
@@ -124,8 +129,8 @@ Public Class clsBanco
     ''' </summary>
     Public Shared Function GerenciaTabelas() As Boolean
 
-        ' Any exception goes to the empty Catch. The remaining blocks are skipped with no message,
-        ' and steps already run stay applied.
+        ' Any exception goes to the Catch, which shows its message and returns False. The remaining
+        ' blocks are skipped, and steps already run stay applied.
         Try
 
             ' The dots are removed and the rest is converted to Integer, so "1.4.5" becomes 145
@@ -684,7 +689,12 @@ Public Class clsBanco
                 End If
             End If
 
+            GerenciaTabelas = True
+
         Catch ex As Exception
+
+            MsgBox(ex.Message, MsgBoxStyle.Information)
+            GerenciaTabelas = False
 
         End Try
 
