@@ -17,12 +17,13 @@ Partial Public Class clsFuncoes
     Public Shared Function ExcluirAccess(ByVal strSQL As String) As Boolean
         Try
             If Not TesteConexao() Then Exit Function
-            Dim conn = New OleDb.OleDbConnection(My.Settings.MecanicaString)
-            conn.open()
-            Dim comando As New OleDb.OleDbCommand(strSQL, conn)
-            comando.ExecuteNonQuery()
-            comando.UpdatedRowSource = UpdateRowSource.Both
-            conn.Close()
+            Using conn As New OleDb.OleDbConnection(My.Settings.MecanicaString)
+                conn.open()
+                Dim comando As New OleDb.OleDbCommand(strSQL, conn)
+                comando.ExecuteNonQuery()
+                comando.UpdatedRowSource = UpdateRowSource.Both
+                conn.Close()
+            End Using
             Return True
         Catch ex As Exception
             If TelaErro(ex.Message, strSQL) Then
@@ -47,12 +48,13 @@ Partial Public Class clsFuncoes
             If Not TesteConexao() Then Exit Function
             strSQL = "SET DATEFORMAT dmy " & strSQL
 
-            Dim conn = New SqlClient.SqlConnection(StringDeConexao)
-            conn.open()
-            Dim comando As New SqlCommand(strSQL, conn)
-            comando.ExecuteNonQuery()
-            comando.UpdatedRowSource = UpdateRowSource.Both
-            conn.Close()
+            Using conn As New SqlClient.SqlConnection(StringDeConexao)
+                conn.open()
+                Dim comando As New SqlCommand(strSQL, conn)
+                comando.ExecuteNonQuery()
+                comando.UpdatedRowSource = UpdateRowSource.Both
+                conn.Close()
+            End Using
             Return True
         Catch ex As Exception
             If TelaErro(ex.Message, strSQL) Then
@@ -70,12 +72,13 @@ Partial Public Class clsFuncoes
         Try
             If Not TesteConexao() Then Exit Function
 
-            Dim conn = New OleDb.OleDbConnection(My.Settings.MecanicaString)
-            conn.open()
-            Dim comando As New OleDb.OleDbCommand(strSQL, conn)
-            comando.ExecuteNonQuery()
-            comando.UpdatedRowSource = UpdateRowSource.Both
-            conn.Close()
+            Using conn As New OleDb.OleDbConnection(My.Settings.MecanicaString)
+                conn.open()
+                Dim comando As New OleDb.OleDbCommand(strSQL, conn)
+                comando.ExecuteNonQuery()
+                comando.UpdatedRowSource = UpdateRowSource.Both
+                conn.Close()
+            End Using
             Return True
         Catch ex As Exception
             If TelaErro(ex.Message, strSQL) Then
@@ -116,6 +119,8 @@ Partial Public Class clsFuncoes
             End If
         Catch ex As Exception
             Return False
+        Finally
+            If cn IsNot Nothing Then cn.Close()
         End Try
 
         Return True
@@ -350,7 +355,10 @@ Partial Public Class clsFuncoes
 
                 cn.Close()
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+                Return False
+            Finally
+                cn.Close()
             End Try
         Else
             Dim cn As System.Data.OleDb.OleDbConnection
@@ -386,7 +394,10 @@ Partial Public Class clsFuncoes
 
                 cn.Close()
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+                Return False
+            Finally
+                cn.Close()
             End Try
         End If
 
@@ -410,7 +421,7 @@ Partial Public Class clsFuncoes
             If parCodConfig = 0 Then
                 CmdSql = "Select max(" + parChave + ") as " + parChave + " From " + parTabela
             Else
-                CmdSql = "Select max(" + parChave + ") as " + parChave + " From " + parTabela + " where CodConfig =" & CodConfig
+                CmdSql = "Select max(" + parChave + ") as " + parChave + " From " + parTabela + " where CodConfig =" & parCodConfig
             End If
 
 
@@ -538,6 +549,7 @@ Partial Public Class clsFuncoes
         Dim dt As New DataTable
         adp.Fill(dt)
         parGrid.DataSource = dt.DefaultView
+        Return True
 
     End Function
     Public Shared Function CarregarDados(ByVal parCmdSql As String, ByVal parGrid As GridControl) As Boolean
@@ -559,6 +571,7 @@ Partial Public Class clsFuncoes
                     adp = New SqlDataAdapter(NovoComandoSQL, cn)
                     dt = New DataTable
                     adp.Fill(dt)
+                    parGrid.DataSource = dt.DefaultView
                 End If
             End If
         End Try
@@ -582,9 +595,10 @@ Partial Public Class clsFuncoes
                 Erro.IniciaThread()
             Else
                 If NovoComandoSQL <> vbNullString Then
-                    adp = New OleDb.OleDbDataAdapter(parCmdSql, cn)
+                    adp = New OleDb.OleDbDataAdapter(NovoComandoSQL, cn)
                     dt = New DataTable
                     adp.Fill(dt)
+                    parGrid.DataSource = dt.DefaultView
                 End If
             End If
         End Try
