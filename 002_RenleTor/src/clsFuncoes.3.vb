@@ -162,7 +162,8 @@ Partial Public Class clsFuncoes
         Try
             dataAdapter.Fill(dt)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Information)
+            Return False
         End Try
         parLue.Properties.DataSource = dt.DefaultView
         Return True
@@ -179,7 +180,8 @@ Partial Public Class clsFuncoes
         Try
             dataAdapter.Fill(dt)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Information)
+            Return False
         End Try
         parLue.Properties.DataSource = dt.DefaultView
         Return True
@@ -203,7 +205,7 @@ Partial Public Class clsFuncoes
                 Retorno &= crs(1) & "|"
             End While
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Information)
         End Try
         ConnectionSql.close()
         Return Retorno
@@ -221,13 +223,14 @@ Partial Public Class clsFuncoes
             crs = cmd.ExecuteReader()
             Dim st As Integer = 0
             While crs.Read
+                If st > UBound(Retorno) Then ReDim Preserve Retorno(st)
                 Temp = CDbl(crs(2))
                 Retorno(st) = crs(0) & " R$ " & Temp.ToString("0.00")
                 st = st + 1
             End While
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Information)
         End Try
         ConnectionSql.close()
         Return Retorno
