@@ -75,7 +75,7 @@ Partial Public Class clsFuncoes
 
         If TesteConexao() = False Then Return Nothing
 
-        Dim ConexaoSql As New SqlConnection(StringDeConexao)
+        Using ConexaoSql As New SqlConnection(StringDeConexao)
 
         Dim strCommand As String = ""
 
@@ -105,6 +105,7 @@ Partial Public Class clsFuncoes
         ConexaoSql.Close()
 
         Existe = bolExiste
+        End Using
 
     End Function
 
@@ -113,7 +114,7 @@ Partial Public Class clsFuncoes
 
         If TesteConexao() = False Then Return Nothing
 
-        Dim ConexaoBanco As New OleDb.OleDbConnection(My.Settings.MecanicaString)
+        Using ConexaoBanco As New OleDb.OleDbConnection(My.Settings.MecanicaString)
 
         Dim strCommand As String = ""
 
@@ -143,6 +144,7 @@ Partial Public Class clsFuncoes
         ConexaoBanco.Close()
 
         ExisteAccess = bolExiste
+        End Using
 
     End Function
 
@@ -163,10 +165,11 @@ Partial Public Class clsFuncoes
     Public Shared Function ExcreveArquivo(ByVal parPath As String, ByVal parTexto As String) As Boolean
 
         Try
-            Dim streamWriter As New StreamWriter(New FileStream(parPath, FileMode.Create), Encoding.Default)   'CRIA o novo arquivo abrindo para escrita com a codificação ANSI
+            Using streamWriter As New StreamWriter(New FileStream(parPath, FileMode.Create), Encoding.Default)   'CRIA o novo arquivo abrindo para escrita com a codificação ANSI
 
             streamWriter.Write(parTexto)    'ESCREVE O TEXTO
             streamWriter.Close()            'FECHA O ARQUIVO
+            End Using
             Return True
 
         Catch ex As Exception
@@ -220,7 +223,7 @@ Partial Public Class clsFuncoes
             iRetorno = DarumaFramework.eDefinirProduto_Daruma("DUAL")
             iRetorno = DarumaFramework.rStatusImpressora_DUAL_DarumaFramework()
 
-            If iRetorno = 1 Then
+            If Array.IndexOf(New Int16() {0, 1, -27, -50, -51, -52}, iRetorno) >= 0 Then
 
                 Select Case iRetorno
 
@@ -272,13 +275,14 @@ Partial Public Class clsFuncoes
             If TesteConexao() = False Then Return Nothing
 
             strSQL = "SET DATEFORMAT dmy " & strSQL
-            Dim objcon = New System.Data.SqlClient.SqlConnection(StringDeConexao)
+            Using objcon As New System.Data.SqlClient.SqlConnection(StringDeConexao)
             objcon.open()
             Dim cm As New SqlCommand(strSQL, objcon)
             cm.Parameters.Add("@Img", SqlDbType.Image).Value = parImagem
             cm.ExecuteNonQuery()
             cm.UpdatedRowSource = UpdateRowSource.Both
             objcon.close()
+            End Using
 
             Return True
         Catch ex As Exception
@@ -304,13 +308,14 @@ Partial Public Class clsFuncoes
 
         Try
 
-            Dim objcon = New System.Data.OleDb.OleDbConnection(My.Settings.MecanicaString)
+            Using objcon As New System.Data.OleDb.OleDbConnection(My.Settings.MecanicaString)
             objcon.open()
             Dim cm As New OleDb.OleDbCommand(strSQL, objcon)
             cm.Parameters.Add("@Img", OleDb.OleDbType.Binary).Value = parImagem
             cm.ExecuteNonQuery()
             cm.UpdatedRowSource = UpdateRowSource.Both
             objcon.close()
+            End Using
 
             Return True
         Catch ex As Exception
@@ -346,6 +351,8 @@ Partial Public Class clsFuncoes
             dadosAdapter.Fill(dtiDados)
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information)
+            Return False
         End Try
 
         parLue.DataSource = dtiDados.DefaultView
@@ -369,6 +376,8 @@ Partial Public Class clsFuncoes
             dadosAdapter.Fill(dtiDados)
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information)
+            Return False
         End Try
 
         parLue.Edit.DataSource = dtiDados.DefaultView
@@ -497,7 +506,7 @@ Partial Public Class clsFuncoes
     'FUNÇÃO DE VERIFICAR SE EXISTE O BANCO DE DADOS
     Public Shared Function ExisteBanco() As Boolean
 
-        Dim ConexaoSql As New SqlConnection(StringDeConexao.Replace(NomeDoBancoSql, "Master"))
+        Using ConexaoSql As New SqlConnection(StringDeConexao.Replace(NomeDoBancoSql, "Master"))
         ConexaoSql.Open()
 
         Dim cmmSelect As New SqlCommand("SELECT * FROM SYSDATABASES where Name = @NomeBanco", ConexaoSql)
@@ -515,6 +524,7 @@ Partial Public Class clsFuncoes
         ConexaoSql.Close()
 
         Return bolExiste
+        End Using
 
     End Function
 
