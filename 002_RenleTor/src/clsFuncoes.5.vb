@@ -508,7 +508,7 @@ Partial Public Class clsFuncoes
 
         Next
 
-        If dt.Rows.Count > 0 Then Atualizar("Update Futuro set Recebido ='True' where Data <='" & Date.Today & "'")
+        If dt.Rows.Count > 0 Then Atualizar("Update Futuro set Recebido ='True' where Data <='" & Date.Today & "' and CodConfig =" & CodConfig)
 
     End Function
     Public Shared Function CarregarDadosMySQL(ByVal parCmdSql As String, ByVal parGrid As GridControl) As Boolean
@@ -537,6 +537,8 @@ Partial Public Class clsFuncoes
             End If
 
         End Try
+
+        myConnection.Close()
 
         Return True
 
@@ -573,9 +575,11 @@ Partial Public Class clsFuncoes
     End Function
     Public Shared Function InserirMySQL(ByVal strSQL As String) As Boolean
 
+        Dim conexao As Object = Nothing
+
         Try
 
-            Dim conexao As Object = New MySql.Data.MySqlClient.MySqlConnection( _
+            conexao = New MySql.Data.MySqlClient.MySqlConnection( _
             My.Settings.StringMySQL)
 
             conexao.open()
@@ -597,13 +601,17 @@ Partial Public Class clsFuncoes
             End If
 
             Return False
+        Finally
+            If conexao IsNot Nothing Then conexao.close()
         End Try
 
     End Function
     Public Shared Function AtualizarMySQL(ByVal strSQL As String) As Boolean
 
+        Dim conexao As Object = Nothing
+
         Try
-            Dim conexao As Object = New MySql.Data.MySqlClient.MySqlConnection( _
+            conexao = New MySql.Data.MySqlClient.MySqlConnection( _
             My.Settings.StringMySQL)
 
             conexao.open()
@@ -619,8 +627,16 @@ Partial Public Class clsFuncoes
 
         Catch ex As Exception
 
+            If TelaErro(ex.Message, strSQL) = True Then
+                MensagemDeErro = ex.Message
+                Dim tela As New clsFuncoes
+                tela.IniciaThread()
+            End If
+
             Return False
 
+        Finally
+            If conexao IsNot Nothing Then conexao.close()
         End Try
 
     End Function
