@@ -214,7 +214,7 @@ Partial Public Class clsFuncoes
                         enableSSL = True
                         Exit Select
                 End Select
-                Dim SmtpServer As New SmtpClient
+                Using SmtpServer As New SmtpClient
                 SmtpServer.Credentials = New System.Net.NetworkCredential(from, parSenha)
                 SmtpServer.Port = CInt(parPorta)
                 SmtpServer.Host = servidorSMTP
@@ -222,7 +222,7 @@ Partial Public Class clsFuncoes
 
 
                 ' PEQUENA CORRECAO NA CODIFICACAO DO EMAIL CONSERTA OS CARACTERES DO PORTUGUES
-                Dim mail As New MailMessage()
+                Using mail As New MailMessage()
                 mail.From = New MailAddress(from, from, Encoding.UTF8)
 
                 If parConfirmacao Then
@@ -276,6 +276,8 @@ Partial Public Class clsFuncoes
                     MsgBox("Mensagem enviada com sucesso!", MsgBoxStyle.Information)
                     Return True
                 End If
+                End Using
+                End Using
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Information)
                 Return False
