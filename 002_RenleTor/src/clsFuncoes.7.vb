@@ -39,8 +39,6 @@ Partial Public Class clsFuncoes
 
                 Dim Exibir As Boolean = Campo(1)
 
-                parGrid.Columns.Item(Campo(0)).Visible = Campo(1)
-
                 If Exibir = True Then
                   x += 1
                   If Campo.Length > 2 Then
@@ -59,6 +57,7 @@ Partial Public Class clsFuncoes
                     End If
                   End If
                 End If
+                parGrid.Columns.Item(Campo(0)).Visible = Campo(1)
               End If
             End If
             i += 1
@@ -184,6 +183,7 @@ Partial Public Class clsFuncoes
         listaTabelas &= dtb.Rows(i)("TABLE_NAME").ToString & "|"
       Next
     End If
+    cnx.Close()
     Return listaTabelas
   End Function
 
