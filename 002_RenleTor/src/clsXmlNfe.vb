@@ -400,8 +400,9 @@ Public Class clsXmlNfe
                 vTexto = vTexto & "<orig>" & parOrigem & "</orig>" & vbNewLine
                 vTexto = vTexto & "<CST>" & parCST & "</CST>" & vbNewLine
                 vTexto = vTexto & "<modBC>" & parModBC & "</modBC>" & vbNewLine
+                If parCST = "70" Then vTexto = vTexto & "<pRedBC>" & parPRedBC & "</pRedBC>" & vbNewLine
                 vTexto = vTexto & "<vBC>" & parVBC & "</vBC>" & vbNewLine
-                vTexto = vTexto & "<pRedBC>" & parPRedBC & "</pRedBC>" & vbNewLine
+                If parCST <> "70" Then vTexto = vTexto & "<pRedBC>" & parPRedBC & "</pRedBC>" & vbNewLine
                 vTexto = vTexto & "<pICMS>" & parPIcms & "</pICMS>" & vbNewLine
                 vTexto = vTexto & "<vICMS>" & parVIcms & "</vICMS>" & vbNewLine
                 vTexto = vTexto & "<modBCST>" & parModBCST & "</modBCST>" & vbNewLine
