@@ -424,6 +424,14 @@ Partial Public Class frmCadProduto
             txtAliquotaIPI.Text = tbImp2.Rows(0)("PerIPI").ToString
             txtAliquotaPIS.Text = tbImp2.Rows(0)("PerPIS").ToString
             txtAliquotaCOFINS.Text = tbImp2.Rows(0)("PerCOFINS").ToString
+        Else
+            cboCSTIPI.SelectedIndex = -1
+            cboCSTPIS.SelectedIndex = -1
+            cboCSTCOFINS.SelectedIndex = -1
+            txtCodEnq.ResetText()
+            txtAliquotaIPI.ResetText()
+            txtAliquotaPIS.ResetText()
+            txtAliquotaCOFINS.ResetText()
         End If
 
 
