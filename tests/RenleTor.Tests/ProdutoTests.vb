@@ -128,6 +128,7 @@ Public Class ProdutoTests
         Using u As New Usuario(AddressOf Sim)
             Rodar("VENDA", Sub(f)
                                Preencher(f, "84713012")
+                               Membro(f, "txtObs").Text = "CAIXA D'AGUA"
                                RenleTor.modFuncoes.CodigoDoProduto = -1
                                Dim ordens = Contar("Ordens WHERE Tabela = 'Produto'")
                                Membro(f, "btnSalvar").PerformClick()
@@ -135,6 +136,7 @@ Public Class ProdutoTests
                                Dim cod = CInt(Sql("SELECT Codigo FROM Produto WHERE Nome = @p0", Marca & " NOVO"))
                                Dim interno = CStr(Sql("SELECT CodigoInterno FROM Produto WHERE Codigo = @p0", cod))
                                Assert.Equal(cod, RenleTor.modFuncoes.CodigoDoProduto)
+                               Assert.Equal("CAIXA D'AGUA", Sql("SELECT Obs FROM Produto WHERE Codigo = @p0", cod))
                                Assert.True(f.IsDisposed)
                                Assert.Equal(1, Contar("Nfe WHERE CodProd = @p0 AND NCM = '84713012' AND CST = '102' AND Origem = '0' AND CFOP = '5102' AND Regime = 'Simples Nacional'", cod))
                                Assert.Equal(1, Contar("Tributos WHERE CodProd = @p0 AND CSTPIS = '07' AND CSTCOFINS = '07'", cod))
