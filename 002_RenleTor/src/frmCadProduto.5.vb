@@ -241,6 +241,7 @@ Partial Public Class frmCadProduto
     End Sub
 
     Private Sub txtAltNfe_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAltNfe.DoubleClick
+        If Not Me.grd3.IsDataRow(Me.grd3.FocusedRowHandle) Then Exit Sub
         bolAltNfe = True
         intIndexNfe = Me.grd3.FocusedRowHandle
         ' The regime is set first so the CST list is rebuilt for that regime before the CST is
