@@ -318,6 +318,7 @@ Partial Public Class frmCadProduto
         Dim frm As New frmPesquisaImp
         frm.Size = New Size(900, 600)
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub btnManter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnManter.Click
