@@ -159,6 +159,7 @@ Partial Public Class frmEmisaoNfe
         ' Modal, so Calcular runs only after the dialog closes. It runs whether or not anything
         ' was saved.
         f.ShowDialog()
+        f.Dispose()
         Me.Calcular()
 
     End Sub
