@@ -131,7 +131,7 @@ Partial Public Class frmEmisaoNfe
 
                     End If
 
-                    dAdapter = CarregarDataTable("Select Codigo, Nome, UnidadeMedida, ValorCusto, Valor, Desconto, " & strBarCodeScaner & " as CodigoInterno, CodigoBarra from Produto where Produto.Tipo <> 'CONSUMO' and Produto.Tipo <> 'SERVIÇO' and CodigoInterno ='" & TextoSql(txtCodPro.Text.Trim) & "' or CodigoBarra ='" & TextoSql(txtCodPro.Text.Trim) & "'")
+                    dAdapter = CarregarDataTable("Select Codigo, Nome, UnidadeMedida, ValorCusto, Valor, Desconto, " & strBarCodeScaner & " as CodigoInterno, CodigoBarra from Produto where Produto.Tipo <> 'CONSUMO' and Produto.Tipo <> 'SERVIÇO' and (CodigoInterno ='" & TextoSql(txtCodPro.Text.Trim) & "' or CodigoBarra ='" & TextoSql(txtCodPro.Text.Trim) & "')")
 
             End Select
 
@@ -245,11 +245,11 @@ Partial Public Class frmEmisaoNfe
             End With
         Else
 
-            txtNomePro.Text = "INEXISTENTE"
             txtCodPro.ResetText()
             txtQtd.ResetText()
             txtNomePro.ResetText()
             txtValor.ResetText()
+            txtNomePro.Text = "INEXISTENTE"
 
             ' Cached codes and unit are cleared so a failed lookup does not carry the previous
             ' product's values into the next item.
