@@ -174,7 +174,7 @@ Partial Public Class frmEmisaoNfe
 
     Private Sub btnExcluirDup_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnExcluirDup.Click
 
-        If grd4.RowCount < 0 Then
+        If grd4.RowCount <= 0 Then
             Exit Sub
         End If
 
