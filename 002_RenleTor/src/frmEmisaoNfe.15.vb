@@ -249,7 +249,9 @@ Partial Public Class frmEmisaoNfe
                 ' The file logo is read first. A non-empty LogoTipo from the database is passed to
                 ' CarregarLogo afterwards.
                 If System.IO.File.Exists(PastaRemessas.Replace("Remessas", "Arquivos") & "\logo.jpg") Then
-                    LogoTipo = Image.FromFile(PastaRemessas.Replace("Remessas", "Arquivos") & "\logo.jpg")
+                    Using imgArquivo As Image = Image.FromFile(PastaRemessas.Replace("Remessas", "Arquivos") & "\logo.jpg")
+                        LogoTipo = New Bitmap(imgArquivo)
+                    End Using
                 End If
 
                 If NanoBanco = "0" Then
