@@ -205,6 +205,7 @@ Partial Public Class frmEmisaoNfe
                                     Next
 
                                     If xmlEvento.nSeqEvento = parNumSeq And xmlEvento.tpEvento = parTipo Then
+                                        flgOk = True
                                         If xmlEvento.xMotivo.Contains("Rejeição") Then
                                             flgOk = False
                                         End If
@@ -311,7 +312,7 @@ Partial Public Class frmEmisaoNfe
                 ' An existing "-procNfe.xml" is exported unchanged. Otherwise the file is rebuilt
                 ' from the signed XML plus the protocol just returned by the web service.
                 If File.Exists(PastaAutorizadas & "\" & txtChaveDeAcesso.Text & "-procNfe.xml") Then
-                    File.Copy(PastaAutorizadas & "\" & txtChaveDeAcesso.Text & "-procNfe.xml", fullFileName)
+                    File.Copy(PastaAutorizadas & "\" & txtChaveDeAcesso.Text & "-procNfe.xml", fullFileName, True)
                 Else
                     If File.Exists(PastaAssinadas & "\" & txtChaveDeAcesso.Text & ".xml") Then
                         ' Both copies are overwritten below by the assembled nfeProc. File.Copy
@@ -361,6 +362,7 @@ Partial Public Class frmEmisaoNfe
 
                 MsgBox("Arquivo xml gerado com sucesso!", vbInformation)
             Catch ex As Exception
+                MsgBox(ex.Message, 64)
 
             End Try
 
@@ -400,15 +402,15 @@ Partial Public Class frmEmisaoNfe
 
         Dim strCPF As String
 
+        If txtCPFAut.Text = txtCPF.Text Then
+            MsgBox("CPF já informado no destinatário!", vbInformation)
+            Exit Sub
+        End If
+
         For intRow As Integer = 0 To grd5.RowCount - 1
             strCPF = grd5.GetRowCellDisplayText(intRow, colCPF)
             If txtCPFAut.Text = strCPF Then
                 MsgBox("CPF já informado!", vbInformation)
-                Exit Sub
-            End If
-
-            If txtCPFAut.Text = txtCPF.Text Then
-                MsgBox("CPF já informado no destinatário!", vbInformation)
                 Exit Sub
             End If
         Next
@@ -474,12 +476,17 @@ Partial Public Class frmEmisaoNfe
             grd5.SetRowCellValue(x, colItem, x + 1)
         Next
 
+        Dim lstCPF As New List(Of String)
+        For x As Integer = 0 To grd5.RowCount - 1
+            lstCPF.Add(grd5.GetRowCellDisplayText(x, colCPF))
+        Next
+
         tbAut.Rows.Clear()
 
-        For x As Integer = 0 To grd5.RowCount - 1
+        For x As Integer = 0 To lstCPF.Count - 1
             tbAut.Rows.Add()
             tbAut.Rows(x)("Item") = x + 1
-            tbAut.Rows(x)("CPF") = grd5.GetRowCellDisplayText(x, colCPF)
+            tbAut.Rows(x)("CPF") = lstCPF(x)
         Next
     End Sub
 
