@@ -11,9 +11,11 @@ Partial Public Class frmEmisaoNfe
         If Timer2.Tag = "Valor" Then
             Try
                 If txtValLiqFatura.Text = "" Then
+                    Timer2.Stop()
                     Exit Sub
                 End If
                 If seParcela.Text = "" Then
+                    Timer2.Stop()
                     Exit Sub
                 End If
                 Dim ValorParcela As Double
@@ -50,6 +52,7 @@ Partial Public Class frmEmisaoNfe
                     MsgBox("A soma das parcelas não batem com o valor da conta!", MsgBoxStyle.Information)
                 End If
             Catch ex As Exception
+                Timer2.Stop()
                 MsgBox("Caracter digitado não é permitido para este campo!", 48)
                 ' Only the focused cell is cleared, which may not be the row that failed.
                 grd4.SetFocusedValue("")
@@ -58,8 +61,10 @@ Partial Public Class frmEmisaoNfe
             For x As Integer = 0 To grd4.RowCount - 1
                 ' Any Tag other than "Valor" takes this path. Display text is read as Date with
                 ' the current culture and rewritten as dd/MM/yyyy.
-                Dim _datas As Date = grd4.GetRowCellDisplayText(x, colData)
-                grd4.SetRowCellValue(x, colData, Format(_datas, "dd/MM/yyyy"))
+                If grd4.GetRowCellDisplayText(x, colData) <> "" Then
+                    Dim _datas As Date = grd4.GetRowCellDisplayText(x, colData)
+                    grd4.SetRowCellValue(x, colData, Format(_datas, "dd/MM/yyyy"))
+                End If
             Next
         End If
         ' Every path ends stopped, so each Leave that starts the timer runs this work only once.
