@@ -148,8 +148,9 @@ Partial Public Class frmEmisaoNfe
 
         '---CLIENTE---'
         txtNomeCli.ResetText()
-        ' txtEmailCli, txtComplementoCli and rdgDocCli are not reset in this block, so they keep
-        ' their previous values.
+        txtEmailCli.ResetText()
+        txtComplementoCli.ResetText()
+        rdgDocCli.SelectedIndex = 0
         txtCPF.ResetText()
         txtIECli.ResetText()
         txtEndCli.ResetText()
