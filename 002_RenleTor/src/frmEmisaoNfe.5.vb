@@ -24,7 +24,7 @@ Partial Public Class frmEmisaoNfe
                     If NomeEmpresa.Contains(EmpresaBeltetor) Then
                         ' This branch matches the code as text, with quotes doubled. The other
                         ' branches go through Val, so a non-numeric code becomes 0.
-                        dttPed = CarregarDataTable("Select CodNfe from Total where Total.CodigoPedido ='" & Replace(intCod(m), "'", "''") & "' and Total.CodConfig =" & CodConfig)
+                        dttPed = CarregarDataTable("Select CodNfe, Status from Total where Total.CodigoPedido ='" & Replace(intCod(m), "'", "''") & "' and Total.CodConfig =" & CodConfig)
                     Else
                         dttPed = CarregarDataTable("Select CodNfe, Status from Total where Total.Codigo =" & Val(intCod(m)) & " and Total.CodConfig =" & CodConfig)
                     End If
@@ -244,7 +244,7 @@ Partial Public Class frmEmisaoNfe
 
         ' intCodCli is put into the SQL unquoted. In segment "0" it comes from matching Cliente on
         ' the order's CPF.
-        Dim dttCliente As DataTable = CarregarDataTable("SELECT Nome, CPF, " & strRgIe & ", Endereco, Numero, Bairro, Cep, Cidade, Estado, Telefone, CodPais, NomePais, CodMunicipio, Complemento, Email FROM Cliente where Codigo = " & intCodCli)
+        Dim dttCliente As DataTable = CarregarDataTable("SELECT Nome, CPF, " & strRgIe & ", Endereco, Numero, Bairro, Cep, Cidade, Estado, Telefone, CodPais, NomePais, CodMunicipio, Complemento, Email FROM Cliente where Codigo = " & Val(intCodCli))
         ' With no customer row, the customer fields keep their previous contents and the load goes
         ' on to the items.
         If dttCliente.Rows.Count > 0 Then
@@ -466,7 +466,7 @@ Partial Public Class frmEmisaoNfe
             For i As Integer = 0 To dttPedido.Rows.Count - 1
 
                 ' Rows for which JaInserido returns True are skipped and get no item line.
-                If Not JaInserido(CInt(dttPedido.Rows(i)("CodProd").ToString), dttPedido.Rows(i)("Qtd").ToString, dttPedido.Rows(i)("ValorUnitario")) Then
+                If Not JaInserido(CInt(Val(dttPedido.Rows(i)("CodProd").ToString)), dttPedido.Rows(i)("Qtd").ToString, dttPedido.Rows(i)("ValorUnitario")) Then
 
                     With tbItens.Rows
                         Dim strNomeProd As String = dttPedido.Rows(i)("Produto").ToString
