@@ -84,12 +84,12 @@ Partial Public Class frmEmisaoNfe
 
         tbDupBanco = CarregarDataTable("SELECT Numero, Data, Valor FROM DuplicataNfe where CodOrdem = " & parCodOrdem & " and CodConfig = " & CodConfig & " and CodEmitente = " & CodEmitente & " and StatusEmitente = '" & StatusEmitente & "'")
 
-        ' With no saved installments, tbDup, seParcela and dtDataDup keep whatever they held
-        ' before; they are cleared and refilled only when rows exist.
+        ' Installments are always cleared first; with no saved installments, seParcela and
+        ' dtDataDup are reset, otherwise they are refilled from the saved rows.
+        tbDup.Rows.Clear()
         If tbDupBanco.Rows.Count > 0 Then
             dtDataDup.Text = Format(tbDupBanco.Rows(0).Item("Data"), "dd/MM/yyyy")
             seParcela.Text = tbDupBanco.Rows.Count
-            tbDup.Rows.Clear()
             With tbDup.Rows
                 For i = 0 To tbDupBanco.Rows.Count - 1
                     .Add()
@@ -101,6 +101,9 @@ Partial Public Class frmEmisaoNfe
                 Next
             End With
             ValidaCobranca()
+        Else
+            seParcela.ResetText()
+            dtDataDup.ResetText()
         End If
 
         ' The customer takes precedence over the supplier, and the literal text "NULL" counts as
