@@ -24,6 +24,9 @@ Partial Public Class frmEmisaoNfe
         If txtCodNF.Text = "" Then
             Exit Sub
         End If
+        If txtSerie.Text = "" Then
+            Exit Sub
+        End If
         ' Padding to 8 digits keeps the key segments fixed width, so "123" becomes "00000123".
         ' CInt throws on non-numeric text. The padded value is written back to the field.
         txtCodNF.Text = Format(CInt(txtCodNF.Text), "00000000")
