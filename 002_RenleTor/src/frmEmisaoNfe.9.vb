@@ -38,7 +38,9 @@ Partial Public Class frmEmisaoNfe
         Dim bites As Byte() = System.IO.File.ReadAllBytes(fileToAdd)
         '
         'Compress and save the Byte array to the Package Part Stream
-        zipPart.GetStream().Write(bites, 0, bites.Length)
+        Using partStream As System.IO.Stream = zipPart.GetStream()
+            partStream.Write(bites, 0, bites.Length)
+        End Using
         '
         ' NOTE:  The Package class includes methods for extracting the Package Part
         '        Stream directly to a file (System.IO.Packaging.PackagePart.GetStream)
