@@ -106,7 +106,7 @@ sqlserver_stop() {
     fi
 }
 
-# ---- Notice/banner server stand-in (stubs/Avisos) on 18080: blank banners for MDI.4 ----
+# ---- Notice/banner server stand-in (stubs/Avisos) on 18080: blank banners for MDI.Avisos ----
 AVISOS_PORT=18080
 avisos_start() {
     port_open $AVISOS_PORT && return 0
