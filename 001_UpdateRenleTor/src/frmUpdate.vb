@@ -42,9 +42,7 @@ Public Class frmUpdate
     End Sub
 
     Public Shared Function VerificarNano() As Boolean
-        Dim hProcesso() As Process = Process.GetProcessesByName("RenleTor")
-
-        If hProcesso.Length > 0 Then
+        If Process.GetProcessesByName("RenleTor").Length > 0 Then
             Return True
         Else
             Return False

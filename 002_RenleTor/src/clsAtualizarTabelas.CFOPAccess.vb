@@ -15,13 +15,12 @@ Partial Public Class clsAtualizarTabelas
     Public Shared Function InserirCFOPAccess(ByVal parCFOP As String) As Boolean
         Dim ok As Boolean
 
-        Dim sql, CFOP As String
+        Dim sql As String
         sql = ""
-        CFOP = parCFOP
         ' The match is on the exact string. "1" matches, but " 1", "01" and "1 " do not. A Nothing
         ' or empty parCFOP matches no Case either. There is no Case Else, so any value other than
         ' the three listed sends no statement and leaves the table as it was.
-        Select Case CFOP
+        Select Case parCFOP
             ' Batch 1 sends 200 INSERT statements in ascending code order, from 1101 up to 2906.
             ' Batch 2 starts at 2907 and batch 3 at 6111, each right after the last code of the
             ' batch before. Keep the codes in order across the three Case blocks, so that running

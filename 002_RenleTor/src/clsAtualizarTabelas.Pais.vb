@@ -8,7 +8,6 @@ Partial Public Class clsAtualizarTabelas
     ''' appended; nothing in the table is deleted or updated here.
     ''' </summary>
     Public Shared Function InserirPais(ByVal parPais As String) As Boolean
-        Dim ret As Boolean
         ' Initialised to an empty string so that a parPais matching neither case still reaches the
         ' insert call with a defined string rather than Nothing.
         Dim sql = ""
@@ -275,8 +274,7 @@ Partial Public Class clsAtualizarTabelas
         ' Both batches go through this single call, so each is sent as one text made of its insert
         ' statements joined by line breaks rather than row by row.
         clsFuncoes.Inserir(sql)
-        ret = True
-        Return ret
+        Return True
     End Function
 
 #End Region

@@ -43,10 +43,8 @@ Partial Public Class clsFuncoes
         Try
             dataAdapter.Fill(dt)
         Catch ex As Exception
-            Dim Teste As Boolean
             Dim LFuncao As clsFuncoes
-            Teste = TelaErro(ex.Message, parCmdSql)
-            If Teste = True Then
+            If TelaErro(ex.Message, parCmdSql) Then
                 MensagemDeErro = ex.Message
                 LFuncao = New clsFuncoes
                 LFuncao.IniciaThread()
@@ -75,10 +73,8 @@ Partial Public Class clsFuncoes
             Try
                 dataAdapter.Fill(dt)
             Catch ex As Exception
-                Dim Teste As Boolean
                 Dim LFuncao As clsFuncoes
-                Teste = TelaErro(ex.Message, parCmdSql)
-                If Teste = True Then
+                If TelaErro(ex.Message, parCmdSql) Then
                     MensagemDeErro = ex.Message
                     LFuncao = New clsFuncoes
                     LFuncao.IniciaThread()
@@ -100,10 +96,8 @@ Partial Public Class clsFuncoes
             Try
                 dataAdapter.Fill(dt)
             Catch ex As Exception
-                Dim Teste As Boolean
                 Dim LFuncao As clsFuncoes
-                Teste = TelaErro(ex.Message, parCmdSql)
-                If Teste = True Then
+                If TelaErro(ex.Message, parCmdSql) Then
                     MensagemDeErro = ex.Message
                     LFuncao = New clsFuncoes
                     LFuncao.IniciaThread()
@@ -125,18 +119,15 @@ Partial Public Class clsFuncoes
         If Not TesteConexao() Then
             Return Nothing
         End If
-        Dim lstr As String = StringDeConexao.Replace(NomeDoBancoSql, "MASTER")
-        Dim ConnectionSql As New SqlConnection(lstr)
+        Dim ConnectionSql As New SqlConnection(StringDeConexao.Replace(NomeDoBancoSql, "MASTER"))
         parCmdSql = "SET DATEFORMAT dmy " + parCmdSql
         Dim dataAdapter As SqlDataAdapter = New SqlDataAdapter(parCmdSql, ConnectionSql)
         Dim dt As DataTable = New DataTable
         Try
             dataAdapter.Fill(dt)
         Catch ex As Exception
-            Dim Teste As Boolean
             Dim LFuncao As clsFuncoes
-            Teste = TelaErro(ex.Message, parCmdSql)
-            If Teste = True Then
+            If TelaErro(ex.Message, parCmdSql) Then
                 MensagemDeErro = ex.Message
                 LFuncao = New clsFuncoes
                 LFuncao.IniciaThread()
@@ -283,7 +274,7 @@ Partial Public Class clsFuncoes
         Conteudo = Conteudo & PontosCampos
         Conteudo = Conteudo.ToLower
         Letra = Char.ToUpper(Conteudo(0))
-        Conteudo = CStr(Letra) & Conteudo.Substring(1)
+        Conteudo = Letra & Conteudo.Substring(1)
         Return Conteudo
 
     End Function
@@ -328,9 +319,9 @@ Partial Public Class clsFuncoes
                 Case 20 To 99
                     Dim arrayDecimal As String() = {"Vinte", "Trinta", "Quarenta", "Cinquenta", "Sessenta", "Setenta", "Oitenta", "Noventa"}
                     If (number Mod 10 = 0) Then
-                        Return arrayDecimal(CInt((number \ 10) - 2)) & " "
+                        Return arrayDecimal((number \ 10) - 2) & " "
                     Else
-                        Return arrayDecimal(CInt((number \ 10) - 2)) & " e " & Me.getDecimal((number Mod 10)) & " "
+                        Return arrayDecimal((number \ 10) - 2) & " e " & Me.getDecimal((number Mod 10)) & " "
                     End If
                 Case Else
                     Return ""

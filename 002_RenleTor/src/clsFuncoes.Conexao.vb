@@ -22,13 +22,9 @@ Partial Public Class clsFuncoes
 
         If TesteConexao() = False Then Exit Function
 
-        Dim StringDeConexao = modFuncoes.StringDeConexao.Replace(NomeDoBancoSql, parBanco)
+        Dim Conexao As New SqlClient.SqlConnection(modFuncoes.StringDeConexao.Replace(NomeDoBancoSql, parBanco))
 
-        Dim Conexao As New SqlClient.SqlConnection(StringDeConexao)
-
-        Dim strDataBr = "SET DATEFORMAT dmy "
-
-        parCmdSql = strDataBr & parCmdSql
+        parCmdSql = "SET DATEFORMAT dmy " & parCmdSql
 
         Dim adapter As New SqlClient.SqlDataAdapter(parCmdSql, Conexao) '1
 
@@ -491,9 +487,7 @@ Partial Public Class clsFuncoes
     End Function
     Public Shared Function BaixarCartoes() As Boolean
 
-        Dim NovoComandoSQL = "Select Pagamento, Data, sum(TotalDesconto) as Valor from Futuro where Data <='" & Date.Today & "' and Recebido ='False' and CodConfig =" & CodConfig & " Group By Pagamento, Data"
-
-        Dim dt = CarregarDataTable(NovoComandoSQL)
+        Dim dt = CarregarDataTable("Select Pagamento, Data, sum(TotalDesconto) as Valor from Futuro where Data <='" & Date.Today & "' and Recebido ='False' and CodConfig =" & CodConfig & " Group By Pagamento, Data")
 
         For i = 0 To dt.Rows.Count - 1
 

@@ -258,8 +258,7 @@ Partial Public Class clsFuncoes
       ' The stream is left open because a Bitmap built from a stream needs it for the Bitmap's
       ' lifetime.
       Dim ms As New MemoryStream(bytDocumento)
-      Dim bmImage As Bitmap = New Bitmap(ms)
-      LogoTipo = bmImage
+      LogoTipo = New Bitmap(ms)
       Return True
     Catch ex As Exception
     End Try

@@ -10,7 +10,7 @@ Imports System.Net.Mail
 Partial Public Class clsFuncoes
 
     Public Shared Function AjusteQtde(ByVal parCodConfig As String, ByVal parCodProd As String) As Double
-        Dim ESTOQUE, ENTRADAS, SAIDAS, FINAL As Double
+        Dim ENTRADAS, SAIDAS, FINAL As Double
         ENTRADAS = 0
         SAIDAS = 0
         FINAL = 0
@@ -20,8 +20,7 @@ Partial Public Class clsFuncoes
         SAIDAS = CDbl(dtSaidas.Rows(0)("Saida").ToString)
         Dim dtAjuste As DataTable = CarregarDataTable("SELECT case when Sum(Qtd) is null then 0 else sum(Qtd) end as Ajuste FROM Produto left join AjusteQtde on Produto.Codigo = AjusteQtde.CodProd where Produto.Codigo = " & parCodProd & " and AjusteQtde.Codconfig = " & parCodConfig)
         FINAL = CDbl(dtAjuste.Rows(0)("Ajuste").ToString())
-        ESTOQUE = ENTRADAS - SAIDAS + FINAL
-        Return ESTOQUE
+        Return ENTRADAS - SAIDAS + FINAL
     End Function
 
     Public Shared Function ProcuraForm(ByVal form_name As String) As String
@@ -174,10 +173,8 @@ Partial Public Class clsFuncoes
         Return True
     End Function
     Public Shared Function TipoDoProduto() As String
-        Dim sQuadTipo As String
         Dim dtQuadTipo As DataTable
-        sQuadTipo = "SELECT Top 1 Codigo FROM Produto where TipoProduto = 'PEÇA'"
-        dtQuadTipo = CarregarDataTable(sQuadTipo)
+        dtQuadTipo = CarregarDataTable("SELECT Top 1 Codigo FROM Produto where TipoProduto = 'PEÇA'")
         If dtQuadTipo.Rows.Count > 0 Then
             Return "PEÇA"
         End If
@@ -250,7 +247,7 @@ Partial Public Class clsFuncoes
                 For i As Integer = 0 To parAnexos.Length - 1
                     If (parAnexos(i) Is Nothing) Then
                     Else
-                        mail.Attachments.Add(New Attachment(parAnexos(i).ToString()))
+                        mail.Attachments.Add(New Attachment(parAnexos(i)))
                     End If
                 Next
                 mail.Subject = subject

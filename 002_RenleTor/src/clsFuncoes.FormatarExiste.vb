@@ -204,11 +204,11 @@ Partial Public Class clsFuncoes
     'PROCEDIMENTO PARA PEDIR A SENHA PARA ALGUM PROCEDIMENTO
     Public Shared Function SenhaEstaOK() As Boolean
 
-        Dim frmSenha As New frmSenhaExcluir
+        Dim telaSenhaExcluir As New frmSenhaExcluir
 
         bolSenhaOK = False
 
-        frmSenha.ShowDialog()
+        telaSenhaExcluir.ShowDialog()
 
         SenhaEstaOK = bolSenhaOK
 

@@ -496,8 +496,7 @@ Partial Public Class clsFuncoes
         End If
 
         Try
-            Dim Valor As Double = CDbl(parCampo.Text.Trim.Replace(".", ","))
-            parCampo.Text = Valor.ToString("0.00")
+            parCampo.Text = CDbl(parCampo.Text.Trim.Replace(".", ",")).ToString("0.00")
 
             Return True
 

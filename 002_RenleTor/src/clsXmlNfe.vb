@@ -52,7 +52,7 @@ Public Class clsXmlNfe
         ' CLng(Val(...)) turns the order code into an integer, so a non-numeric code becomes 0 and
         ' matches orders stored with CodOrdem 0. Ordering by Tipo groups the references of the
         ' same kind together in the output.
-        Dim tabelaRef As DataTable = clsFuncoes.CarregarDataTable("SELECT Tipo, Chave, Serie, Numero, Modelo, UF, Emissao, CNPJ, NumECF, NumCOO FROM RefNfe where CodOrdem = " & CStr(CLng(Val(parCodOrdem))) & " and CodEmitente = " & CodEmitente & " order by Tipo")
+        Dim tabelaRef As DataTable = clsFuncoes.CarregarDataTable("SELECT Tipo, Chave, Serie, Numero, Modelo, UF, Emissao, CNPJ, NumECF, NumCOO FROM RefNfe where CodOrdem = " & CLng(Val(parCodOrdem)) & " and CodEmitente = " & CodEmitente & " order by Tipo")
         Dim contadorTabRef As Integer
         Dim lTipoReferencia As String
 
@@ -264,7 +264,7 @@ Public Class clsXmlNfe
 
         ' parNumProd goes into the nItem attribute as given, so it must be the item's sequence
         ' number in the invoice.
-        Dim vTexto As String = "<det nItem=" & Chr(34) & parNumProd & Chr(34) & ">" & vbNewLine
+        Dim vTexto As String = "<det nItem=" & ControlChars.Quote & parNumProd & ControlChars.Quote & ">" & vbNewLine
         vTexto = vTexto & "<prod>" & vbNewLine
         vTexto = vTexto & "<cProd>" & TextoXml(parCodProd) & "</cProd>" & vbNewLine
 
@@ -800,7 +800,7 @@ Public Class clsXmlNfe
         vTexto = vTexto & "<verEvento>" & parverEvento & "</verEvento>" & vbNewLine
         ' parverEvento is written both as the verEvento element and as the versao attribute of
         ' detEvento, so the two always match.
-        vTexto = vTexto & "<detEvento versao = " & Chr(34) & parverEvento & Chr(34) & ">" & vbNewLine
+        vTexto = vTexto & "<detEvento versao = " & ControlChars.Quote & parverEvento & ControlChars.Quote & ">" & vbNewLine
         vTexto = vTexto & "<descEvento>" & TextoXml(pardescEvento.Trim) & "</descEvento>" & vbNewLine
         vTexto = vTexto & "<xCorrecao>" & TextoXml(parxCorrecao.Trim) & "</xCorrecao>" & vbNewLine
         vTexto = vTexto & "<xCondUso>" & TextoXml(parxCondUso) & "</xCondUso>" & vbNewLine
@@ -827,7 +827,7 @@ Public Class clsXmlNfe
         vTexto = vTexto & "<tpEvento>" & partpEvento & "</tpEvento>" & vbNewLine
         vTexto = vTexto & "<nSeqEvento>" & parnSeqEvento & "</nSeqEvento>" & vbNewLine
         vTexto = vTexto & "<verEvento>" & parverEvento & "</verEvento>" & vbNewLine
-        vTexto = vTexto & "<detEvento versao = " & Chr(34) & parverEvento & Chr(34) & ">" & vbNewLine
+        vTexto = vTexto & "<detEvento versao = " & ControlChars.Quote & parverEvento & ControlChars.Quote & ">" & vbNewLine
         vTexto = vTexto & "<descEvento>" & TextoXml(pardescEvento) & "</descEvento>" & vbNewLine
         vTexto = vTexto & "<nProt>" & TextoXml(parnProt) & "</nProt>" & vbNewLine
         vTexto = vTexto & "<xJust>" & TextoXml(parxJust.Trim) & "</xJust>" & vbNewLine
