@@ -136,7 +136,7 @@ Module Exportacao
         Dim bolFaturas As Boolean
         Dim dblPrecoTotal As Double
         Dim intItens As Integer
-        Dim strInfoAdicional, strAno, strVolume, strBairroDestinatario, strBairroTrans, strCepDestinatario, strChave, strCidadeTrsns, strCpfcnpjdestinatario, strCNPJTrans, strFatura, strCodCliente, strCodForn, strcodcidadedestimatario, strCodNf, strPaisDestinatario, strCofins, strObsCont, strComplemento, strAutorizadoBaixar, strCodDestinatario, strDEmi, strDestinatario, strDEntSai, strDuplicata, strChaveDv, strEmailDestinatario, strEnderecoDestinatario, strEndereco_Transportadora, strEndTrans, strEspecie, strFinalidade, strObsFisco, strHEntSai, strICMS, strICMSUFDest, strIdDest, strIdeNota, strIE_Destinatario, strIETrans, strIndFinal, strIndIEDest, strTipoPagamento, strIndPres, strIPI, strItens, strMarca, strMes, strModFrete, strNomeCidadeDestinatario, strNatOp As String
+        Dim strInfoAdicional, strAno, strAutorizadosXml, strBairroDestinatario, strBairroTrans, strCepDestinatario, strChave, strCidadeTrsns, strCpfcnpjdestinatario, strCNPJTrans, strFatura, strCodCliente, strCodForn, strcodcidadedestimatario, strCodNf, strPaisDestinatario, strCofins, strObsCont, strComplemento, strAutorizadoBaixar, strCodDestinatario, strDEmi, strDestinatario, strDEntSai, strDuplicata, strChaveDv, strEmailDestinatario, strEnderecoDestinatario, strEndereco_Transportadora, strEndTrans, strEspecie, strFinalidade, strObsFisco, strHEntSai, strICMS, strICMSUFDest, strIdDest, strIdeNota, strIE_Destinatario, strIETrans, strIndFinal, strIndIEDest, strTipoPagamento, strIndPres, strIPI, strItens, strMarca, strMes, strModFrete, strNomeCidadeDestinatario, strNatOp As String
         Dim strNomeDestinatario, strNomepaisdestimatario, strNomeTrans, strArquivo, strNumeroDestinatario, strNumeroVolume, strnumfatura, strNumNf, strNumTrans, strPesoBTransp, strPesoLiquido, strPIS, strPlaca, strProcEmi, strProdutoXml, strQtdeVolume, strRNTC, strTelefoneDestinatario, strTipoAmb, strTipoEmi, strTipoImp, strTipoNf, strTipoDestinatario, strTotal, dblFcpufdest, dblICMSUFDest, dblICMSUFRemet, strOBSDescontoImposto, strTransportadora, strUFDest, strUFTrans, strUFVei, strvalordesconto, dblfxVICMS, strvalorliquido, strvalororiginal, dblBCST, dblfxVBCST, dblVConfins, dblVDesc, strVerProc, dblVFrete, dblVIPI, dblVTotalNota, dblVOutrasDes, dblVPIS, dblVTProd, dblVSeguro, dblICMSST As String
         Dim strCalcCred, strCest, strCFOP, strCodBarra, strCodEnq, strCodigoANP, strCodInterno, strCSTCOFINS, strCST, strCSTIPI, strCSTPIS, strEXTIPI, strVFretetIten, strICMSST, strModBC, strModBCST, strMVaST, strNCM, strProduto, strNumeroItemPedidoCompra, strOrigem, strVOutroitem, strPedidoCompra, strPCOfins, strPerFCPUFDest, strPerICMSInter, strPerICMSInterPart, dblPerICMSUFDest, strPPIS, strAliqIcms, strQcom, strRedBC, strRedBCST, strUCom, strCodigoUFConsumo, strValAprox, strVBCUFDest, strVCalcCred, strVCofins, strValFCPUFDest, strVALICMS, strVICMSST, strValICMSUFDest, strValICMSUFRemet, strVPis, strVBCCofins, strBcicms, strBcpis, strVBCST, strVProd, strVUnCom As String
         Dim strPercIpi, strVIpiIpi, strVbcipiIPI As String
@@ -198,7 +198,7 @@ Module Exportacao
                     strChave = dtTotalNfe.Rows(0)("Chave").ToString
                     strChaveDv = dtTotalNfe.Rows(0)("CDV").ToString
                     strDEntSai = ""
-                    strDEmi = Format(CDate(dtTotalNfe.Rows(0)("DEmi")), "yyyy-MM-dd").ToString
+                    strDEmi = Format(CDate(dtTotalNfe.Rows(0)("DEmi")), "yyyy-MM-dd")
                     ' v 3.10
                     If VersaoXml = "2.00" Then
                         strDEntSai = dtTotalNfe.Rows(0)("DEntSai").ToString
@@ -207,23 +207,23 @@ Module Exportacao
                         If strDEntSai.Contains("01/01/1900") Then
                             strDEntSai = ""
                         Else
-                            strDEntSai = Format(CDate(dtTotalNfe.Rows(0)("DEntSai")), "yyyy-MM-dd").ToString
+                            strDEntSai = Format(CDate(dtTotalNfe.Rows(0)("DEntSai")), "yyyy-MM-dd")
                         End If
                     Else
-                        strDEmi = strDEmi & "T" & Format(CDate(dtTotalNfe.Rows(0)("DEmi")), "HH:mm:ss").ToString & strTZD
+                        strDEmi = strDEmi & "T" & Format(CDate(dtTotalNfe.Rows(0)("DEmi")), "HH:mm:ss") & strTZD
                         strDEntSai = dtTotalNfe.Rows(0)("DEntSai").ToString
                         ' Same placeholder rule as the "2.00" branch. A real date gets the time
                         ' and offset appended, like the issue date.
                         If strDEntSai.Contains("01/01/1900") Then
                             strDEntSai = ""
                         Else
-                            strDEntSai = Format(CDate(dtTotalNfe.Rows(0)("DEntSai")), "yyyy-MM-dd").ToString
-                            strDEntSai = strDEntSai & "T" & Format(CDate(dtTotalNfe.Rows(0)("DEntSai")), "HH:mm:ss").ToString & strTZD
+                            strDEntSai = Format(CDate(dtTotalNfe.Rows(0)("DEntSai")), "yyyy-MM-dd")
+                            strDEntSai = strDEntSai & "T" & Format(CDate(dtTotalNfe.Rows(0)("DEntSai")), "HH:mm:ss") & strTZD
                         End If
                     End If
                     ' The entry/exit time is always formatted. HEntSai must hold a value CDate
                     ' accepts, or the export stops in the Catch.
-                    strHEntSai = Format(CDate(dtTotalNfe.Rows(0)("HEntSai")), "HH:mm:ss").ToString
+                    strHEntSai = Format(CDate(dtTotalNfe.Rows(0)("HEntSai")), "HH:mm:ss")
                     strIndFinal = dtTotalNfe.Rows(0)("IndFinal").ToString
                     ' v 3.10
                     strIdDest = dtTotalNfe.Rows(0)("IdDest").ToString
@@ -283,7 +283,7 @@ Module Exportacao
                     strcodcidadedestimatario = dtTotalNfe.Rows(0)("CodMunicipioDest").ToString
                     strNomeCidadeDestinatario = dtTotalNfe.Rows(0)("CidadeDest").ToString
                     strUFDest = dtTotalNfe.Rows(0)("UFDest").ToString
-                    strCepDestinatario = dtTotalNfe.Rows(0)("CepDest").ToString.ToString.Replace(".", "").Replace("/", "").Replace("-", "").Replace(" ", "")
+                    strCepDestinatario = dtTotalNfe.Rows(0)("CepDest").ToString.Replace(".", "").Replace("/", "").Replace("-", "").Replace(" ", "")
                     strPaisDestinatario = dtTotalNfe.Rows(0)("CodPaisDest").ToString
                     strNomepaisdestimatario = dtTotalNfe.Rows(0)("NomePaisDest").ToString
                     strTelefoneDestinatario = dtTotalNfe.Rows(0)("TelefoneDest").ToString
@@ -295,7 +295,7 @@ Module Exportacao
                     strEmailDestinatario = clsFuncoes.CaracInvalido(dtTotalNfe.Rows(0)("EmailDest").ToString)
                     strDestinatario = clsXmlNfe.Destinatario(strTipoDestinatario, strCpfcnpjdestinatario, strNomeDestinatario, strEnderecoDestinatario, strNumeroDestinatario, strBairroDestinatario, strcodcidadedestimatario, strNomeCidadeDestinatario, strUFDest, strCepDestinatario, strPaisDestinatario, strNomepaisdestimatario, strTelefoneDestinatario, strIE_Destinatario, strEmailDestinatario, strIndIEDest, strComplemento)
 
-                    strVolume = ""
+                    strAutorizadosXml = ""
                     strAutorizadoBaixar = dtTotalNfe.Rows(0)("AutXml").ToString
 
                     If strAutorizadoBaixar <> "" Then
@@ -309,10 +309,10 @@ Module Exportacao
                             If resultado <> "" Then
                                 If resultado.Contains("/") Then
                                     resultado = resultado.Replace(".", "").Replace("-", "").Replace("/", "")
-                                    strVolume += clsXmlNfe.Autorizacao(resultado, "J")
+                                    strAutorizadosXml += clsXmlNfe.Autorizacao(resultado, "J")
                                 Else
                                     resultado = resultado.Replace(".", "").Replace("-", "")
-                                    strVolume += clsXmlNfe.Autorizacao(resultado, "F")
+                                    strAutorizadosXml += clsXmlNfe.Autorizacao(resultado, "F")
                                 End If
                             End If
                         Next
@@ -860,7 +860,7 @@ Module Exportacao
                                 strNumeroDup = Replace(strNumeroDup, "/", "").ToString
                             End If
                             If strVigencia <> "Null" And strVigencia <> "" Then
-                                strVigencia = Format(CDate(strVigencia), "yyyy-MM-dd").ToString
+                                strVigencia = Format(CDate(strVigencia), "yyyy-MM-dd")
                             End If
                             If strValor <> "Null" And strValor <> "" Then
                                 strValor = Replace(CDec(FormatNumber(CDec(strValor), 2)).ToString, ",", ".").ToString
@@ -914,7 +914,7 @@ Module Exportacao
                     strArquivo = strArquivo & strIdeNota & vbCr & vbLf
                     strArquivo = strArquivo & strEmitente & vbCr & vbLf   'Emitente
                     strArquivo = strArquivo & strDestinatario & vbCr & vbLf  'Destinatario 
-                    strArquivo = strArquivo & strVolume & vbCr & vbLf  'Autorizados a baixar o XML 
+                    strArquivo = strArquivo & strAutorizadosXml & vbCr & vbLf  'Autorizados a baixar o XML 
                     strArquivo = strArquivo & strItens & vbCr & vbLf  'Produtos
                     strArquivo = strArquivo & strTotal & vbCr & vbLf  'Total
                     strArquivo = strArquivo & strTransportadora & vbCr & vbLf  'Transportadora
@@ -991,7 +991,7 @@ Module Exportacao
                 strCondUso = dtEvento.Rows(0)("CondUso").ToString
                 ' The event timestamp combines the DEmi date, the HEmi time and the stored TZD
                 ' offset.
-                strDataHorEvento = Format(CDate(dtEvento.Rows(0)("DEmi")), "yyyy-MM-dd").ToString & "T" & Format(CDate(dtEvento.Rows(0)("HEmi")), "HH:mm:ss").ToString & strTZD
+                strDataHorEvento = Format(CDate(dtEvento.Rows(0)("DEmi")), "yyyy-MM-dd") & "T" & Format(CDate(dtEvento.Rows(0)("HEmi")), "HH:mm:ss") & strTZD
                 strEventoXml = ""
                 Select Case parTipo
                     Case "Carta de Correcao"

@@ -20,7 +20,7 @@ Public Class GerarDanfe
         Dim DtProd As DataTable, DtLogo As DataTable, DtAux As DataTable, DtItens As DataTable, DtDet As DataTable
         Dim XX As Integer
         Dim Array() As Byte
-        Dim cpfcnpjDestinatario, Immg, ModFrete As String
+        Dim CNPJEmit, Immg, ModFrete As String
         Dim ANoNf, DataEmi, VersaoNfe, emailcliente, indPag, tpAmb, tpNF As String
         Dim Logomarca As System.Windows.Forms.PictureBox
         Dim LogoEmitente As System.Windows.Forms.PictureBox
@@ -128,7 +128,7 @@ Public Class GerarDanfe
         TextObj(10).Text = EnderecoEmitente
 
         ' Holds the issuer's formatted CNPJ, later handed to frmDanfe.strCNPJ.
-        cpfcnpjDestinatario = clsFuncoes.AddPonto(DtEvento.Rows(0)("CNPJ").ToString, "J")
+        CNPJEmit = clsFuncoes.AddPonto(DtEvento.Rows(0)("CNPJ").ToString, "J")
 
         TextObj(11) = objReportCrystal.Section2.ReportObjects("txtCNPJEmitente")
         TextObj(11).Text = clsFuncoes.AddPonto(DtEvento.Rows(0)("CNPJ").ToString, "J")
@@ -598,7 +598,7 @@ Public Class GerarDanfe
 
         ' strNumNf receives the access key taken from the Id, not nNF.
         frmDanfe.strNumNf = InfNfe
-        frmDanfe.strCNPJ = cpfcnpjDestinatario
+        frmDanfe.strCNPJ = CNPJEmit
         frmDanfe.strTipo = "NF-e"
         frmDanfe.Show()
         Return True
@@ -849,7 +849,7 @@ Public Class GerarDanfe
 
         Dim TextObj(21) As CrystalDecisions.CrystalReports.Engine.TextObject
         Dim REFERENTE, nProt, dhEvento, xMotivo, NomeEmit, IEEmit, ChaveNfe, Email As String
-        Dim cpfcnpjDestinatario As String
+        Dim CNPJEmit As String
 
         xml = clsFuncoes.LerArquivo(CaminhoXml, True)
         Dim NomeArquivo As String = "/procInut"
@@ -896,14 +896,14 @@ Public Class GerarDanfe
         NomeEmit = ""
         IEEmit = ""
         Dim EnderecoEmitente = ""
-        cpfcnpjDestinatario = ""
+        CNPJEmit = ""
         Email = ""
         DtEvento = clsFuncoes.ArquivoNfeXml(xml, NomeArquivo & "/NFe/infNFe/emit/enderEmit", "CNPJ varchar(20) '../CNPJ',xNome Varchar(100) '../xNome', IE varchar(20) '../IE', nro Varchar(10), xLgr varchar(100), xBairro varchar(80), xMun varchar(80), UF varchar(2), CEP varchar(9), fone varchar(20)", "")
 
         If DtEvento.Rows.Count > 0 Then
             NomeEmit = DtEvento.Rows(0)("xNome").ToString
             IEEmit = DtEvento.Rows(0)("IE").ToString
-            cpfcnpjDestinatario = DtEvento.Rows(0)("CNPJ").ToString
+            CNPJEmit = DtEvento.Rows(0)("CNPJ").ToString
             Dim Telefone = ""
             If DtEvento.Rows(0)("fone").ToString <> "" Then Telefone = " FONE: " & clsFuncoes.AddPonto(DtEvento.Rows(0)("fone").ToString, "Telefone")
             EnderecoEmitente = DtEvento.Rows(0)("xLgr").ToString & ", " & DtEvento.Rows(0)("nro").ToString & " - " & DtEvento.Rows(0)("xBairro").ToString & " " & DtEvento.Rows(0)("xMun").ToString & " - " & DtEvento.Rows(0)("UF").ToString & " CEP: " & clsFuncoes.AddPonto(DtEvento.Rows(0)("CEP").ToString, "CEP") & Telefone
@@ -930,7 +930,7 @@ Public Class GerarDanfe
         TextObj(8) = objReportCrystal.Section1.ReportObjects("txtEnderecoEmitente")
         TextObj(8).Text = EnderecoEmitente
         TextObj(9) = objReportCrystal.Section1.ReportObjects("txtCNPJ") 'CNPJ
-        TextObj(9).Text = clsFuncoes.AddPonto(cpfcnpjDestinatario, "J")
+        TextObj(9).Text = clsFuncoes.AddPonto(CNPJEmit, "J")
         TextObj(10) = objReportCrystal.Section1.ReportObjects("txtIE")
         TextObj(10).Text = IEEmit
         TextObj(11) = objReportCrystal.Section1.ReportObjects("txtNumSeq")
@@ -1053,7 +1053,7 @@ Public Class GerarDanfe
         frmDanfe.strEmailCliente = Email
 
         frmDanfe.strNumNf = ChaveNfe
-        frmDanfe.strCNPJ = clsFuncoes.AddPonto(cpfcnpjDestinatario, "J")
+        frmDanfe.strCNPJ = clsFuncoes.AddPonto(CNPJEmit, "J")
         frmDanfe.strTipo = "NF-e"
         frmDanfe.Show()
         Return Nothing
@@ -1296,40 +1296,40 @@ Public Class GerarDanfe
             Select Case Item.Name
                 Case "vBC"
                     TextObj(22) = objReportCrystal.Section2.ReportObjects("txtBCICMS")
-                    TextObj(22).Text = Item.InnerText.ToString.Replace(".", ",")
+                    TextObj(22).Text = Item.InnerText.Replace(".", ",")
                 Case "vICMS"
                     TextObj(23) = objReportCrystal.Section2.ReportObjects("txtValIcms")
-                    TextObj(23).Text = Item.InnerText.ToString.Replace(".", ",")
+                    TextObj(23).Text = Item.InnerText.Replace(".", ",")
                 Case "vBCST"
                     TextObj(24) = objReportCrystal.Section2.ReportObjects("txtBCIcmsST")
-                    TextObj(24).Text = Item.InnerText.ToString.Replace(".", ",")
+                    TextObj(24).Text = Item.InnerText.Replace(".", ",")
                 Case "vST"
                     TextObj(25) = objReportCrystal.Section2.ReportObjects("txtValIcmsST")
-                    TextObj(25).Text = Item.InnerText.ToString.Replace(".", ",")
+                    TextObj(25).Text = Item.InnerText.Replace(".", ",")
                 Case "vProd"
                     TextObj(26) = objReportCrystal.Section2.ReportObjects("txtValProd")
-                    TextObj(26).Text = Item.InnerText.ToString.Replace(".", ",")
+                    TextObj(26).Text = Item.InnerText.Replace(".", ",")
                 Case "vFrete"
                     TextObj(27) = objReportCrystal.Section2.ReportObjects("txtValFrete")
-                    TextObj(27).Text = Item.InnerText.ToString.Replace(".", ",")
+                    TextObj(27).Text = Item.InnerText.Replace(".", ",")
                 Case "vSeg"
                     TextObj(28) = objReportCrystal.Section2.ReportObjects("txtValSeguro")
-                    TextObj(28).Text = Item.InnerText.ToString.Replace(".", ",")
+                    TextObj(28).Text = Item.InnerText.Replace(".", ",")
                 Case "vDesc"
                     TextObj(29) = objReportCrystal.Section2.ReportObjects("txtDesconto")
-                    TextObj(29).Text = Item.InnerText.ToString.Replace(".", ",")
+                    TextObj(29).Text = Item.InnerText.Replace(".", ",")
                 Case "vOutro"
                     TextObj(30) = objReportCrystal.Section2.ReportObjects("txtOutraDesp")
-                    TextObj(30).Text = Item.InnerText.ToString.Replace(".", ",")
+                    TextObj(30).Text = Item.InnerText.Replace(".", ",")
                 Case "vIPI"
                     TextObj(31) = objReportCrystal.Section2.ReportObjects("txtValIPI")
-                    TextObj(31).Text = Item.InnerText.ToString.Replace(".", ",")
+                    TextObj(31).Text = Item.InnerText.Replace(".", ",")
                 Case "vTotTrib"
                     TextObj(32) = objReportCrystal.Section2.ReportObjects("txtValAprox")
-                    TextObj(32).Text = Item.InnerText.ToString.Replace(".", ",")
+                    TextObj(32).Text = Item.InnerText.Replace(".", ",")
                 Case "vNF"
                     TextObj(33) = objReportCrystal.Section2.ReportObjects("txtValNF")
-                    TextObj(33).Text = Item.InnerText.ToString.Replace(".", ",")
+                    TextObj(33).Text = Item.InnerText.Replace(".", ",")
             End Select
         Next
         'Transportador
@@ -1454,7 +1454,7 @@ Public Class GerarDanfe
                                     Case "dVenc"
                                         dVenc = Format(CDate(ItemD.InnerText), "dd/MM/yyyy")
                                     Case "vDup"
-                                        vDup = ItemD.InnerText.ToString.Replace(".", ",")
+                                        vDup = ItemD.InnerText.Replace(".", ",")
                                 End Select
                             Next
 
@@ -1482,7 +1482,7 @@ Public Class GerarDanfe
 
                     Case "dhRecbto"
                         ' Same stripping of T and offsets before CDate below.
-                        dhRecbto = Item.InnerText.ToString.Replace("T", " ").Replace("-03:00", "").Replace("-02:00", "").Replace("-04:00", "")
+                        dhRecbto = Item.InnerText.Replace("T", " ").Replace("-03:00", "").Replace("-02:00", "").Replace("-04:00", "")
                     Case "nProt"
                         nProt = Item.InnerText
                     Case "chNFe"
@@ -1843,7 +1843,7 @@ Public Class GerarDanfe
         Dim xCondUso As String = ""
         Dim xJust As String = ""
         Dim chNFe As String = ""
-        Dim ModeloNota As String = ""
+        Dim tpEvento As String = ""
         Dim nSeqEvento As String = ""
 
         For Each Item As XmlNode In Node
@@ -1851,7 +1851,7 @@ Public Class GerarDanfe
                 Case "chNFe"
                     chNFe = Item.InnerText
                 Case "tpEvento"
-                    ModeloNota = Item.InnerText
+                    tpEvento = Item.InnerText
                 Case "nSeqEvento"
                     nSeqEvento = Item.InnerText
                 Case "detEvento"
@@ -1871,7 +1871,7 @@ Public Class GerarDanfe
 
         ' Builds the event key from event type, NF-e key and sequence padded to two digits.
         ' Example: sequence "1" becomes "01". CInt throws on an empty nSeqEvento.
-        chNFe = ModeloNota & chNFe & Format(CInt(nSeqEvento), "00")
+        chNFe = tpEvento & chNFe & Format(CInt(nSeqEvento), "00")
 
         Node = xdoc.SelectSingleNode("nfe:procEventoNFe/nfe:retEvento/nfe:infEvento", xnm)
         Dim NumeroEvento As String = "", NumeroNota As String = "", dhEvento As String = "", Protocolo As String = ""

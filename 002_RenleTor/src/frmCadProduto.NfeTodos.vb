@@ -157,8 +157,7 @@ Partial Public Class frmCadProduto
     ''' also accept a comma as the decimal separator.
     ''' </summary>
     Private Sub txtAlterarQtd_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        Dim RecCombo As String = cboUniMed.Text
-        Select Case RecCombo
+        Select Case cboUniMed.Text
             Case "UN", "JG", "KIT"
                 If Not Char.IsNumber(e.KeyChar) And CStr(e.KeyChar) <> Chr(8) Then
                     e.Handled = True
@@ -191,12 +190,12 @@ Partial Public Class frmCadProduto
         Dim rows As DataRowCollection = frm.tbProd.Rows
         Dim i, linha As Int32
         linha = 0
-        Dim codigo As String
+        Dim strNomeProduto As String
         ' linha counts only the rows copied. Grid rows with a blank name are skipped, so i and
         ' linha drift apart. For example, if grid row 2 is blank, grid row 3 fills table row 2.
         For i = 0 To grd1.RowCount - 1
-            codigo = grd1.GetRowCellDisplayText(i, colNome)
-            If codigo <> "" Then
+            strNomeProduto = grd1.GetRowCellDisplayText(i, colNome)
+            If strNomeProduto <> "" Then
                 rows.Add()
 
                 rows(linha)("CodigoInterno") = grd1.GetRowCellDisplayText(i, colCodigoInterno)

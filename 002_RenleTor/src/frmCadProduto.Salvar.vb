@@ -78,7 +78,7 @@ Partial Public Class frmCadProduto
                     "UnidadeMedida = '" & cboUniMed.Text.Trim & "' and Grupo = '" & cboGrp.Text.Trim.Replace("'", "''") & "' " & _
                     "order by Codigo Desc")
                     If dt.Rows.Count > 0 Then
-                        CodPro = CInt(CType(dt.Rows(0).Item("Codigo").ToString, Integer))
+                        CodPro = CInt(dt.Rows(0).Item("Codigo").ToString)
                         intCodPro = CodPro
                     End If
 
@@ -130,7 +130,7 @@ Partial Public Class frmCadProduto
                     "UnidadeMedida = '" & cboUniMed.Text.Trim & "' and Grupo = '" & cboGrp.Text.Trim & "' " & _
                     "order by Codigo Desc")
                     If dt.Rows.Count > 0 Then
-                        CodPro = CInt(CType(dt.Rows(0).Item("Codigo").ToString, Integer))
+                        CodPro = CInt(dt.Rows(0).Item("Codigo").ToString)
                         intCodPro = CodPro
                     End If
 

@@ -82,7 +82,7 @@ Partial Public Class frmEmisaoNfe
             End If
 
 
-            .Item(.Count - 1).Item("CodigoBarra") = CType(strCodigoBarra, String)
+            .Item(.Count - 1).Item("CodigoBarra") = strCodigoBarra
 
             .Item(.Count - 1).Item("CodInterno") = strCodigoInterno
 

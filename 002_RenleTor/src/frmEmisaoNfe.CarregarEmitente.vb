@@ -48,62 +48,62 @@ Partial Public Class frmEmisaoNfe
         End If
 
 
-        Dim dataSetConfigNfe As DataTable = CarregarDataTable("SELECT Codigo, Razao, Fantasia, CNPJ, IE, Endereco, Bairro, Numero, Cidade, CodMun, Cep, UF, CodUF, Pais, CodPais, CRT, Telefone, NatOp, Serie, TipoNF, TipoImp, TipoEmi, TipoAmb, FinNfe, ProcEmi, VerProc, ModFrete, ObsCont, SerialName, PastaBackup, Email, IndFinal, IndPres, IdDest, VersaoXml, AutXml FROM ConfigNfe where Codigo = " & CodEmitente)
+        Dim dtConfigNfe As DataTable = CarregarDataTable("SELECT Codigo, Razao, Fantasia, CNPJ, IE, Endereco, Bairro, Numero, Cidade, CodMun, Cep, UF, CodUF, Pais, CodPais, CRT, Telefone, NatOp, Serie, TipoNF, TipoImp, TipoEmi, TipoAmb, FinNfe, ProcEmi, VerProc, ModFrete, ObsCont, SerialName, PastaBackup, Email, IndFinal, IndPres, IdDest, VersaoXml, AutXml FROM ConfigNfe where Codigo = " & CodEmitente)
 
         ' With no matching row nothing is loaded, and the form keeps whatever it showed before.
-        If dataSetConfigNfe.Rows.Count > 0 Then
-            txtNome.Text = dataSetConfigNfe.Rows(0)("Razao").ToString
-            txtFant.Text = dataSetConfigNfe.Rows(0)("Fantasia").ToString
-            CodEmitente = dataSetConfigNfe.Rows(0)("Codigo").ToString
-            txtCNPJ.Text = dataSetConfigNfe.Rows(0)("CNPJ").ToString
-            txtIE.Text = dataSetConfigNfe.Rows(0)("IE").ToString
-            txtCRT.Text = dataSetConfigNfe.Rows(0)("CRT").ToString
-            txtEnd.Text = dataSetConfigNfe.Rows(0)("Endereco").ToString
-            txtBairro.Text = dataSetConfigNfe.Rows(0)("Bairro").ToString
-            txtNum.Text = dataSetConfigNfe.Rows(0)("Numero").ToString
-            txtCep.Text = dataSetConfigNfe.Rows(0)("Cep").ToString
-            cboUF.Text = dataSetConfigNfe.Rows(0)("UF").ToString
-            cboCidade.Text = dataSetConfigNfe.Rows(0)("Cidade").ToString
-            txtCodMun.Text = dataSetConfigNfe.Rows(0)("CodMun").ToString
-            strCodUF = dataSetConfigNfe.Rows(0)("CodUF").ToString
-            cboPais.Text = dataSetConfigNfe.Rows(0)("Pais").ToString
-            txtCodPais.Text = dataSetConfigNfe.Rows(0)("CodPais").ToString
-            txtTel1.Text = dataSetConfigNfe.Rows(0)("Telefone").ToString
-            cboNat.Text = dataSetConfigNfe.Rows(0)("NatOp").ToString
+        If dtConfigNfe.Rows.Count > 0 Then
+            txtNome.Text = dtConfigNfe.Rows(0)("Razao").ToString
+            txtFant.Text = dtConfigNfe.Rows(0)("Fantasia").ToString
+            CodEmitente = dtConfigNfe.Rows(0)("Codigo").ToString
+            txtCNPJ.Text = dtConfigNfe.Rows(0)("CNPJ").ToString
+            txtIE.Text = dtConfigNfe.Rows(0)("IE").ToString
+            txtCRT.Text = dtConfigNfe.Rows(0)("CRT").ToString
+            txtEnd.Text = dtConfigNfe.Rows(0)("Endereco").ToString
+            txtBairro.Text = dtConfigNfe.Rows(0)("Bairro").ToString
+            txtNum.Text = dtConfigNfe.Rows(0)("Numero").ToString
+            txtCep.Text = dtConfigNfe.Rows(0)("Cep").ToString
+            cboUF.Text = dtConfigNfe.Rows(0)("UF").ToString
+            cboCidade.Text = dtConfigNfe.Rows(0)("Cidade").ToString
+            txtCodMun.Text = dtConfigNfe.Rows(0)("CodMun").ToString
+            strCodUF = dtConfigNfe.Rows(0)("CodUF").ToString
+            cboPais.Text = dtConfigNfe.Rows(0)("Pais").ToString
+            txtCodPais.Text = dtConfigNfe.Rows(0)("CodPais").ToString
+            txtTel1.Text = dtConfigNfe.Rows(0)("Telefone").ToString
+            cboNat.Text = dtConfigNfe.Rows(0)("NatOp").ToString
             txtModelo.Text = "55"
-            txtSerie.Text = dataSetConfigNfe.Rows(0)("Serie").ToString
+            txtSerie.Text = dtConfigNfe.Rows(0)("Serie").ToString
             ' TipoNF and ProcEmi are stored as 0-based codes and used directly as indexes.
             ' TipoImp, TipoEmi, TipoAmb and FinNfe are stored 1-based, so TipoAmb 2 selects index
             ' 1.
-            cboTipoNf.SelectedIndex = dataSetConfigNfe.Rows(0)("TipoNF").ToString
-            cboTipoImp.SelectedIndex = dataSetConfigNfe.Rows(0)("TipoImp") - 1
-            cboTipoEmi.SelectedIndex = dataSetConfigNfe.Rows(0)("TipoEmi") - 1
-            cboTipoAmb.SelectedIndex = dataSetConfigNfe.Rows(0)("TipoAmb") - 1
+            cboTipoNf.SelectedIndex = dtConfigNfe.Rows(0)("TipoNF").ToString
+            cboTipoImp.SelectedIndex = dtConfigNfe.Rows(0)("TipoImp") - 1
+            cboTipoEmi.SelectedIndex = dtConfigNfe.Rows(0)("TipoEmi") - 1
+            cboTipoAmb.SelectedIndex = dtConfigNfe.Rows(0)("TipoAmb") - 1
 
             ' StatusEmitente also filters TotalNfe below, so production and test keep separate
             ' invoice number sequences.
-            If dataSetConfigNfe.Rows(0)("TipoAmb").ToString = "2" Then
+            If dtConfigNfe.Rows(0)("TipoAmb").ToString = "2" Then
                 StatusEmitente = "HOMOLOGAÇÃO"
             Else
                 StatusEmitente = "PRODUÇÃO"
             End If
 
-            cboFinalidade.SelectedIndex = dataSetConfigNfe.Rows(0)("FinNfe") - 1
-            cboProcEmi.SelectedIndex = dataSetConfigNfe.Rows(0)("ProcEmi").ToString
-            txtVersaoProc.Text = dataSetConfigNfe.Rows(0)("VerProc").ToString
-            memContribuinte.Text = dataSetConfigNfe.Rows(0)("ObsCont").ToString
-            CertificadoDigital = dataSetConfigNfe.Rows(0)("SerialName").ToString
-            If dataSetConfigNfe.Rows(0)("Email").ToString <> "" Then
-                EmailNfe = dataSetConfigNfe.Rows(0)("Email")
+            cboFinalidade.SelectedIndex = dtConfigNfe.Rows(0)("FinNfe") - 1
+            cboProcEmi.SelectedIndex = dtConfigNfe.Rows(0)("ProcEmi").ToString
+            txtVersaoProc.Text = dtConfigNfe.Rows(0)("VerProc").ToString
+            memContribuinte.Text = dtConfigNfe.Rows(0)("ObsCont").ToString
+            CertificadoDigital = dtConfigNfe.Rows(0)("SerialName").ToString
+            If dtConfigNfe.Rows(0)("Email").ToString <> "" Then
+                EmailNfe = dtConfigNfe.Rows(0)("Email")
             End If
-            PastaBackup = dataSetConfigNfe.Rows(0)("PastaBackup").ToString
+            PastaBackup = dtConfigNfe.Rows(0)("PastaBackup").ToString
 
             ' Codes 0–2 map straight to indexes 0–2, and code 9 takes index 3.
-            Select Case dataSetConfigNfe.Rows(0)("ModFrete")
+            Select Case dtConfigNfe.Rows(0)("ModFrete")
                 Case 9
                     cboModFrete.SelectedIndex = 3
                 Case Else
-                    cboModFrete.SelectedIndex = dataSetConfigNfe.Rows(0)("ModFrete")
+                    cboModFrete.SelectedIndex = dtConfigNfe.Rows(0)("ModFrete")
             End Select
 
             dtDEmi.Text = Date.Today
@@ -115,22 +115,22 @@ Partial Public Class frmEmisaoNfe
 
             ' An empty value leaves the combo at its current selection. The same applies to
             ' IndPres and IdDest.
-            If dataSetConfigNfe.Rows(0)("IndFinal") <> "" Then
-                cboIndFinal.SelectedIndex = dataSetConfigNfe.Rows(0)("IndFinal")
+            If dtConfigNfe.Rows(0)("IndFinal") <> "" Then
+                cboIndFinal.SelectedIndex = dtConfigNfe.Rows(0)("IndFinal")
             End If
 
-            If dataSetConfigNfe.Rows(0)("IndPres") <> "" Then
+            If dtConfigNfe.Rows(0)("IndPres") <> "" Then
                 ' Codes 0–3 map straight to indexes, and code 9 takes index 4.
-                Select Case dataSetConfigNfe.Rows(0)("IndPres")
+                Select Case dtConfigNfe.Rows(0)("IndPres")
                     Case 9
                         cboIndPres.SelectedIndex = 4
                     Case Else
-                        cboIndPres.SelectedIndex = dataSetConfigNfe.Rows(0)("IndPres")
+                        cboIndPres.SelectedIndex = dtConfigNfe.Rows(0)("IndPres")
                 End Select
             End If
 
-            If dataSetConfigNfe.Rows(0)("IdDest") <> "" Then
-                cboIdDest.SelectedIndex = dataSetConfigNfe.Rows(0)("IdDest") - 1
+            If dtConfigNfe.Rows(0)("IdDest") <> "" Then
+                cboIdDest.SelectedIndex = dtConfigNfe.Rows(0)("IdDest") - 1
             End If
 
 
@@ -159,7 +159,7 @@ Partial Public Class frmEmisaoNfe
                 txtCodNF.Text = Format(CInt(GerarCodigoOrdens("Nfe", CodEmitente) + 2), "00000000")
             End If
 
-            VersaoXml = dataSetConfigNfe.Rows(0)("VersaoXml").ToString
+            VersaoXml = dtConfigNfe.Rows(0)("VersaoXml").ToString
 
             If VersaoXml = "2.00" Then
                 VersaoXmlEvento = "1.00"
@@ -178,9 +178,9 @@ Partial Public Class frmEmisaoNfe
 
                 ' TipoAmb minus 1 equals 1 only for TipoAmb 2 (HOMOLOGAÇÃO). Case Else covers
                 ' production. A UF missing from a list leaves the version variables as they were.
-                Select Case dataSetConfigNfe.Rows(0)("TipoAmb") - 1
+                Select Case dtConfigNfe.Rows(0)("TipoAmb") - 1
                     Case "1"
-                        Select Case dataSetConfigNfe.Rows(0)("UF").ToString
+                        Select Case dtConfigNfe.Rows(0)("UF").ToString
                             Case "AC", "AL", "AP", "DF", "ES", "PB", "RJ", "RN", "RO", "RR", "SC", "SE", "TO", "CE", "GO", "MS", "PE", "RS", "PI"
                                 VersaoXmlEvento = "1.00"
                                 VersaoXmlInutilizacao = "3.10"
@@ -209,7 +209,7 @@ Partial Public Class frmEmisaoNfe
                         End Select
 
                     Case Else
-                        Select Case dataSetConfigNfe.Rows(0)("UF").ToString
+                        Select Case dtConfigNfe.Rows(0)("UF").ToString
                             Case "AC", "AL", "AP", "DF", "ES", "PB", "RJ", "RN", "RO", "RR", "SC", "SE", "TO", "CE", "GO", "MS", "PE", "RS", "AM", "MG"
                                 VersaoXmlEvento = "1.00"
                                 VersaoXmlInutilizacao = "3.10"
@@ -233,7 +233,7 @@ Partial Public Class frmEmisaoNfe
                 ' AutXml holds CPFs separated by "|". "a|b" gives rows Item 1 and Item 2, and an
                 ' empty segment adds an empty CPF row. When AutXml is empty, existing rows are
                 ' kept. Authorised CPFs and the logo load only when VersaoXml is not "2.00".
-                Dim strAutXml As String = dataSetConfigNfe.Rows(0)("AutXml").ToString
+                Dim strAutXml As String = dtConfigNfe.Rows(0)("AutXml").ToString
 
                 If strAutXml <> "" Then
                     Dim strAutxml1 As String() = Split(strAutXml, "|", , CompareMethod.Binary)
@@ -255,10 +255,10 @@ Partial Public Class frmEmisaoNfe
                 End If
 
                 If NanoBanco = "0" Then
-                    Dim dataSetNfe1 As DataTable = CarregarDataTable("SELECT LogoTipo FROM ConfigNfe where Codigo = " & CodEmitente)
-                    If dataSetNfe1.Rows.Count > 0 Then
-                        If dataSetNfe1.Rows(0)("LogoTipo").ToString <> "" Then
-                            CarregarLogo(dataSetNfe1.Rows(0)("LogoTipo"))
+                    Dim dtLogo As DataTable = CarregarDataTable("SELECT LogoTipo FROM ConfigNfe where Codigo = " & CodEmitente)
+                    If dtLogo.Rows.Count > 0 Then
+                        If dtLogo.Rows(0)("LogoTipo").ToString <> "" Then
+                            CarregarLogo(dtLogo.Rows(0)("LogoTipo"))
                         End If
                     End If
                 Else

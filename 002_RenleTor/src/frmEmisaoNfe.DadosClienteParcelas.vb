@@ -130,31 +130,31 @@ Partial Public Class frmEmisaoNfe
                     If txtCepCli.Text = "" Then
                         clsFuncoes.CampoInvalido(txtCepCli, True)
                     Else
-                        clsFuncoes.CampoInvalido(txtCepCli, 0)
+                        clsFuncoes.CampoInvalido(txtCepCli, False)
                     End If
 
                     If txtEndCli.Text = "" Then
                         clsFuncoes.CampoInvalido(txtEndCli, True)
                     Else
-                        clsFuncoes.CampoInvalido(txtEndCli, 0)
+                        clsFuncoes.CampoInvalido(txtEndCli, False)
                     End If
 
                     If txtBairroCli.Text = "" Then
                         clsFuncoes.CampoInvalido(txtBairroCli, True)
                     Else
-                        clsFuncoes.CampoInvalido(txtBairroCli, 0)
+                        clsFuncoes.CampoInvalido(txtBairroCli, False)
                     End If
 
                     If cboCidadeCli.Text = "" Then
                         clsFuncoes.CampoInvalido(cboCidadeCli, True)
                     Else
-                        clsFuncoes.CampoInvalido(cboCidadeCli, 0)
+                        clsFuncoes.CampoInvalido(cboCidadeCli, False)
                     End If
 
                     If cboUFCli.Text = "" Then
                         clsFuncoes.CampoInvalido(cboUFCli, True)
                     Else
-                        clsFuncoes.CampoInvalido(cboUFCli, 0)
+                        clsFuncoes.CampoInvalido(cboUFCli, False)
                     End If
                     ' A successful lookup leaves focus on the number field instead of the UF
                     ' combo.
@@ -272,7 +272,7 @@ Partial Public Class frmEmisaoNfe
         If txtCPF.Text.Trim = "" Then
             clsFuncoes.CampoInvalido(txtCPF, True)
         Else
-            clsFuncoes.CampoInvalido(txtCPF, 0)
+            clsFuncoes.CampoInvalido(txtCPF, False)
 
             ' A document that fails ValidaCPF is cleared and focus returns to it.
             If clsFuncoes.ValidaCPF(txtCPF.Text.Trim) = False Then

@@ -13,7 +13,7 @@ Partial Public Class frmEmisaoNfe
     Private Sub btnSelecionar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelecionar.Click
         CarregarEmitente()
 
-        strCodOrdem = GerarCodigoOrdens("Nfe", CStr(CodEmitente))
+        strCodOrdem = GerarCodigoOrdens("Nfe", CodEmitente)
         ' CInt requires a numeric code. The result is padded to nine digits, so 42 becomes
         ' "000000042". The access key is generated only after the number is set.
         txtNumNF.Text = Format(CInt(strCodOrdem), "000000000")
@@ -467,8 +467,7 @@ Partial Public Class frmEmisaoNfe
         End If
 
         ' Removes the focused row, not necessarily the last one.
-        Dim intRow As Integer = grd5.FocusedRowHandle
-        grd5.DeleteRow(intRow)
+        grd5.DeleteRow(grd5.FocusedRowHandle)
 
         ' Renumbers the grid and then rebuilds tbAut from the grid's display text, so Item stays
         ' contiguous. Deleting item 2 of 3 leaves items 1 and 2.

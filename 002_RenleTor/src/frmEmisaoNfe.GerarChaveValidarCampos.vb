@@ -37,8 +37,7 @@ Partial Public Class frmEmisaoNfe
         ' The emission type is the combo position plus one, so the list order must match the type
         ' codes. It stays one digit only while the index is below 9.
         TIPOEMISSAO = cboTipoEmi.SelectedIndex + 1
-        STRSERIE = txtSerie.Text
-        STRSERIE = Format(CInt(STRSERIE), "000")
+        STRSERIE = Format(CInt(txtSerie.Text), "000")
         ' The segment order forms the key body and must not change. Series, number and code have
         ' fixed widths from the padding above. UF, CNPJ and model are used as stored.
         strChave = strCodUF & AA & MM & strCNPJEmitente & txtModelo.Text & STRSERIE & txtNumNF.Text & TIPOEMISSAO & txtCodNF.Text

@@ -23,9 +23,9 @@ Partial Public Class frmEmisaoNfe
     ''' the product search dialog.
     ''' </summary>
     Private Sub InserirProduto(ByVal parPesquisaPorNome As Boolean, Optional ByVal parTamanho As String = "")
-        Dim dAdapter As DataTable
+        Dim dtProduto As DataTable
         Dim strBarCodeScaner As String
-        Dim dAdapterCodBarra As DataTable
+        Dim dtCodBarra As DataTable
         Dim strBarCodeScanerSomado As String
 
         If parPesquisaPorNome = False Then
@@ -38,7 +38,7 @@ Partial Public Class frmEmisaoNfe
                 Case "0"
 
                     If (NomeEmpresa.Contains(EmpresaBeltetor)) Then
-                        dAdapter = CarregarDataTable("Select CodigoAut as Codigo, Nome, UnidadeMedida, ValorCusto, Valor, CodigoPeca as CodigoInterno, 0 as Desconto, CodigoBarra from Produto where CodigoPeca ='" & TextoSql(txtCodPro.Text.Trim) & "' or CodigoBarra ='" & TextoSql(txtCodPro.Text.Trim) & "'")
+                        dtProduto = CarregarDataTable("Select CodigoAut as Codigo, Nome, UnidadeMedida, ValorCusto, Valor, CodigoPeca as CodigoInterno, 0 as Desconto, CodigoBarra from Produto where CodigoPeca ='" & TextoSql(txtCodPro.Text.Trim) & "' or CodigoBarra ='" & TextoSql(txtCodPro.Text.Trim) & "'")
 
                     Else
 
@@ -52,15 +52,15 @@ Partial Public Class frmEmisaoNfe
                             ' code.
                             If NomeEmpresa.Contains("ZETAMAR") Then
 
-                                dAdapterCodBarra = CarregarDataTable("SELECT CodigoBarra FROM Produto where CodConfig = " & CodConfig & " and CodigoPeca ='" & TextoSql(txtCodPro.Text.Trim) & "'")
+                                dtCodBarra = CarregarDataTable("SELECT CodigoBarra FROM Produto where CodConfig = " & CodConfig & " and CodigoPeca ='" & TextoSql(txtCodPro.Text.Trim) & "'")
 
-                                If dAdapterCodBarra.Rows.Count = 0 Then
-                                    dAdapterCodBarra = CarregarDataTable("SELECT CodigoBarra FROM Produto where CodConfig = " & CodConfig & " and CodigoBarra ='" & TextoSql(txtCodPro.Text.Trim) & "'")
+                                If dtCodBarra.Rows.Count = 0 Then
+                                    dtCodBarra = CarregarDataTable("SELECT CodigoBarra FROM Produto where CodConfig = " & CodConfig & " and CodigoBarra ='" & TextoSql(txtCodPro.Text.Trim) & "'")
                                 End If
 
-                                If dAdapterCodBarra.Rows.Count > 0 Then
+                                If dtCodBarra.Rows.Count > 0 Then
 
-                                    If dAdapterCodBarra.Rows(0).Item("CodigoBarra").ToString <> "" Then
+                                    If dtCodBarra.Rows(0).Item("CodigoBarra").ToString <> "" Then
                                         strBarCodeScaner = "CodigoBarra"
                                     End If
 
@@ -70,12 +70,12 @@ Partial Public Class frmEmisaoNfe
 
                             ' The column name is concatenated into the SQL, so strBarCodeScaner
                             ' must only ever hold a fixed column name.
-                            dAdapter = CarregarDataTable("Select CodigoAut as Codigo, Nome, UnidadeMedida, ValorCusto, Valor, " & strBarCodeScaner & " as CodigoInterno, 0 as Desconto, CodigoBarra from Produto where CodConfig = " & CodConfig & " and Produto.TipoProduto = '" & TipoDoProduto() & "' and CodigoPeca ='" & TextoSql(txtCodPro.Text.Trim) & "'")
+                            dtProduto = CarregarDataTable("Select CodigoAut as Codigo, Nome, UnidadeMedida, ValorCusto, Valor, " & strBarCodeScaner & " as CodigoInterno, 0 as Desconto, CodigoBarra from Produto where CodConfig = " & CodConfig & " and Produto.TipoProduto = '" & TipoDoProduto() & "' and CodigoPeca ='" & TextoSql(txtCodPro.Text.Trim) & "'")
 
                             ' The barcode is tried only after the piece code finds nothing, so a
                             ' piece code that equals another product's barcode always wins.
-                            If dAdapter.Rows.Count = 0 Then
-                                dAdapter = CarregarDataTable("Select CodigoAut as Codigo, Nome, UnidadeMedida, ValorCusto, Valor, " & strBarCodeScaner & " as CodigoInterno, 0 as Desconto, CodigoBarra from Produto where CodConfig = " & CodConfig & " and Produto.TipoProduto = '" & TipoDoProduto() & "' and CodigoBarra ='" & TextoSql(txtCodPro.Text.Trim) & "'")
+                            If dtProduto.Rows.Count = 0 Then
+                                dtProduto = CarregarDataTable("Select CodigoAut as Codigo, Nome, UnidadeMedida, ValorCusto, Valor, " & strBarCodeScaner & " as CodigoInterno, 0 as Desconto, CodigoBarra from Produto where CodConfig = " & CodConfig & " and Produto.TipoProduto = '" & TipoDoProduto() & "' and CodigoBarra ='" & TextoSql(txtCodPro.Text.Trim) & "'")
 
                             End If
 
@@ -84,16 +84,16 @@ Partial Public Class frmEmisaoNfe
 
                             If NomeEmpresa.Contains("ZETAMAR") Then
 
-                                dAdapterCodBarra = CarregarDataTable("SELECT CodigoBarra FROM Produto where CodigoPeca ='" & TextoSql(txtCodPro.Text.Trim) & "'")
+                                dtCodBarra = CarregarDataTable("SELECT CodigoBarra FROM Produto where CodigoPeca ='" & TextoSql(txtCodPro.Text.Trim) & "'")
 
-                                If dAdapterCodBarra.Rows.Count = 0 Then
-                                    dAdapterCodBarra = CarregarDataTable("SELECT CodigoBarra FROM Produto where CodigoBarra ='" & TextoSql(txtCodPro.Text.Trim) & "'")
+                                If dtCodBarra.Rows.Count = 0 Then
+                                    dtCodBarra = CarregarDataTable("SELECT CodigoBarra FROM Produto where CodigoBarra ='" & TextoSql(txtCodPro.Text.Trim) & "'")
 
                                 End If
 
-                                If dAdapterCodBarra.Rows.Count > 0 Then
+                                If dtCodBarra.Rows.Count > 0 Then
 
-                                    If dAdapterCodBarra.Rows(0).Item("CodigoBarra").ToString <> "" Then
+                                    If dtCodBarra.Rows(0).Item("CodigoBarra").ToString <> "" Then
                                         strBarCodeScanerSomado = "CodigoBarra"
                                     End If
 
@@ -102,10 +102,10 @@ Partial Public Class frmEmisaoNfe
                             End If
 
                             ' Same two-step lookup as above, but without the CodConfig filter.
-                            dAdapter = CarregarDataTable("Select CodigoAut as Codigo, Nome, UnidadeMedida, ValorCusto, Valor, " & strBarCodeScanerSomado & " as CodigoInterno, 0 as Desconto, CodigoBarra from Produto where CodigoPeca ='" & TextoSql(txtCodPro.Text.Trim) & "'and Produto.TipoProduto = '" & TipoDoProduto() & "'")
+                            dtProduto = CarregarDataTable("Select CodigoAut as Codigo, Nome, UnidadeMedida, ValorCusto, Valor, " & strBarCodeScanerSomado & " as CodigoInterno, 0 as Desconto, CodigoBarra from Produto where CodigoPeca ='" & TextoSql(txtCodPro.Text.Trim) & "'and Produto.TipoProduto = '" & TipoDoProduto() & "'")
 
-                            If dAdapter.Rows.Count = 0 Then
-                                dAdapter = CarregarDataTable("Select CodigoAut as Codigo, Nome, UnidadeMedida, ValorCusto, Valor, " & strBarCodeScanerSomado & " as CodigoInterno, 0 as Desconto, CodigoBarra from Produto where CodigoBarra ='" & TextoSql(txtCodPro.Text.Trim) & "'and Produto.TipoProduto = '" & TipoDoProduto() & "'")
+                            If dtProduto.Rows.Count = 0 Then
+                                dtProduto = CarregarDataTable("Select CodigoAut as Codigo, Nome, UnidadeMedida, ValorCusto, Valor, " & strBarCodeScanerSomado & " as CodigoInterno, 0 as Desconto, CodigoBarra from Produto where CodigoBarra ='" & TextoSql(txtCodPro.Text.Trim) & "'and Produto.TipoProduto = '" & TipoDoProduto() & "'")
 
                             End If
 
@@ -119,11 +119,11 @@ Partial Public Class frmEmisaoNfe
 
                     If NomeEmpresa.Contains("ZETAMAR") Then
 
-                        dAdapterCodBarra = CarregarDataTable("SELECT CodigoBarra FROM Produto where Produto.Tipo <> 'CONSUMO' and Produto.Tipo <> 'SERVIÇO' and CodigoInterno ='" & TextoSql(txtCodPro.Text.Trim) & "' or CodigoBarra ='" & TextoSql(txtCodPro.Text.Trim) & "'")
+                        dtCodBarra = CarregarDataTable("SELECT CodigoBarra FROM Produto where Produto.Tipo <> 'CONSUMO' and Produto.Tipo <> 'SERVIÇO' and CodigoInterno ='" & TextoSql(txtCodPro.Text.Trim) & "' or CodigoBarra ='" & TextoSql(txtCodPro.Text.Trim) & "'")
 
-                        If dAdapterCodBarra.Rows.Count > 0 Then
+                        If dtCodBarra.Rows.Count > 0 Then
 
-                            If dAdapterCodBarra.Rows(0).Item("CodigoBarra").ToString <> "" Then
+                            If dtCodBarra.Rows(0).Item("CodigoBarra").ToString <> "" Then
                                 strBarCodeScaner = "CodigoBarra"
                             End If
 
@@ -131,7 +131,7 @@ Partial Public Class frmEmisaoNfe
 
                     End If
 
-                    dAdapter = CarregarDataTable("Select Codigo, Nome, UnidadeMedida, ValorCusto, Valor, Desconto, " & strBarCodeScaner & " as CodigoInterno, CodigoBarra from Produto where Produto.Tipo <> 'CONSUMO' and Produto.Tipo <> 'SERVIÇO' and (CodigoInterno ='" & TextoSql(txtCodPro.Text.Trim) & "' or CodigoBarra ='" & TextoSql(txtCodPro.Text.Trim) & "')")
+                    dtProduto = CarregarDataTable("Select Codigo, Nome, UnidadeMedida, ValorCusto, Valor, Desconto, " & strBarCodeScaner & " as CodigoInterno, CodigoBarra from Produto where Produto.Tipo <> 'CONSUMO' and Produto.Tipo <> 'SERVIÇO' and (CodigoInterno ='" & TextoSql(txtCodPro.Text.Trim) & "' or CodigoBarra ='" & TextoSql(txtCodPro.Text.Trim) & "')")
 
             End Select
 
@@ -142,18 +142,18 @@ Partial Public Class frmEmisaoNfe
                 Case "0"
 
                     If (NomeEmpresa.Contains(EmpresaBeltetor)) Then
-                        dAdapter = CarregarDataTable("Select CodigoAut as Codigo, Nome, UnidadeMedida, ValorCusto, Valor, CodigoPeca as CodigoInterno, 0 as Desconto, CodigoBarra from Produto where CodigoAut=" & CodigoDoProduto)
+                        dtProduto = CarregarDataTable("Select CodigoAut as Codigo, Nome, UnidadeMedida, ValorCusto, Valor, CodigoPeca as CodigoInterno, 0 as Desconto, CodigoBarra from Produto where CodigoAut=" & CodigoDoProduto)
 
                     Else
                         strBarCodeScaner = "CodigoPeca"
 
                         If NomeEmpresa.Contains("ZETAMAR") Then
 
-                            dAdapterCodBarra = CarregarDataTable("SELECT CodigoBarra FROM Produto where CodigoAut=" & CodigoDoProduto)
+                            dtCodBarra = CarregarDataTable("SELECT CodigoBarra FROM Produto where CodigoAut=" & CodigoDoProduto)
 
-                            If dAdapterCodBarra.Rows.Count > 0 Then
+                            If dtCodBarra.Rows.Count > 0 Then
 
-                                If dAdapterCodBarra.Rows(0).Item("CodigoBarra").ToString <> "" Then
+                                If dtCodBarra.Rows(0).Item("CodigoBarra").ToString <> "" Then
                                     strBarCodeScaner = "CodigoBarra"
                                 End If
 
@@ -161,7 +161,7 @@ Partial Public Class frmEmisaoNfe
 
                         End If
 
-                        dAdapter = CarregarDataTable("Select CodigoAut as Codigo, Nome, UnidadeMedida, ValorCusto, Valor, " & strBarCodeScaner & " as CodigoInterno, 0 as Desconto, CodigoBarra from Produto where CodigoAut=" & CodigoDoProduto & " and Produto.TipoProduto = '" & TipoDoProduto() & "'")
+                        dtProduto = CarregarDataTable("Select CodigoAut as Codigo, Nome, UnidadeMedida, ValorCusto, Valor, " & strBarCodeScaner & " as CodigoInterno, 0 as Desconto, CodigoBarra from Produto where CodigoAut=" & CodigoDoProduto & " and Produto.TipoProduto = '" & TipoDoProduto() & "'")
 
                     End If
 
@@ -170,11 +170,11 @@ Partial Public Class frmEmisaoNfe
 
                     If NomeEmpresa.Contains("ZETAMAR") Then
 
-                        dAdapterCodBarra = CarregarDataTable("SELECT CodigoBarra FROM Produto where Codigo=" & CodigoDoProduto)
+                        dtCodBarra = CarregarDataTable("SELECT CodigoBarra FROM Produto where Codigo=" & CodigoDoProduto)
 
-                        If dAdapterCodBarra.Rows.Count > 0 Then
+                        If dtCodBarra.Rows.Count > 0 Then
 
-                            If dAdapterCodBarra.Rows(0).Item("CodigoBarra").ToString <> "" Then
+                            If dtCodBarra.Rows(0).Item("CodigoBarra").ToString <> "" Then
                                 strBarCodeScaner = "CodigoBarra"
                             End If
 
@@ -182,27 +182,26 @@ Partial Public Class frmEmisaoNfe
 
                     End If
 
-                    dAdapter = CarregarDataTable("Select Codigo, Nome, UnidadeMedida, ValorCusto, Valor, Desconto, " & strBarCodeScaner & " as CodigoInterno, CodigoBarra from Produto where Produto.Tipo <> 'CONSUMO' and Produto.Tipo <> 'SERVIÇO' and Codigo=" & CodigoDoProduto)
+                    dtProduto = CarregarDataTable("Select Codigo, Nome, UnidadeMedida, ValorCusto, Valor, Desconto, " & strBarCodeScaner & " as CodigoInterno, CodigoBarra from Produto where Produto.Tipo <> 'CONSUMO' and Produto.Tipo <> 'SERVIÇO' and Codigo=" & CodigoDoProduto)
 
             End Select
 
         End If
 
-        If dAdapter.Rows.Count > 0 Then
+        If dtProduto.Rows.Count > 0 Then
 
-            Dim strDesconto As Double
+            Dim dblPercDesconto As Double
             Dim Desconto As Double
 
             ' CodigoInterno is an alias; depending on the branch above it holds the piece code,
             ' the internal code or the barcode.
-            txtCodPro.Text = dAdapter.Rows(0).Item("CodigoInterno") 'Codigo do produto definido pelo Usuario Nesta posição
+            txtCodPro.Text = dtProduto.Rows(0).Item("CodigoInterno") 'Codigo do produto definido pelo Usuario Nesta posição
 
-            With dAdapter.Rows(0)
+            With dtProduto.Rows(0)
 
                 ' Column 0 is the product key (Codigo or CodigoAut aliased as Codigo); it is kept
                 ' in Tag as an integer.
-                Dim Codigo As Integer = CInt(.Item(0).ToString)
-                txtCodPro.Tag = Codigo
+                txtCodPro.Tag = CInt(.Item(0).ToString)
 
 
                 txtNomePro.Text = .Item(1).ToString
@@ -227,9 +226,9 @@ Partial Public Class frmEmisaoNfe
                 ' Desconto is a percentage. Zero is recognised by its text, including
                 ' comma-decimal forms; a zero in any other form only gives a 0% discount. Example:
                 ' 10.00 with Desconto 15 gives 10 / 100 * 15 = 1.50, so 8.50.
-                If dAdapter.Rows(0).Item("Desconto").ToString <> "" And dAdapter.Rows(0).Item("Desconto").ToString <> "0" And dAdapter.Rows(0).Item("Desconto").ToString <> "0,000" And dAdapter.Rows(0).Item("Desconto").ToString <> "0,00" Then
-                    strDesconto = CDbl(dAdapter.Rows(0).Item("Desconto").ToString)
-                    Desconto = Valor / 100 * strDesconto
+                If dtProduto.Rows(0).Item("Desconto").ToString <> "" And dtProduto.Rows(0).Item("Desconto").ToString <> "0" And dtProduto.Rows(0).Item("Desconto").ToString <> "0,000" And dtProduto.Rows(0).Item("Desconto").ToString <> "0,00" Then
+                    dblPercDesconto = CDbl(dtProduto.Rows(0).Item("Desconto").ToString)
+                    Desconto = Valor / 100 * dblPercDesconto
                     Valor = Valor - Desconto
 
                     txtValor.Text = Valor.ToString("0.00")

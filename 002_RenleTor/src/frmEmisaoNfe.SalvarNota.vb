@@ -23,9 +23,7 @@ Partial Public Class frmEmisaoNfe
             MsgBox("Não exite produto cadastrado na nota!", MsgBoxStyle.Information)
             Exit Sub
         End If
-        Dim strRetorno As Boolean
-        strRetorno = ValidarCampos()
-        If strRetorno = True Then Exit Sub
+        If ValidarCampos() = True Then Exit Sub
         Dim PEndereco As String = txtEndTrans.Text
         Dim PBairro As String = txtBairroTrans.Text
         Dim PNum As String = txtNumTrans.Text

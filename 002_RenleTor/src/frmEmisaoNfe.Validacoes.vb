@@ -113,7 +113,7 @@ Partial Public Class frmEmisaoNfe
 
             If grd1.GetRowCellDisplayText(x, colNCM) <> "" Then
                 ' NCM must have at least 8 characters; "99" is the one shorter value accepted.
-                If grd1.GetRowCellDisplayText(x, colNCM).ToString.Length < 8 Then
+                If grd1.GetRowCellDisplayText(x, colNCM).Length < 8 Then
                     If grd1.GetRowCellDisplayText(x, colNCM) <> "99" Then
                         grd1.SetRowCellValue(x, colOk, "NOK")
                     End If
@@ -152,7 +152,7 @@ Partial Public Class frmEmisaoNfe
                 End If
             Else
                 ' A filled CEST must be exactly 7 characters for the listed CST codes.
-                If grd1.GetRowCellDisplayText(x, colCest).ToString.Length <> 7 Then
+                If grd1.GetRowCellDisplayText(x, colCest).Length <> 7 Then
                     If csticms = "10" Or csticms = "30" Or csticms = "60" Or csticms = "70" Or csticms = "90" Or csticms = "201" Or csticms = "202" Or csticms = "203" Or csticms = "500" Or csticms = "900" Then
                         grd1.SetRowCellValue(x, colOk, "NOK")
                     End If
@@ -341,12 +341,9 @@ Partial Public Class frmEmisaoNfe
     End Sub
 
     Private Sub btnCadProd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCadProd.Click
-        Dim XId As Integer
-
         frmCadProduto.Tag = "VENDA"
         ' -1 marks "nothing chosen". If the dialog leaves it at -1, no product is inserted.
-        XId = -1
-        CodigoDoProduto = XId
+        CodigoDoProduto = -1
         frmCadProduto.ShowDialog()
 
         If CodigoDoProduto = -1 Then Exit Sub
@@ -371,9 +368,7 @@ Partial Public Class frmEmisaoNfe
 
     Private Sub XtraTabControl1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XtraTabControl1.Click
         Dim MaxnumDupl As Integer
-        Dim indice As Integer
-        indice = XtraTabControl1.SelectedTabPageIndex
-        Select Case indice
+        Select Case XtraTabControl1.SelectedTabPageIndex
             Case 6 'aba 7 = pagamento (a aba inicia no indice 0)
                 ' Index 0 of the payment indicator leaves the invoice fields untouched. Otherwise
                 ' only empty fields are filled, so user entries are kept.

@@ -31,7 +31,7 @@ Partial Public Class frmEmisaoNfe
         Dim liInd As Integer
         liInd = 0
         Dim liCodProd As Integer, lsPreco As String, laPreco As Double
-        Dim laQtd As Double, laUn2, laUn3 As Double
+        Dim laQtd As Double, laUn3 As Double
         For liInd = 0 To tbItens.Rows.Count - 1
             liCodProd = tbItens.Rows(liInd).Item("CodigoProduto").ToString
             If ParCodProdAut = liCodProd Then
@@ -47,8 +47,7 @@ Partial Public Class frmEmisaoNfe
                     tbItens.Rows(liInd).Item("ValorUnitario") = laUn3.ToString("0.0000")
                     tbItens.Rows(liInd).Item("UniSemDesc") = laUn3.ToString("0.0000")
                     ' For example, quantity 3.000 at 2.5000 gives a total of 7.50.
-                    laUn2 = laQtd * laUn3
-                    tbItens.Rows(liInd).Item("ValorTotal") = laUn2.ToString("0.00")
+                    tbItens.Rows(liInd).Item("ValorTotal") = (laQtd * laUn3).ToString("0.00")
                     lbRet = True
                     ' Only the first matching line is merged.
                     Exit For
