@@ -11,6 +11,7 @@ Partial Public Class frmCadProduto
     Private strCfopDoProduto As String
     Private strValorVenda As String
     Private strValorCusto As String
+    Private bolInativo As Boolean
     Private IndexGrid As Integer
 
     Friend WithEvents cboUniMed As DevExpress.XtraEditors.ComboBoxEdit
@@ -300,6 +301,7 @@ Partial Public Class frmCadProduto
             txtCodBarra.Text = .GetRowCellDisplayText(i, colCodigoBarra)
             cboSet.Text = .GetRowCellDisplayText(i, colSetor)
             chkInativar.Checked = .GetRowCellValue(i, colInativo)
+            bolInativo = chkInativar.Checked
             txtPor1.Text = .GetRowCellDisplayText(i, colPorcentagens)
 
         End With

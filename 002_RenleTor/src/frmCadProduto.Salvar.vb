@@ -65,9 +65,9 @@ Partial Public Class frmCadProduto
                     "CodigoInterno, Porcentagens, Fabricante, Grupo, Obs, Data, CodigoBarra, NivelComboCodCF, " & _
                     "Setor, Tipo, Inativo, Comissao, Locacao2) VALUES ('" & _
                    txtNome.Text.Trim.Replace("'", "") & "','" & cboUniMed.Text.Trim & "'," & Num(txtVal.Text.Trim) & "," & _
-                    Num(txtValCus.Text.Trim) & ",'" & txtLoc.Text.Trim.Replace("'", "''") & "','" & txtCodInt.Text.Trim & "','" & _
-                    txtPor1.Text.Trim & "','" & cboFabricante.Text.Trim.Replace("'", "''") & "','" & cboGrp.Text.Trim.Replace("'", "''") & "','" & _
-                    txtObs.Text.Trim.Replace("'", "''") & "','" & Date.Today & "','" & txtCodBarra.Text.Trim & "','','" & _
+                    Num(txtValCus.Text.Trim) & ",'" & TextoSql(txtLoc.Text.Trim) & "','" & txtCodInt.Text.Trim & "','" & _
+                    txtPor1.Text.Trim & "','" & TextoSql(cboFabricante.Text.Trim) & "','" & TextoSql(cboGrp.Text.Trim) & "','" & _
+                    TextoSql(txtObs.Text.Trim) & "','" & Date.Today & "','" & txtCodBarra.Text.Trim & "','','" & _
                     cboSet.Text.Trim & "','" & "VENDA" & "','" & chkInativar.Checked & "',0,'')") Then
 
                     MsgBox("Produto " & txtNome.Text.Trim & " cadastrado com sucesso!", MsgBoxStyle.Information)
@@ -75,7 +75,7 @@ Partial Public Class frmCadProduto
                     intCodPro = CodPro
                     Dim dt As DataTable = CarregarDataTable("SELECT Codigo FROM Produto where Nome = '" & _
                     txtNome.Text.Trim.Replace("'", "") & "' and CodigoInterno = '" & txtCodInt.Text.Trim & "' and " & _
-                    "UnidadeMedida = '" & cboUniMed.Text.Trim & "' and Grupo = '" & cboGrp.Text.Trim.Replace("'", "''") & "' " & _
+                    "UnidadeMedida = '" & cboUniMed.Text.Trim & "' and Grupo = '" & TextoSql(cboGrp.Text.Trim) & "' " & _
                     "order by Codigo Desc")
                     If dt.Rows.Count > 0 Then
                         CodPro = CInt(dt.Rows(0).Item("Codigo").ToString)
@@ -117,9 +117,9 @@ Partial Public Class frmCadProduto
                 "CodigoInterno, Porcentagens, Fabricante, Grupo, Obs, Data, CodigoBarra, NivelComboCodCF, Setor, Tipo, " & _
                 "Inativo, Comissao, Locacao2) VALUES ('" & _
                txtNome.Text.Trim.Replace("'", "") & "','" & cboUniMed.Text.Trim & "','" & Num(txtVal.Text.Trim) & "','" & _
-                Num(txtValCus.Text.Trim) & "','" & txtLoc.Text.Trim.Replace("'", "''") & "','" & txtCodInt.Text.Trim & "','" & _
-                txtPor1.Text.Trim & "','" & cboFabricante.Text.Trim.Replace("'", "''") & "','" & cboGrp.Text.Trim.Replace("'", "''") & "','" & _
-                txtObs.Text.Trim.Replace("'", "''") & "','" & Date.Today & "','" & txtCodBarra.Text.Trim & "','','" & _
+                Num(txtValCus.Text.Trim) & "','" & TextoSql(txtLoc.Text.Trim) & "','" & txtCodInt.Text.Trim & "','" & _
+                txtPor1.Text.Trim & "','" & TextoSql(cboFabricante.Text.Trim) & "','" & TextoSql(cboGrp.Text.Trim) & "','" & _
+                TextoSql(txtObs.Text.Trim) & "','" & Date.Today & "','" & txtCodBarra.Text.Trim & "','','" & _
                 cboSet.Text.Trim & "','VENDA'," & chkInativar.Checked & ",'0','')") Then
 
                     MsgBox("Produto " & txtNome.Text.Trim & " cadastrado com sucesso!", MsgBoxStyle.Information)
@@ -166,13 +166,11 @@ Partial Public Class frmCadProduto
             End If
         Else
             If NanoBanco = "0" Then
-                Dim dtInativo As DataTable = clsFuncoes.CarregarDataTable("SELECT Inativo FROM Produto where Codigo = " & intCodPro)
-                Dim bolJaInativo As Boolean = dtInativo.Rows.Count > 0 AndAlso Not IsDBNull(dtInativo.Rows(0).Item("Inativo")) AndAlso CBool(dtInativo.Rows(0).Item("Inativo"))
                 If clsFuncoes.Atualizar("UPDATE Produto SET CodigoInterno ='" & txtCodInt.Text.Trim & "', Nome='" & _
                     txtNome.Text.Trim.Replace("'", "") & "', UnidadeMedida='" & cboUniMed.Text.Trim & "', ValorCusto=" & _
-                    Num(txtValCus.Text.Trim) & ", Valor=" & Num(txtVal.Text.Trim) & ", Locacao='" & txtLoc.Text.Trim.Replace("'", "''") & _
-                     "', Porcentagens='" & txtPor1.Text.Trim & "', Fabricante = '" & cboFabricante.Text.Trim.Replace("'", "''") & "', Grupo = '" & _
-                    cboGrp.Text.Trim.Replace("'", "''") & "', Obs = '" & txtObs.Text.Trim.Replace("'", "''") & "', Data ='" & Date.Today & "', CodigoBarra ='" & _
+                    Num(txtValCus.Text.Trim) & ", Valor=" & Num(txtVal.Text.Trim) & ", Locacao='" & TextoSql(txtLoc.Text.Trim) & _
+                     "', Porcentagens='" & txtPor1.Text.Trim & "', Fabricante = '" & TextoSql(cboFabricante.Text.Trim) & "', Grupo = '" & _
+                    TextoSql(cboGrp.Text.Trim) & "', Obs = '" & TextoSql(txtObs.Text.Trim) & "', Data ='" & Date.Today & "', CodigoBarra ='" & _
                     txtCodBarra.Text.Trim & "', NivelComboCodCF ='', Setor ='" & cboSet.Text.Trim & "', " & _
                     "Tipo ='VENDA', Inativo = '" & chkInativar.Checked & "', Comissao = 0, " & _
                     "Locacao2 = '' where Codigo = " & intCodPro) Then
@@ -211,7 +209,7 @@ Partial Public Class frmCadProduto
                          txtCodInt.Text.Trim & "','VALOR CUSTO','PRODUTO','ALTERAÇÃO'," & CodConfig & ")")
                     End If
 
-                    If chkInativar.Checked AndAlso Not bolJaInativo Then
+                    If chkInativar.Checked AndAlso Not bolInativo Then
                         clsFuncoes.Inserir("INSERT INTO Log (Data, CodUser, Antigo, Novo, Coluna, Tabela, " & _
                         "Motivo, CodConfig) VALUES ('" & My.Computer.Clock.LocalTime & "'," & CodUser & ",'" & _
                           "Produto Ativo" & "','" & txtNome.Text.Trim.Replace("'", "") & " - INATIVO" & "','INATIVO','PRODUTO','ALTERAÇÃO'," & _
@@ -258,13 +256,11 @@ Partial Public Class frmCadProduto
                     Exit Sub
                 End If
             Else
-                Dim dtInativo As DataTable = clsFuncoes.CarregarDataTableAccess("SELECT Inativo FROM Produto where Codigo = " & intCodPro)
-                Dim bolJaInativo As Boolean = dtInativo.Rows.Count > 0 AndAlso Not IsDBNull(dtInativo.Rows(0).Item("Inativo")) AndAlso CBool(dtInativo.Rows(0).Item("Inativo"))
                 If clsFuncoes.AtualizarAccess("UPDATE Produto SET CodigoInterno ='" & txtCodInt.Text.Trim & "', Nome='" & _
                   txtNome.Text.Trim.Replace("'", "") & "', UnidadeMedida='" & cboUniMed.Text.Trim & "', ValorCusto= '" & _
-                  Num(txtValCus.Text.Trim) & "', Valor= '" & Num(txtVal.Text.Trim) & "', Locacao='" & txtLoc.Text.Trim.Replace("'", "''") & _
-                   "', Porcentagens='" & txtPor1.Text.Trim & "', Fabricante = '" & cboFabricante.Text.Trim.Replace("'", "''") & "', Grupo = '" & _
-                  cboGrp.Text.Trim.Replace("'", "''") & "', Obs = '" & txtObs.Text.Trim.Replace("'", "''") & "', Data ='" & Date.Today & "', CodigoBarra ='" & _
+                  Num(txtValCus.Text.Trim) & "', Valor= '" & Num(txtVal.Text.Trim) & "', Locacao='" & TextoSql(txtLoc.Text.Trim) & _
+                   "', Porcentagens='" & txtPor1.Text.Trim & "', Fabricante = '" & TextoSql(cboFabricante.Text.Trim) & "', Grupo = '" & _
+                  TextoSql(cboGrp.Text.Trim) & "', Obs = '" & TextoSql(txtObs.Text.Trim) & "', Data ='" & Date.Today & "', CodigoBarra ='" & _
                   txtCodBarra.Text.Trim & "',NivelComboCodCF ='', Setor ='" & cboSet.Text.Trim & "', " & _
                   "Tipo ='VENDA', Inativo = " & chkInativar.Checked & ", Comissao = '0', " & _
                   "Locacao2 = '' where Codigo = " & intCodPro) Then
@@ -303,7 +299,7 @@ Partial Public Class frmCadProduto
                          txtCodInt.Text.Trim & "','VALOR CUSTO','PRODUTO','ALTERAÇÃO'," & CodConfig & ")")
                     End If
 
-                    If chkInativar.Checked AndAlso Not bolJaInativo Then
+                    If chkInativar.Checked AndAlso Not bolInativo Then
                         clsFuncoes.InserirAccess("INSERT INTO Log (Data, CodUser, Antigo, Novo, Coluna, Tabela, " & _
                         "Motivo, CodConfig) VALUES ('" & My.Computer.Clock.LocalTime & "'," & CodUser & ",'" & _
                           "Produto Ativo" & "','" & txtNome.Text.Trim.Replace("'", "") & " - INATIVO" & "','INATIVO','PRODUTO','ALTERAÇÃO'," & _
