@@ -469,23 +469,10 @@ Partial Public Class frmEmisaoNfe
         ' Removes the focused row, not necessarily the last one.
         grd5.DeleteRow(grd5.FocusedRowHandle)
 
-        ' Renumbers the grid and then rebuilds tbAut from the grid's display text, so Item stays
+        ' The grid shows tbAut, so the delete and the renumbering both land in tbAut and Item stays
         ' contiguous. Deleting item 2 of 3 leaves items 1 and 2.
         For x As Integer = 0 To grd5.RowCount - 1
             grd5.SetRowCellValue(x, colItem, x + 1)
-        Next
-
-        Dim lstCPF As New List(Of String)
-        For x As Integer = 0 To grd5.RowCount - 1
-            lstCPF.Add(grd5.GetRowCellDisplayText(x, colCPF))
-        Next
-
-        tbAut.Rows.Clear()
-
-        For x As Integer = 0 To lstCPF.Count - 1
-            tbAut.Rows.Add()
-            tbAut.Rows(x)("Item") = x + 1
-            tbAut.Rows(x)("CPF") = lstCPF(x)
         Next
     End Sub
 
