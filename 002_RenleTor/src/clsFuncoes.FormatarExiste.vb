@@ -223,41 +223,36 @@ Partial Public Class clsFuncoes
             iRetorno = DarumaFramework.eDefinirProduto_Daruma("DUAL")
             iRetorno = DarumaFramework.rStatusImpressora_DUAL_DarumaFramework()
 
-            If Array.IndexOf(New Int16() {0, 1, -27, -50, -51, -52}, iRetorno) >= 0 Then
+            Select Case iRetorno
 
-                Select Case iRetorno
+                Case "0"
+                    MsgBox("Impressora desligada!", MsgBoxStyle.Information)
+                    Return False
 
-                    Case "0"
-                        MsgBox("Impressora desligada!", MsgBoxStyle.Information)
-                        Return False
+                Case "1"
+                    Return True
 
-                    Case "1"
-                        Return True
+                Case "-27"
+                    MsgBox("Erro generico", MsgBoxStyle.Information)
+                    Return False
 
-                    Case "-27"
-                        MsgBox("Erro generico", MsgBoxStyle.Information)
-                        Return False
+                Case "-50"
+                    MsgBox("Impressora OFFLINE!", MsgBoxStyle.Information)
+                    Return False
 
-                    Case "-50"
-                        MsgBox("Impressora OFFLINE!", MsgBoxStyle.Information)
-                        Return False
+                Case "-51"
+                    MsgBox("Impressora sem papel!", MsgBoxStyle.Information)
+                    Return False
 
-                    Case "-51"
-                        MsgBox("Impressora sem papel!", MsgBoxStyle.Information)
-                        Return False
+                Case "-52"
+                    MsgBox("Impressora inicializando!", MsgBoxStyle.Information)
+                    Return False
 
-                    Case "-52"
-                        MsgBox("Impressora inicializando!", MsgBoxStyle.Information)
-                        Return False
+                Case Else
+                    MsgBox("Retorno inesperado da impressora!", MsgBoxStyle.Information)
+                    Return False
 
-                End Select
-
-            Else
-
-                MsgBox("Retorno inesperado da impressora!", MsgBoxStyle.Information)
-                Return False
-
-            End If
+            End Select
 
         Catch ex As Exception
 
