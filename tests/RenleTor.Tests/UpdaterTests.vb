@@ -15,6 +15,12 @@ Public Class UpdaterTests
         End Using
     End Function
 
+    ' The updater's download address (its EnderecoAtualizacao setting).
+    Private Shared Sub Endereco(url As String)
+        Dim ajustes = CType(GetType(UpdateRenleTor.frmUpdate).Assembly.GetType("UpdateRenleTor.My.MySettings").GetProperty("Default").GetValue(Nothing), System.Configuration.ApplicationSettingsBase)
+        ajustes("EnderecoAtualizacao") = url
+    End Sub
+
     <Fact>
     Public Sub Iniciar_BaixaDescompactaERemoveOsGz()
         Dim pasta = AppDomain.CurrentDomain.BaseDirectory
@@ -28,8 +34,7 @@ Public Class UpdaterTests
             File.WriteAllBytes(Path.Combine(servida, nome & ".gz"), Gzip(esperado(nome)))
         Next
         Dim servidor = Process.Start(New ProcessStartInfo("python3", "-m http.server 18765 --bind 127.0.0.1 --directory " & servida) With {.UseShellExecute = False, .RedirectStandardError = True, .RedirectStandardOutput = True})
-        Dim ajustes = CType(GetType(UpdateRenleTor.frmUpdate).Assembly.GetType("UpdateRenleTor.My.MySettings").GetProperty("Default").GetValue(Nothing), System.Configuration.ApplicationSettingsBase)
-        ajustes("EnderecoAtualizacao") = "http://127.0.0.1:18765/"
+        Endereco("http://127.0.0.1:18765/")
         Try
             Threading.Thread.Sleep(1500)
             Sta(Sub()
@@ -61,8 +66,7 @@ Public Class UpdaterTests
     Public Sub Iniciar_DownloadFalha_MantemOProgramaInstalado()
         Dim exe = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RenleTor.exe")
         Dim antes = File.ReadAllBytes(exe)
-        Dim ajustes = CType(GetType(UpdateRenleTor.frmUpdate).Assembly.GetType("UpdateRenleTor.My.MySettings").GetProperty("Default").GetValue(Nothing), System.Configuration.ApplicationSettingsBase)
-        ajustes("EnderecoAtualizacao") = "http://127.0.0.1:18766/"
+        Endereco("http://127.0.0.1:18766/")
         Sta(Sub()
                 Using r As New Respondedor("OK")
                     Dim f As New UpdateRenleTor.frmUpdate()
