@@ -59,7 +59,8 @@ Public Module TestSupport
                                      Thread.Sleep(100)
                                      Try
                                          Dim d = Application.OpenForms.OfType(Of T)().FirstOrDefault()
-                                         If d Is Nothing OrElse Not d.Visible Then Continue For
+                                         ' Mono turns Visible on before the window is mapped and raises Load only then.
+                                         If d Is Nothing OrElse Not d.Visible OrElse Not CBool(Membro(d, "shown_raised")) Then Continue For
                                          d.Invoke(Sub() acao(d))
                                      Catch ex As Exception
                                          Console.Error.WriteLine("Usuario(" & GetType(T).Name & "): " & ex.ToString())
