@@ -72,8 +72,14 @@ Public Class UpdaterTests
                     Dim f As New UpdateRenleTor.frmUpdate()
                     f.Show()
                     CType(Membro(f, "btnIniciar"), Button).PerformClick()
+                    ' The worker reports the three failed downloads on its own thread; once they are
+                    ' answered, the screen's timer closes the window on the error.
                     Dim limite = Now.AddSeconds(60)
-                    Do While CType(Membro(f, "bwWork"), ComponentModel.BackgroundWorker).IsBusy AndAlso Now < limite
+                    Do While r.Mensagens.Count < 3 AndAlso Now < limite
+                        Threading.Thread.Sleep(50)
+                    Loop
+                    Threading.Thread.Sleep(500)
+                    Do Until f.IsDisposed OrElse Now > limite
                         Application.DoEvents()
                         Threading.Thread.Sleep(50)
                     Loop
