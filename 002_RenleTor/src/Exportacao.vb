@@ -645,6 +645,7 @@ Module Exportacao
                                 If dtItensNfe.Rows(intItens)("ValICMSUFRemet").ToString <> "Null" And dtItensNfe.Rows(intItens)("ValICMSUFRemet").ToString <> "" Then
                                     strValICMSUFRemet = Replace(CDec(FormatNumber(CDec(dtItensNfe.Rows(intItens)("ValICMSUFRemet").ToString), 2)).ToString, ",", ".").ToString
                                 End If
+                                strICMSUFDest = ""
                                 If BolICMSUFDest Then
                                     strICMSUFDest = clsXmlNfe.ICMSUFDest(strVBCUFDest, strPerFCPUFDest, dblPerICMSUFDest, strPerICMSInter, strPerICMSInterPart, strValFCPUFDest, strValICMSUFDest, strValICMSUFRemet)
                                 End If
@@ -952,7 +953,7 @@ Module Exportacao
 
                     frmEmisaoNfe.strCaminhoDaNfe = PastaRemessas & "\" & strChave & ".xml"
                 End If
-                Return True
+                Return dtTotalNfe.Rows.Count > 0
             End If
         Catch ex As Exception
             MsgBox("Erro ao gerar o xml, Favor verificar os dados da nota!", vbCritical)

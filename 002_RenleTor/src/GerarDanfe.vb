@@ -2130,7 +2130,7 @@ Public Class GerarDanfe
         Dim xdoc As XmlDocument = New XmlDocument
         xdoc.XmlResolver = Nothing
         Dim xnm As XmlNamespaceManager = New XmlNamespaceManager(xdoc.NameTable)
-        xnm.AddNamespace("nfe", "")
+        xnm.AddNamespace("nfe", "http://www.portalfiscal.inf.br/nfe")
         xdoc.Load(CaminhoXml)
         Dim Node As XmlNode
 
@@ -2229,8 +2229,7 @@ Public Class GerarDanfe
         End If
 
         Dim Email As String = ""
-        ' Remaps the prefix to the NF-e namespace before loading the authorised file, whose
-        ' elements use it.
+        ' The authorised file's elements are in the NF-e namespace too.
         xnm.AddNamespace("nfe", "http://www.portalfiscal.inf.br/nfe")
         xdoc.Load(CaminhoFinal)
         Node = xdoc.SelectSingleNode("nfe:nfeProc/nfe:NFe/nfe:infNFe/nfe:emit", xnm)

@@ -36,7 +36,7 @@ Partial Public Class clsFuncoes
 
     Public Shared Function CarregarOutroBD(ByVal parCmdSql As String) As DataTable
 
-        Dim ConnectionSql As New SqlConnection("Data Source=SERVER;Initial Catalog=dbLoja1;Persist Security Info=True;User ID=sa;Password=YOUR_PASSWORD")
+        Dim ConnectionSql As New SqlConnection(My.Settings.StringOutroBD)
         parCmdSql = "SET DATEFORMAT dmy " + parCmdSql
         Dim dataAdapter As SqlDataAdapter = New SqlDataAdapter(parCmdSql, ConnectionSql)
         Dim dt As DataTable = New DataTable

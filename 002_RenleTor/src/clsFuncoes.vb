@@ -39,7 +39,7 @@ Partial Public Class clsFuncoes
                 vsql = "Select max(convert(integer,NumDav)) as NumDav From " & parTabela
 
             Else
-                vsql = "Select max(convert(integer,NumDav)) as NumDav From " & parTabela & " where CodConfig =" & CodConfig
+                vsql = "Select max(convert(integer,NumDav)) as NumDav From " & parTabela & " where CodConfig =" & parCodConfig
 
             End If
 
@@ -188,6 +188,8 @@ Partial Public Class clsFuncoes
                 Exit While
             End While
 
+            vCon.Close()
+
             If jaExiste = True Then
                 MsgBox("Já existe um Funcionário cadastrado com esse CPF!", MsgBoxStyle.Information)
                 parCampo.ResetText()
@@ -254,7 +256,7 @@ Partial Public Class clsFuncoes
 
             While vDataReader.Read()
                 For x As Integer = 0 To vDataReader.FieldCount - 1
-                    vArray(x) = vDataReader.Item(x)
+                    vArray(x) = vDataReader.Item(x).ToString
                 Next
             End While
 

@@ -87,18 +87,18 @@ Partial Public Class frmCadProduto
                         txtCodInt.Text.Trim & " - " & txtNome.Text & "','" & "PRODUTO" & "','" & "PRODUTO" & "'," & _
                         "'" & "CADASTRO" & "'," & CodConfig & ")")
 
-                    clsFuncoes.Inserir("INSERT INTO Nfe (CodProd, EXTIPI, Genero, CST, Origem, ModBC, ICMS, RedBC, " & _
+                    clsSqlParametros.Executar("INSERT INTO Nfe (CodProd, EXTIPI, Genero, CST, Origem, ModBC, ICMS, RedBC, " & _
                        "ModBCST, RedBCST, MVaST, CFOP, ICMSST, NCM, Regime, CalculoCred, CodigoANP, UFComb, Cest, " & _
-                       "PerFCPUF, PerICMSUF) VALUES (" & CodPro & ",'" & txtEXTIPI.Text & "','" & txtGenero.Text & "','" & _
-                       CST & "','" & Origem & "','" & ModBC & "','" & txtNfeICMS.Text.Trim & "','" & txtRedBC.Text.Trim & "','" & _
-                       ModBCST & "','" & txtRedBCST.Text.Trim & "','" & txtMVAST.Text.Trim & "','" & strCfopDoProduto & "','" & _
-                       txtICMSST.Text.Trim & "','" & txtNfeNCM.Text.Trim & "','" & _
-                       cboRegime.Text & "','" & txtCalcCred.Text.Trim & "','" & cboCodigoANP.Text & "','" & cboUF.Text & "','" & txtCest.Text & _
-                       "','" & txtPerFCPUF.Text & "','" & txtPerICMSUF.Text & "')")
+                       "PerFCPUF, PerICMSUF) VALUES (" & CodPro & ",@p0,@p1,'" & _
+                       CST & "','" & Origem & "','" & ModBC & "',@p2,@p3,'" & _
+                       ModBCST & "',@p4,@p5,'" & strCfopDoProduto & "'," & _
+                       "@p6,@p7,'" & _
+                       cboRegime.Text & "',@p8,@p9,@p10,@p11" & _
+                       ",@p12,@p13)", txtEXTIPI.Text, txtGenero.Text, txtNfeICMS.Text.Trim, txtRedBC.Text.Trim, txtRedBCST.Text.Trim, txtMVAST.Text.Trim, txtICMSST.Text.Trim, txtNfeNCM.Text.Trim, txtCalcCred.Text.Trim, cboCodigoANP.Text, cboUF.Text, txtCest.Text, txtPerFCPUF.Text, txtPerICMSUF.Text)
 
-                    clsFuncoes.Inserir("INSERT INTO Tributos (CodProd, CSTIPI, PerIPI, CodEnq, CSTPIS, PerPIS, " & _
-                        "CSTCOFINS, PerCOFINS) Values (" & CodPro & ",'" & CSTIPI & "','" & txtAliquotaIPI.Text & "','" & txtCodEnq.Text & "','" & _
-                        CSTPIS & "','" & txtAliquotaPIS.Text & "','" & CSTCOFINS & "','" & txtAliquotaCOFINS.Text & "')")
+                    clsSqlParametros.Executar("INSERT INTO Tributos (CodProd, CSTIPI, PerIPI, CodEnq, CSTPIS, PerPIS, " & _
+                        "CSTCOFINS, PerCOFINS) Values (" & CodPro & ",'" & CSTIPI & "',@p0,@p1,'" & _
+                        CSTPIS & "',@p2,'" & CSTCOFINS & "',@p3)", txtAliquotaIPI.Text, txtCodEnq.Text, txtAliquotaPIS.Text, txtAliquotaCOFINS.Text)
 
                     If Me.Tag = "VENDA" Then
                         CodigoDoProduto = CodPro
@@ -139,18 +139,18 @@ Partial Public Class frmCadProduto
                         txtCodInt.Text.Trim & " - " & txtNome.Text & "','" & "PRODUTO" & "','" & "PRODUTO" & "'," & _
                         "'" & "CADASTRO" & "'," & CodConfig & ")")
 
-                    clsFuncoes.InserirAccess("INSERT INTO Nfe (CodProd, EXTIPI, Genero, CST, Origem, ModBC, ICMS, RedBC, " & _
+                    clsSqlParametros.Executar("INSERT INTO Nfe (CodProd, EXTIPI, Genero, CST, Origem, ModBC, ICMS, RedBC, " & _
                        "ModBCST, RedBCST, MVaST, CFOP, ICMSST, NCM, Regime, CalculoCred, CodigoANP, UFComb, Cest, " & _
-                       "PerFCPUF, PerICMSUF) VALUES (" & CodPro & ",'" & txtEXTIPI.Text & "','" & txtGenero.Text & "','" & _
-                       CST & "','" & Origem & "','" & ModBC & "','" & txtNfeICMS.Text.Trim & "','" & txtRedBC.Text.Trim & "','" & _
-                       ModBCST & "','" & txtRedBCST.Text.Trim & "','" & txtMVAST.Text.Trim & "','" & strCfopDoProduto & "','" & _
-                       txtICMSST.Text.Trim & "','" & txtNfeNCM.Text.Trim & "','" & _
-                       cboRegime.Text & "','" & txtCalcCred.Text.Trim & "','" & cboCodigoANP.Text & "','" & cboUF.Text & "','" & txtCest.Text & _
-                       "','" & txtPerFCPUF.Text & "','" & txtPerICMSUF.Text & "')")
+                       "PerFCPUF, PerICMSUF) VALUES (" & CodPro & ",@p0,@p1,'" & _
+                       CST & "','" & Origem & "','" & ModBC & "',@p2,@p3,'" & _
+                       ModBCST & "',@p4,@p5,'" & strCfopDoProduto & "'," & _
+                       "@p6,@p7,'" & _
+                       cboRegime.Text & "',@p8,@p9,@p10,@p11" & _
+                       ",@p12,@p13)", txtEXTIPI.Text, txtGenero.Text, txtNfeICMS.Text.Trim, txtRedBC.Text.Trim, txtRedBCST.Text.Trim, txtMVAST.Text.Trim, txtICMSST.Text.Trim, txtNfeNCM.Text.Trim, txtCalcCred.Text.Trim, cboCodigoANP.Text, cboUF.Text, txtCest.Text, txtPerFCPUF.Text, txtPerICMSUF.Text)
 
-                    clsFuncoes.InserirAccess("INSERT INTO Tributos (CodProd, CSTIPI, PerIPI, CodEnq, CSTPIS, PerPIS, " & _
-                        "CSTCOFINS, PerCOFINS) Values (" & CodPro & ",'" & CSTIPI & "','" & txtAliquotaIPI.Text & "','" & txtCodEnq.Text & "','" & _
-                        CSTPIS & "','" & txtAliquotaPIS.Text & "','" & CSTCOFINS & "','" & txtAliquotaCOFINS.Text & "')")
+                    clsSqlParametros.Executar("INSERT INTO Tributos (CodProd, CSTIPI, PerIPI, CodEnq, CSTPIS, PerPIS, " & _
+                        "CSTCOFINS, PerCOFINS) Values (" & CodPro & ",'" & CSTIPI & "',@p0,@p1,'" & _
+                        CSTPIS & "',@p2,'" & CSTCOFINS & "',@p3)", txtAliquotaIPI.Text, txtCodEnq.Text, txtAliquotaPIS.Text, txtAliquotaCOFINS.Text)
 
                     If Me.Tag = "VENDA" Then
                         CodigoDoProduto = CodPro
@@ -220,35 +220,35 @@ Partial Public Class frmCadProduto
 
                     Dim dtTributos As DataTable = clsFuncoes.CarregarDataTable("SELECT Codigo FROM Tributos where CodProd = " & intCodPro)
                     If dtTributos.Rows.Count = 0 Then
-                        clsFuncoes.Inserir("INSERT INTO Tributos (CodProd, CSTIPI, PerIPI, CodEnq, CSTPIS, PerPIS, " & _
-                         "CSTCOFINS, PerCOFINS) Values (" & intCodPro & ",'" & CSTIPI & "','" & txtAliquotaIPI.Text & "','" & txtCodEnq.Text & "','" & _
-                         CSTPIS & "','" & txtAliquotaPIS.Text & "','" & CSTCOFINS & "','" & txtAliquotaCOFINS.Text & "')")
+                        clsSqlParametros.Executar("INSERT INTO Tributos (CodProd, CSTIPI, PerIPI, CodEnq, CSTPIS, PerPIS, " & _
+                         "CSTCOFINS, PerCOFINS) Values (" & intCodPro & ",'" & CSTIPI & "',@p0,@p1,'" & _
+                         CSTPIS & "',@p2,'" & CSTCOFINS & "',@p3)", txtAliquotaIPI.Text, txtCodEnq.Text, txtAliquotaPIS.Text, txtAliquotaCOFINS.Text)
                     Else
-                        clsFuncoes.Atualizar("UPDATE Tributos SET CSTIPI = '" & CSTIPI & "', PerIPI = '" & _
-                        txtAliquotaIPI.Text & "', CodEnq = '" & txtCodEnq.Text & "', CSTPIS = '" & CSTPIS & "', PerPIS = '" & _
-                         txtAliquotaPIS.Text & "', CSTCOFINS = '" & CSTCOFINS & "', PerCOFINS = '" & txtAliquotaCOFINS.Text & _
-                         "' where CodProd = " & intCodPro)
+                        clsSqlParametros.Executar("UPDATE Tributos SET CSTIPI = '" & CSTIPI & "', PerIPI = " & _
+                        "@p0, CodEnq = @p1, CSTPIS = '" & CSTPIS & "', PerPIS = " & _
+                         "@p2, CSTCOFINS = '" & CSTCOFINS & "', PerCOFINS = @p3" & _
+                         " where CodProd = " & intCodPro, txtAliquotaIPI.Text, txtCodEnq.Text, txtAliquotaPIS.Text, txtAliquotaCOFINS.Text)
                     End If
 
                     Dim dtNfe As DataTable = clsFuncoes.CarregarDataTable("SELECT Codigo FROM Nfe where CodProd = " & intCodPro)
                     If dtNfe.Rows.Count = 0 Then
-                        clsFuncoes.Inserir("INSERT INTO Nfe (CodProd, EXTIPI, Genero, CST, Origem, ModBC, ICMS, RedBC, " & _
+                        clsSqlParametros.Executar("INSERT INTO Nfe (CodProd, EXTIPI, Genero, CST, Origem, ModBC, ICMS, RedBC, " & _
                        "ModBCST, RedBCST, MVaST, CFOP, ICMSST, NCM, Regime, CalculoCred, CodigoANP, UFComb, Cest, " & _
-                       "PerFCPUF, PerICMSUF) VALUES (" & intCodPro & ",'" & txtEXTIPI.Text & "','" & txtGenero.Text & "','" & _
-                        CST & "','" & Origem & "','" & ModBC & "','" & txtNfeICMS.Text.Trim & "','" & txtRedBC.Text.Trim & "','" & _
-                        ModBCST & "','" & txtRedBCST.Text.Trim & "','" & txtMVAST.Text.Trim & "','" & strCfopDoProduto & "','" & _
-                       txtICMSST.Text.Trim & "','" & txtNfeNCM.Text.Trim & "','" & _
-                       cboRegime.Text & "','" & txtCalcCred.Text.Trim & "','" & cboCodigoANP.Text & "','" & cboUF.Text & "','" & txtCest.Text & _
-                       "','" & txtPerFCPUF.Text & "','" & txtPerICMSUF.Text & "')")
+                       "PerFCPUF, PerICMSUF) VALUES (" & intCodPro & ",@p0,@p1,'" & _
+                        CST & "','" & Origem & "','" & ModBC & "',@p2,@p3,'" & _
+                        ModBCST & "',@p4,@p5,'" & strCfopDoProduto & "'," & _
+                       "@p6,@p7,'" & _
+                       cboRegime.Text & "',@p8,@p9,@p10,@p11" & _
+                       ",@p12,@p13)", txtEXTIPI.Text, txtGenero.Text, txtNfeICMS.Text.Trim, txtRedBC.Text.Trim, txtRedBCST.Text.Trim, txtMVAST.Text.Trim, txtICMSST.Text.Trim, txtNfeNCM.Text.Trim, txtCalcCred.Text.Trim, cboCodigoANP.Text, cboUF.Text, txtCest.Text, txtPerFCPUF.Text, txtPerICMSUF.Text)
                     Else
-                        clsFuncoes.Atualizar("UPDATE Nfe SET EXTIPI = '" & txtEXTIPI.Text & "', Genero = '" & txtGenero.Text & "', CST = '" & _
-                        CST & "', Origem = '" & Origem & "', ModBC = '" & ModBC & "', ICMS = '" & txtNfeICMS.Text.Trim & "', RedBC = '" & _
-                         txtRedBC.Text.Trim & "', ModBCST = '" & ModBCST & "', RedBCST = '" & txtRedBCST.Text.Trim & "', " & _
-                         "MVaST = '" & txtMVAST.Text.Trim & "', CFOP = '" & strCfopDoProduto & "', ICMSST = '" & txtICMSST.Text.Trim & "', NCM = '" & _
-                        txtNfeNCM.Text.Trim & "', Regime = '" & _
-                        cboRegime.Text & "', CalculoCred = '" & txtCalcCred.Text.Trim & "', CodigoANP = '" & cboCodigoANP.Text & "', " & _
-                        "UFComb = '" & cboUF.Text & "', Cest = '" & txtCest.Text & "', PerFCPUF = '" & txtPerFCPUF.Text & "', PerICMSUF = '" & _
-                        txtPerICMSUF.Text & "' where CodProd = " & intCodPro)
+                        clsSqlParametros.Executar("UPDATE Nfe SET EXTIPI = @p0, Genero = @p1, CST = '" & _
+                        CST & "', Origem = '" & Origem & "', ModBC = '" & ModBC & "', ICMS = @p2, RedBC = " & _
+                         "@p3, ModBCST = '" & ModBCST & "', RedBCST = @p4, " & _
+                         "MVaST = @p5, CFOP = '" & strCfopDoProduto & "', ICMSST = @p6, NCM = " & _
+                        "@p7, Regime = '" & _
+                        cboRegime.Text & "', CalculoCred = @p8, CodigoANP = @p9, " & _
+                        "UFComb = @p10, Cest = @p11, PerFCPUF = @p12, PerICMSUF = " & _
+                        "@p13 where CodProd = " & intCodPro, txtEXTIPI.Text, txtGenero.Text, txtNfeICMS.Text.Trim, txtRedBC.Text.Trim, txtRedBCST.Text.Trim, txtMVAST.Text.Trim, txtICMSST.Text.Trim, txtNfeNCM.Text.Trim, txtCalcCred.Text.Trim, cboCodigoANP.Text, cboUF.Text, txtCest.Text, txtPerFCPUF.Text, txtPerICMSUF.Text)
                     End If
 
                 Else
@@ -310,35 +310,35 @@ Partial Public Class frmCadProduto
 
                     Dim dtTributos As DataTable = clsFuncoes.CarregarDataTable("SELECT Codigo FROM Tributos where CodProd = " & intCodPro)
                     If dtTributos.Rows.Count = 0 Then
-                        clsFuncoes.InserirAccess("INSERT INTO Tributos (CodProd, CSTIPI, PerIPI, CodEnq, CSTPIS, PerPIS, " & _
-                         "CSTCOFINS, PerCOFINS) Values (" & intCodPro & ",'" & CSTIPI & "','" & txtAliquotaIPI.Text & "','" & txtCodEnq.Text & "','" & _
-                         CSTPIS & "','" & txtAliquotaPIS.Text & "','" & CSTCOFINS & "','" & txtAliquotaCOFINS.Text & "')")
+                        clsSqlParametros.Executar("INSERT INTO Tributos (CodProd, CSTIPI, PerIPI, CodEnq, CSTPIS, PerPIS, " & _
+                         "CSTCOFINS, PerCOFINS) Values (" & intCodPro & ",'" & CSTIPI & "',@p0,@p1,'" & _
+                         CSTPIS & "',@p2,'" & CSTCOFINS & "',@p3)", txtAliquotaIPI.Text, txtCodEnq.Text, txtAliquotaPIS.Text, txtAliquotaCOFINS.Text)
                     Else
-                        clsFuncoes.AtualizarAccess("UPDATE Tributos SET CSTIPI = '" & CSTIPI & "', PerIPI = '" & _
-                        txtAliquotaIPI.Text & "', CodEnq = '" & txtCodEnq.Text & "', CSTPIS = '" & CSTPIS & "', PerPIS = '" & _
-                         txtAliquotaPIS.Text & "', CSTCOFINS = '" & CSTCOFINS & "', PerCOFINS = '" & txtAliquotaCOFINS.Text & _
-                         "' where CodProd = " & intCodPro)
+                        clsSqlParametros.Executar("UPDATE Tributos SET CSTIPI = '" & CSTIPI & "', PerIPI = " & _
+                        "@p0, CodEnq = @p1, CSTPIS = '" & CSTPIS & "', PerPIS = " & _
+                         "@p2, CSTCOFINS = '" & CSTCOFINS & "', PerCOFINS = @p3" & _
+                         " where CodProd = " & intCodPro, txtAliquotaIPI.Text, txtCodEnq.Text, txtAliquotaPIS.Text, txtAliquotaCOFINS.Text)
                     End If
 
                     Dim dtNfe As DataTable = clsFuncoes.CarregarDataTable("SELECT Codigo FROM Nfe where CodProd = " & intCodPro)
                     If dtNfe.Rows.Count = 0 Then
-                        clsFuncoes.InserirAccess("INSERT INTO Nfe (CodProd, EXTIPI, Genero, CST, Origem, ModBC, ICMS, RedBC, " & _
+                        clsSqlParametros.Executar("INSERT INTO Nfe (CodProd, EXTIPI, Genero, CST, Origem, ModBC, ICMS, RedBC, " & _
                        "ModBCST, RedBCST, MVaST, CFOP, ICMSST, NCM, Regime, CalculoCred, CodigoANP, UFComb, Cest, " & _
-                       "PerFCPUF, PerICMSUF) VALUES (" & intCodPro & ",'" & txtEXTIPI.Text & "','" & txtGenero.Text & "','" & _
-                        CST & "','" & Origem & "','" & ModBC & "','" & txtNfeICMS.Text.Trim & "','" & txtRedBC.Text.Trim & "','" & _
-                        ModBCST & "','" & txtRedBCST.Text.Trim & "','" & txtMVAST.Text.Trim & "','" & strCfopDoProduto & "','" & _
-                       txtICMSST.Text.Trim & "','" & txtNfeNCM.Text.Trim & "','" & _
-                       cboRegime.Text & "','" & txtCalcCred.Text.Trim & "','" & cboCodigoANP.Text & "','" & cboUF.Text & "','" & txtCest.Text & _
-                       "','" & txtPerFCPUF.Text & "','" & txtPerICMSUF.Text & "')")
+                       "PerFCPUF, PerICMSUF) VALUES (" & intCodPro & ",@p0,@p1,'" & _
+                        CST & "','" & Origem & "','" & ModBC & "',@p2,@p3,'" & _
+                        ModBCST & "',@p4,@p5,'" & strCfopDoProduto & "'," & _
+                       "@p6,@p7,'" & _
+                       cboRegime.Text & "',@p8,@p9,@p10,@p11" & _
+                       ",@p12,@p13)", txtEXTIPI.Text, txtGenero.Text, txtNfeICMS.Text.Trim, txtRedBC.Text.Trim, txtRedBCST.Text.Trim, txtMVAST.Text.Trim, txtICMSST.Text.Trim, txtNfeNCM.Text.Trim, txtCalcCred.Text.Trim, cboCodigoANP.Text, cboUF.Text, txtCest.Text, txtPerFCPUF.Text, txtPerICMSUF.Text)
                     Else
-                        clsFuncoes.AtualizarAccess("UPDATE Nfe SET EXTIPI = '" & txtEXTIPI.Text & "', Genero = '" & txtGenero.Text & "', CST = '" & _
-                        CST & "', Origem = '" & Origem & "', ModBC = '" & ModBC & "', ICMS = '" & txtNfeICMS.Text.Trim & "', RedBC = '" & _
-                         txtRedBC.Text.Trim & "', ModBCST = '" & ModBCST & "', RedBCST = '" & txtRedBCST.Text.Trim & "', " & _
-                         "MVaST = '" & txtMVAST.Text.Trim & "', CFOP = '" & strCfopDoProduto & "', ICMSST = '" & txtICMSST.Text.Trim & "', NCM = '" & _
-                        txtNfeNCM.Text.Trim & "', Regime = '" & _
-                        cboRegime.Text & "', CalculoCred = '" & txtCalcCred.Text.Trim & "', CodigoANP = '" & cboCodigoANP.Text & "', " & _
-                        "UFComb = '" & cboUF.Text & "', Cest = '" & txtCest.Text & "', PerFCPUF = '" & txtPerFCPUF.Text & "', PerICMSUF = '" & _
-                        txtPerICMSUF.Text & "' where CodProd = " & intCodPro)
+                        clsSqlParametros.Executar("UPDATE Nfe SET EXTIPI = @p0, Genero = @p1, CST = '" & _
+                        CST & "', Origem = '" & Origem & "', ModBC = '" & ModBC & "', ICMS = @p2, RedBC = " & _
+                         "@p3, ModBCST = '" & ModBCST & "', RedBCST = @p4, " & _
+                         "MVaST = @p5, CFOP = '" & strCfopDoProduto & "', ICMSST = @p6, NCM = " & _
+                        "@p7, Regime = '" & _
+                        cboRegime.Text & "', CalculoCred = @p8, CodigoANP = @p9, " & _
+                        "UFComb = @p10, Cest = @p11, PerFCPUF = @p12, PerICMSUF = " & _
+                        "@p13 where CodProd = " & intCodPro, txtEXTIPI.Text, txtGenero.Text, txtNfeICMS.Text.Trim, txtRedBC.Text.Trim, txtRedBCST.Text.Trim, txtMVAST.Text.Trim, txtICMSST.Text.Trim, txtNfeNCM.Text.Trim, txtCalcCred.Text.Trim, cboCodigoANP.Text, cboUF.Text, txtCest.Text, txtPerFCPUF.Text, txtPerICMSUF.Text)
                     End If
                 Else
                     MsgBox("Os dados não foram salvos!", MsgBoxStyle.Information)

@@ -119,13 +119,13 @@ Partial Public Class frmEmisaoNfe
                     ' when saved.
                     txtEndCli.Text = xTUnico.ToUpper().Replace("'", "´")
                     txtBairroCli.Text = xXBairUnico.ToUpper().Replace("'", "´")
-                    cboCidadeCli.Text = xXMunUnico.ToUpper().Replace("'", "´")
                     cboUFCli.Text = dadosEndereco("UF")
+                    cboCidadeCli.Text = xXMunUnico.ToUpper().Replace("'", "´")
 
                     txtNumCli.Focus()
 
                     'Busca Código do Município IBGE
-                    clsFuncoes.CodigoMunicipio(cboCidadeCli.Text, cboUFCli.Text)
+                    txtCodMunCli.Text = clsFuncoes.CodigoMunicipio(cboCidadeCli.Text, cboUFCli.Text)
 
                     If txtCepCli.Text = "" Then
                         clsFuncoes.CampoInvalido(txtCepCli, True)

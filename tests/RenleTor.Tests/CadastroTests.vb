@@ -141,4 +141,17 @@ Public Class CadastroTests
         Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM Cliente WHERE Nome = @p0", "CLIENTE " & Marca)))
     End Sub
 
+    ' A representative looked up by CPF (clsFuncoes.RetornarRepresentante) comes back whole though
+    ' some of its columns are empty.
+    <Fact>
+    Public Sub Representante_PeloCpf_VoltaComAsColunasVazias()
+        Sql("INSERT INTO Representante (Nome, Tel1, CPFFor) VALUES (@p0, '(19) 3333-4444', @p1)", "REP " & Marca, Cpf)
+        Try
+            Dim linha = RenleTor.clsFuncoes.RetornarRepresentante(Cpf)
+            Assert.Equal({"", "REP " & Marca, "(19) 3333-4444", "", "", Cpf}, {linha(1), linha(2), linha(3), linha(4), linha(5), linha(6)})
+        Finally
+            Sql("DELETE FROM Representante WHERE Nome = @p0", "REP " & Marca)
+        End Try
+    End Sub
+
 End Class

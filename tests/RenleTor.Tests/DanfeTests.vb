@@ -146,6 +146,35 @@ Public Class DanfeTests
         End Using
     End Sub
 
+    ' A voiding as the program saves it (procInut, in the NF-e namespace) read through the Access
+    ' method; the issuer comes from the authorised note in PastaAutorizadas.
+    <Fact>
+    Public Sub GerarInutilizacaoAccess_MostraAFaixaInutilizada()
+        Using pastas As New Pastas()
+            pastas.Gravar(Chave & "-procNfe.xml", NfeXml())
+            Dim inut = pastas.Arquivo("Arquivos", "35241122233300018155001000000015000000020-procInut.xml")
+            File.WriteAllText(inut, "<?xml version=""1.0"" encoding=""UTF-8""?><procInut xmlns=""http://www.portalfiscal.inf.br/nfe"" versao=""3.10"">" &
+                "<inutNFe versao=""3.10""><infInut Id=""ID35241122233300018155001000000015000000020""><tpAmb>2</tpAmb><xServ>INUTILIZAR</xServ><cUF>35</cUF><ano>24</ano>" &
+                "<CNPJ>11222333000181</CNPJ><mod>55</mod><serie>1</serie><nNFIni>15</nNFIni><nNFFin>20</nNFFin><xJust>Numeracao pulada por falha no sistema</xJust></infInut></inutNFe>" &
+                "<retInutNFe versao=""3.10""><infInut><tpAmb>2</tpAmb><cStat>102</cStat><xMotivo>Inutilizacao de numero homologado</xMotivo><cUF>35</cUF>" &
+                "<dhRecbto>2024-01-20T08:30:00-03:00</dhRecbto><nProt>135240000077777</nProt></infInut></retInutNFe></procInut>")
+            Sta(Sub()
+                    Using r As New Respondedor("OK")
+                        GerarDanfe.GerarInutilizacaoAccess(inut, False)
+                        Assert.Equal("", r.Todas())
+                    End Using
+                    Dim frm = FrmDanfe()
+                    Dim rel As CrystalReport2 = Membro(frm, "CrystalReportViewer1").ReportSource
+                    Assert.Equal("Inutilização de Numeração", Texto(rel, "txtTitulo"))
+                    Assert.Equal("35241122233300018155001000000015000000020", Texto(rel, "txtChave"))
+                    Assert.Equal("20/01/2024 08:30:00", Texto(rel, "txtEmissao"))
+                    Assert.Equal("Numeracao pulada por falha no sistema", Texto(rel, "txtJustificativa"))
+                    Assert.Equal("EMPRESA TESTE LTDA", Texto(rel, "txtRazaoEmitente"))
+                    frm.Dispose()
+                End Sub)
+        End Using
+    End Sub
+
     ' The local SMTP sink (Python's smtpd DebuggingServer) on a free port; it prints each message.
     Private Class SinkSmtp
         Implements IDisposable

@@ -45,9 +45,15 @@ Public Class EmissaoNfeTests
         If c.CodConfig <> 0 Then Sql("DELETE FROM Config WHERE Codigo = @p0", c.CodConfig)
     End Sub
 
-    ' A recipient typed in on the Destinatário tab and two items added on the Produtos tab.
-    Private Shared Sub Preencher(f As RenleTor.frmEmisaoNfe, c As Cenario)
-        Membro(f, "txtNomeCli").Text = "JOAO DA SILVA"
+    ' Exportacao.ExportarNotas (a module of the program), as the emission and frmGerarArquivo call it.
+    Private Shared Function Exportar(ordem As String) As Boolean
+        Return CBool(GetType(RenleTor.frmEmisaoNfe).Assembly.GetType("RenleTor.Exportacao").GetMethod("ExportarNotas").Invoke(Nothing, {ordem, ""}))
+    End Function
+
+    ' A recipient typed in on the Destinatário tab and two items added on the Produtos tab, the
+    ' first one's description retyped when one is given.
+    Private Shared Sub Preencher(f As RenleTor.frmEmisaoNfe, c As Cenario, Optional nome As String = "JOAO DA SILVA", Optional descricao As String = "")
+        Membro(f, "txtNomeCli").Text = nome
         Membro(f, "txtCPF").Text = "529.982.247-25"
         Membro(f, "txtEndCli").Text = "RUA DOS TESTES"
         Membro(f, "txtNumCli").Text = "123"
@@ -62,6 +68,7 @@ Public Class EmissaoNfeTests
         For i = 0 To c.Produtos.Count - 1
             Membro(f, "txtCodPro").Text = c.Produtos(i)
             Evento(f, "txtCodPro_Leave")
+            If i = 0 AndAlso descricao <> "" Then Membro(f, "txtNomePro").Text = descricao
             Membro(f, "txtQtd").Text = If(i = 0, "4", "10")
             Evento(f, "btnAdd_Click")
         Next
@@ -69,6 +76,7 @@ Public Class EmissaoNfeTests
 
     ' Salvar keeps the NF-e as PENDENTE with its items and number; the next opening of the screen
     ' brings the draft back, and saving it again keeps it (a typed-in recipient has no CodCli).
+    ' Apostrophes in the recipient's name and an item's description are saved as typed.
     <Fact>
     Public Sub RascunhoSalvoERetomado()
         Sta(Sub()
@@ -77,7 +85,7 @@ Public Class EmissaoNfeTests
                     Preparar(c)
                     Using r As New Respondedor("OK")
                         Dim f = TelaDeEmissao()
-                        Preencher(f, c)
+                        Preencher(f, c, "JOAO D'AVILA", "PARAFUSO 1/4' SEXTAVADO")
                         Assert.Equal(2, CType(Membro(f, "tbItens"), DataTable).Rows.Count)
                         Dim numero = Membro(f, "txtNumNF").Text
                         Evento(f, "btnSalvar_ItemClick")
@@ -85,10 +93,11 @@ Public Class EmissaoNfeTests
                         Assert.Equal("PENDENTE", Sql("SELECT Status FROM TotalNfe WHERE CodEmitente = @p0", c.CodEmitente))
                         Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM ItensNfe WHERE CodEmitente = @p0", c.CodEmitente)))
                         Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM Ordens WHERE Tabela = 'Nfe' AND CodEmitente = @p0", c.CodEmitente)))
+                        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM ItensNfe WHERE Produto = 'PARAFUSO 1/4'' SEXTAVADO' AND CodEmitente = @p0", c.CodEmitente)))
 
                         Dim g = TelaDeEmissao()
                         Assert.NotSame(f, g)
-                        Assert.Equal("JOAO DA SILVA", Membro(g, "txtNomeCli").Text)
+                        Assert.Equal("JOAO D'AVILA", Membro(g, "txtNomeCli").Text)
                         Assert.Equal(numero, Membro(g, "txtNumNF").Text)
                         Assert.Equal(2, CType(Membro(g, "tbItens"), DataTable).Rows.Count)
                         Assert.Equal(18.0, CDbl(Membro(g, "txtTotalNota").Text))
@@ -142,7 +151,56 @@ Public Class EmissaoNfeTests
                     Assert.Equal("18.00", xml.SelectSingleNode("/n:NFe/n:infNFe/n:total/n:ICMSTot/n:vProd", ns).InnerText)
                     Assert.Equal("18.00", xml.SelectSingleNode("/n:NFe/n:infNFe/n:total/n:ICMSTot/n:vNF", ns).InnerText)
                     Assert.Equal("52998224725", xml.SelectSingleNode("/n:NFe/n:infNFe/n:dest/n:CPF", ns).InnerText)
+
+                    ' Written again from the saved rows with a base for the destination state's ICMS
+                    ' on the first item only: the second item carries no ICMSUFDest group. An order
+                    ' with no saved NF-e writes nothing and says so.
+                    Dim primeiro = Sql("SELECT MIN(Codigo) FROM ItensNfe WHERE CodEmitente = @p0", c.CodEmitente)
+                    Sql("UPDATE ItensNfe SET ValBCUFDest = '10,00', PerFCPUFDest = '2,00', PerICMSUFDest = '18,00', PerICMSInter = '12,00', PerICMSInterPart = '100,00', " &
+                        "ValFCPUFDest = '0,20', ValICMSUFDest = '0,60', ValICMSUFRemet = '0,00' WHERE Codigo = @p0", primeiro)
+                    Dim ordem = CStr(Sql("SELECT CodOrdem FROM TotalNfe WHERE CodEmitente = @p0", c.CodEmitente))
+                    Assert.True(Exportar(ordem))
+                    Using conteudo = File.OpenRead(arquivo)
+                        xml.Load(conteudo)
+                    End Using
+                    itens = xml.SelectNodes("/n:NFe/n:infNFe/n:det", ns)
+                    Assert.Equal(1, itens(0).SelectNodes(".//n:ICMSUFDest", ns).Count)
+                    Assert.Equal(0, itens(1).SelectNodes(".//n:ICMSUFDest", ns).Count)
+                    Assert.False(Exportar(CStr(CLng(ordem) + 1)))
                 Finally
+                    Apagar(c)
+                End Try
+            End Sub)
+    End Sub
+
+    ' Leaving the CEP field fills the address from the look-up; a CEP of another state than the
+    ' one selected changes the state and keeps the city it brought, with its IBGE code.
+    <Fact>
+    Public Sub CepDeOutroEstadoPreencheEnderecoECidade()
+        Sta(Sub()
+                Dim c As New Cenario
+                Try
+                    Preparar(c)
+                    Sql("INSERT INTO Cidade (Nome, UF, CodIBGE) VALUES ('RIO DE JANEIRO', 'RJ', '3304557')")
+                    RenleTor.modFuncoes.ValidarCep = True
+                    ' The look-up service (stubs/WebServices), as the program's app.config names it.
+                    Dim ajustes = CType(GetType(RenleTor.dsJalteTor).Assembly.GetType("RenleTor.My.MySettings").GetProperty("Default").GetValue(Nothing), System.Configuration.ApplicationSettingsBase)
+                    ajustes("UrlBuscaCep") = "http://127.0.0.1:18085/cep/xml/"
+                    Dim f = TelaDeEmissao()
+                    Membro(f, "cboUFCli").Text = "SP"
+                    Membro(f, "txtCepCli").Text = "20040-020"
+                    Using r As New Respondedor("OK")
+                        Evento(f, "txtCepCli_Leave")
+                        Assert.Equal("", r.Todas())
+                    End Using
+                    Assert.Equal("AVENIDA RIO BRANCO", Membro(f, "txtEndCli").Text)
+                    Assert.Equal("RJ", Membro(f, "cboUFCli").Text)
+                    Assert.Equal("RIO DE JANEIRO", Membro(f, "cboCidadeCli").Text)
+                    Assert.Equal("3304557", Membro(f, "txtCodMunCli").Text)
+                    f.Dispose()
+                Finally
+                    RenleTor.modFuncoes.ValidarCep = False
+                    Sql("DELETE FROM Cidade WHERE Nome = 'RIO DE JANEIRO' AND CodIBGE = '3304557'")
                     Apagar(c)
                 End Try
             End Sub)

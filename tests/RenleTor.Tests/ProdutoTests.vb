@@ -171,9 +171,11 @@ Public Class ProdutoTests
                                Membro(f, "btnAlterar").PerformClick()
                                Assert.Equal(Marca & " A", CStr(Membro(f, "txtNome").Text))
                                Membro(f, "txtVal").Text = "18,00"
+                               Membro(f, "txtCest").Text = "280010'"    ' a tax field: saved as typed, logged by no row
                                Membro(f, "btnSalvar").PerformClick()
                                Assert.Contains("Produto " & Marca & " A alterado com sucesso!", u.Todos())
                                Assert.Equal(18D, CDec(Sql("SELECT Valor FROM Produto WHERE Codigo = @p0", cod)))
+                               Assert.Equal("280010'", CStr(Sql("SELECT Cest FROM Nfe WHERE CodProd = @p0", cod)))
                                Assert.Equal(1, Contar("Log WHERE Motivo = 'ALTERAÇÃO' AND (Antigo LIKE @p0 OR Novo LIKE @p0)", "%" & Marca & " A%"))
                                Assert.Equal(1, Contar("Log WHERE Motivo = 'ALTERAÇÃO' AND Coluna = 'VALOR VENDA' AND Antigo = @p0", "15,00 - " & Marca & " A"))
                            End Sub)

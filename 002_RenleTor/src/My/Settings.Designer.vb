@@ -154,6 +154,15 @@ Namespace My
                 Return CType(Me("UrlBuscaCep2"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=SERVER;Initial Catalog=dbLoja1;Persist Security Info=True;User ID=sa;Password=YOUR_PASSWORD")>  _
+        Public ReadOnly Property StringOutroBD() As String
+            Get
+                Return CType(Me("StringOutroBD"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
